@@ -1,0 +1,7 @@
+Public Class cExcelExemplos
+
+    Public Sub New()
+
+    End Sub
+
+End Class

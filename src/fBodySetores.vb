@@ -1,0 +1,11 @@
+Public Class fBodySetores
+
+    Private Sub btnFinanceiro_Click(sender As Object, e As EventArgs) Handles btnFinanceiro.Click
+        mForms.cForms.openChildForm(ml_Financeiro, fPrincipal.pnlMenuL)
+        mForms.cForms.openChildForm(fBodyFinanceiro, fPrincipal.pnlBody)
+        ' Once the financial sector opens, the fixed side menu replaces the toggle.
+        fPrincipal.pnlMenuLFixo.Visible = True
+        fPrincipal.btnMenuH.Visible = False
+    End Sub
+
+End Class
