@@ -1,0 +1,34 @@
+-- SolviVo schema: the tables and columns the program reads and writes, and the rows a first start needs.
+-- Loaded by .ci/run (and by hand, see README) into the database `veltatia`.
+SET NAMES utf8mb4;
+CREATE DATABASE IF NOT EXISTS veltatia CHARACTER SET utf8mb4 COLLATE utf8mb4_general_ci;
+USE veltatia;
+
+-- ===== start and administration (issues 2, 5) =====
+
+
+-- ===== shared helpers and look-ups (issue 3) =====
+
+
+-- ===== sales and clients (issue 6) =====
+
+
+-- ===== payments, till and cash (issue 7) =====
+
+
+-- ===== finance (issue 8) =====
+
+
+-- ===== stock, products and purchases (issue 9) =====
+
+
+-- ===== service orders and maintenance (issue 10) =====
+
+
+-- ===== fiscal documents (issue 11) =====
+
+
+-- ===== first-start rows =====
+
+
+-- ===== database user that cBancoDados.OpenBD uses by default =====
