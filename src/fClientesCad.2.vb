@@ -9,6 +9,7 @@ Imports Newtonsoft.Json.Linq
 
 Partial Public Class fClientesCad
     Inherits System.Windows.Forms.Form
+    Private gr, gs, gt, gu As Integer
 
     ''' <summary>
     ''' Drags the window by its title label. While no button is down, the cursor's position inside

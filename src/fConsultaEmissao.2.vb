@@ -1,5 +1,6 @@
 Partial Public Class fConsultaEmissao
     Inherits System.Windows.Forms.Form
+    Private ez, fa, fb, fc As Integer
 
 #Region "Movimentação do form"
     ''' <summary>

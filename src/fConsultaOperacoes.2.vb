@@ -2,6 +2,7 @@ Imports MySql.Data.MySqlClient
 
 Partial Public Class fConsultaOperacoes
     Inherits System.Windows.Forms.Form
+    Private fd, fe, ff, fg As Integer
 
     ''' <summary>
     ''' With no button held, the pointer offset is stored; while dragging, the form moves by the

@@ -1,5 +1,6 @@
 Partial Public Class fConsultaPagar
     Inherits System.Windows.Forms.Form
+    Private dg, dh, di, dj As Integer
 
     ''' <summary>
     ''' While no button is down, this stores the grab point. While dragging, it moves the form by

@@ -5,6 +5,7 @@ Imports SolviVo.mFuncoes
 
 Partial Public Class fDemonstrativoCaixa
     Inherits System.Windows.Forms.Form
+    Private dx, dy, dz, ea As Integer
 
     ''' <summary>
     ''' While no button is held, the cursor position is stored as the grab offset. During a drag the

@@ -1,5 +1,6 @@
 Partial Public Class fEmissaoNFe
     Inherits System.Windows.Forms.Form
+    Private fh, fi, fj, fk As Integer
 
     ''' <summary>
     ''' With no button held the cursor offset is stored; while dragging, the form moves by the

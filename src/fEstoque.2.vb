@@ -2,6 +2,7 @@ Imports System.Text.RegularExpressions
 Imports MySql.Data.MySqlClient
 Partial Public Class fEstoque
     Inherits System.Windows.Forms.Form
+    Private bv, bw, bx, bz As Integer
 
     Private Sub lblTitulo_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblTitulo.MouseMove
         If e.Button = Windows.Forms.MouseButtons.None Then

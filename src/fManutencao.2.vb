@@ -1,5 +1,6 @@
 Partial Public Class fManutencao
     Inherits System.Windows.Forms.Form
+    Private gf, gg, gh, gi As Integer
 
     Private Sub lblTitulo_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblTitulo.MouseMove
         If e.Button = Windows.Forms.MouseButtons.None Then

@@ -1,5 +1,6 @@
 Partial Public Class fOperacoesInt
     Inherits System.Windows.Forms.Form
+    Private fl, fm, fn, fo As Integer
 
     ''' <summary>
     ''' While no button is down, this records where the cursor is on the label. While any button is

@@ -1,5 +1,6 @@
 Partial Public Class fPagamentos
     Inherits System.Windows.Forms.Form
+    Private fp, fq, fr, fs As Integer
 
     Private Sub lblTitulo_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles lblTitulo.MouseMove
         ' While no button is held, this only records the grab point. Once dragged, the form moves

@@ -2,6 +2,7 @@ Imports MySql.Data.MySqlClient
 
 Partial Public Class fPagamentosCons
     Inherits System.Windows.Forms.Form
+    Private eb, ec, ed, ee As Integer
 
     'Movimentação do form
     Private Sub lblTitulo_MouseMove(sender As Object, e As MouseEventArgs) Handles lblTitulo.MouseMove

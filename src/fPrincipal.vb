@@ -5,6 +5,16 @@ Public Class fPrincipal
     ''' </summary>
     Private currentMenu As Form = Nothing
 
+    ''' <summary>
+    ''' The look-up dialog, as the default instance: after a caller disposes it, the next use
+    ''' opens a fresh one.
+    ''' </summary>
+    Public ReadOnly Property pGeral As pGeral
+        Get
+            Return My.Forms.pGeral
+        End Get
+    End Property
+
     Private Sub fPrincipal_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         'Top, Left
         Me.Top = 0

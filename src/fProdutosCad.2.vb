@@ -8,6 +8,7 @@ Imports System.Math
 
 Partial Public Class fProdutosCad
     Inherits System.Windows.Forms.Form
+    Private ci, cj, ck, cl As Integer
 
     Private Sub lblTitulo_MouseMove(sender As Object, e As MouseEventArgs) Handles lblTitulo.MouseMove
         If e.Button = Windows.Forms.MouseButtons.None Then
