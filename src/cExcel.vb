@@ -8,6 +8,7 @@ Public Class cExcel
     ''' </summary>
     Public Class CellProperties
         Public Enum CellFormat
+            Nenhum = -1
             Text = 0
             Numeric = 1
             Moeda = 2

@@ -177,7 +177,7 @@ Partial Public Class fClientesCad
             If grdOperacoes.Rows(i).Cells("cSituacao").FormattedValue = "2" Then
                 For n As Integer = 0 To grdOperacoes.Columns.Count - 1
                     grdOperacoes.Rows(i).Cells(n).Style.ForeColor = System.Drawing.Color.Firebrick
-                    grdOperacoes.Rows(i).Cells(n).Style.Font = New Font("Segoe UI", 10, FontStyle.Italic + FontStyle.Strikeout)
+                    grdOperacoes.Rows(i).Cells(n).Style.Font = New Font("Segoe UI", 10, FontStyle.Italic Or FontStyle.Strikeout)
                 Next
             End If
 

@@ -424,7 +424,7 @@ Partial Public Class fConsultaPagar
         Dim vContQuit As Double = 0
         Dim vContAbert As Double = 0
 
-        For X = 0 To grdContas.Rows.Count - 1
+        For X As Integer = 0 To grdContas.Rows.Count - 1
 
             Dim oFonte As New Font("Segoe UI", 12)
 

@@ -1,0 +1,17 @@
+#!/usr/bin/env bash
+# Builds the program, its stand-ins and the tests, then runs the tests under Mono and Xvfb against MariaDB
+# (database veltatia on 127.0.0.1, loaded from db/schema.sql). Prints "N passed, N failed" last.
+set -uo pipefail
+cd "$(dirname "$0")/.."
+dotnet build tests/SolviVo.Tests -nologo -v q || exit 1
+pkgs="${NUGET_PACKAGES:-$HOME/.nuget/packages}"
+cd tests/SolviVo.Tests/bin/Debug/net48
+LANG=pt_BR.UTF-8 MONO_IOMAP=all xvfb-run -a mono "$pkgs/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
+    SolviVo.Tests.dll -noshadow -parallel none 2>&1 | tee /tmp/solvivo-tests.log
+line=$(grep -E "Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+" /tmp/solvivo-tests.log | tail -1)
+total=$(sed -E 's/.*Total: ([0-9]+).*/\1/' <<<"$line"); errors=$(sed -E 's/.*Errors: ([0-9]+).*/\1/' <<<"$line")
+failed=$(sed -E 's/.*Failed: ([0-9]+).*/\1/' <<<"$line"); skipped=$(sed -E 's/.*Skipped: ([0-9]+).*/\1/' <<<"$line")
+if [ -z "$line" ]; then total=0; errors=1; failed=0; skipped=0; fi
+failed=$((failed + errors))
+echo "$((total - failed - skipped)) passed, $failed failed"
+[ "$failed" -eq 0 ] && [ "$total" -gt 0 ]
