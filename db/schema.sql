@@ -8,6 +8,35 @@ USE veltatia;
 
 
 -- ===== shared helpers and look-ups (issue 3) =====
+-- Code/description tables edited by fCadastroSimples and searched through pGeral.
+CREATE TABLE IF NOT EXISTS profissoes (
+  Id INT AUTO_INCREMENT PRIMARY KEY,
+  Codigo VARCHAR(20) NOT NULL DEFAULT '',
+  Descricao VARCHAR(100) NOT NULL DEFAULT '',
+  KEY ix_profissoes_codigo (Codigo)
+) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
+
+CREATE TABLE IF NOT EXISTS clientes_esportes (
+  Id INT AUTO_INCREMENT PRIMARY KEY,
+  Codigo VARCHAR(20) NOT NULL DEFAULT '',
+  Descricao VARCHAR(100) NOT NULL DEFAULT '',
+  KEY ix_clientes_esportes_codigo (Codigo)
+) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
+
+CREATE TABLE IF NOT EXISTS fabricantes (
+  Id INT AUTO_INCREMENT PRIMARY KEY,
+  Codigo VARCHAR(20) NOT NULL DEFAULT '',
+  Descricao VARCHAR(100) NOT NULL DEFAULT '',
+  KEY ix_fabricantes_codigo (Codigo)
+) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
+
+CREATE TABLE IF NOT EXISTS centrocusto (
+  Id INT AUTO_INCREMENT PRIMARY KEY,
+  Codigo VARCHAR(20) NOT NULL DEFAULT '',
+  Descricao VARCHAR(100) NOT NULL DEFAULT '',
+  KEY ix_centrocusto_codigo (Codigo)
+) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
+
 
 
 -- ===== sales and clients (issue 6) =====

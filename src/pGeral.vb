@@ -142,8 +142,9 @@ Public Class pGeral
         If vTabela = "" Or vCampoLike = "" Then Exit Sub
 
         ' The list is ordered by the first column, the code (caixas has CodigoCaixa, not Codigo).
+        ' A caller's vWhere may bring its own "Order by".
         Dim vOrdem As String = ""
-        If Me.grdPesquisa.Columns.Count > 0 Then
+        If Me.grdPesquisa.Columns.Count > 0 And InStr(vWhere, "order by", CompareMethod.Text) = 0 Then
             vOrdem = " Order by " & Me.grdPesquisa.Columns(0).DataPropertyName
         End If
 
