@@ -8,7 +8,6 @@ Imports MySql.Data.MySqlClient
 ''' </summary>
 Public Class fCadastroSimples
 
-    Private vLoad As Boolean = False
     Dim vlADOCom As cBancoDados
 
     Public vTabela As String = ""
@@ -41,13 +40,8 @@ Public Class fCadastroSimples
         Me.Close()
     End Sub
 
-    Private Sub fMe_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
-        Abre_Conexao()
-
-        If vLoad = False Then
-            vLoad = True
-            Limpa_Tela()
-        End If
+    Private Sub fMe_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Limpa_Tela()
     End Sub
 
     Private Sub fMe_KeyPress(sender As Object, e As KeyPressEventArgs) Handles MyBase.KeyPress

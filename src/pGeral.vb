@@ -8,7 +8,6 @@ Imports MySql.Data.MySqlClient
 ''' </summary>
 Public Class pGeral
 
-    Private vLoad As Boolean = False
     Dim vlADOCom As cBancoDados
 
     Public vTabela As String = ""
@@ -45,22 +44,20 @@ Public Class pGeral
         Me.Hide()
     End Sub
 
+    ' The first load runs on Load, raised by the first Show; Activated needs a window manager under X.
+    Private Sub pGeral_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Abre_Conexao()
+        PLoad()
+        Me.Top = fPrincipal.Top + fPrincipal.pnlTitulo.Height + ((fPrincipal.pnlBody.Height - Me.Height) / 4)
+        Me.Left = (fPrincipal.Width - Me.Width) - 20
+        cForms.DrawBoderAddPnl(Me.pnlBody, Color.Silver)
+        Me.ActiveControl = Me.txtPesquisa
+    End Sub
+
     Private Sub pGeral_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
         Abre_Conexao()
-
-        If vLoad = False Then
-            PLoad()
-            vLoad = True
-            Me.Top = fPrincipal.Top + fPrincipal.pnlTitulo.Height + ((fPrincipal.pnlBody.Height - Me.Height) / 4)
-            Me.Left = (fPrincipal.Width - Me.Width) - 20
-            Application.DoEvents()
-            cForms.DrawBoderAddPnl(Me.pnlBody, Color.Silver)
-        Else
-            Application.DoEvents()
-        End If
-
+        Application.DoEvents()
         Me.txtPesquisa.SetFocus()
-
     End Sub
 
     Private Sub Abre_Conexao()
