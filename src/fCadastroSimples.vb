@@ -11,6 +11,7 @@ Public Class fCadastroSimples
     Dim vlADOCom As cBancoDados
 
     Public vTabela As String = ""
+    Private vTabelaLista As String = ""   'tabela listada na grade
 
     Private Sub lblTitulo_MouseMove(sender As Object, e As MouseEventArgs) Handles lblTitulo.MouseMove
         Static x As Single
@@ -42,6 +43,11 @@ Public Class fCadastroSimples
 
     Private Sub fMe_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Limpa_Tela()
+    End Sub
+
+    ' The open form can be called again for another table.
+    Private Sub fMe_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        If vTabela <> vTabelaLista Then Limpa_Tela()
     End Sub
 
     Private Sub fMe_KeyPress(sender As Object, e As KeyPressEventArgs) Handles MyBase.KeyPress
@@ -79,6 +85,7 @@ Public Class fCadastroSimples
         If vTabela = "" Then Exit Sub
         Dim vlDataT As DataTable = vlADOCom.FillTable(vTabela, "Order by Codigo")
         grdCadastro.DataSource = vlDataT
+        vTabelaLista = vTabela
         grdCadastro.ClearSelection()
     End Sub
 
