@@ -4,6 +4,7 @@
 
 Imports System.Drawing
 Imports System.Drawing.Imaging
+Imports System.IO
 Imports ZXing
 
 Namespace BarcodeLib
@@ -109,7 +110,11 @@ Namespace BarcodeLib
                 Case SaveTypes.UNSPECIFIED : vFormato = EncodedImage.RawFormat
                 Case Else : vFormato = ImageFormat.Jpeg
             End Select
-            EncodedImage.Save(Filename, vFormato)
+            ' Written through a managed stream, so the file goes where the path says under Mono too
+            ' (Image.Save(path) hands the path to the native library as it is).
+            Using vArquivo As FileStream = File.Create(Filename)
+                EncodedImage.Save(vArquivo, vFormato)
+            End Using
         End Sub
 
     End Class

@@ -6,7 +6,6 @@
 
 Imports System.Drawing
 Imports System.Globalization
-Imports System.IO
 Imports System.Runtime.InteropServices
 Imports ClosedXML.Excel
 
@@ -80,7 +79,7 @@ Namespace Microsoft.Office.Interop.Excel
         End Property
 
         Public Function Open(ByVal Filename As String) As Workbook
-            Dim vBook As New Workbook(vApp, New XLWorkbook(Filename), Path.GetFullPath(Filename))
+            Dim vBook As New Workbook(vApp, New XLWorkbook(Filename), Filename)
             Lista.Add(vBook)
             Return vBook
         End Function
@@ -132,7 +131,7 @@ Namespace Microsoft.Office.Interop.Excel
                           Optional ByVal ConflictResolution As Object = Nothing, Optional ByVal AddToMru As Object = Nothing,
                           Optional ByVal TextCodepage As Object = Nothing, Optional ByVal TextVisualLayout As Object = Nothing,
                           Optional ByVal Local As Object = Nothing)
-            vArquivo = Path.GetFullPath(CStr(Filename))
+            vArquivo = CStr(Filename)
             XL.SaveAs(vArquivo)
         End Sub
 
