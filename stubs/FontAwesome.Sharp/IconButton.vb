@@ -19,6 +19,7 @@ Namespace FontAwesome.Sharp
         Private vIconSize As Integer = 48
         Private vFlip As FlipOrientation = FlipOrientation.Normal
         Private vRotation As Double = 0
+        Private vImagemIcone As Image
 
         <DefaultValue(GetType(IconChar), "None")>
         Public Property IconChar As IconChar
@@ -79,12 +80,18 @@ Namespace FontAwesome.Sharp
             End Set
         End Property
 
+        ''' <summary>
+        ''' Redraws the mark; an Image the button was given by other code stays while there is
+        ''' no icon to draw.
+        ''' </summary>
         Private Sub AtualizaImagem()
-            Dim vAnterior As Image = Me.Image
+            Dim vAnterior As Image = vImagemIcone
             If vIconChar = IconChar.None OrElse vIconSize <= 0 Then
-                Me.Image = Nothing
+                vImagemIcone = Nothing
+                If Me.Image Is vAnterior Then Me.Image = Nothing
             Else
-                Me.Image = DesenhaMarca(vIconChar, vIconColor, vIconSize, vFlip, vRotation)
+                vImagemIcone = DesenhaMarca(vIconChar, vIconColor, vIconSize, vFlip, vRotation)
+                Me.Image = vImagemIcone
             End If
             If vAnterior IsNot Nothing Then vAnterior.Dispose()
         End Sub
