@@ -135,8 +135,9 @@ Namespace mForms
 
         Private Sub frmCamposJSon(ByVal varControle As Control, ByVal varJSon As cJSon)
             For Each vC As Control In varControle.Controls
-                If String.IsNullOrEmpty(vC.Name) Then Continue For
-                If frmE_PN_Text(vC) Then
+                If String.IsNullOrEmpty(vC.Name) Then
+                    If vC.HasChildren AndAlso Not TypeOf vC Is DataGridView Then frmCamposJSon(vC, varJSon)
+                ElseIf frmE_PN_Text(vC) Then
                     Dim vObj As Object = vC
                     varJSon.AddJSon(vC.Name, CStr(vObj.Text))
                 ElseIf TypeOf vC Is TextBoxBase OrElse TypeOf vC Is Label OrElse TypeOf vC Is ComboBox Then
@@ -259,7 +260,7 @@ Namespace mForms
 
         Private Function cboTexto(ByVal varValor As Object) As String
             If IsNothing(varValor) OrElse IsDBNull(varValor) Then Return ""
-            Return CStr(varValor)
+            Return varValor.ToString
         End Function
 
         <Extension>

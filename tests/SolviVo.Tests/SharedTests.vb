@@ -1,0 +1,59 @@
+Imports SolviVo.mForms
+
+''' <summary>
+''' Regras comuns em que as telas se apoiam: formatos pt-BR de moeda e data, conferência de
+''' CPF/CNPJ, escolha de item de combo por valor ou texto e a cifra das senhas gravadas.
+''' </summary>
+Public Class SharedTests
+
+    <Fact>
+    Public Sub Moeda_e_datas_no_formato_da_tela_e_do_MySQL()
+        Assert.Equal("1.234,56", cFormat.Moeda(1234.556))
+        Assert.Equal("1.234,56", cFormat.Moeda("1234,56", "", -1))
+        Assert.Equal("0,00", cFormat.Moeda("", "0,00", -1))
+        Assert.Equal("1234.50", cFormat.MoedaMySQL("1.234,5", ""))
+
+        Assert.Equal("05/03/2024", cFormat.Data(New Date(2024, 3, 5)))
+        Assert.Equal("05/03/2024", cFormat.Data("05032024"))
+        Assert.Equal("", cFormat.Data("31/02/2024"))
+        Assert.Equal("2024-03-05", cFormat.DataMySQL("05/03/2024"))
+    End Sub
+
+    <Fact>
+    Public Sub Confere_CPF_CNPJ_pelos_digitos_verificadores()
+        Assert.True(cFormat.Confere_CPF_CNPJ("529.982.247-25"))
+        Assert.True(cFormat.Confere_CPF_CNPJ("11222333000181"))
+        Assert.False(cFormat.Confere_CPF_CNPJ("529.982.247-24"))
+        Assert.False(cFormat.Confere_CPF_CNPJ("11.222.333/0001-80"))
+        Assert.False(cFormat.Confere_CPF_CNPJ("111.111.111-11"))
+        Assert.Equal("11.222.333/0001-81", cFormat.Format_CPFCNPJ("11222333000181", False))
+    End Sub
+
+    <Fact>
+    Public Sub SetIndex_escolhe_por_valor_ou_por_texto()
+        Using vCbo As New ComboBox
+            cCombobox.AddItem(vCbo, "Venda Reserva", "VDR")
+            cCombobox.AddItem(vCbo, "Pedidos", "VND")
+            vCbo.Items.Add("                  4,75")
+
+            Assert.Equal(1, cCombobox.SetIndex(vCbo, "VND", -1))
+            Assert.Equal("Pedidos", cCombobox.GetTexto(vCbo))
+            Assert.Equal(0, cCombobox.SetIndex(vCbo, "Venda Reserva", -1))
+            Assert.Equal("VDR", cCombobox.GetValue(vCbo))
+            Assert.Equal(2, vCbo.SetIndex("4,75", 0))
+            Assert.Equal(-1, cCombobox.SetIndex(vCbo, "Outro", -1))
+            Assert.Equal("", cCombobox.GetValue(vCbo))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Cripto_e_DesCripto_voltam_ao_texto_com_o_mesmo_tamanho()
+        For Each vTexto As String In {"(default)", "usuario_bd", "4106902", "Senha#123"}
+            Dim vCifrado As String = cFuncoes.Cripto(vTexto)
+            Assert.Equal(vTexto.Length, vCifrado.Length)
+            Assert.NotEqual(vTexto, vCifrado)
+            Assert.Equal(vTexto, cFuncoes.DesCripto(vCifrado))
+        Next
+    End Sub
+
+End Class
