@@ -32,6 +32,7 @@ Public Module mWebRequest
         End Function
 
         Private Function CriaRequest(ByVal varURL As String, ByVal varMetodo As String, ByVal varTimeOut As Integer) As HttpWebRequest
+            ServicePointManager.SecurityProtocol = ServicePointManager.SecurityProtocol Or SecurityProtocolType.Tls12
             Dim vReq As HttpWebRequest = CType(WebRequest.Create(varURL), HttpWebRequest)
             vReq.Method = varMetodo
             If varTimeOut > 0 Then
