@@ -10,7 +10,10 @@ Module app
     Sub Main()
         Application.EnableVisualStyles()
         Application.SetCompatibleTextRenderingDefault(False)
-        SetProcessDpiAwareness(DpiAwareness.PerMonitorAware)
+        Try
+            SetProcessDpiAwareness(DpiAwareness.PerMonitorAware)
+        Catch ex As Exception   ' Shcore.dll existe só no Windows 8.1 ou superior
+        End Try
 
         'Verifica DLLs => Tive que colocar a verificação aqui pois o SolviVo.exe perde a sua referência aqui!
         Dim vArq = ""

@@ -17,8 +17,8 @@ Public Class cAuth
     End Sub
 
     Public Sub New()
-        vlADOComUser = New cBancoDados(Nothing)
-        vgADOComAuth = New cBancoDados(Nothing)
+        vlADOComUser = New cBancoDados(CType(Nothing, MySqlConnection))
+        vgADOComAuth = New cBancoDados(CType(Nothing, MySqlConnection))
 
         vgUsuario = New cUsuario
     End Sub

@@ -88,7 +88,7 @@ Public Class cPNAuth
 
             ' Days between due date and now. Positive means overdue, zero or negative means not
             ' yet due.
-            Dim xdias As Long = DateDiff(DateInterval.Day, DataVencimento, DateTime.Now)
+            Dim xdias As Long = DateDiff(DateInterval.Day, DataVencimento.Value, DateTime.Now)
             ' Simple interest of 4% per 30 days. Example: 300.00 overdue 15 days gives
             ' 300*4/100/30*15 = 6.00, so ValorAtual = 306.00.
             Dim xJurosDia As Double = ValorOriginal * 4 / 100 / 30 * xdias               '-> Fixo em 4% ao mês depois da data vencimento
@@ -299,7 +299,7 @@ Public Class cPNAuth
         ' open invoice DiasPendente comes out negative and is clamped to 0.
         Dim vMaxData As Date = Date.Now.AddYears(5)
 
-        For x = 0 To xJsC.vJArray.Count - 1
+        For x As Integer = 0 To xJsC.vJArray.Count - 1
             Dim xJsV As New cJSon(xJsC.vJArray.Item(x))
 
             Dim xCobV As New Cobranca

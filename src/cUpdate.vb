@@ -43,7 +43,7 @@ Public Class cUpdate
 
         For i = 0 To 5
             Dim vIDupd As Integer = cProcessos.ProcuraID("PNUpdater")
-            If vIDupd <> 0 Then
+            If vIDupd <> -1 Then
                 Application.Exit()
                 End
             Else

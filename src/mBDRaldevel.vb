@@ -187,7 +187,7 @@ Module mBDRaldevel
     End Function
 
     Public Function Confere_ClientesCodigoxIDs(Optional varConfereConfig As Boolean = True) As Boolean
-        Dim cADO As New cBancoDados(Nothing)
+        Dim cADO As New cBancoDados(CType(Nothing, MySqlConnection))
         Dim varSQL As String
 
         ' Any client whose id differs from its Codigo fails the check at once.

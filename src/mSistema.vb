@@ -47,7 +47,7 @@ Module mSistema
         vlblStatus.Text = "Conectando ao servidor .... a1"
         Application.DoEvents()
 
-        Dim ctaBanco As New SolviVo.cBancoDados(Nothing)
+        Dim ctaBanco As New SolviVo.cBancoDados(CType(Nothing, MySql.Data.MySqlClient.MySqlConnection))
         Dim xConnectionString As String = String.Format("server={0};user id={1}; password={2}; database=gdmodelo2; pooling=false;",
                                                         "mysql.updates.example", "gdmodelo", "<password>")
         ctaBanco.vConnectionString = xConnectionString
@@ -263,7 +263,7 @@ Module mSistema
     End Sub
 
     Sub Verifica_AtualizaoTabelas(Optional ByRef vlblStatus As Label = Nothing)
-        Dim XRadar As New SolviVo.cBancoDados(Nothing)
+        Dim XRadar As New SolviVo.cBancoDados(CType(Nothing, MySql.Data.MySqlClient.MySqlConnection))
         Dim xConnectionString As String = String.Format("server={0};user id={1}; password={2}; database=gdmodelo2; pooling=false;",
                                                         "mysql.updates.example", "gdmodelo", "<password>")
         XRadar.vConnectionString = xConnectionString
@@ -274,7 +274,7 @@ Module mSistema
                                  "WHERE sistemas LIKE '%" & vgVersaoNome & "%'"
 
             Dim vDTB As DataTable = XRadar.FillTable(vSQL)
-            If vgADOComLoc Is Nothing Then vgADOComLoc = New cBancoDados(Nothing)
+            If vgADOComLoc Is Nothing Then vgADOComLoc = New cBancoDados(CType(Nothing, MySql.Data.MySqlClient.MySqlConnection))
             If IsNothing(vDTB) Then Exit Sub
 
             For t As Integer = 0 To vDTB.Rows.Count - 1
