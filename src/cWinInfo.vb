@@ -222,6 +222,7 @@ Public Class cWinInfo
             ' so the 64-bit view is read explicitly.
             Dim x64Reg64 = Microsoft.Win32.RegistryKey.OpenBaseKey(Microsoft.Win32.RegistryHive.LocalMachine, Microsoft.Win32.RegistryView.Registry64)
             Dim x64Cv = x64Reg64.OpenSubKey("SOFTWARE\Microsoft\Cryptography", Microsoft.Win32.RegistryKeyPermissionCheck.ReadSubTree)
+            If x64Cv Is Nothing Then Return String.Empty   ' sem a chave (fora do Windows), como sem o valor
             value = x64Cv.GetValue("MachineGuid", "defaultValue")
             x64Reg64.Close()
             x64Cv.Close()
