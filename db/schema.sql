@@ -5,6 +5,193 @@ CREATE DATABASE IF NOT EXISTS veltatia CHARACTER SET utf8mb4 COLLATE utf8mb4_gen
 USE veltatia;
 
 -- ===== start and administration (issues 2, 5) =====
+-- Tables other areas also use are created with Id only and get their columns through
+-- ADD COLUMN IF NOT EXISTS, so each area adds the columns it needs whichever section made the table.
+
+-- Company (Empresa_Dados2, NFe_VeltaTia, fEmpresaCad): CPF holds the formatted CNPJ.
+CREATE TABLE IF NOT EXISTS empresas (Id INT AUTO_INCREMENT PRIMARY KEY) DEFAULT CHARSET=utf8mb4;
+ALTER TABLE empresas
+  ADD COLUMN IF NOT EXISTS Codigo VARCHAR(6),
+  ADD COLUMN IF NOT EXISTS Ativo CHAR(1) DEFAULT '1',
+  ADD COLUMN IF NOT EXISTS CPF VARCHAR(20),
+  ADD COLUMN IF NOT EXISTS Nome VARCHAR(100),
+  ADD COLUMN IF NOT EXISTS NomeFantasia VARCHAR(100),
+  ADD COLUMN IF NOT EXISTS InscricaoEstadual VARCHAR(20),
+  ADD COLUMN IF NOT EXISTS InscricaoMunicipal VARCHAR(20),
+  ADD COLUMN IF NOT EXISTS ApelidoPasta VARCHAR(40),
+  ADD COLUMN IF NOT EXISTS E_mail VARCHAR(100),
+  ADD COLUMN IF NOT EXISTS HTTP VARCHAR(100),
+  ADD COLUMN IF NOT EXISTS Telefone VARCHAR(20),
+  ADD COLUMN IF NOT EXISTS CEP VARCHAR(10),
+  ADD COLUMN IF NOT EXISTS Endereco VARCHAR(100),
+  ADD COLUMN IF NOT EXISTS Numero VARCHAR(10),
+  ADD COLUMN IF NOT EXISTS Complemento VARCHAR(60),
+  ADD COLUMN IF NOT EXISTS Bairro VARCHAR(60),
+  ADD COLUMN IF NOT EXISTS Municipio VARCHAR(60),
+  ADD COLUMN IF NOT EXISTS UF CHAR(2),
+  ADD COLUMN IF NOT EXISTS CRT VARCHAR(1),
+  ADD COLUMN IF NOT EXISTS SNPercentual VARCHAR(10),
+  ADD COLUMN IF NOT EXISTS RegimeApuracao VARCHAR(10),
+  ADD COLUMN IF NOT EXISTS SubstitutoTributario CHAR(1) DEFAULT '0',
+  ADD COLUMN IF NOT EXISTS ChaveAcesso VARCHAR(100),
+  ADD COLUMN IF NOT EXISTS Observacao TEXT;
+
+-- Municipalities: Codigo is 4 characters and then the Cripto'd IBGE code (Substring(4, 7)).
+CREATE TABLE IF NOT EXISTS nfe_municipios (Id INT AUTO_INCREMENT PRIMARY KEY) DEFAULT CHARSET=utf8mb4;
+ALTER TABLE nfe_municipios
+  ADD COLUMN IF NOT EXISTS Codigo VARCHAR(20),
+  ADD COLUMN IF NOT EXISTS Nome VARCHAR(60),
+  ADD COLUMN IF NOT EXISTS SiglaUF CHAR(2),
+  ADD COLUMN IF NOT EXISTS NomeUF VARCHAR(30);
+
+-- Settings: N_Terminal '*' for every terminal, '001'... for one terminal.
+CREATE TABLE IF NOT EXISTS configpn (Id INT AUTO_INCREMENT PRIMARY KEY) DEFAULT CHARSET=utf8mb4;
+ALTER TABLE configpn
+  ADD COLUMN IF NOT EXISTS N_Terminal VARCHAR(3),
+  ADD COLUMN IF NOT EXISTS Codigo VARCHAR(60),
+  ADD COLUMN IF NOT EXISTS Valor TEXT,
+  ADD COLUMN IF NOT EXISTS DataUsuIND VARCHAR(8);
+
+-- Terminals (PNNumeroTerminal): one row per machine key.
+CREATE TABLE IF NOT EXISTS terminais (Id INT AUTO_INCREMENT PRIMARY KEY) DEFAULT CHARSET=utf8mb4;
+ALTER TABLE terminais
+  ADD COLUMN IF NOT EXISTS N_Terminal VARCHAR(3),
+  ADD COLUMN IF NOT EXISTS WinCrypto VARCHAR(100);
+
+-- Users (cUsuario): Senha holds cFuncoes.Cripto of the password; Grupo is usu_grupos.Id.
+CREATE TABLE IF NOT EXISTS usuarios (Id INT AUTO_INCREMENT PRIMARY KEY) DEFAULT CHARSET=utf8mb4;
+ALTER TABLE usuarios
+  ADD COLUMN IF NOT EXISTS Codigo VARCHAR(3),
+  ADD COLUMN IF NOT EXISTS Nome VARCHAR(60),
+  ADD COLUMN IF NOT EXISTS Senha VARCHAR(100),
+  ADD COLUMN IF NOT EXISTS Setor VARCHAR(40),
+  ADD COLUMN IF NOT EXISTS Administrador CHAR(1) DEFAULT '0',
+  ADD COLUMN IF NOT EXISTS Grupo VARCHAR(10),
+  ADD COLUMN IF NOT EXISTS Email VARCHAR(100),
+  ADD COLUMN IF NOT EXISTS CelWhats VARCHAR(20),
+  ADD COLUMN IF NOT EXISTS Ativo CHAR(1) DEFAULT '1',
+  ADD COLUMN IF NOT EXISTS Vendedor CHAR(1) DEFAULT '0',
+  ADD COLUMN IF NOT EXISTS TipoEC VARCHAR(10),
+  ADD COLUMN IF NOT EXISTS BDEmpresa VARCHAR(60),
+  ADD COLUMN IF NOT EXISTS EmpresaOrigem VARCHAR(20),
+  ADD COLUMN IF NOT EXISTS EmpresaDestino VARCHAR(20),
+  ADD COLUMN IF NOT EXISTS keystring VARCHAR(120),
+  ADD COLUMN IF NOT EXISTS SenhaPUK VARCHAR(120),
+  ADD COLUMN IF NOT EXISTS ExpiracaoPUK DATETIME NULL,
+  ADD COLUMN IF NOT EXISTS UltimoLogin DATETIME NULL,
+  ADD COLUMN IF NOT EXISTS DataCadastro DATETIME NULL;
+
+CREATE TABLE IF NOT EXISTS usu_grupos (Id INT AUTO_INCREMENT PRIMARY KEY) DEFAULT CHARSET=utf8mb4;
+ALTER TABLE usu_grupos
+  ADD COLUMN IF NOT EXISTS Grupo VARCHAR(60);
+
+-- Rights (cUsuario.Usuario_Acesso): TipoAcesso and ValorPadrao 1 = allowed, 0 = denied.
+CREATE TABLE IF NOT EXISTS usuarios_acessos (Id INT AUTO_INCREMENT PRIMARY KEY) DEFAULT CHARSET=utf8mb4;
+ALTER TABLE usuarios_acessos
+  ADD COLUMN IF NOT EXISTS EmpresaDestino VARCHAR(20),
+  ADD COLUMN IF NOT EXISTS UsuarioId INT,
+  ADD COLUMN IF NOT EXISTS Funcao VARCHAR(60),
+  ADD COLUMN IF NOT EXISTS TipoAcesso CHAR(1) DEFAULT '0';
+
+CREATE TABLE IF NOT EXISTS usu_telas (Id INT AUTO_INCREMENT PRIMARY KEY) DEFAULT CHARSET=utf8mb4;
+ALTER TABLE usu_telas
+  ADD COLUMN IF NOT EXISTS NomeTela VARCHAR(100);
+
+CREATE TABLE IF NOT EXISTS usu_funcoes (Id INT AUTO_INCREMENT PRIMARY KEY) DEFAULT CHARSET=utf8mb4;
+ALTER TABLE usu_funcoes
+  ADD COLUMN IF NOT EXISTS TelaId INT,
+  ADD COLUMN IF NOT EXISTS CodigoFuncao VARCHAR(60),
+  ADD COLUMN IF NOT EXISTS Descricao VARCHAR(100),
+  ADD COLUMN IF NOT EXISTS ValorPadrao CHAR(1) DEFAULT '0';
+
+CREATE TABLE IF NOT EXISTS usu_loghs (Id INT AUTO_INCREMENT PRIMARY KEY) DEFAULT CHARSET=utf8mb4;
+ALTER TABLE usu_loghs
+  ADD COLUMN IF NOT EXISTS DataAcesso DATETIME,
+  ADD COLUMN IF NOT EXISTS LocalOrigem VARCHAR(60),
+  ADD COLUMN IF NOT EXISTS UsuarioId INT,
+  ADD COLUMN IF NOT EXISTS EmpresaDestino VARCHAR(20),
+  ADD COLUMN IF NOT EXISTS TelaId INT,
+  ADD COLUMN IF NOT EXISTS CodigoFuncao VARCHAR(60),
+  ADD COLUMN IF NOT EXISTS IDRegistro VARCHAR(40),
+  ADD COLUMN IF NOT EXISTS Historico TEXT;
+
+CREATE TABLE IF NOT EXISTS usu_logus (Id INT AUTO_INCREMENT PRIMARY KEY) DEFAULT CHARSET=utf8mb4;
+ALTER TABLE usu_logus
+  ADD COLUMN IF NOT EXISTS DataUso DATETIME,
+  ADD COLUMN IF NOT EXISTS LocalOrigem VARCHAR(60),
+  ADD COLUMN IF NOT EXISTS UsuarioId INT,
+  ADD COLUMN IF NOT EXISTS EmpresaDestino VARCHAR(20),
+  ADD COLUMN IF NOT EXISTS TelaId INT,
+  ADD COLUMN IF NOT EXISTS CodigoUtilizacao VARCHAR(60),
+  ADD COLUMN IF NOT EXISTS Complemento TEXT;
+
+-- Cash registers and payment forms (CodigoLoja '*' = every company).
+CREATE TABLE IF NOT EXISTS caixas (Id INT AUTO_INCREMENT PRIMARY KEY) DEFAULT CHARSET=utf8mb4;
+ALTER TABLE caixas
+  ADD COLUMN IF NOT EXISTS CodigoLoja VARCHAR(6),
+  ADD COLUMN IF NOT EXISTS CodigoCaixa VARCHAR(3),
+  ADD COLUMN IF NOT EXISTS Descricao VARCHAR(60),
+  ADD COLUMN IF NOT EXISTS Valor DECIMAL(15,2) DEFAULT 0,
+  ADD COLUMN IF NOT EXISTS UltimaAtualizacao DATETIME NULL;
+
+CREATE TABLE IF NOT EXISTS pagamentos_formas (Id INT AUTO_INCREMENT PRIMARY KEY) DEFAULT CHARSET=utf8mb4;
+ALTER TABLE pagamentos_formas
+  ADD COLUMN IF NOT EXISTS CodigoPagamento VARCHAR(10),
+  ADD COLUMN IF NOT EXISTS Descricao VARCHAR(60);
+
+-- The landing page (fBodyFinanceiro, and the hidden fConsultaOperacoes it fills from) reads these.
+CREATE TABLE IF NOT EXISTS clientes (Id INT AUTO_INCREMENT PRIMARY KEY) DEFAULT CHARSET=utf8mb4;
+ALTER TABLE clientes
+  ADD COLUMN IF NOT EXISTS Codigo VARCHAR(6),
+  ADD COLUMN IF NOT EXISTS Nome VARCHAR(100),
+  ADD COLUMN IF NOT EXISTS NomeFantasia VARCHAR(100),
+  ADD COLUMN IF NOT EXISTS CPF VARCHAR(20),
+  ADD COLUMN IF NOT EXISTS Telefone VARCHAR(20),
+  ADD COLUMN IF NOT EXISTS Endereco VARCHAR(100),
+  ADD COLUMN IF NOT EXISTS Ativo CHAR(1) DEFAULT '1';
+
+CREATE TABLE IF NOT EXISTS contas_rp (Id INT AUTO_INCREMENT PRIMARY KEY) DEFAULT CHARSET=utf8mb4;
+ALTER TABLE contas_rp
+  ADD COLUMN IF NOT EXISTS Empresa VARCHAR(6) NULL,
+  ADD COLUMN IF NOT EXISTS CodigoParticipante VARCHAR(6),
+  ADD COLUMN IF NOT EXISTS TipoRP CHAR(1),
+  ADD COLUMN IF NOT EXISTS Vencimento DATETIME,
+  ADD COLUMN IF NOT EXISTS Situacao CHAR(2) DEFAULT '00',
+  ADD COLUMN IF NOT EXISTS ValorParcela DECIMAL(15,2) DEFAULT 0,
+  ADD COLUMN IF NOT EXISTS ValorRecebido DECIMAL(15,2) DEFAULT 0,
+  ADD COLUMN IF NOT EXISTS CPlanoContas VARCHAR(20),
+  ADD COLUMN IF NOT EXISTS DataPagamento DATETIME NULL;
+
+CREATE TABLE IF NOT EXISTS opinternac (Id INT AUTO_INCREMENT PRIMARY KEY) DEFAULT CHARSET=utf8mb4;
+ALTER TABLE opinternac
+  ADD COLUMN IF NOT EXISTS CodigoTipoOp VARCHAR(3),
+  ADD COLUMN IF NOT EXISTS DataOperacao DATETIME,
+  ADD COLUMN IF NOT EXISTS CodigoVendedor VARCHAR(3),
+  ADD COLUMN IF NOT EXISTS CodigoCliente VARCHAR(6),
+  ADD COLUMN IF NOT EXISTS NomeCliente VARCHAR(100),
+  ADD COLUMN IF NOT EXISTS TotalBruto DECIMAL(15,2) DEFAULT 0,
+  ADD COLUMN IF NOT EXISTS Desconto_Perc DECIMAL(15,2) DEFAULT 0,
+  ADD COLUMN IF NOT EXISTS Desconto_RS DECIMAL(15,2) DEFAULT 0,
+  ADD COLUMN IF NOT EXISTS ValorTele DECIMAL(15,2) DEFAULT 0,
+  ADD COLUMN IF NOT EXISTS TotalLiquido DECIMAL(15,2) DEFAULT 0,
+  ADD COLUMN IF NOT EXISTS Situacao CHAR(1) DEFAULT '1',
+  ADD COLUMN IF NOT EXISTS Observacao TEXT;
+
+CREATE TABLE IF NOT EXISTS opinternai (Id INT AUTO_INCREMENT PRIMARY KEY) DEFAULT CHARSET=utf8mb4;
+ALTER TABLE opinternai
+  ADD COLUMN IF NOT EXISTS Id_Referencia VARCHAR(40),
+  ADD COLUMN IF NOT EXISTS CodigoProduto VARCHAR(20),
+  ADD COLUMN IF NOT EXISTS CodigoVendedor VARCHAR(3),
+  ADD COLUMN IF NOT EXISTS CodigoTecnico VARCHAR(3),
+  ADD COLUMN IF NOT EXISTS Subtotal DECIMAL(15,2) DEFAULT 0,
+  ADD COLUMN IF NOT EXISTS ItemAdicional INT DEFAULT 0;
+
+CREATE TABLE IF NOT EXISTS produtos (Id INT AUTO_INCREMENT PRIMARY KEY) DEFAULT CHARSET=utf8mb4;
+ALTER TABLE produtos
+  ADD COLUMN IF NOT EXISTS CodigoProduto VARCHAR(20),
+  ADD COLUMN IF NOT EXISTS Grupo VARCHAR(20),
+  ADD COLUMN IF NOT EXISTS TipoItem VARCHAR(2) DEFAULT '00',
+  ADD COLUMN IF NOT EXISTS Ativo INT DEFAULT 1;
 
 
 -- ===== shared helpers and look-ups (issue 3) =====
@@ -29,6 +216,47 @@ USE veltatia;
 
 
 -- ===== first-start rows =====
+-- Company Id 1 (Empresa_Dados2 loads it; its UF + Municipio must match a nfe_municipios row).
+INSERT IGNORE INTO empresas (Id, Codigo, Ativo, CPF, Nome, NomeFantasia, InscricaoEstadual, E_mail, Telefone, CEP,
+                             Endereco, Numero, Bairro, Municipio, UF, CRT, SNPercentual, RegimeApuracao)
+VALUES (1, '000001', '1', '11.222.333/0001-81', 'Empresa Modelo Ltda', 'Empresa Modelo', 'ISENTO', 'contato@empresa.example',
+        '(85) 3333-0000', '60000-000', 'Rua Principal', '100', 'Centro', 'Fortaleza', 'CE', '1', '4', '');
 
+-- A few municipalities: Codigo = 4 characters + cFuncoes.Cripto(IBGE code).
+INSERT IGNORE INTO nfe_municipios (Id, Codigo, Nome, SiglaUF, NomeUF) VALUES
+  (1, '@@MUN_2304400@@', 'Fortaleza', 'CE', 'Ceará'),
+  (2, '@@MUN_2211001@@', 'Teresina', 'PI', 'Piauí'),
+  (3, '@@MUN_3550308@@', 'São Paulo', 'SP', 'São Paulo'),
+  (4, '@@MUN_3304557@@', 'Rio de Janeiro', 'RJ', 'Rio de Janeiro'),
+  (5, '@@MUN_4216602@@', 'São José', 'SC', 'Santa Catarina');
+
+-- Settings read on the first screens (Config_VeltaTia2 adds the others with their defaults).
+INSERT IGNORE INTO configpn (Id, N_Terminal, Codigo, Valor) VALUES
+  (1, '*', 'CtasRec.porLoja', '0'),
+  (2, '*', 'CtasRP.porLoja', '0'),
+  (3, '001', 'CaixaPDV.CxPadrao', '001');
+
+-- The administrator: code 001, password admin (Senha = cFuncoes.Cripto("admin")).
+INSERT IGNORE INTO usu_grupos (Id, Grupo) VALUES (1, 'Administração'), (2, 'Vendas'), (3, 'Técnicos');
+INSERT IGNORE INTO usuarios (Id, Codigo, Nome, Senha, Setor, Administrador, Grupo, Ativo, Vendedor, DataCadastro)
+VALUES (1, '001', 'Administrador', '@@SENHA_ADMIN@@', 'Administração', '1', '1', '1', '1', NOW());
+
+INSERT IGNORE INTO caixas (Id, CodigoLoja, CodigoCaixa, Descricao, Valor) VALUES
+  (1, '*', '001', 'Caixa 001', 0);
+
+INSERT IGNORE INTO pagamentos_formas (Id, CodigoPagamento, Descricao) VALUES
+  (1, 'Din', 'Dinheiro'),
+  (2, 'Crt', 'Cartão'),
+  (3, 'TEF', 'Cartão TEF'),
+  (4, 'PIX', 'PIX'),
+  (5, 'Dep', 'Depósito bancário'),
+  (6, 'Prz', 'A prazo'),
+  (7, 'Vale', 'Vale');
 
 -- ===== database user that cBancoDados.OpenBD uses by default =====
+-- With no BDLogin in Veltatia.ini, OpenBD logs on as usuario_bd with its built-in password.
+CREATE USER IF NOT EXISTS 'usuario_bd'@'localhost' IDENTIFIED BY '<db-password>';
+CREATE USER IF NOT EXISTS 'usuario_bd'@'%' IDENTIFIED BY '<db-password>';
+GRANT ALL PRIVILEGES ON veltatia.* TO 'usuario_bd'@'localhost';
+GRANT ALL PRIVILEGES ON veltatia.* TO 'usuario_bd'@'%';
+FLUSH PRIVILEGES;

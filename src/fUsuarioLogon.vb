@@ -1,5 +1,3 @@
-Imports SolviVo.mForms
-
 ''' <summary>
 ''' Logon por código e senha (cUsuario.LoginCodigo).
 ''' Com varAcessoCod vazio, entra ou troca o usuário do sistema (MUsuarios.vgUsuario).
