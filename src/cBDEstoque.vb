@@ -26,7 +26,7 @@ Partial Public Class cBDEstoque
 
     Shared Sub Produtos_MovEstoque(ByRef vcADOCom As cBancoDados, varIDReferencia As String, varDataMovimento As Date, varCodigoLoja As String,
                                    varCodigoProduto As String, varQuantidade As Double, varTipoES As String, varCodigoHistorico As String,
-                                   varComplemento As String, varCusto As Double)
+                                   varComplemento As String, Optional varCusto As Double = 0)
 
         '************************************************************************
         '*** SUBPRODUTO
@@ -242,6 +242,31 @@ Partial Public Class cBDEstoque
         Next
 
         If IsNothing(varLabel) = False Then varLabel.Text = "Pronto"
+
+    End Sub
+
+    ''' <summary>
+    ''' Writes (or rewrites) the open inventory row of one product for the store and date.
+    ''' </summary>
+    Shared Sub Grava_Inventario(varDataInventario As Date, varCodigoLoja As String, varCodigoProduto As String, varUnidade As String,
+                                varSaldoEstoque As Double, varCustoUnitario As Double, ByRef vcADOCom As cBancoDados)
+
+        vcADOCom.OpenBD()
+        Dim vCmd As New Global.MySql.Data.MySqlClient.MySqlCommand("Select Id from produtos_inventario Where Fechado = 'A' and CodigoLoja = @Loja and CodigoProduto = @Produto and DataInventario = @Data Limit 1", vcADOCom.vADOComLoc)
+        vCmd.Parameters.AddWithValue("@Loja", varCodigoLoja)
+        vCmd.Parameters.AddWithValue("@Produto", varCodigoProduto)
+        vCmd.Parameters.AddWithValue("@Data", varDataInventario.Date)
+        Dim vID As Object = vCmd.ExecuteScalar()
+
+        Dim vDRowInventario As DataRow = vcADOCom.FindRow("produtos_inventario", If(IsNothing(vID), "-1", vID.ToString))
+        vDRowInventario("CodigoLoja") = varCodigoLoja
+        vDRowInventario("DataInventario") = varDataInventario.Date
+        vDRowInventario("Fechado") = "A"
+        vDRowInventario("CodigoProduto") = varCodigoProduto
+        vDRowInventario("Unidade") = varUnidade
+        vDRowInventario("EstoqueContado") = varSaldoEstoque
+        vDRowInventario("Custo_NF") = varCustoUnitario
+        vcADOCom.UpdateRow(Nothing)
 
     End Sub
 

@@ -528,4 +528,25 @@ Partial Public Class fComprasAdd
         grdVencimentos.ReadOnly = False
     End Sub
 
+
+    ''' <summary>
+    ''' Splits the invoice total into txtParcelas monthly instalments from the issue date; the
+    ''' last one takes the rounding difference.
+    ''' </summary>
+    Private Sub CalculaParcelas()
+        Dim vParcelas As Integer = Val(txtParcelas.Text)
+        If vParcelas < 1 Then vParcelas = 1
+        txtParcelas.Text = vParcelas
+
+        Dim vTotal As Double = CDbl(lblTotalFinal.Text)
+        Dim vValorParcela As Double = Math.Round(vTotal / vParcelas, 2)
+
+        grdVencimentos.Rows.Clear()
+        For i = 1 To vParcelas
+            Dim vValor As Double = vValorParcela
+            If i = vParcelas Then vValor = Math.Round(vTotal - vValorParcela * (vParcelas - 1), 2)
+            grdVencimentos.Rows.Add("NFe." & txtNotaFiscal.Text & "/" & Format(i, "000"), Format(dtpEmissao.Value.AddMonths(i), "dd/MM/yyyy"), cFormat.Moeda(vValor))
+        Next
+    End Sub
+
 End Class

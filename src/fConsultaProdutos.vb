@@ -185,4 +185,8 @@ Public Class fConsultaProdutos
         Dim frm As New fProdutosFaltas
         cForms.OpenModal(frm)
     End Sub
+    Public Sub OpenModal()
+        mForms.cForms.OpenModal(Me)
+    End Sub
+
 End Class

@@ -6,14 +6,6 @@ Imports SolviVo.mPNAlert
 Partial Public Class fEstoque
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Doubles backslashes and single quotes so the text can sit inside a single-quoted MySQL
-    ''' literal. For example, O'Neil\ becomes O''Neil\\.
-    ''' </summary>
-    Private Shared Function SqlTexto(varTexto As String) As String
-        Return Replace(Replace(varTexto, "\", "\\"), "'", "''")
-    End Function
-
 #Region "Baixas"
 
     ''' <summary>

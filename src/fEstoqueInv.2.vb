@@ -202,4 +202,11 @@ Partial Public Class fEstoqueInv
         Next
     End Sub
 
+    ''' <summary>
+    ''' Products counted in an inventory: stock items (tipoitem 00 and 04).
+    ''' </summary>
+    Private Function Config_WhereEst() As String
+        Config_WhereEst = "Where produtos.Id <> '' and (produtos.tipoitem = '00' or produtos.tipoitem = '04') "
+    End Function
+
 End Class
