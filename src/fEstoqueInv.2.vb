@@ -122,15 +122,15 @@ Partial Public Class fEstoqueInv
         lblProcessando.Visible = False
     End Sub
 
-    Private Sub cboDifCusto_SelectedValueChanged(sender As Object, e As EventArgs)
+    Private Sub cboDifCusto_SelectedValueChanged(sender As Object, e As EventArgs) Handles cboDifCusto.SelectedValueChanged
         Pinta_grdComparativo()
     End Sub
 
-    Private Sub cboDifQtd_SelectedValueChanged(sender As Object, e As EventArgs)
+    Private Sub cboDifQtd_SelectedValueChanged(sender As Object, e As EventArgs) Handles cboDifQtd.SelectedValueChanged
         Pinta_grdComparativo()
     End Sub
 
-    Private Sub btnGerar_Click(sender As Object, e As EventArgs)
+    Private Sub btnGerar_Click(sender As Object, e As EventArgs) Handles btnGerar.Click
         ' The button stays hidden after one click; nothing here shows it again.
         btnGerar.Visible = False
 
@@ -150,18 +150,33 @@ Partial Public Class fEstoqueInv
         grdInventarios.Visible = True
     End Sub
 
-    Private Sub PN_BtnFA3_Click(sender As Object, e As EventArgs)
+    Private Sub PN_BtnFA3_Click(sender As Object, e As EventArgs) Handles PN_BtnFA3.Click
         cBDEstoque.Gerar_InventarioPI2(vlADOCom, vgEmpresaCodigo, lblProcInventario)
     End Sub
 
-    Private Sub btnExcluir_Click(sender As Object, e As EventArgs)
+    ''' <summary>
+    ''' Deletes the open inventory of the date selected in grdInventarios, with its "INV-" stock
+    ''' adjustments, and lists the inventories again.
+    ''' </summary>
+    Private Sub btnExcluir_Click(sender As Object, e As EventArgs) Handles btnExcluir.Click
+        If IsNothing(grdInventarios.CurrentRow) Then Exit Sub
+        If Not IsDate(grdInventarios.CurrentRow.Cells("DataGridViewTextBoxColumn8").Value) Then Exit Sub
+        Dim vDataInventario As Date = CDate(grdInventarios.CurrentRow.Cells("DataGridViewTextBoxColumn8").Value)
+
+        If MsgBox("Excluir o inventário de " & Format(vDataInventario, "dd/MM/yyyy") & " ?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo Or MsgBoxStyle.DefaultButton2, "Excluir") <> MsgBoxResult.Yes Then Exit Sub
+
+        Comando_Inventario("Delete from produtos_movestoquef Where TipoES = 'A' and CodigoLoja = @Loja and ID_Referencia in " &
+                           "(Select Concat('INV-', Id) from produtos_inventario Where Fechado = 'A' and CodigoLoja = @Loja and DataInventario = @Data)", vDataInventario).ExecuteNonQuery()
+        Comando_Inventario("Delete from produtos_inventario Where Fechado = 'A' and CodigoLoja = @Loja and DataInventario = @Data", vDataInventario).ExecuteNonQuery()
+
+        btnAtuEstoqueAtual.PerformClick()
     End Sub
 
     ''' <summary>
     ''' Records an inventory for the chosen date from current stock, plus a matching stock movement
     ''' per product.
     ''' </summary>
-    Private Sub PN_BtnFA4_Click(sender As Object, e As EventArgs)
+    Private Sub PN_BtnFA4_Click(sender As Object, e As EventArgs) Handles PN_BtnFA4.Click
         Dim vDataInventario As Date = dtpInventarioGerar.Value
         Dim vTipoProduto As String = cCombobox.GetValue(cboCusto)
         Dim WHERE As String = Config_WhereEst()
@@ -208,5 +223,171 @@ Partial Public Class fEstoqueInv
     Private Function Config_WhereEst() As String
         Config_WhereEst = "Where produtos.Id <> '' and (produtos.tipoitem = '00' or produtos.tipoitem = '04') "
     End Function
+
+    '=== MOVE FORM ===
+    Private Sub lblTitulo_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblTitulo.MouseMove, lblStatus.MouseMove
+        If e.Button = Windows.Forms.MouseButtons.None Then
+            bi1 = e.X : bi2 = e.Y
+        Else
+            Me.Left = Me.Left + (e.X - bi1) : Me.Top = Me.Top + (e.Y - bi2)
+        End If
+    End Sub
+    Private Sub pnlTitulo_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pnlTitulo.MouseMove
+        If e.Button = Windows.Forms.MouseButtons.None Then
+            bi3 = e.X : bi4 = e.Y
+        Else
+            Me.Left = Me.Left + (e.X - bi3) : Me.Top = Me.Top + (e.Y - bi4)
+        End If
+    End Sub
+    Private Sub btnMenuH_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMenuH.Click
+        pnlMenuL.Visible = Not pnlMenuL.Visible
+    End Sub
+
+    Private Sub btnFechar_Click(sender As Object, e As EventArgs) Handles btnFechar.Click
+        Me.Close()
+    End Sub
+
+    Private Sub btnMFechar_Click(sender As Object, e As EventArgs) Handles btnMFechar.Click
+        pnlMenuL.Visible = False
+    End Sub
+
+    Private Sub fMe_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.Top = fPrincipal.Top + fPrincipal.pnlTitulo.Height + ((fPrincipal.pnlBody.Height - Me.Height) / 3)
+        Me.Left = fPrincipal.Left + fPrincipal.pnlMenuLFixo.Width + 20
+        If varServidorWebBool Then
+            vlADOCom = vgADOComWeb
+        Else
+            vlADOCom = vgADOComLoc
+        End If
+    End Sub
+
+    Private Sub fMe_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        If vlADOCom.OpenBD("") = False Then
+            MsgBox("Problemas ao conectar servidor de dados.", MsgBoxStyle.Information, "Aviso")
+            Me.Close()
+        End If
+
+        If vLoad = False Then
+            vLoad = True
+            ' The difference filters keep rows by the side that holds more: Pinta_grdComparativo
+            ' reads the values "(Todos)", "A" and "B".
+            cboDifQtd.Items.Clear() : cboDifCusto.Items.Clear()
+            For Each vCbo As ComboBox In {cboDifQtd, cboDifCusto}
+                cCombobox.AddItem(vCbo, "(Todos)", "(Todos)")
+                cCombobox.AddItem(vCbo, "Maior em A", "A")
+                cCombobox.AddItem(vCbo, "Maior em B", "B")
+                vCbo.SelectedIndex = 0
+            Next
+            cboCusto.Items.Clear()
+            cCombobox.AddItem(cboCusto, "Custo Médio", "M")
+            cCombobox.AddItem(cboCusto, "Último Custo", "U")
+            cCombobox.SetIndex(cboCusto, vlADOCom.Config_Get("Estoque.Custo", "M", "*"), -1)
+
+            btnAEstoque.PerformClick()
+        End If
+    End Sub
+
+    Private Sub btnAEstoque_Click(sender As Object, e As EventArgs) Handles btnAEstoque.Click
+        tabAbas.SelectedTab = TabPage1
+        If grdInventarios.Rows.Count = 0 Then btnAtuEstoqueAtual.PerformClick()
+    End Sub
+
+    Private Sub btnAGerar_Click(sender As Object, e As EventArgs) Handles btnAGerar.Click
+        tabAbas.SelectedTab = TabPage2
+    End Sub
+
+    Private Sub btnAComparativo_Click(sender As Object, e As EventArgs) Handles btnAComparativo.Click
+        tabAbas.SelectedTab = TabPage4
+    End Sub
+
+    ''' <summary>
+    ''' A command on the open inventories of this store for one date; @Grupo holds the group
+    ''' prefix of the comparison filter.
+    ''' </summary>
+    Private Function Comando_Inventario(varSQL As String, varDataInventario As Date) As MySql.Data.MySqlClient.MySqlCommand
+        vlADOCom.OpenBD()
+        Dim vCmd As New MySql.Data.MySqlClient.MySqlCommand(varSQL, vlADOCom.vADOComLoc)
+        vCmd.Parameters.AddWithValue("@Loja", vgEmpresaCodigo)
+        vCmd.Parameters.AddWithValue("@Data", varDataInventario.Date)
+        vCmd.Parameters.AddWithValue("@Grupo", txtCGrupoInt.Text & "%")
+        Return vCmd
+    End Function
+
+    ''' <summary>
+    ''' Lists inventory A (dtInventarioA) beside inventory B (dtInventarioB), one row per product;
+    ''' products counted only in B get a row of their own. Pinta_grdComparativo then works out
+    ''' the differences.
+    ''' </summary>
+    Private Sub btnComparativo_Click(sender As Object, e As EventArgs) Handles btnComparativo.Click
+        Dim vSQL As String = "Select produtos_inventario.CodigoProduto, produtos.Descricao as DescricaoProduto, produtos_inventario.Unidade, " &
+                             "produtos_inventario.EstoqueContado, produtos_inventario.EstoqueContado * produtos_inventario.Custo_NF as CustoTotal " &
+                             "from produtos_inventario Left Join produtos On produtos.CodigoProduto = produtos_inventario.CodigoProduto " &
+                             "Where produtos_inventario.Fechado = 'A' and produtos_inventario.CodigoLoja = @Loja and produtos_inventario.DataInventario = @Data "
+        If lblCGrupoInt.Text <> "" Then vSQL &= "and produtos.Grupo like @Grupo "
+        vSQL &= "Order by produtos_inventario.CodigoProduto"
+
+        lblProcessando.Text = "Carregando..." : lblProcessando.Visible = True
+        Application.DoEvents()
+
+        grdComparativo.Rows.Clear()
+        Dim vLinhas As New Dictionary(Of String, Integer)
+
+        For Each vLT As String In {"A", "B"}
+            Dim vDT As New DataTable
+            Dim vData As Date = If(vLT = "A", dtInventarioA.Value, dtInventarioB.Value)
+            Dim vAdapter As New MySql.Data.MySqlClient.MySqlDataAdapter(Comando_Inventario(vSQL, vData))
+            vAdapter.Fill(vDT)
+
+            For Each vRow As DataRow In vDT.Rows
+                Dim vCodigo As String = vRow("CodigoProduto").ToString
+                If Not vLinhas.ContainsKey(vCodigo) Then
+                    vLinhas(vCodigo) = grdComparativo.Rows.Add()
+                    grdComparativo.Rows(vLinhas(vCodigo)).Cells("colPCodigo").Value = vCodigo
+                    grdComparativo.Rows(vLinhas(vCodigo)).Cells("colPDescricao").Value = vRow("DescricaoProduto").ToString
+                    grdComparativo.Rows(vLinhas(vCodigo)).Cells("colPUnidade").Value = vRow("Unidade").ToString
+                End If
+                grdComparativo.Rows(vLinhas(vCodigo)).Cells("colPQtd" & vLT).Value = vRow("EstoqueContado")
+                grdComparativo.Rows(vLinhas(vCodigo)).Cells("colPCusto" & vLT).Value = cFormat.Moeda(vRow("CustoTotal").ToString)
+            Next
+        Next
+
+        Call Pinta_grdComparativo()
+    End Sub
+
+    Private Sub btnFindCGI_Click(sender As Object, e As EventArgs) Handles btnFindCGI.Click
+        pGeral.grdAddColumn("Codigo", "Código", 100, HorizontalAlignment.Center, "", True)
+        pGeral.grdAddColumn("Descricao", "Descrição", 400, HorizontalAlignment.Left, "", True)
+        pGeral.lblTitulo.Text = "Pesquisa de Grupos"
+        pGeral.vTabela = "produtos_grupos"
+        pGeral.vCampoLike = "descricao"
+        mForms.cForms.OpenModal(pGeral)
+        txtCGrupoInt.Text = pGeral.lblCodigo.Text
+        pGeral.Dispose()
+
+        fPrincipal.Select()
+        Me.Select()
+
+        txtCGrupoInt.SetFocus()
+        Procura_GrupoInt()
+    End Sub
+
+    ''' <summary>
+    ''' An empty code clears lblCGrupoInt, which switches the group filter of the comparison off.
+    ''' </summary>
+    Private Sub Procura_GrupoInt()
+        lblCGrupoInt.Text = ""
+        If txtCGrupoInt.Text = "" Then Exit Sub
+
+        txtCGrupoInt.Text = cFormat.SubGrupo(txtCGrupoInt.Text)
+
+        Dim vCmd = Comando_Inventario("Select Descricao from produtos_grupos Where Codigo = @Codigo", Date.Now)
+        vCmd.Parameters.AddWithValue("@Codigo", txtCGrupoInt.Text)
+        Dim vDescricao As Object = vCmd.ExecuteScalar()
+        If Not IsNothing(vDescricao) Then lblCGrupoInt.Text = vDescricao.ToString
+    End Sub
+
+    Private Sub txtCGrupoInt_TextChangeComplete(sender As Object, e As EventArgs) Handles txtCGrupoInt.TextChangeComplete
+        Procura_GrupoInt()
+    End Sub
 
 End Class
