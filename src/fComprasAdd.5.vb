@@ -203,7 +203,7 @@ Proc_Primeira_Tentativa:
         If varCNPJ = "" Then
             varWhere = "Where clientes.Codigo = '" & Texto_SQL(txtCodigoFornec.Text) & "'"
         Else
-            varWhere = "Where clientes.CPF = '" & cFormat.Format_CPFCNPJ(txtCPF, False) & "'"
+            varWhere = "Where clientes.CPF = '" & cFormat.Format_CPFCNPJ(txtCPF.Text, False) & "'"
         End If
 
         Dim varSQL As String = ""

@@ -123,7 +123,7 @@ Public Class fConsultaProdutos
     End Sub
     Private Sub Pinta_grdProdutos()
         Dim i As Integer
-        Dim estLj, estDep As Integer
+        Dim estLj, estDep As Double
 
         For i = 0 To grdProdutos.Rows.Count - 1
             estLj = 0 : estDep = 0

@@ -228,9 +228,8 @@ Partial Public Class fEstoque
 
     Private Sub Procura_ProdutoCodBarras()
         Dim _Row As DataRow
-        ' The early exit compares the product code with its previous value, not the barcode. The
-        ' code is then emptied and is refilled only if the barcode is found.
-        If txtCodigoProduto.Text = txtCodigoProduto.TextAnterior Then Exit Sub
+        ' The code is emptied and is refilled only if the barcode is found.
+        If txtCodigoBarras.Text = txtCodigoBarras.TextAnterior Then Exit Sub
         lblProduto.Text = ""
 
         txtCodigoProduto.Text = ""

@@ -232,8 +232,7 @@ Partial Public Class fEstoque
 
     ''' <summary>
     ''' Steps run in this order: access check, confirmation, a stock entry ("E") of the row's
-    ''' quantity at the row's location, then retagging its cash entries. The product code comes from
-    ''' txtCodigoProduto, not from the row.
+    ''' quantity of the row's product at the row's location, then retagging its cash entries.
     ''' </summary>
     Private Sub btnCancelar_Click(sender As Object, e As EventArgs) Handles btnCancelar.Click
 
@@ -252,7 +251,7 @@ Partial Public Class fEstoque
         ' The implicit conversion to Double throws if the cell is not numeric.
         Dim vlQuantidade As Double = grdBaixas.CurrentRow.Cells("cBxQuantidade").FormattedValue
 
-        cBDEstoque.Produtos_MovEstoque(vgADOComLoc, "", Date.Now, vlCodigoLocal, txtCodigoProduto.Text, vlQuantidade, "E", "Est. Baixa", "Estorno de Baixa", 0)
+        cBDEstoque.Produtos_MovEstoque(vgADOComLoc, "", Date.Now, vlCodigoLocal, grdBaixas.CurrentRow.Cells("Column1").FormattedValue, vlQuantidade, "E", "Est. Baixa", "Estorno de Baixa", 0)
 
         ' Every caixa_demonstrativo entry referencing 'Mov-<id>' is moved to CodigoCaixa
         ' 'EstBaixa'. Nothing is deleted.

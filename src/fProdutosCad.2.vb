@@ -45,7 +45,7 @@ Partial Public Class fProdutosCad
         pnlMenuL.Visible = False
     End Sub
 
-    Private Sub fMe_Activated(sender As Object, e As EventArgs)
+    Private Sub fMe_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         ' Activated runs on every activation, so the connection is chosen and opened each time,
         ' not only on first display.
         If mVariaveisG.varServidorWebBool = True Then vlADOCom = mVariaveisG.vgADOComWeb Else vlADOCom = mVariaveisG.vgADOComLoc
@@ -96,7 +96,7 @@ Partial Public Class fProdutosCad
         If lblID.Text = "" And txtDescricao.Text = "" Then txtCodigoBarras.SetFocus()
     End Sub
 
-    Private Sub fMe_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub fMe_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
         If e.KeyChar = Chr(13) Then
             ' Enter is left alone in the notes box so it can take a line break; elsewhere it moves
             ' to the next tab stop, wrapping around.
@@ -108,7 +108,7 @@ Partial Public Class fProdutosCad
         End If
         If e.KeyChar = Chr(27) Then btnDesfazer.PerformClick()
     End Sub
-    Private Sub fMe_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub fMe_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Up Then
             ' Up arrow moves to the previous field except in the notes box, where it moves within
             ' the text.

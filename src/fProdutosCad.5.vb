@@ -210,7 +210,7 @@ Partial Public Class fProdutosCad
     End Sub
 
     Private Sub txtReferencia_TextChangeComplete(sender As Object, e As EventArgs) Handles txtReferencia.TextChangeComplete
-
+        Procura_Produto_Referencia()
     End Sub
 
     Private Sub picIcon_Click(sender As Object, e As EventArgs) Handles picIcon.Click

@@ -216,7 +216,7 @@ Public Class fProdutosFaltas
         cForms.OpenModal(fPrincipal.pGeral)
 
         txtGrupo.Text = fPrincipal.pGeral.lblCodigo.Text
-        lblGrupo.Text = fPrincipal.pGeral.lblCodigo.Text
+        lblGrupo.Text = fPrincipal.pGeral.lblDescricao.Text
         ' Disposed after its code is read, so each search opens fresh.
         fPrincipal.pGeral.Dispose()
 

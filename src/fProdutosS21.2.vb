@@ -44,7 +44,7 @@ Partial Public Class fProdutosS21
         pnlMenuL.Visible = False
     End Sub
 
-    Private Sub fMe_Activated(sender As Object, e As EventArgs)
+    Private Sub fMe_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         If mVariaveisG.varServidorWebBool = True Then
             vlADOCom = mVariaveisG.vgADOComWeb
         Else
@@ -83,7 +83,7 @@ Partial Public Class fProdutosS21
         If lblID.Text = "" And txtDescricao.Text = "" Then txtCodigoBarras.SetFocus()
     End Sub
 
-    Private Sub fMe_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub fMe_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
         If e.KeyChar = Chr(13) Then
             ' Enter in the notes field is left to the text box; elsewhere it moves to the next
             ' control.
@@ -96,7 +96,7 @@ Partial Public Class fProdutosS21
         If e.KeyChar = Chr(27) Then btnDesfazer.PerformClick()
     End Sub
 
-    Private Sub fMe_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub fMe_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Up Then
             If Me.ActiveControl.Name = "txtObservacao" Then Exit Sub
             ' Up arrow moves to the previous control by sending Shift+Tab.

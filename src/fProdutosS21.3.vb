@@ -43,7 +43,7 @@ Partial Public Class fProdutosS21
         If vlADOCom.vIDNew = True Then
             row.Item("Id_Chave") = vIdChave
         End If
-        row.Item("Ativo") = CInt(chkAtivo.Checked)
+        row.Item("Ativo") = (chkAtivo.Checked * -1)
         row.Item("DiscriminarItens") = 0
         row.Item("CodigoBarras") = "|" & txtCodigoBarras.Text & "|"
         row.Item("Descricao") = txtDescricao.Text
@@ -110,7 +110,7 @@ Partial Public Class fProdutosS21
         ' --- Grava os novos precos na tabela de precos
         '
         If Not (varPrecoAnterior * 1) = (CDbl(txtPrecoVenda.Text) * 1) Then
-            Dim vNovoBigKey As String = CStr(cFuncoes.GeraBigKey()(CInt(vgNTerminal)))
+            Dim vNovoBigKey As String = cFuncoes.GeraBigKey(vgNTerminal)
             Dim rowP As DataRow = vgADOComLoc.FindRow("produtos_precos", "BigKey = '" & vNovoBigKey & "'")
             rowP.Item("CodigoLoja") = vgEmpresaCodigo
             rowP.Item("BigKey") = vNovoBigKey

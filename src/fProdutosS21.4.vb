@@ -340,4 +340,12 @@ Partial Public Class fProdutosS21
         fEstoque.Pesquisa_Promocoes()
     End Sub
 
+    Private Sub btnEtiquetas_Click(sender As Object, e As EventArgs) Handles btnEtiquetas.Click
+        mForms.cForms.openChildForm(fProdutosEtiquetas)
+    End Sub
+
+    Private Sub PN_BtnFA1_Click(sender As Object, e As EventArgs) Handles PN_BtnFA1.Click
+        Call mForms.cForms.openChildForm(fProdutosGrupos)
+    End Sub
+
 End Class
