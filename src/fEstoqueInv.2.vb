@@ -283,6 +283,7 @@ Partial Public Class fEstoqueInv
             cCombobox.AddItem(cboCusto, "Último Custo", "U")
             cCombobox.SetIndex(cboCusto, vlADOCom.Config_Get("Estoque.Custo", "M", "*"), -1)
 
+            Carrega_CboTipoMov()
             btnAEstoque.PerformClick()
         End If
     End Sub
