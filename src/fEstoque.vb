@@ -61,7 +61,6 @@ Partial Public Class fEstoque
     ''' throws NullReferenceException.
     ''' </summary>
     Private vlADOCom As cBancoDados
-    Dim bv, bw, bx, bz As Single                                             '=== Usadas para deslocar o form pela barra de título
     ''' <summary>
     ''' A String field starts as Nothing, not as an empty string. Comparisons using the = operator
     ''' treat the two as equal, but String.Equals and member calls do not.

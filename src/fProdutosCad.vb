@@ -78,7 +78,6 @@ Partial Public Class fProdutosCad
     ''' any use before that fails with a NullReferenceException.
     ''' </summary>
     Private vlADOCom As cBancoDados
-    Dim ci, cj, ck, cl As Single                                             '=== Usadas para deslocar o form pela barra de título
     ''' <summary>
     ''' A Double field starts at 0, so it reads 0 until a value is stored. A binary Double cannot
     ''' hold most cent amounts exactly, so comparing it with another price should allow for
