@@ -35,7 +35,7 @@ Partial Public Class fConsultaCompras
         Me.Close()
     End Sub
 
-    Private Sub btnMFechar_Click(sender As Object, e As EventArgs)
+    Private Sub btnMFechar_Click(sender As Object, e As EventArgs) Handles btnMFechar.Click
         pnlMenuL.Visible = False
     End Sub
 
