@@ -197,7 +197,7 @@ Partial Public Class fPagamentos
         cboTEFPgto.Items.Clear()
         cCombobox.AddItem(cboTEFPgto, "(Indefinida)", "-")
         cCombobox.AddItem(cboTEFPgto, "Débito", "D")
-        cCombobox.AddItem(cboTEFPgto, "Crédito", "D")
+        cCombobox.AddItem(cboTEFPgto, "Crédito", "C")
     End Sub
 
     Public Sub Carrega_cboFormaCobranca()

@@ -92,6 +92,9 @@ Partial Public Class fPagamentos
         varTEF.vcFilename = lblArquivoTEF.Text
         ' The return file is read under the stored file name prefixed with "S".
         varTEF.LeRetorno("S" & lblArquivoTEF.Text)
+        Processa_RetornoTEF()
+    End Sub
+    Private Sub Processa_RetornoTEF()
         ' Only "000" is treated as success. For "009" the file name is kept and the refresh button
         ' shown so this return can be read again, and the method returns before re-enabling the
         ' controls below.
@@ -125,19 +128,23 @@ Partial Public Class fPagamentos
             Next
             mPNAlert.ShowAlert("OK", mPNAlert.PNAlertType.Success, "")
 
-            Dim var_row As Integer = mForms.cGridview.Find_Row(grdPgtos, "pTipo", "TEF", True)
-            grdPgtos.Rows(var_row).Cells("pcolXML").Value = "03"
-            grdPgtos.Rows(var_row).Cells("pTipo").Value = "TEF"
-            grdPgtos.Rows(var_row).Cells("pDescricao").Value = "T.E.F. - " & lblTEFBandeira.Text & " - " & lblTEFCartao.Text
-            ' Unlike the voucher row, an existing TEF value is left as is, not added to.
-            If grdPgtos.Rows(var_row).Cells("pValor").FormattedValue = "" Then
-                grdPgtos.Rows(var_row).Cells("pValor").Value = cFormat.Moeda(txtTEFRecebido.Text, "", -1)
-            End If
             Dim var_valor As Double = lblValorReceber.Text
             ' Caps the received amount at the amount due, so the remaining balance never goes
             ' below zero.
             If var_valor < txtTEFRecebido.Text Then txtTEFRecebido.Text = cFormat.Moeda(var_valor, "", -1)
             var_valor = var_valor - txtTEFRecebido.Text
+
+            Dim var_row As Integer = mForms.cGridview.Find_Row(grdPgtos, "pTipo", "TEF", True)
+            ' A debit card is tPag 04, anything else 03 (credit).
+            grdPgtos.Rows(var_row).Cells("pcolXML").Value = If(UCase(lblTEFCartao.Text).Contains("DEBITO") Or UCase(lblTEFCartao.Text).Contains("DÉBITO"), "04", "03")
+            grdPgtos.Rows(var_row).Cells("pTipo").Value = "TEF"
+            grdPgtos.Rows(var_row).Cells("pDescricao").Value = "T.E.F. - " & lblTEFBandeira.Text & " - " & lblTEFCartao.Text
+            ' A second TEF payment is added to the same row, as the voucher row does.
+            If grdPgtos.Rows(var_row).Cells("pValor").FormattedValue = "" Then
+                grdPgtos.Rows(var_row).Cells("pValor").Value = cFormat.Moeda(txtTEFRecebido.Text, "", -1)
+            Else
+                grdPgtos.Rows(var_row).Cells("pValor").Value = cFormat.Moeda(grdPgtos.Rows(var_row).Cells("pValor").FormattedValue * 1 + CDbl(txtTEFRecebido.Text), "", -1)
+            End If
 
             'Atualiza os Valores da Tela
             lblValorReceber.Text = cFormat.Moeda(var_valor, "", -1)
@@ -177,7 +184,7 @@ Partial Public Class fPagamentos
     End Sub
 
     ''' <summary>
-    ''' Polls the bank each tick, updates the countdown, and stops on expiry, "Vencido" or "Pago".
+    ''' Polls the bank each tick, updates the countdown, and stops on expiry, "Vencida" or "Pago".
     ''' </summary>
     Private Sub TimerPIX_Tick(sender As Object, e As EventArgs) Handles TimerPIX.Tick
         Dim var_pix As cPIX.Pix = vartPIX.VerificarSituacao(lblPIXIdBanco.Text)
@@ -186,9 +193,9 @@ Partial Public Class fPagamentos
         ' Seconds left equal the timeout plus 24 minus the seconds elapsed; for example, a timeout
         ' of 300 with 100 seconds elapsed leaves 224.
         Dim var_tempo As Integer = (varPIXTimeOut + 24) - DateDiff(DateInterval.Second, varPIXHoraIni, DateTime.Now)
-        ' Status is compared by the enum's ToString text, so renaming the Vencido or Pago members
+        ' Status is compared by the enum's ToString text, so renaming the Vencida or Pago members
         ' of PIXStatus breaks both checks.
-        If var_tempo <= 0 Or lblPIXStatus.Text = "Vencido" Then
+        If var_tempo <= 0 Or lblPIXStatus.Text = "Vencida" Then
             picPIX.Image = picPIXErr.Image
             btnPIX.Enabled = True
             TimerPIX.Enabled = False
