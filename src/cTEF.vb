@@ -138,7 +138,7 @@ Public Class cTEF
     End Function
 
     Public vcProcessoNome As String = "Veltatia-TEF"
-    Public vcPathTEFexe As String = cConfig_Ini.ConfigGet(Funcoes.App_Path() + "\TEF.ini", "TEF", "Path-EXE", "C:\Veltatia\TEF-App")
+    Public vcPathTEFexe As String = cConfig_Ini.ConfigGet(Funcoes.App_Path() + "\TEF.ini", "TEF", "Path-EXE", Funcoes.App_Path() + "\TEF-App")
 
 
     Public vcComprovanteVias As Integer = CInt(cConfig_Ini.ConfigGet(Funcoes.App_Path() + "\TEF.ini", "TEF", "Comprovante-vias", "1"))
@@ -266,13 +266,8 @@ Public Class cTEF
 
         cFuncoes.TempoMilisec(1000, True)
 
-        ' A second pass re-checks whether the process is now running. varTentativa 1 stops the
-        ' recursion.
-        If varTentativa = 0 Then
-            Return Liga_TEFApp(1)
-        End If
-
-        Return False
+        ' A second look checks whether the process is now running, without starting it again.
+        Return cProcessos.ProcuraID("Veltatia-TEF") > 0
 
     End Function
     ''' <summary>
