@@ -179,6 +179,10 @@ Partial Public Class fPagamentos
             vartPIX = var_pix
             varPIXHoraIni = DateTime.Now
             TimerPIX.Enabled = True
+        Else
+            ' No charge could be opened (bank unreachable or not set up): the button comes back.
+            mPNAlert.ShowAlert("PIX não gerado", mPNAlert.PNAlertType.Warning, varPIXBanco)
+            btnPIX.Enabled = True
         End If
 
     End Sub
@@ -189,7 +193,7 @@ Partial Public Class fPagamentos
     Private Sub TimerPIX_Tick(sender As Object, e As EventArgs) Handles TimerPIX.Tick
         Dim var_pix As cPIX.Pix = vartPIX.VerificarSituacao(lblPIXIdBanco.Text)
         lblPIXStatus.Text = var_pix.PIXSituacao.ToString
-        lblPIXIdConfirmacao.Text = var_pix.Vencimento
+        lblPIXIdConfirmacao.Text = var_pix.IDTransacao
         ' Seconds left equal the timeout plus 24 minus the seconds elapsed; for example, a timeout
         ' of 300 with 100 seconds elapsed leaves 224.
         Dim var_tempo As Integer = (varPIXTimeOut + 24) - DateDiff(DateInterval.Second, varPIXHoraIni, DateTime.Now)
