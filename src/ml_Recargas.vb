@@ -2,7 +2,7 @@
 ''' Top-docked menu controls stack in reverse order of Controls.Add.
 ''' </summary>
 Public Class ml_Recargas
-    Private Sub btnClientes_Click(sender As Object, e As EventArgs)
+    Private Sub btnClientes_Click(sender As Object, e As EventArgs) Handles btnLClientes.Click
         mForms.cForms.openChildForm(fClientesCad)
     End Sub
 
