@@ -390,8 +390,8 @@ Partial Public Class fDemonstrativoCaixa
         For vpi = 0 To rTabela.Rows.Count - 1
 
             ' Comes from caixa_demonstrativo.*, so in a grouped row this is the code of one of the
-            ' group's entries.
-            Dim find As String = rTabela.Rows(vpi).Item("codigohistorico").ToString
+            ' group's entries; cut to the level's length it is the group's own code.
+            Dim find As String = Mid(rTabela.Rows(vpi).Item("codigohistorico").ToString, 1, vpNivel)
             Dim vpLinha As Integer = cGridview.Find_Row(grdPC, "colPCCodigo", find, False)
 
             Label30.Text = "Pesquisando... " & rTabela.Rows.Count - vpi & "  " & find

@@ -198,8 +198,8 @@ Partial Public Class fDemonstrativoCaixa
 
     Private Sub btnTransferir_Click(sender As Object, e As EventArgs) Handles btnTransferir.Click
 
-        ' Only checks that both boxes resolved through Procura_Caixa.
-        If lblCaixaOrig.Text = "" Or lblCaixaDest.Text = "" Then
+        ' Both boxes must have resolved through Procura_Caixa and be different.
+        If lblCaixaOrig.Text = "" Or lblCaixaDest.Text = "" Or txtCaixaOrig.Text = txtCaixaDest.Text Then
             mPNAlert.ShowAlert("Aviso", mPNAlert.PNAlertType.Warning, "Caixa origem e destino devem ser diferentes.")
             Exit Sub
         End If
@@ -268,7 +268,7 @@ Partial Public Class fDemonstrativoCaixa
         Procura_Caixa(txtCaixaOrig, lblCaixaOrig, lblSaldoCaixOrig, True)
         Procura_Caixa(txtCaixaDest, lblCaixaDest, lblSaldoCaixDest, True)
         txtTransfValor.Text = ""
-        txtComplemento.Text = ""
+        txtTransfComp.Text = ""
 
         mPNAlert.ShowAlert("Transferência realizada.", mPNAlert.PNAlertType.Success)
 
@@ -298,17 +298,22 @@ Partial Public Class fDemonstrativoCaixa
         Dim _dt As DataTable = vlADOCom.FillTable(_SQL)
         For i As Integer = 0 To _dt.Rows.Count - 1
             Dim _Saldo As Double = 0
-            _SQL = "Select * from caixa_demonstrativo "
+            ' A box shared by all stores ('*') holds the entries posted under this store's code.
+            Dim _Loja As String = _dt.Rows(i).Item("CodigoLoja").ToString
+            If _Loja = "*" Then _Loja = vgEmpresaCodigo
+            _SQL = "Select caixa_demonstrativo.*, caixa_planocontas.TipoContaFC from caixa_demonstrativo "
+            _SQL &= " Left Join caixa_planocontas ON caixa_planocontas.Codigo = caixa_demonstrativo.CodigoHistorico "
             ' Entries are ordered by Data and then Id, so entries on the same day add up in the
             ' order they were inserted. The running balance depends on this order.
-            _SQL &= " Where CodigoLoja = '" & _dt.Rows(i).Item("CodigoLoja").ToString & "' and CodigoCaixa = '" & _dt.Rows(i).Item("CodigoCaixa").ToString & "' Order by Data, Id "
+            _SQL &= " Where caixa_demonstrativo.CodigoLoja = '" & _Loja & "' and CodigoCaixa = '" & _dt.Rows(i).Item("CodigoCaixa").ToString & "' Order by Data, caixa_demonstrativo.Id "
             Dim _dt2 As DataTable = vlADOCom.FillTable(_SQL)
             For x As Integer = 0 To _dt2.Rows.Count - 1
                 LblSaldoCx.Text = "-> " & cFormat.Moeda(_Saldo)
                 Application.DoEvents()
                 ' Running balance example: entry values 100, -30 and 5.5 give stored balances of
                 ' 100, 70 and 75.5. A box with no entries ends with a balance of 0.
-                _Saldo = _Saldo + _dt2.Rows(x).Item("Valor")
+                ' Cash-flow plan entries (TipoContaFC "0") never moved the box's balance.
+                If _dt2.Rows(x).Item("TipoContaFC").ToString <> "0" Then _Saldo = _Saldo + _dt2.Rows(x).Item("Valor")
                 _Saldo = cFormat.Moeda(_Saldo)
                 If IsDBNull(_dt2.Rows(x).Item("Saldo")) Then
                     vlADOCom.Comando_SQL("Update caixa_demonstrativo set Saldo = '" & cFormat.MoedaMySQL(_Saldo) & "' Where Id = '" & _dt2.Rows(x).Item("Id") & "'", False)

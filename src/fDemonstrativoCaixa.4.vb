@@ -139,7 +139,7 @@ Partial Public Class fDemonstrativoCaixa
         Procura_ClienteId()
     End Sub
 
-    Private Sub txtCPF_Load(sender As Object, e As EventArgs) Handles txtCPF.Load
+    Private Sub txtCPF_Load(sender As Object, e As EventArgs) Handles txtCPF.TextChangeComplete
         Procura_ClienteCPF()
     End Sub
 
@@ -351,7 +351,7 @@ Partial Public Class fDemonstrativoCaixa
         ' Balances on screen are stale after a deletion until the user recalculates.
         btnRecalcular.Visible = True
 
-        mPNAlert.ShowAlert("Lançamento excluído", mPNAlert.PNAlertType.Error, "")
+        mPNAlert.ShowAlert("Lançamento excluído", mPNAlert.PNAlertType.Success, "")
     End Sub
 
     Private Sub txtCodigoPC_LostFocus2(sender As Object, e As EventArgs) Handles txtCodigoPC.LostFocus2
