@@ -457,23 +457,40 @@ Partial Public Class fCaixaPagamentos
             vMov.Valor = varValor
             cCaixa.LancaCaixaDemontrativo(vMov, vlADOCom)
 
-            If varCaixaVinculado <> "" Then
-                vMov = New cCaixa.Movimento
-                vMov.Id_Referencia = vReferencia
-                vMov.DataMovimento = DateTime.Now
-                vMov.CodigoLoja = varCaixaVinculadoLoja
-                vMov.CodigoCaixa = varCaixaVinculado
-                vMov.CPlanoContas = If(varTipoES = "S", "LE", "LS")
-                vMov.Complemento = If(varTipoES = "S", "<- ", "-> ") & "(Cx." & txtCaixa.Text & ") " & varOrigem & " " & varComplemento
-                vMov.TipoES = If(varTipoES = "S", "E", "S")
-                vMov.Valor = varValor
-                cCaixa.LancaCaixaDemontrativo(vMov, vlADOCom)
-            End If
+            If varCaixaVinculado <> "" Then Lanca_Vinculado(vReferencia, varOrigem, If(varTipoES = "S", "E", "S"), varValor, varComplemento)
         End If
 
         Carrega_Caixa()
         Return vReferencia
     End Function
+
+    ''' <summary>
+    ''' The other side of a movement on the linked till: its statement entry ("LE"/"LS") and its
+    ''' cash payment, so both of its balances agree.
+    ''' </summary>
+    Private Sub Lanca_Vinculado(varReferencia As String, varOrigem As String, varTipoES As String, varValor As Double, varComplemento As String)
+        Dim vMov As New cCaixa.Movimento
+        vMov.Id_Referencia = varReferencia
+        vMov.DataMovimento = DateTime.Now
+        vMov.CodigoLoja = varCaixaVinculadoLoja
+        vMov.CodigoCaixa = varCaixaVinculado
+        vMov.CPlanoContas = If(varTipoES = "E", "LE", "LS")
+        vMov.Complemento = If(varTipoES = "E", "<- ", "-> ") & "(Cx." & txtCaixa.Text & ") " & varOrigem & " " & varComplemento
+        vMov.TipoES = varTipoES
+        vMov.Valor = varValor
+        cCaixa.LancaCaixaDemontrativo(vMov, vlADOCom)
+
+        Dim vPag As New cCaixa.Pagamento
+        vPag.Id_Referencia = varReferencia
+        vPag.CodigoCaixa = varCaixaVinculado
+        vPag.OrigemPagamento = varOrigem
+        vPag.CodigoPagamento = "Din"
+        vPag.DescricaoPagamento = "Dinheiro"
+        vPag.Complemento = vMov.Complemento
+        vPag.TipoES = varTipoES
+        vPag.Valor = varValor
+        cCaixa.LancaPagamento(vPag, vlADOCom)
+    End Sub
 #End Region
 
 #Region "Fechamento"
@@ -551,18 +568,7 @@ Partial Public Class fCaixaPagamentos
             vMov.TipoES = "S"
             vMov.Valor = vSaida
             cCaixa.LancaCaixaDemontrativo(vMov, vlADOCom)
-            If varCaixaVinculado <> "" Then
-                vMov = New cCaixa.Movimento
-                vMov.Id_Referencia = vPag.Id_Referencia
-                vMov.DataMovimento = DateTime.Now
-                vMov.CodigoLoja = varCaixaVinculadoLoja
-                vMov.CodigoCaixa = varCaixaVinculado
-                vMov.CPlanoContas = "LE"
-                vMov.Complemento = "<- (Cx." & txtCaixa.Text & ") Encerramento " & lblFecSequencia.Text
-                vMov.TipoES = "E"
-                vMov.Valor = vSaida
-                cCaixa.LancaCaixaDemontrativo(vMov, vlADOCom)
-            End If
+            If varCaixaVinculado <> "" Then Lanca_Vinculado(vPag.Id_Referencia, "Encerramento", "E", vSaida, lblFecSequencia.Text)
         End If
 
         ' The opening row carries the new session number; every later payment joins it.
