@@ -172,8 +172,8 @@ Partial Class fCaixaPagamentos
         Layout_BotaoMenu(Me.btnAResumo, "btnAResumo", "Resumo", FontAwesome.Sharp.IconChar.Shapes)
         Layout_BotaoMenu(Me.btnADetalhado, "btnADetalhado", "Detalhado", FontAwesome.Sharp.IconChar.List)
         Layout_BotaoMenu(Me.btnARetirada, "btnARetirada", "Retirada", FontAwesome.Sharp.IconChar.SignOutAlt)
-        Layout_BotaoMenu(Me.btnASuprimento, "btnASuprimento", "Suprimento", FontAwesome.Sharp.IconChar.SignInAlt)
-        Layout_BotaoMenu(Me.btnAFechamento, "btnAFechamento", "Fechamento", FontAwesome.Sharp.IconChar.Lock)
+        Layout_BotaoMenu(Me.btnASuprimento, "btnASuprimento", "Suprimento", FontAwesome.Sharp.IconChar.RightToBracket)
+        Layout_BotaoMenu(Me.btnAFechamento, "btnAFechamento", "Fechamento", FontAwesome.Sharp.IconChar.UserLock)
         Layout_TituloMenu(Me.btnTitMenuH, "btnTitMenuH", "Atalhos", FontAwesome.Sharp.IconChar.WindowRestore)
         Layout_TituloMenu(Me.btnAPagamentos, "btnAPagamentos", "Pagamentos", FontAwesome.Sharp.IconChar.MoneyBill)
         Layout_TituloMenu(Me.btnDemonstrativo, "btnDemonstrativo", "Demonstrativo", FontAwesome.Sharp.IconChar.FileInvoiceDollar)
@@ -324,7 +324,7 @@ Partial Class fCaixaPagamentos
         Me.txtSSuprimento.PNFormato = SolviVo.PN_Text.TextFormato.PMoeda
         Layout_Label(Me.Label13, "Label13", "Motivo", 40, 128, 200, 15, Me.TabPage4)
         Layout_Text(Me.txtSMotivo, "txtSMotivo", 40, 146, 420, Me.TabPage4)
-        Layout_Botao(Me.btnSuprimento, "btnSuprimento", "Suprir", FontAwesome.Sharp.IconChar.SignInAlt, 40, 190, Me.TabPage4)
+        Layout_Botao(Me.btnSuprimento, "btnSuprimento", "Suprir", FontAwesome.Sharp.IconChar.RightToBracket, 40, 190, Me.TabPage4)
         '
         'TabPage5: closing the session (Encerramento) and opening the next (Abertura)
         '
@@ -352,7 +352,7 @@ Partial Class fCaixaPagamentos
         Me.txtTrocoIni.PNFormato = SolviVo.PN_Text.TextFormato.PMoeda
         Layout_Label(Me.Label26, "Label26", "Caixa destino", 40, 178, 200, 15, Me.TabPage5)
         Layout_Label(Me.lblFCaixaDest, "lblFCaixaDest", "", 40, 194, 400, 24, Me.TabPage5)
-        Layout_Botao(Me.btnEncerrar, "btnEncerrar", "Encerrar", FontAwesome.Sharp.IconChar.Lock, 40, 232, Me.TabPage5)
+        Layout_Botao(Me.btnEncerrar, "btnEncerrar", "Encerrar", FontAwesome.Sharp.IconChar.UserLock, 40, 232, Me.TabPage5)
         '
         'TabPage6: change the form of a payment chosen in the detail grid
         '

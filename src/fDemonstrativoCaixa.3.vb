@@ -283,7 +283,7 @@ Partial Public Class fDemonstrativoCaixa
         _HTMLMask1.JSonObj = cForms.Form2JSon(Me)
         _HTMLMask1.DatatableObj.Add(cForms.GridviewToDataTable(grdCaixa))
         _HTMLMask1.Imprime_HTML(App_Path() & "\Relatorios\Caixa\PDF3-Demonstrativo.html")
-        _HTMLMask1.PDFOpen(_HTMLMask1.HTMLMascara)
+        _HTMLMask1.PDFOpen(_HTMLMask1.HTMLMascara, True)
     End Sub
 
     ''' <summary>
