@@ -8,4 +8,11 @@ Public Class fBodySetores
         fPrincipal.btnMenuH.Visible = False
     End Sub
 
+    Private Sub btnAdministrativo_Click(sender As Object, e As EventArgs) Handles btnAdministrativo.Click
+        mForms.cForms.openChildForm(ml_Inicio, fPrincipal.pnlMenuL)
+        mForms.cForms.openChildForm(fBodyAdministrativo, fPrincipal.pnlBody)
+        fPrincipal.pnlMenuLFixo.Visible = True
+        fPrincipal.btnMenuH.Visible = False
+    End Sub
+
 End Class
