@@ -251,10 +251,10 @@ Public Class fAtividades
                 ' 10th and a forecast on the 12th give 2, shown as "2 dias". 1 shows as "Amanhã"
                 ' and 0 as "Hoje".
                 .Cells("colcDataPraz").Value = DateDiff(DateInterval.Day, CDate(Format(Date.Now, "dd/MM/yyyy")), vlDataPrev)
-                ' A past date shows "Atrasado" only when the status is "Efetuado". Otherwise the
-                ' cell is left blank.
+                ' A past date shows "Atrasado" while the task is still open (Aberta or
+                ' Negociação). Otherwise the cell is left blank.
                 If (.Cells("colcDataPraz").FormattedValue * 1 < 0) Then
-                    If .Cells("colcSituacao").Value = "Efetuado" Then
+                    If .Cells("colcSituacao").Value = "Aberta" Or .Cells("colcSituacao").Value = "Negociação" Then
                         .Cells("colcDataPraz").Value = "Atrasado"
                         .Cells("colcDataPraz").Style.ForeColor = Color.Firebrick
                     Else

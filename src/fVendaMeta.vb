@@ -320,8 +320,8 @@ Public Class fVendaMeta
         grdVendaMeta.Rows.Clear()
 
         Dim varData As DateTime
-        ' This loads the current calendar month from the clock, not the month chosen in dtDataMes.
-        varData = New DateTime(Date.Now.Year, Date.Now.Month, 1)
+        ' Loads the month chosen in dtDataMes.
+        varData = New DateTime(dtDataMes.Value.Year, dtDataMes.Value.Month, 1)
         Dim vRow As DataRow = vlADOCom.FindRow("vendametageral", "Data = '" & cFormat.DataMySQL(varData) & "'")
         ' The grid is filled only when this month already has a saved general row. Otherwise it
         ' stays empty.
