@@ -123,7 +123,7 @@ Public Class fConsultaProdutos
     End Sub
     Private Sub Pinta_grdProdutos()
         Dim i As Integer
-        Dim estLj, estDep As Integer
+        Dim estLj, estDep As Double
 
         For i = 0 To grdProdutos.Rows.Count - 1
             estLj = 0 : estDep = 0
@@ -185,4 +185,8 @@ Public Class fConsultaProdutos
         Dim frm As New fProdutosFaltas
         cForms.OpenModal(frm)
     End Sub
+    Public Sub OpenModal()
+        mForms.cForms.OpenModal(Me)
+    End Sub
+
 End Class

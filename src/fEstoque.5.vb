@@ -6,14 +6,6 @@ Imports SolviVo.mPNAlert
 Partial Public Class fEstoque
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Doubles backslashes and single quotes so the text can sit inside a single-quoted MySQL
-    ''' literal. For example, O'Neil\ becomes O''Neil\\.
-    ''' </summary>
-    Private Shared Function SqlTexto(varTexto As String) As String
-        Return Replace(Replace(varTexto, "\", "\\"), "'", "''")
-    End Function
-
 #Region "Baixas"
 
     ''' <summary>
@@ -240,8 +232,7 @@ Partial Public Class fEstoque
 
     ''' <summary>
     ''' Steps run in this order: access check, confirmation, a stock entry ("E") of the row's
-    ''' quantity at the row's location, then retagging its cash entries. The product code comes from
-    ''' txtCodigoProduto, not from the row.
+    ''' quantity of the row's product at the row's location, then retagging its cash entries.
     ''' </summary>
     Private Sub btnCancelar_Click(sender As Object, e As EventArgs) Handles btnCancelar.Click
 
@@ -260,7 +251,7 @@ Partial Public Class fEstoque
         ' The implicit conversion to Double throws if the cell is not numeric.
         Dim vlQuantidade As Double = grdBaixas.CurrentRow.Cells("cBxQuantidade").FormattedValue
 
-        cBDEstoque.Produtos_MovEstoque(vgADOComLoc, "", Date.Now, vlCodigoLocal, txtCodigoProduto.Text, vlQuantidade, "E", "Est. Baixa", "Estorno de Baixa", 0)
+        cBDEstoque.Produtos_MovEstoque(vgADOComLoc, "", Date.Now, vlCodigoLocal, grdBaixas.CurrentRow.Cells("Column1").FormattedValue, vlQuantidade, "E", "Est. Baixa", "Estorno de Baixa", 0)
 
         ' Every caixa_demonstrativo entry referencing 'Mov-<id>' is moved to CodigoCaixa
         ' 'EstBaixa'. Nothing is deleted.
