@@ -66,17 +66,14 @@ Namespace mForms
         End Function
 
         ''' <summary>
-        ''' Caixa de resultado: um Label "lbl..." (minúsculo) desenhado como caixa, com fundo próprio
-        ''' ou borda, onde as procuras escrevem a descrição achada (lblCliente, lblCaixa, lblID).
-        ''' Títulos ("lblTitulo"), rótulos e totais transparentes não são resultado.
+        ''' Label de resultado: nome iniciado por "lbl" (minúsculo), onde as telas escrevem o que
+        ''' acharam ou guardam dados (lblCliente, lblIdOp, lblTipoES, lblSubTotal); quem chama
+        ''' guarda e repõe os que quer manter (fPagamentos). Títulos ("lblTitulo", chave das
+        ''' permissões), rótulos "LabelN" e "Lbl..." ficam.
         ''' </summary>
         Private Function frmE_LabelResultado(ByVal varLabel As Label) As Boolean
             If IsNothing(varLabel.Name) OrElse Not varLabel.Name.StartsWith("lbl", StringComparison.Ordinal) Then Return False
-            If varLabel.Name.StartsWith("lblTitulo", StringComparison.OrdinalIgnoreCase) Then Return False
-            If varLabel.BorderStyle <> BorderStyle.None Then Return True
-            If varLabel.BackColor.A = 0 Then Return False
-            If IsNothing(varLabel.Parent) Then Return False
-            Return varLabel.BackColor.ToArgb <> varLabel.Parent.BackColor.ToArgb
+            Return Not varLabel.Name.StartsWith("lblTitulo", StringComparison.OrdinalIgnoreCase)
         End Function
 
         Private Sub frmLimpaControle(ByVal varControle As Control)
