@@ -66,14 +66,32 @@ Namespace mForms
         End Function
 
         ''' <summary>
-        ''' Label de resultado: nome iniciado por "lbl" (minúsculo), onde as telas escrevem o que
-        ''' acharam ou guardam dados (lblCliente, lblIdOp, lblTipoES, lblSubTotal); quem chama
-        ''' guarda e repõe os que quer manter (fPagamentos). Títulos ("lblTitulo", chave das
-        ''' permissões), rótulos "LabelN" e "Lbl..." ficam.
+        ''' Visibilidade do próprio controle (Visible diz False para tudo enquanto a tela não
+        ''' aparece). Lida pelo campo do Mono ou pelo estado interno do .NET Framework.
+        ''' </summary>
+        Private Function frmVisivelProprio(ByVal varControle As Control) As Boolean
+            Const vFlags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Dim vCampo As Reflection.FieldInfo = GetType(Control).GetField("is_visible", vFlags)
+            If Not IsNothing(vCampo) Then Return CBool(vCampo.GetValue(varControle))
+            Dim vEstado As Reflection.MethodInfo = GetType(Control).GetMethod("GetState", vFlags, Nothing, New Type() {GetType(Integer)}, Nothing)
+            If Not IsNothing(vEstado) Then Return CBool(vEstado.Invoke(varControle, New Object() {2}))
+            Return varControle.Visible
+        End Function
+
+        ''' <summary>
+        ''' Label de resultado, com nome iniciado por "lbl" (minúsculo): a caixa onde uma procura
+        ''' escreve o que achou (fundo próprio ou borda: lblCliente, lblCaixa, lblID) ou o label
+        ''' escondido que guarda um dado da tela (lblIdOp, lblTipoES em fPagamentos, que quem chama
+        ''' guarda e repõe). Títulos ("lblTitulo", chave das permissões), rótulos e totais à
+        ''' vista ficam.
         ''' </summary>
         Private Function frmE_LabelResultado(ByVal varLabel As Label) As Boolean
             If IsNothing(varLabel.Name) OrElse Not varLabel.Name.StartsWith("lbl", StringComparison.Ordinal) Then Return False
-            Return Not varLabel.Name.StartsWith("lblTitulo", StringComparison.OrdinalIgnoreCase)
+            If varLabel.Name.StartsWith("lblTitulo", StringComparison.OrdinalIgnoreCase) Then Return False
+            If Not frmVisivelProprio(varLabel) Then Return True
+            If varLabel.BorderStyle <> BorderStyle.None Then Return True
+            If varLabel.BackColor.A = 0 OrElse IsNothing(varLabel.Parent) Then Return False
+            Return varLabel.BackColor.ToArgb <> varLabel.Parent.BackColor.ToArgb
         End Function
 
         Private Sub frmLimpaControle(ByVal varControle As Control)

@@ -1,3 +1,4 @@
+Imports System.Drawing
 Imports SolviVo.mForms
 
 ''' <summary>
@@ -54,6 +55,26 @@ Public Class SharedTests
             Assert.NotEqual(vTexto, vCifrado)
             Assert.Equal(vTexto, cFuncoes.DesCripto(vCifrado))
         Next
+    End Sub
+
+    <Fact>
+    Public Sub Clear_esvazia_campos_e_labels_de_resultado_e_mantem_o_titulo()
+        Using vForm As New Form
+            Dim vTitulo As New Label With {.Name = "lblTitulo", .Text = "Contas Pagar"}
+            Dim vCliente As New Label With {.Name = "lblCliente", .Text = "Fulano", .BackColor = Color.FromArgb(234, 234, 234)}
+            Dim vIdOp As New Label With {.Name = "lblIdOp", .Text = "15", .Visible = False}
+            Dim vTotal As New Label With {.Name = "lblTotal", .Text = "0,00", .BackColor = Color.Transparent}
+            Dim vTexto As New TextBox With {.Name = "txtCPF", .Text = "123"}
+            vForm.Controls.AddRange(New Control() {vTitulo, vCliente, vIdOp, vTotal, vTexto})
+
+            cForms.Clear(vForm)
+
+            Assert.Equal("", vTexto.Text)
+            Assert.Equal("", vCliente.Text)
+            Assert.Equal("", vIdOp.Text)
+            Assert.Equal("0,00", vTotal.Text)
+            Assert.Equal("Contas Pagar", vTitulo.Text)
+        End Using
     End Sub
 
 End Class
