@@ -251,7 +251,7 @@ Public Module cFormat
         If Not IsNothing(vControle) Then
             Dim vObj As Object = vControle
             If vRet <> vTexto Then vObj.Text = vRet
-            If varCor Then vControle.ForeColor = If(Confere_CPF_CNPJ(vRet), Color.DarkGreen, Color.Firebrick)
+            If varCor Then vObj.ForeColor = If(Confere_CPF_CNPJ(vRet), Color.DarkGreen, Color.Firebrick)
         End If
         Return vRet
     End Function
