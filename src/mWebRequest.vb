@@ -1,6 +1,7 @@
 Imports System.IO
 Imports System.Net
 Imports System.Text
+Imports System.Text.RegularExpressions
 Imports System.Xml
 
 ''' <summary>
@@ -91,12 +92,14 @@ Public Module mWebRequest
         Public Function ExecutaWSe(Optional ByVal varTimeOut As Integer = 10000) As Boolean
             SoapRetXML = Nothing
             Try
-                Dim vOperacao As New XmlDocument
-                vOperacao.LoadXml(ConteudoBody)
-                Dim vNS As String = vOperacao.DocumentElement.NamespaceURI
-                Dim vAcao As String = vNS
-                If vAcao <> "" AndAlso Not vAcao.EndsWith("/") Then vAcao &= "/"
-                vAcao &= vOperacao.DocumentElement.LocalName
+                ' SOAPAction = namespace do serviço + nome da operação, lidos do elemento raiz.
+                Dim vRaiz As Match = Regex.Match(If(ConteudoBody, ""), "^\s*<(?:[\w.\-]+:)?([\w.\-]+)[^>]*?\sxmlns\s*=\s*['""]([^'""]*)['""]")
+                Dim vAcao As String = ""
+                If vRaiz.Success Then
+                    vAcao = vRaiz.Groups(2).Value
+                    If vAcao <> "" AndAlso Not vAcao.EndsWith("/") Then vAcao &= "/"
+                    vAcao &= vRaiz.Groups(1).Value
+                End If
 
                 Dim vEnvelope As String = "<?xml version=""1.0"" encoding=""utf-8""?>" &
                     "<soap:Envelope xmlns:xsi=""http://www.w3.org/2001/XMLSchema-instance"" xmlns:xsd=""http://www.w3.org/2001/XMLSchema"" xmlns:soap=""http://schemas.xmlsoap.org/soap/envelope/"">" &
