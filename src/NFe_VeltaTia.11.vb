@@ -249,7 +249,7 @@ Partial Public Class NFe_VeltaTia : Implements IDisposable
         AlturaLinha = PDFMeasureHeight(esquadro, NFeProduto.Quantidade, fonteNormal, 35)
         AlturaProduto += AlturaLinha
 
-        If rect.Y + AlturaProduto > pagina.Height Then
+        If rect.Y + AlturaProduto > pagina.Height.Point Then
             VerifiqueCabeProduto = False
         End If
     End Function

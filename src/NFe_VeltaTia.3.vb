@@ -64,7 +64,7 @@ Partial Public Class NFe_VeltaTia
         Dim pdf_Text As New cPDF.PDF_Text
         pdf_Text.FontName = "Arial"
         pdf_Text.FontSize = 8
-        pdf_Text.FontStyle = PdfSharp.Drawing.XFontStyle.Regular
+        pdf_Text.FontStyle = PdfSharp.Drawing.XFontStyleEx.Regular
         pdf_Text.Alignment = PdfSharp.Drawing.Layout.XParagraphAlignment.Left
 
         ' The 66 points removed here match the customer block, which is printed only when both CPF
@@ -100,7 +100,7 @@ Partial Public Class NFe_VeltaTia
 
 
         If NFeEmitente.NomeFantasia <> "" Then
-            pdf_Text.FontStyle = PdfSharp.Drawing.XFontStyle.Bold
+            pdf_Text.FontStyle = PdfSharp.Drawing.XFontStyleEx.Bold
             pdf_Text.FontSize = 11
 
             ' The loop shrinks the font before it measures, so the first size tried is 10. If the
@@ -117,11 +117,11 @@ Partial Public Class NFe_VeltaTia
             pdf.Imprime_Texto(NFeEmitente.NomeFantasia, pdf_Text, cPDF.RecPosition.ProximaLinha, 5, 2, 0, 206)
 
 
-            pdf_Text.FontStyle = PdfSharp.Drawing.XFontStyle.Regular
+            pdf_Text.FontStyle = PdfSharp.Drawing.XFontStyleEx.Regular
             pdf_Text.FontSize = 8
             pdf.Imprime_Texto(NFeEmitente.Nome, pdf_Text, cPDF.RecPosition.ProximaLinha, 5, 2, 0, 206)
         Else
-            pdf_Text.FontStyle = PdfSharp.Drawing.XFontStyle.Bold
+            pdf_Text.FontStyle = PdfSharp.Drawing.XFontStyleEx.Bold
             pdf_Text.FontSize = 11
             Dim varLarguraText As Long = 999
             While 1 = 1
@@ -131,7 +131,7 @@ Partial Public Class NFe_VeltaTia
                 If varLarguraText <= 206 Then Exit While
             End While
             pdf.Imprime_Texto(NFeEmitente.Nome, pdf_Text, cPDF.RecPosition.ProximaLinha, 5, 2, 0, 206)
-            pdf_Text.FontStyle = PdfSharp.Drawing.XFontStyle.Regular
+            pdf_Text.FontStyle = PdfSharp.Drawing.XFontStyleEx.Regular
             pdf_Text.FontSize = 8
         End If
 
@@ -146,7 +146,7 @@ Partial Public Class NFe_VeltaTia
 
         pdf_Text.Alignment = PdfSharp.Drawing.Layout.XParagraphAlignment.Center
         pdf.Imprime_Texto("DANFE NFCe Documento Auxiliar da Nota Fiscal de Consumidor Eletrônica - Via Consumidor", pdf_Text, cPDF.RecPosition.ProximaLinha, 5, 2, 20, 206)
-        pdf_Text.FontStyle = PdfSharp.Drawing.XFontStyle.Bold
+        pdf_Text.FontStyle = PdfSharp.Drawing.XFontStyleEx.Bold
         pdf.Imprime_Texto("Não permite aproveitamento de crédito de ICMS", pdf_Text, cPDF.RecPosition.ProximaLinha, 5, 2, 0, 206)
         pdf.Imprime_Retangulo(cPDF.RecPosition.ProximaLinha, 8, 5, 0, 210, PdfSharp.Drawing.XColors.Black)
 
@@ -164,7 +164,7 @@ Partial Public Class NFe_VeltaTia
         For I As Integer = 0 To NFeProdutos.Count - 1
             varProduto = NFeProdutos(I)
 
-            pdf_Text.FontStyle = PdfSharp.Drawing.XFontStyle.Regular
+            pdf_Text.FontStyle = PdfSharp.Drawing.XFontStyleEx.Regular
             pdf_Text.Alignment = PdfSharp.Drawing.Layout.XParagraphAlignment.Center
             pdf.Imprime_Texto(I + 1, pdf_Text, cPDF.RecPosition.ProximaLinha, 8, 5, 0, 18)
 
@@ -198,7 +198,7 @@ Partial Public Class NFe_VeltaTia
 
         ' The total is bold. The payment loop resets the style to Regular because this setting is
         ' still active.
-        pdf_Text.FontStyle = PdfSharp.Drawing.XFontStyle.Bold
+        pdf_Text.FontStyle = PdfSharp.Drawing.XFontStyleEx.Bold
         pdf_Text.Alignment = PdfSharp.Drawing.Layout.XParagraphAlignment.Right
         pdf.Imprime_Texto(NFeTotalizador.ValorTotalNota, pdf_Text, cPDF.RecPosition.RelativoLeft, 0, 5, 0, 85)
 
@@ -211,7 +211,7 @@ Partial Public Class NFe_VeltaTia
 
 
         For I2 As Integer = 0 To NFePagamentos.Count - 1
-            pdf_Text.FontStyle = PdfSharp.Drawing.XFontStyle.Regular
+            pdf_Text.FontStyle = PdfSharp.Drawing.XFontStyleEx.Regular
             varNFePagto = NFePagamentos(I2)
             pdf_Text.Alignment = PdfSharp.Drawing.Layout.XParagraphAlignment.Left
 

@@ -53,7 +53,7 @@ Partial Public Class NFe_VeltaTia : Implements IDisposable
         Dim G_Text As New cPDF.PDF_Text
         G_Text.FontName = "Calibri"
         G_Text.FontSize = 8
-        G_Text.FontStyle = XFontStyle.Regular
+        G_Text.FontStyle = XFontStyleEx.Regular
         G_Text.Alignment = XParagraphAlignment.Left
         Dim TotalAltura As Integer = 520 + 20
         ' The 66 points are for the buyer block. It prints only when both CPF and name are filled,
@@ -91,7 +91,7 @@ Partial Public Class NFe_VeltaTia : Implements IDisposable
 
         ' 1 - titulo
         If Me.NFeEmitente.NomeFantasia <> "" And Imprimiu_Logo = False Then
-            G_Text.FontStyle = XFontStyle.Bold
+            G_Text.FontStyle = XFontStyleEx.Bold
             G_Text.FontSize = 10
             ' The first size tried is 9, because the size drops before each measure. If it still
             ' overflows at 6, the loop exits at 5 without measuring, so 5 is the floor.
@@ -102,13 +102,13 @@ Partial Public Class NFe_VeltaTia : Implements IDisposable
                 MedirLargura = G_PDF.PDFCalc_Width(Me.NFeEmitente.NomeFantasia, G_Text)
             Loop While MedirLargura > 206
             G_PDF.Imprime_Texto(Me.NFeEmitente.NomeFantasia, G_Text, cPDF.RecPosition.ProximaLinha, 2, 2, , 206)
-            G_Text.FontStyle = XFontStyle.Regular
+            G_Text.FontStyle = XFontStyleEx.Regular
             G_Text.FontSize = 8
             G_PDF.Imprime_Texto(Me.NFeEmitente.Nome, G_Text, cPDF.RecPosition.ProximaLinha, 2, 2, , 114)
         Else
             ' With a logo, or with no trade name, the legal name gets 114 points so the CNPJ fits
             ' to its right. The first size tried here is 10.
-            G_Text.FontStyle = XFontStyle.Bold
+            G_Text.FontStyle = XFontStyleEx.Bold
             G_Text.FontSize = 11
             Dim MedirLargura As Long = 999
             Do
@@ -117,7 +117,7 @@ Partial Public Class NFe_VeltaTia : Implements IDisposable
                 MedirLargura = G_PDF.PDFCalc_Width(Me.NFeEmitente.Nome, G_Text)
             Loop While MedirLargura > 114
             G_PDF.Imprime_Texto(Me.NFeEmitente.Nome, G_Text, cPDF.RecPosition.ProximaLinha, 2, 2, , 114)
-            G_Text.FontStyle = XFontStyle.Regular
+            G_Text.FontStyle = XFontStyleEx.Regular
             G_Text.FontSize = 8
         End If
         G_Text.Alignment = XParagraphAlignment.Right
@@ -129,7 +129,7 @@ Partial Public Class NFe_VeltaTia : Implements IDisposable
         G_Text.Alignment = XParagraphAlignment.Right
         G_PDF.Imprime_Texto("I.E.: " & Me.NFeEmitente.InscricaoEstadual, G_Text, cPDF.RecPosition.RelativoLeft, 0, 2, , 65)
 
-        G_Text.FontStyle = XFontStyle.Bold
+        G_Text.FontStyle = XFontStyleEx.Bold
         G_Text.Alignment = XParagraphAlignment.Center
         G_PDF.Imprime_Texto("Documento Auxiliar da Nota Fiscal de Consumidor Eletrônica", G_Text, cPDF.RecPosition.ProximaLinha, 2, 2, 10, 206)
 
@@ -159,7 +159,7 @@ Partial Public Class NFe_VeltaTia : Implements IDisposable
             Dim NProduto As NFeProduto = NFeProdutos.Item(x)
 
             If varModelo = "C1" Then
-                G_Text.FontStyle = XFontStyle.Regular
+                G_Text.FontStyle = XFontStyleEx.Regular
                 G_Text.Alignment = XParagraphAlignment.Center
                 G_PDF.Imprime_Texto(NProduto.CodigoProduto, G_Text, cPDF.RecPosition.ProximaLinha, 0, 2, , 30)
                 G_Text.Alignment = XParagraphAlignment.Left
@@ -176,7 +176,7 @@ Partial Public Class NFe_VeltaTia : Implements IDisposable
 
             End If
             If varModelo = "C2" Then
-                G_Text.FontStyle = XFontStyle.Regular
+                G_Text.FontStyle = XFontStyleEx.Regular
                 G_Text.Alignment = XParagraphAlignment.Center
                 G_PDF.Imprime_Texto(NProduto.CodigoProduto, G_Text, cPDF.RecPosition.ProximaLinha, 0, 2, , 30)
                 ' The C2 description is drawn in a narrower font. G_Text is shared, so Calibri
@@ -200,7 +200,7 @@ Partial Public Class NFe_VeltaTia : Implements IDisposable
 
         G_Text.Alignment = XParagraphAlignment.Left
         G_PDF.Imprime_Texto("Valor total das mercadorias: ", G_Text, cPDF.RecPosition.ProximaLinha, 4, 10)
-        G_Text.FontStyle = XFontStyle.Bold
+        G_Text.FontStyle = XFontStyleEx.Bold
         G_Text.Alignment = XParagraphAlignment.Right
         G_PDF.Imprime_Texto(Me.NFeTotalizador.ValorTotalNota, G_Text, cPDF.RecPosition.RelativoLeft, 0, 7, , 94)
         G_Text.Alignment = XParagraphAlignment.Left
@@ -208,7 +208,7 @@ Partial Public Class NFe_VeltaTia : Implements IDisposable
         G_Text.Alignment = XParagraphAlignment.Right
         G_PDF.Imprime_Texto("Valor Pago", G_Text, cPDF.RecPosition.RelativoLeft, 0, 2, , 94)
         For x = 0 To NFePagamentos.Count - 1
-            G_Text.FontStyle = XFontStyle.Regular
+            G_Text.FontStyle = XFontStyleEx.Regular
             Dim PFP As NFePagamento = NFePagamentos.Item(x)
             G_Text.Alignment = XParagraphAlignment.Left
             ' Card names are shortened to fit the 98-point column, for example "Cartão de Crédito"
@@ -236,9 +236,9 @@ Partial Public Class NFe_VeltaTia : Implements IDisposable
         G_PDF.Imprime_Texto("Consulte pela chave de acesso em https://www.sefaz.rs.gov.br/nfce-com.aspx", G_Text, cPDF.RecPosition.ProximaLinha, 2, 20, 20, 180)
 
         G_PDF.Imprime_Texto("Chave de Acesso ", G_Text, cPDF.RecPosition.ProximaLinha, 2, 2, 10, 206)
-        G_Text.FontStyle = XFontStyle.Bold
+        G_Text.FontStyle = XFontStyleEx.Bold
         G_PDF.Imprime_Texto(Me.NFeIDE.ChaveDocumento, G_Text, cPDF.RecPosition.ProximaLinha, 0, 2, 10, 206)
-        G_Text.FontStyle = XFontStyle.Regular
+        G_Text.FontStyle = XFontStyleEx.Regular
 
         '========================================================================================
         'Insere QRCode do documento

@@ -4,14 +4,6 @@ Imports PdfSharp.Pdf
 
 Partial Public Class NFe_VeltaTia
     Implements IDisposable
-    Private timesB6 As XFont
-    Private times7 As XFont
-    Private timesB7 As XFont
-    Private times8 As XFont
-    Private timesB8 As XFont
-    Private times9 As XFont
-    Private timesB9 As XFont
-    Private times12 As XFont
 
 
 

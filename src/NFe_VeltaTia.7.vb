@@ -2,9 +2,6 @@ Public Partial Class NFe_VeltaTia
     Implements IDisposable
 
     'font para Danfe
-    Private times6 As PdfSharp.Drawing.XFont
-    Private times10 As PdfSharp.Drawing.XFont, timesB10 As PdfSharp.Drawing.XFont
-    Private timesB11 As PdfSharp.Drawing.XFont
 
     ''' <summary>
     ''' Draws the issuer header: frames first, then fixed labels, then issuer and invoice values,

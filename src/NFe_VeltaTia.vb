@@ -26,55 +26,55 @@ Partial Public Class NFe_VeltaTia
     Private caneta As PdfSharp.Drawing.Layout.XTextFormatter
     Private listaCanetas As List(Of PdfSharp.Drawing.Layout.XTextFormatter)
     Private times5 As New PdfSharp.Drawing.XFont("Times New Roman", 5),
-            timesB5 As New PdfSharp.Drawing.XFont("Times New Roman", 5, PdfSharp.Drawing.XFontStyle.Bold),
+            timesB5 As New PdfSharp.Drawing.XFont("Times New Roman", 5, PdfSharp.Drawing.XFontStyleEx.Bold),
             times6 As New PdfSharp.Drawing.XFont("Times New Roman", 6),
-            timesB6 As New PdfSharp.Drawing.XFont("Times New Roman", 6, PdfSharp.Drawing.XFontStyle.Bold),
+            timesB6 As New PdfSharp.Drawing.XFont("Times New Roman", 6, PdfSharp.Drawing.XFontStyleEx.Bold),
             times7 As New PdfSharp.Drawing.XFont("Times New Roman", 7),
-            timesB7 As New PdfSharp.Drawing.XFont("Times New Roman", 7, PdfSharp.Drawing.XFontStyle.Bold),
+            timesB7 As New PdfSharp.Drawing.XFont("Times New Roman", 7, PdfSharp.Drawing.XFontStyleEx.Bold),
             times8 As New PdfSharp.Drawing.XFont("Times New Roman", 8),
-            timesB8 As New PdfSharp.Drawing.XFont("Times New Roman", 8, PdfSharp.Drawing.XFontStyle.Bold),
-            timesI8 As New PdfSharp.Drawing.XFont("Times New Roman", 8, PdfSharp.Drawing.XFontStyle.Italic),
+            timesB8 As New PdfSharp.Drawing.XFont("Times New Roman", 8, PdfSharp.Drawing.XFontStyleEx.Bold),
+            timesI8 As New PdfSharp.Drawing.XFont("Times New Roman", 8, PdfSharp.Drawing.XFontStyleEx.Italic),
             times9 As New PdfSharp.Drawing.XFont("Times New Roman", 9),
-            timesB9 As New PdfSharp.Drawing.XFont("Times New Roman", 9, PdfSharp.Drawing.XFontStyle.Bold),
+            timesB9 As New PdfSharp.Drawing.XFont("Times New Roman", 9, PdfSharp.Drawing.XFontStyleEx.Bold),
             times10 As New PdfSharp.Drawing.XFont("Times New Roman", 10),
-            timesB10 As New PdfSharp.Drawing.XFont("Times New Roman", 10, PdfSharp.Drawing.XFontStyle.Bold),
+            timesB10 As New PdfSharp.Drawing.XFont("Times New Roman", 10, PdfSharp.Drawing.XFontStyleEx.Bold),
             times11 As New PdfSharp.Drawing.XFont("Times New Roman", 11),
-            timesB11 As New PdfSharp.Drawing.XFont("Times New Roman", 11, PdfSharp.Drawing.XFontStyle.Bold),
+            timesB11 As New PdfSharp.Drawing.XFont("Times New Roman", 11, PdfSharp.Drawing.XFontStyleEx.Bold),
             times12 As New PdfSharp.Drawing.XFont("Times New Roman", 12),
-            timesB12 As New PdfSharp.Drawing.XFont("Times New Roman", 12, PdfSharp.Drawing.XFontStyle.Bold),
-            timesI12 As New PdfSharp.Drawing.XFont("Times New Roman", 12, PdfSharp.Drawing.XFontStyle.Italic),
-            verdana5 As New PdfSharp.Drawing.XFont("Verdana", 5, PdfSharp.Drawing.XFontStyle.Regular),
-            verdanaB5 As New PdfSharp.Drawing.XFont("Verdana", 5, PdfSharp.Drawing.XFontStyle.Bold),
-            verdanaI5 As New PdfSharp.Drawing.XFont("Verdana", 5, PdfSharp.Drawing.XFontStyle.Italic),
-            verdanaBI5 As New PdfSharp.Drawing.XFont("Verdana", 5, PdfSharp.Drawing.XFontStyle.BoldItalic),
-            verdana6 As New PdfSharp.Drawing.XFont("Verdana", 6, PdfSharp.Drawing.XFontStyle.Regular),
-            verdanaB6 As New PdfSharp.Drawing.XFont("Verdana", 6, PdfSharp.Drawing.XFontStyle.Bold),
-            verdanaI6 As New PdfSharp.Drawing.XFont("Verdana", 6, PdfSharp.Drawing.XFontStyle.Italic),
-            verdanaBI6 As New PdfSharp.Drawing.XFont("Verdana", 6, PdfSharp.Drawing.XFontStyle.BoldItalic),
-            verdana7 As New PdfSharp.Drawing.XFont("Verdana", 7, PdfSharp.Drawing.XFontStyle.Regular),
-            verdanaB7 As New PdfSharp.Drawing.XFont("Verdana", 7, PdfSharp.Drawing.XFontStyle.Bold),
-            verdanaI7 As New PdfSharp.Drawing.XFont("Verdana", 7, PdfSharp.Drawing.XFontStyle.Italic),
-            verdanaBI7 As New PdfSharp.Drawing.XFont("Verdana", 7, PdfSharp.Drawing.XFontStyle.BoldItalic),
-            verdana8 As New PdfSharp.Drawing.XFont("Verdana", 8, PdfSharp.Drawing.XFontStyle.Regular),
-            verdanaB8 As New PdfSharp.Drawing.XFont("Verdana", 8, PdfSharp.Drawing.XFontStyle.Bold),
-            verdanaI8 As New PdfSharp.Drawing.XFont("Verdana", 8, PdfSharp.Drawing.XFontStyle.Italic),
-            verdanaBI8 As New PdfSharp.Drawing.XFont("Verdana", 8, PdfSharp.Drawing.XFontStyle.BoldItalic),
-            verdana9 As New PdfSharp.Drawing.XFont("Verdana", 9, PdfSharp.Drawing.XFontStyle.Regular),
-            verdanaB9 As New PdfSharp.Drawing.XFont("Verdana", 9, PdfSharp.Drawing.XFontStyle.Bold),
-            verdanaI9 As New PdfSharp.Drawing.XFont("Verdana", 9, PdfSharp.Drawing.XFontStyle.Italic),
-            verdanaBI9 As New PdfSharp.Drawing.XFont("Verdana", 9, PdfSharp.Drawing.XFontStyle.BoldItalic),
-            verdana10 As New PdfSharp.Drawing.XFont("Verdana", 10, PdfSharp.Drawing.XFontStyle.Regular),
-            verdanaB10 As New PdfSharp.Drawing.XFont("Verdana", 10, PdfSharp.Drawing.XFontStyle.Bold),
-            verdanaI10 As New PdfSharp.Drawing.XFont("Verdana", 10, PdfSharp.Drawing.XFontStyle.Italic),
-            verdanaBI10 As New PdfSharp.Drawing.XFont("Verdana", 10, PdfSharp.Drawing.XFontStyle.BoldItalic),
-            verdana11 As New PdfSharp.Drawing.XFont("Verdana", 11, PdfSharp.Drawing.XFontStyle.Regular),
-            verdanaB11 As New PdfSharp.Drawing.XFont("Verdana", 11, PdfSharp.Drawing.XFontStyle.Bold),
-            verdanaI11 As New PdfSharp.Drawing.XFont("Verdana", 11, PdfSharp.Drawing.XFontStyle.Italic),
-            verdanaBI11 As New PdfSharp.Drawing.XFont("Verdana", 11, PdfSharp.Drawing.XFontStyle.BoldItalic),
-            verdana12 As New PdfSharp.Drawing.XFont("Verdana", 12, PdfSharp.Drawing.XFontStyle.Regular),
-            verdanaB12 As New PdfSharp.Drawing.XFont("Verdana", 12, PdfSharp.Drawing.XFontStyle.Bold),
-            verdanaI12 As New PdfSharp.Drawing.XFont("Verdana", 12, PdfSharp.Drawing.XFontStyle.Italic),
-            verdanaBI12 As New PdfSharp.Drawing.XFont("Verdana", 12, PdfSharp.Drawing.XFontStyle.BoldItalic)
+            timesB12 As New PdfSharp.Drawing.XFont("Times New Roman", 12, PdfSharp.Drawing.XFontStyleEx.Bold),
+            timesI12 As New PdfSharp.Drawing.XFont("Times New Roman", 12, PdfSharp.Drawing.XFontStyleEx.Italic),
+            verdana5 As New PdfSharp.Drawing.XFont("Verdana", 5, PdfSharp.Drawing.XFontStyleEx.Regular),
+            verdanaB5 As New PdfSharp.Drawing.XFont("Verdana", 5, PdfSharp.Drawing.XFontStyleEx.Bold),
+            verdanaI5 As New PdfSharp.Drawing.XFont("Verdana", 5, PdfSharp.Drawing.XFontStyleEx.Italic),
+            verdanaBI5 As New PdfSharp.Drawing.XFont("Verdana", 5, PdfSharp.Drawing.XFontStyleEx.BoldItalic),
+            verdana6 As New PdfSharp.Drawing.XFont("Verdana", 6, PdfSharp.Drawing.XFontStyleEx.Regular),
+            verdanaB6 As New PdfSharp.Drawing.XFont("Verdana", 6, PdfSharp.Drawing.XFontStyleEx.Bold),
+            verdanaI6 As New PdfSharp.Drawing.XFont("Verdana", 6, PdfSharp.Drawing.XFontStyleEx.Italic),
+            verdanaBI6 As New PdfSharp.Drawing.XFont("Verdana", 6, PdfSharp.Drawing.XFontStyleEx.BoldItalic),
+            verdana7 As New PdfSharp.Drawing.XFont("Verdana", 7, PdfSharp.Drawing.XFontStyleEx.Regular),
+            verdanaB7 As New PdfSharp.Drawing.XFont("Verdana", 7, PdfSharp.Drawing.XFontStyleEx.Bold),
+            verdanaI7 As New PdfSharp.Drawing.XFont("Verdana", 7, PdfSharp.Drawing.XFontStyleEx.Italic),
+            verdanaBI7 As New PdfSharp.Drawing.XFont("Verdana", 7, PdfSharp.Drawing.XFontStyleEx.BoldItalic),
+            verdana8 As New PdfSharp.Drawing.XFont("Verdana", 8, PdfSharp.Drawing.XFontStyleEx.Regular),
+            verdanaB8 As New PdfSharp.Drawing.XFont("Verdana", 8, PdfSharp.Drawing.XFontStyleEx.Bold),
+            verdanaI8 As New PdfSharp.Drawing.XFont("Verdana", 8, PdfSharp.Drawing.XFontStyleEx.Italic),
+            verdanaBI8 As New PdfSharp.Drawing.XFont("Verdana", 8, PdfSharp.Drawing.XFontStyleEx.BoldItalic),
+            verdana9 As New PdfSharp.Drawing.XFont("Verdana", 9, PdfSharp.Drawing.XFontStyleEx.Regular),
+            verdanaB9 As New PdfSharp.Drawing.XFont("Verdana", 9, PdfSharp.Drawing.XFontStyleEx.Bold),
+            verdanaI9 As New PdfSharp.Drawing.XFont("Verdana", 9, PdfSharp.Drawing.XFontStyleEx.Italic),
+            verdanaBI9 As New PdfSharp.Drawing.XFont("Verdana", 9, PdfSharp.Drawing.XFontStyleEx.BoldItalic),
+            verdana10 As New PdfSharp.Drawing.XFont("Verdana", 10, PdfSharp.Drawing.XFontStyleEx.Regular),
+            verdanaB10 As New PdfSharp.Drawing.XFont("Verdana", 10, PdfSharp.Drawing.XFontStyleEx.Bold),
+            verdanaI10 As New PdfSharp.Drawing.XFont("Verdana", 10, PdfSharp.Drawing.XFontStyleEx.Italic),
+            verdanaBI10 As New PdfSharp.Drawing.XFont("Verdana", 10, PdfSharp.Drawing.XFontStyleEx.BoldItalic),
+            verdana11 As New PdfSharp.Drawing.XFont("Verdana", 11, PdfSharp.Drawing.XFontStyleEx.Regular),
+            verdanaB11 As New PdfSharp.Drawing.XFont("Verdana", 11, PdfSharp.Drawing.XFontStyleEx.Bold),
+            verdanaI11 As New PdfSharp.Drawing.XFont("Verdana", 11, PdfSharp.Drawing.XFontStyleEx.Italic),
+            verdanaBI11 As New PdfSharp.Drawing.XFont("Verdana", 11, PdfSharp.Drawing.XFontStyleEx.BoldItalic),
+            verdana12 As New PdfSharp.Drawing.XFont("Verdana", 12, PdfSharp.Drawing.XFontStyleEx.Regular),
+            verdanaB12 As New PdfSharp.Drawing.XFont("Verdana", 12, PdfSharp.Drawing.XFontStyleEx.Bold),
+            verdanaI12 As New PdfSharp.Drawing.XFont("Verdana", 12, PdfSharp.Drawing.XFontStyleEx.Italic),
+            verdanaBI12 As New PdfSharp.Drawing.XFont("Verdana", 12, PdfSharp.Drawing.XFontStyleEx.BoldItalic)
 
     ''' <summary>
     ''' Arial fonts below use WinAnsi encoding with the font always embedded. The PDF then shows
@@ -82,17 +82,21 @@ Partial Public Class NFe_VeltaTia
     ''' and Verdana fonts above use PdfSharp's default options.
     ''' </summary>
     Dim foptions As New PdfSharp.Drawing.XPdfFontOptions(PdfSharp.Pdf.PdfFontEncoding.WinAnsi, PdfSharp.Pdf.PdfFontEmbedding.Always)
-    Dim fonteNormal As New PdfSharp.Drawing.XFont("Arial", 8, PdfSharp.Drawing.XFontStyle.Regular, foptions)
-    Dim fonteTitulo As New PdfSharp.Drawing.XFont("Arial", 12, PdfSharp.Drawing.XFontStyle.Bold, foptions)
-    Dim fonteNormalP As New PdfSharp.Drawing.XFont("Arial", 7, PdfSharp.Drawing.XFontStyle.Regular, foptions)
-    Dim fonteNormalG As New PdfSharp.Drawing.XFont("Arial", 10, PdfSharp.Drawing.XFontStyle.Bold, foptions)
-    Dim fonteNormalB As New PdfSharp.Drawing.XFont("Arial", 8, PdfSharp.Drawing.XFontStyle.Bold, foptions)
+    Dim fonteNormal As New PdfSharp.Drawing.XFont("Arial", 8, PdfSharp.Drawing.XFontStyleEx.Regular, foptions)
+    Dim fonteTitulo As New PdfSharp.Drawing.XFont("Arial", 12, PdfSharp.Drawing.XFontStyleEx.Bold, foptions)
+    Dim fonteNormalP As New PdfSharp.Drawing.XFont("Arial", 7, PdfSharp.Drawing.XFontStyleEx.Regular, foptions)
+    Dim fonteNormalG As New PdfSharp.Drawing.XFont("Arial", 10, PdfSharp.Drawing.XFontStyleEx.Bold, foptions)
+    Dim fonteNormalB As New PdfSharp.Drawing.XFont("Arial", 8, PdfSharp.Drawing.XFontStyleEx.Bold, foptions)
     ''' <summary>
     ''' Hairline pen of 0.1 point for borders, and a 1 point pen for heavier lines.
     ''' </summary>
     Dim varPen As New PdfSharp.Drawing.XPen(PdfSharp.Drawing.XColors.Black, 0.1)
     Dim varPenLine As New PdfSharp.Drawing.XPen(PdfSharp.Drawing.XColors.Black, 1)
     Public vcEmpresaDados As NFeEmitente
+
+    Shared Sub New()
+        cFontResolver.Registra()
+    End Sub
 
     Public Sub New()
         CrieNovaEstruturaClasses()

@@ -79,6 +79,7 @@ Public Class cPDF
     End Function
 
     Public Sub New()
+        cFontResolver.Registra()
         vgRetanguloAtual = New XRect(0, 0, 0, 0)
         Fontes_Padroes()
     End Sub
@@ -86,7 +87,7 @@ Public Class cPDF
         'Fontes Padrão Sistema
         objTextSpan.FontName = "Arial"
         objTextSpan.FontSize = 10
-        objTextSpan.FontStyle = XFontStyle.Regular
+        objTextSpan.FontStyle = XFontStyleEx.Regular
         objTextSpan.FontColor = New XSolidBrush(XBrushes.Black)
     End Sub
 
@@ -230,7 +231,7 @@ Public Class cPDF
         Return True
     End Function
 
-    Public Function PDFOpen(varArquivoPDF As String, varPDFSave As Boolean) As Boolean
+    Public Function PDFOpen(varArquivoPDF As String, Optional varPDFSave As Boolean = True) As Boolean
         Dim vPDFPatch As String = varArquivoPDF
         ' Replace is case-sensitive, so only a lowercase ".html" becomes ".PDF", although the
         ' check itself ignores case.
@@ -258,7 +259,7 @@ Public Class cPDF
     ''' Returns a status message rather than a Boolean; "Impressão OK" means the print process was
     ''' started, not that printing finished.
     ''' </summary>
-    Public Function PDFPrint(varArquivoPDF As String, varPDFSave As Boolean, Optional varImpressora As String = "") As String
+    Public Function PDFPrint(varArquivoPDF As String, Optional varPDFSave As Boolean = False, Optional varImpressora As String = "") As String
         Dim vPDFPatch As String = varArquivoPDF
         If cFormat.Rigth(vPDFPatch.ToLower, 5) = ".html" Then
             vPDFPatch = vPDFPatch.Replace(".html", ".PDF")
@@ -606,7 +607,7 @@ Public Class cPDF
     ''' formatter. A height of 0 becomes the font size, for example 10 for size 10.
     ''' </summary>
     Public Sub Imprime_Texto(ByVal varTexto As String, varFonte As PDF_Text,
-                                    varPosicao As RecPosition, varTop As Integer, varLeft As Integer, varHeight As Integer, varWidth As Integer)
+                                    varPosicao As RecPosition, varTop As Integer, varLeft As Integer, Optional varHeight As Integer = 0, Optional varWidth As Integer = 0)
 
         Dim varFont As New XFont(varFonte.FontName, varFonte.FontSize, varFonte.FontStyle)
 
@@ -800,7 +801,7 @@ Public Class cPDF
     ''' A missing image is drawn as a red outline of its rectangle. A zero height or width takes the
     ''' image's pixel size.
     ''' </summary>
-    Public Sub Imprime_Imagem(varPosicao As RecPosition, varTop As Integer, varLeft As Integer, varHeight As Integer, varWidth As Integer, vPathImage As String)
+    Public Sub Imprime_Imagem(varPosicao As RecPosition, varTop As Integer, varLeft As Integer, Optional varHeight As Integer = 0, Optional varWidth As Integer = 0, Optional vPathImage As String = "")
         If cFile.Exists(vPathImage) = False Then
             Imprime_Retangulo(varPosicao, varTop, varLeft, varHeight, varWidth, XColors.Red)
             Exit Sub
@@ -900,8 +901,8 @@ Public Class cPDF
         ' A non-numeric font-size keeps the free font's size. "italic" is read from font-weight,
         ' not font-style.
         If IsNumeric(varFSize) Then objTextImp.FontSize = varFSize
-        If varFWeigth = "bold" Then objTextImp.FontStyle = XFontStyle.Bold
-        If varFWeigth = "italic" Then objTextImp.FontStyle = XFontStyle.Italic
+        If varFWeigth = "bold" Then objTextImp.FontStyle = XFontStyleEx.Bold
+        If varFWeigth = "italic" Then objTextImp.FontStyle = XFontStyleEx.Italic
 
         objTextImp.Alignment = tf.Alignment
         ' Without word-break: break-word the value is cut to a single line that fits the width.
@@ -1039,7 +1040,7 @@ Public Class cPDF
     Public Class PDF_Text '-> Auxiliar para imprimir texto com estilo usando html
         Public FontName As String
         Public FontSize As Integer
-        Public FontStyle As XFontStyle
+        Public FontStyle As XFontStyleEx
         Public FontColor As XSolidBrush
         Public Alignment As XParagraphAlignment
 

@@ -629,7 +629,7 @@ Public Class cTEF
         Dim varSpacing As Integer = 1
         Dim _Text As New cPDF.PDF_Text
         With _Text
-            .FontStyle = PdfSharp.Drawing.XFontStyle.Regular
+            .FontStyle = PdfSharp.Drawing.XFontStyleEx.Regular
             .Alignment = PdfSharp.Drawing.Layout.XParagraphAlignment.Left
             .FontName = "Consolas"
             .FontSize = 9

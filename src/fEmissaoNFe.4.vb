@@ -104,6 +104,56 @@ Partial Public Class fEmissaoNFe
         End If
 
     End Sub
+    ''' <summary>
+    ''' Carrega na tela a operação (venda) lblIdOp: vendedor, cliente e os produtos com as
+    ''' quantidades, preços e descontos gravados, e aplica as restrições do tipo da operação.
+    ''' </summary>
+    Public Sub Procura_Operacao()
+        Dim vIdRegistro As Integer = Me.lblIdOp.Text
+
+        grdProdutos.Rows.Clear()
+        lblOpOrig.Text = ""
+        lblReservaFaturouTudo.Text = ""
+
+        Dim vLinha As DataRow
+        vLinha = vlADOCom.FindRow("opinternac", "Id = '" & vIdRegistro & "'")
+        If vlADOCom.vRowNew = vRowRet.Existe Then
+            lblOpOrig.Text = vLinha.Item("CodigoTipoOp").ToString
+            txtVendedor.Text = vLinha.Item("CodigoVendedor").ToString
+            Procura_Vendedor()
+
+            txtCodigoCliente.Text = vLinha.Item("CodigoCliente").ToString
+            Procura_DestinatarioCod()
+            If vLinha.Item("Observacao").ToString <> "" Then txtObservacao.Text = vLinha.Item("Observacao").ToString
+
+            Dim vLinha2 As DataTable
+            vLinha2 = vlADOCom.FillTable("opinternai", "Id_Referencia = 'OPC-" & vIdRegistro & "'")
+
+            Dim varIndex As Integer = 0
+            Dim vxLinha As DataRow
+            For vxRow As Integer = 0 To vLinha2.Rows.Count - 1
+                vxLinha = vLinha2.Rows(vxRow)
+                ' Serviços não entram na NF-e.
+                If vxLinha.Item("ProdutoServico").ToString = "S" Then Continue For
+
+                Call Procura_Produto(vxLinha.Item("CodigoProduto").ToString)
+                grdProdutos.Rows(varIndex).Cells("colbQuantidade").Value = vxLinha("Quantidade")
+                grdProdutos.Rows(varIndex).Cells("colbValorUnitario").Value = cFormat.Moeda(vxLinha.Item("ValorUnitario").ToString, "", -1)
+                Dim Vr100 As Double = vxLinha.Item("ValorUnitario") * vxLinha.Item("Quantidade")
+                grdProdutos.Rows(varIndex).Cells("colbSubTotalOrig").Value = cFormat.Moeda(Vr100, "", -1)
+                grdProdutos.Rows(varIndex).Cells("colbDesconto").Value = cFormat.Moeda(vxLinha.Item("Desconto_Perc").ToString, "0,00", -1)
+                grdProdutos.Rows(varIndex).Cells("colbSubtotal").Value = cFormat.Moeda(vxLinha.Item("SubTotal").ToString, "", -1)
+
+                varIndex += 1
+            Next
+            ' A reserva carregada inteira é faturada inteira.
+            If lblOpOrig.Text = "VDR" Then lblReservaFaturouTudo.Text = "S"
+
+            Call Calcula_Total()
+            Call Procura_TipoOPI(lblOpOrig.Text)
+        End If
+
+    End Sub
     Private Sub Procura_Vendedor()
         ' Normalised with Digito3 before comparing with TextAnterior, so the same seller typed in
         ' different forms counts as unchanged.

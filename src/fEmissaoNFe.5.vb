@@ -17,7 +17,7 @@ Partial Public Class fEmissaoNFe
         Dim varSubtotalL As Double = 0
         Dim varFrete As Double = 0
         Dim varOutrasDespesas As Double = 0
-        For x = 0 To grdProdutos.Rows.Count - 1
+        For x As Integer = 0 To grdProdutos.Rows.Count - 1
             ' Rows without a numeric net subtotal add nothing to net or gross, but their freight
             ' and other costs are still summed.
             If grdProdutos.Rows(x).Cells("colbSubTotal").FormattedValue <> "" And
@@ -43,7 +43,7 @@ Partial Public Class fEmissaoNFe
     End Sub
 
     Private Sub Calcula_DescontoItem(varDesconto As Double)
-        For x = 0 To grdProdutos.Rows.Count - 1
+        For x As Integer = 0 To grdProdutos.Rows.Count - 1
             If grdProdutos.Rows(x).Cells("colbCodigoProduto").FormattedValue <> "" Then
                 grdProdutos.Rows(x).Cells("colbDesconto").Value = cFormat.Moeda(varDesconto, "0,00")
                 ' Every item with a code gets the same percentage, and its subtotal is
@@ -61,7 +61,7 @@ Partial Public Class fEmissaoNFe
     Private Sub Corrigi_ValorR(varCorrecao As Double)
         Dim varMax As Double = 0
         Dim varItem As Int32 = 0
-        For x = 0 To grdProdutos.Rows.Count - 1
+        For x As Integer = 0 To grdProdutos.Rows.Count - 1
             If cFormat.Moeda(grdProdutos.Rows(x).Cells("colbSubTotal").FormattedValue, "0") > varMax Then
                 varMax = grdProdutos.Rows(x).Cells("colbSubTotal").FormattedValue
                 varItem = x
@@ -159,7 +159,7 @@ Partial Public Class fEmissaoNFe
             mPNAlert.ShowAlert("Digite produtos.", mPNAlert.PNAlertType.Warning)
             Return False
         End If
-        For x = 0 To grdProdutos.Rows.Count - 1
+        For x As Integer = 0 To grdProdutos.Rows.Count - 1
             ' Rows with no description, such as the grid's new-entry row, are not validated.
             If grdProdutos.Rows(x).Cells("colbDescricao").FormattedValue.ToString = "" Then Continue For
             If grdProdutos.Rows(x).Cells("colbCFOP").FormattedValue = "" Then
@@ -177,7 +177,7 @@ Partial Public Class fEmissaoNFe
             End If
             Procura_NCM(x)
         Next
-        For x = 0 To grdVolumes.Rows.Count - 1
+        For x As Integer = 0 To grdVolumes.Rows.Count - 1
             With grdVolumes.Rows(x)
                 Dim vlVerifica As String = .Cells("cVolVolume").FormattedValue
                 vlVerifica = vlVerifica & .Cells("cVolEspecie").FormattedValue

@@ -142,7 +142,7 @@ Module mBDRaldevel
 
     End Function
 
-    Public Function Config_VeltaTia2(varCodigo As String, ValorDefault As String, Optional varCfgLocal As Boolean = False,
+    Public Function Config_VeltaTia2(varCodigo As String, Optional ValorDefault As String = "", Optional varCfgLocal As Boolean = False,
                                    Optional varSET As Boolean = False) As Object
         Dim varTerm As String = ""
         Dim varValor = ""
