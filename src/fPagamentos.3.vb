@@ -1,5 +1,6 @@
 Partial Public Class fPagamentos
     Inherits System.Windows.Forms.Form
+    Private fp, fq, fr, fs As Integer
 
     Private Sub lblTitulo_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles lblTitulo.MouseMove
         ' While no button is held, this only records the grab point. Once dragged, the form moves
@@ -197,7 +198,7 @@ Partial Public Class fPagamentos
         cboTEFPgto.Items.Clear()
         cCombobox.AddItem(cboTEFPgto, "(Indefinida)", "-")
         cCombobox.AddItem(cboTEFPgto, "Débito", "D")
-        cCombobox.AddItem(cboTEFPgto, "Crédito", "D")
+        cCombobox.AddItem(cboTEFPgto, "Crédito", "C")
     End Sub
 
     Public Sub Carrega_cboFormaCobranca()
