@@ -47,7 +47,7 @@ Partial Public Class fContasPagar
     ''' Activated fires every time the form regains focus, so the connection is opened each time.
     ''' vLoad keeps positioning, permissions and combo loading to the first activation only.
     ''' </summary>
-    Private Sub fMe_Activated(sender As Object, e As EventArgs)
+    Private Sub fMe_Activated(sender As Object, e As EventArgs) Handles Me.Activated
 
         If varServidorWebBool = True Then
             vlADOCom = vgADOComWeb
@@ -95,7 +95,7 @@ Partial Public Class fContasPagar
             System.Windows.Forms.Application.DoEvents()
         End If
     End Sub
-    Private Sub fMe_KeyPress(sender As Object, e As Windows.Forms.KeyPressEventArgs)
+    Private Sub fMe_KeyPress(sender As Object, e As Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         ' Enter moves to the next field, except in txtObservacao, where Enter must insert a line
         ' break.
         If e.KeyChar = Chr(Keys.Enter) Then
@@ -115,7 +115,7 @@ Partial Public Class fContasPagar
         ' Escape clears the screen through the same path as the Clear button.
         If e.KeyChar = Chr(Keys.Escape) Then btnLimpar.PerformClick()
     End Sub
-    Private Sub fMe_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub fMe_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         ' Atalho TAB + SHIFT - Para voltar campo
         If e.KeyCode = Keys.Up And Me.ActiveControl.Name <> "txtObservacao" Then
             My.Computer.Keyboard.SendKeys("+{TAB}")

@@ -230,4 +230,85 @@ Partial Public Class fContasPagar
 
     End Sub
 
+    ''' <summary>
+    ''' Splits txtValorTotal into txtParcelas instalments by the term chosen in cboPrazo. The
+    ''' cents left by the division go to the last one: 100,00 in 3 gives 33,33 33,33 33,34.
+    ''' </summary>
+    Private Sub CalculaParcelas()
+        grdContasInc.Rows.Clear()
+        If Not IsNumeric(txtValorTotal.Text) Or Not IsNumeric(txtParcelas.Text) Then CalculaValorParcelado() : Exit Sub
+        Dim varTotal As Double = txtValorTotal.Text
+        Dim varQtd As Integer = CInt(txtParcelas.Text)
+        If cboPrazo.Text = "à Vista" Then varQtd = 1
+        If varTotal <= 0 Or varQtd <= 0 Then CalculaValorParcelado() : Exit Sub
+
+        Dim varParcela As Double = Math.Round(varTotal / varQtd, 2)
+        Dim varDia As Integer = Date.Now.Day
+        If IsNumeric(txtDia.Text) AndAlso CInt(txtDia.Text) >= 1 AndAlso CInt(txtDia.Text) <= 31 Then varDia = CInt(txtDia.Text)
+
+        For vIdP As Integer = 1 To varQtd
+            Dim varVencimento As Date
+            Select Case cboPrazo.Text
+                Case "Dia do mês"
+                    Dim varMes As Date = Date.Now.Date.AddMonths(vIdP)
+                    varVencimento = New Date(varMes.Year, varMes.Month, Math.Min(varDia, Date.DaysInMonth(varMes.Year, varMes.Month)))
+                Case "7 Dias"
+                    varVencimento = Date.Now.Date.AddDays(7 * vIdP)
+                Case "15 Dias"
+                    varVencimento = Date.Now.Date.AddDays(15 * vIdP)
+                Case "à Vista"
+                    varVencimento = Date.Now.Date
+                Case Else
+                    varVencimento = Date.Now.Date.AddDays(30 * vIdP)
+            End Select
+
+            Dim varValor As Double = varParcela
+            If vIdP = varQtd Then varValor = Math.Round(varTotal - varParcela * (varQtd - 1), 2)
+
+            Dim varLinha As Integer = grdContasInc.Rows.Add()
+            grdContasInc.Rows(varLinha).Cells("cParcela").Value = Format(vIdP, "00")
+            grdContasInc.Rows(varLinha).Cells("cPrazo").Value = DateDiff(DateInterval.Day, Date.Now.Date, varVencimento)
+            grdContasInc.Rows(varLinha).Cells("cVencimento").Value = cFormat.Data(varVencimento)
+            grdContasInc.Rows(varLinha).Cells("cValor").Value = cFormat.Moeda(varValor, "", -1)
+        Next
+
+        CalculaValorParcelado()
+    End Sub
+
+    ''' <summary>
+    ''' Only the supplier/customer and the form of collection raise an alert. An empty instalment
+    ''' grid, or a row whose due date is not a date or whose value is not numeric, returns False.
+    ''' </summary>
+    Private Function Confere_Dados_Inc() As Boolean
+
+        Confere_Dados_Inc = False
+
+        If lblCliente.Text = "" Then
+            mPNAlert.ShowAlert("É necessário selecionar um cliente.", mPNAlert.PNAlertType.Warning, "")
+            txtCodigoCliente.SetFocus()
+            Exit Function
+        End If
+
+        If cboPrazo.Text = "à Vista" Then
+            If lblCaixaInc.Text = "" Then
+                mPNAlert.ShowAlert("Selecionar o caixa.", mPNAlert.PNAlertType.Warning, "")
+                txtCaixaInc.SetFocus()
+                Exit Function
+            End If
+        ElseIf cCombobox.GetValue(cboFormaCobranca) = "" Then
+            mPNAlert.ShowAlert("Selecionar forma de cobrança", mPNAlert.PNAlertType.Warning, "")
+            cboFormaCobranca.Select()
+            Exit Function
+        End If
+
+        If grdContasInc.Rows.Count = 0 Then Exit Function
+
+        For vIdP = 0 To grdContasInc.Rows.Count - 1
+            If Not IsDate(grdContasInc.Rows(vIdP).Cells("cVencimento").FormattedValue) Then Exit Function
+            If Not IsNumeric(grdContasInc.Rows(vIdP).Cells("cValor").FormattedValue) Then Exit Function
+        Next
+
+        Confere_Dados_Inc = True
+    End Function
+
 End Class

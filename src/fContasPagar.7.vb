@@ -117,6 +117,10 @@ Partial Public Class fContasPagar
         CalculaParcelas()
     End Sub
 
+    Private Sub btnAddCliente_Click(sender As Object, e As EventArgs) Handles btnAddCliente.Click
+        cForms.openChildForm(fClientesCad)
+    End Sub
+
     Private Sub chkCAbertas_EnabledChanged(sender As Object, e As EventArgs) Handles chkCAbertas.EnabledChanged
         ' Visibility follows Enabled, so disabling either filter checkbox also hides it.
         sender.Visible = sender.Enabled
