@@ -66,16 +66,31 @@ Namespace mForms
         End Function
 
         ''' <summary>
-        ''' Caixa de resultado: um Label "lbl..." (minúsculo) desenhado como caixa, com fundo próprio
-        ''' ou borda, onde as procuras escrevem a descrição achada (lblCliente, lblCaixa, lblID).
-        ''' Títulos ("lblTitulo"), rótulos e totais transparentes não são resultado.
+        ''' Visibilidade do próprio controle (Visible diz False para tudo enquanto a tela não
+        ''' aparece). Lida pelo campo do Mono ou pelo estado interno do .NET Framework.
+        ''' </summary>
+        Private Function frmVisivelProprio(ByVal varControle As Control) As Boolean
+            Const vFlags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Dim vCampo As Reflection.FieldInfo = GetType(Control).GetField("is_visible", vFlags)
+            If Not IsNothing(vCampo) Then Return CBool(vCampo.GetValue(varControle))
+            Dim vEstado As Reflection.MethodInfo = GetType(Control).GetMethod("GetState", vFlags, Nothing, New Type() {GetType(Integer)}, Nothing)
+            If Not IsNothing(vEstado) Then Return CBool(vEstado.Invoke(varControle, New Object() {2}))
+            Return varControle.Visible
+        End Function
+
+        ''' <summary>
+        ''' Label de resultado, com nome iniciado por "lbl" (minúsculo): a caixa onde uma procura
+        ''' escreve o que achou (fundo próprio ou borda: lblCliente, lblCaixa, lblID) ou o label
+        ''' escondido que guarda um dado da tela (lblIdOp, lblTipoES em fPagamentos, que quem chama
+        ''' guarda e repõe). Títulos ("lblTitulo", chave das permissões), rótulos e totais à
+        ''' vista ficam.
         ''' </summary>
         Private Function frmE_LabelResultado(ByVal varLabel As Label) As Boolean
             If IsNothing(varLabel.Name) OrElse Not varLabel.Name.StartsWith("lbl", StringComparison.Ordinal) Then Return False
             If varLabel.Name.StartsWith("lblTitulo", StringComparison.OrdinalIgnoreCase) Then Return False
+            If Not frmVisivelProprio(varLabel) Then Return True
             If varLabel.BorderStyle <> BorderStyle.None Then Return True
-            If varLabel.BackColor.A = 0 Then Return False
-            If IsNothing(varLabel.Parent) Then Return False
+            If varLabel.BackColor.A = 0 OrElse IsNothing(varLabel.Parent) Then Return False
             Return varLabel.BackColor.ToArgb <> varLabel.Parent.BackColor.ToArgb
         End Function
 
