@@ -9,7 +9,8 @@ Partial Public Class fOperacoesInt
         Dim varValorF As String = grdProdutos.Rows(vRIndex).Cells(vCIndex).FormattedValue
 
         If varCampo = "colbCodigoProduto" Then
-            Call Procura_Produto(grdProdutos.Rows(vRIndex).Cells("colbCodigoProduto").FormattedValue, -1)
+            If varValorF = "" Then varValorF = varValorNovaLinha
+            Call Procura_Produto(varValorF, -1)
         End If
 
         If varCampo = "colbQuantidade" Then

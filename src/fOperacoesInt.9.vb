@@ -67,4 +67,15 @@ Partial Public Class fOperacoesInt
         Return True
     End Function
 
+    ''' <summary>
+    ''' Under Mono a grid's new row keeps no value until the edit that fills it has ended, so a
+    ''' code typed into it and closed with Enter reads empty in CellEndEdit. The typed text is kept
+    ''' here for it.
+    ''' </summary>
+    Dim varValorNovaLinha As String = ""
+    Private Sub grdProdutos_CellValidating(sender As Object, e As DataGridViewCellValidatingEventArgs) Handles grdProdutos.CellValidating
+        varValorNovaLinha = ""
+        If grdProdutos.Rows(e.RowIndex).IsNewRow Then varValorNovaLinha = CStr(e.FormattedValue)
+    End Sub
+
 End Class
