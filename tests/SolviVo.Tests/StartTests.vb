@@ -55,7 +55,6 @@ Public Class StartTests
         f.btnEntrar.PerformClick()
         Assert.True(f.varAcessoResult)
         Assert.Same(vAdmin, MUsuarios.vgUsuario)
-        f.Close()
     End Sub
 
 End Class
