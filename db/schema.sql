@@ -598,11 +598,11 @@ VALUES (1, '000001', '1', '11.222.333/0001-81', 'Empresa Modelo Ltda', 'Empresa 
 
 -- A few municipalities: Codigo = 4 characters + cFuncoes.Cripto(IBGE code).
 INSERT IGNORE INTO nfe_municipios (Id, Codigo, Nome, SiglaUF, NomeUF) VALUES
-  (1, '@@MUN_2304400@@', 'Fortaleza', 'CE', 'Ceará'),
-  (2, '@@MUN_2211001@@', 'Teresina', 'PI', 'Piauí'),
-  (3, '@@MUN_3550308@@', 'São Paulo', 'SP', 'São Paulo'),
-  (4, '@@MUN_3304557@@', 'Rio de Janeiro', 'RJ', 'Rio de Janeiro'),
-  (5, '@@MUN_4216602@@', 'São José', 'SC', 'Santa Catarina');
+  (1, '2300Vn1Mdq7', 'Fortaleza', 'CE', 'Ceará'),
+  (2, '2200Vm2JZq8', 'Teresina', 'PI', 'Piauí'),
+  (3, '3500Wp6IcqF', 'São Paulo', 'SP', 'São Paulo'),
+  (4, '3300Wn1MevE', 'Rio de Janeiro', 'RJ', 'Rio de Janeiro'),
+  (5, '4200Xm2Ofq9', 'São José', 'SC', 'Santa Catarina');
 
 -- Settings read on the first screens (Config_VeltaTia2 adds the others with their defaults).
 INSERT IGNORE INTO configpn (Id, N_Terminal, Codigo, Valor) VALUES
@@ -613,7 +613,7 @@ INSERT IGNORE INTO configpn (Id, N_Terminal, Codigo, Valor) VALUES
 -- The administrator: code 001, password admin (Senha = cFuncoes.Cripto("admin")).
 INSERT IGNORE INTO usu_grupos (Id, Grupo) VALUES (1, 'Administração'), (2, 'Vendas'), (3, 'Técnicos');
 INSERT IGNORE INTO usuarios (Id, Codigo, Nome, Senha, Setor, Administrador, Grupo, Ativo, Vendedor, DataCadastro)
-VALUES (1, '001', 'Administrador', '@@SENHA_ADMIN@@', 'Administração', '1', '1', '1', '1', NOW());
+VALUES (1, '001', 'Administrador', '3Nn0M', 'Administração', '1', '1', '1', '1', NOW());
 
 INSERT IGNORE INTO caixas (Id, CodigoLoja, CodigoCaixa, Descricao, Valor) VALUES
   (1, '*', '001', 'Caixa 001', 0);
