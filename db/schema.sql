@@ -611,6 +611,140 @@ INSERT INTO tributacaoicms (DescricaoICMS, Ordem, cstICMS) SELECT 'Tributado int
 
 
 -- ===== fiscal documents (issue 11) =====
+-- DF-e header (Grava_DFe, DFe_LeBancoDados, fConsultaEmissao): numbers kept as zero-padded text.
+-- Id_Referencia is "OPC-<opinternac.Id>" of the sale or "Config-PN" (next-number rows of fConfig).
+CREATE TABLE IF NOT EXISTS dfec (
+  Id INT AUTO_INCREMENT PRIMARY KEY,
+  Id_Referencia VARCHAR(60),
+  CodigoLoja VARCHAR(20),
+  TipoDFe VARCHAR(5),
+  NumeroDFe VARCHAR(9),
+  SerieDFe VARCHAR(3),
+  CodigoNF CHAR(8),
+  ChaveDFe VARCHAR(44),
+  Situacao CHAR(2) NULL,
+  CodigoRetornoSEFAZ VARCHAR(10),
+  DescricaoRetornoSEFAZ TEXT,
+  DataRetornoSEFAZ DATETIME NULL,
+  DataEmissao DATE NULL,
+  HoraEmissao VARCHAR(8),
+  DataOperacao DATETIME NULL,
+  GeraMovEstoque CHAR(1) DEFAULT '0',
+  CodigoOperacao CHAR(3),
+  NaturezaOperacao VARCHAR(60),
+  IndPagamento CHAR(1),
+  TipoES CHAR(1),
+  FinalidadeDFe CHAR(1),
+  ReferenciamentoChave VARCHAR(44),
+  Observacao TEXT,
+  OperacaoPresencial CHAR(1),
+  ParticipanteId VARCHAR(6),
+  CodigoDestinatario VARCHAR(6),
+  CodigoVendedor CHAR(3),
+  ValorFrete DECIMAL(15,2) DEFAULT 0,
+  ValorDespesas DECIMAL(15,2) DEFAULT 0,
+  ValorDesconto DECIMAL(15,2) DEFAULT 0,
+  TotalNotaFiscal DECIMAL(15,2) DEFAULT 0,
+  KEY (CodigoLoja, TipoDFe, SerieDFe, NumeroDFe), KEY (Id_Referencia), KEY (ChaveDFe)
+) DEFAULT CHARSET=utf8mb4;
+-- DF-e items, Id_Referencia "DFE-<dfec.Id>".
+CREATE TABLE IF NOT EXISTS dfei (
+  Id INT AUTO_INCREMENT PRIMARY KEY,
+  Id_Referencia VARCHAR(60),
+  CodigoProduto VARCHAR(20),
+  Descricao VARCHAR(200),
+  CFOP VARCHAR(4),
+  CST_ICMS VARCHAR(4),
+  NCM VARCHAR(10),
+  Unidade VARCHAR(10),
+  Quantidade DECIMAL(15,4) DEFAULT 0,
+  ValorUnitario DECIMAL(15,4) DEFAULT 0,
+  Subtotal DECIMAL(15,2) DEFAULT 0,
+  ValorDesconto DECIMAL(15,2) DEFAULT 0,
+  PercDesconto DECIMAL(15,2) DEFAULT 0,
+  ValorFrete DECIMAL(15,2) DEFAULT 0,
+  ValorDespesas DECIMAL(15,2) DEFAULT 0,
+  Base_ICMS_Normal DECIMAL(15,2) DEFAULT 0,
+  PICMS_Normal DECIMAL(15,2) DEFAULT 0,
+  ICMS_Normal DECIMAL(15,2) DEFAULT 0,
+  MVA DECIMAL(15,2) DEFAULT 0,
+  PICMS_ST DECIMAL(15,2) DEFAULT 0,
+  ICMS_ST DECIMAL(15,2) DEFAULT 0,
+  CST_PIS VARCHAR(2),
+  KEY (Id_Referencia), KEY (CodigoProduto)
+) DEFAULT CHARSET=utf8mb4;
+-- DF-e volumes (the code writes the name as dfeVol).
+CREATE TABLE IF NOT EXISTS dfevol (
+  Id INT AUTO_INCREMENT PRIMARY KEY,
+  Id_Referencia VARCHAR(60),
+  Volumes VARCHAR(10),
+  Especie VARCHAR(60),
+  PesoLiquido VARCHAR(15),
+  PesoBruto VARCHAR(15),
+  KEY (Id_Referencia)
+) DEFAULT CHARSET=utf8mb4;
+-- DF-e instalments (Grava_DFe_Duplicatas), Id_Referencia "DFE-<dfec.Id>".
+CREATE TABLE IF NOT EXISTS dfepdupli (
+  Id INT AUTO_INCREMENT PRIMARY KEY,
+  Id_Referencia VARCHAR(60),
+  Item INT,
+  Numero VARCHAR(60),
+  Vencimento VARCHAR(20),
+  Valor DECIMAL(15,2) DEFAULT 0,
+  KEY (Id_Referencia)
+) DEFAULT CHARSET=utf8mb4;
+-- Operation types' limits on the NF-e screen (Procura_TipoOPI): 'N' locks, 'E' locks code and quantity.
+CREATE TABLE IF NOT EXISTS tipoopi (Id INT AUTO_INCREMENT PRIMARY KEY) DEFAULT CHARSET=utf8mb4;
+ALTER TABLE tipoopi
+  ADD COLUMN IF NOT EXISTS Codigo VARCHAR(3),
+  ADD COLUMN IF NOT EXISTS Descricao VARCHAR(60),
+  ADD COLUMN IF NOT EXISTS PermiteAlteracaoCliente CHAR(1) DEFAULT 'S',
+  ADD COLUMN IF NOT EXISTS PermiteAlteracaoProdutos CHAR(1) DEFAULT 'S';
+-- Columns of other areas' tables that the fiscal screens read.
+ALTER TABLE operacoes
+  ADD COLUMN IF NOT EXISTS Codigo VARCHAR(3),
+  ADD COLUMN IF NOT EXISTS MovEstoque CHAR(1) DEFAULT '1',
+  ADD COLUMN IF NOT EXISTS TipoNF CHAR(1) DEFAULT '1',
+  ADD COLUMN IF NOT EXISTS TipoES CHAR(1) DEFAULT 'S',
+  ADD COLUMN IF NOT EXISTS TipoPreco VARCHAR(10);
+ALTER TABLE clientes
+  ADD COLUMN IF NOT EXISTS Complemento VARCHAR(60),
+  ADD COLUMN IF NOT EXISTS Numero VARCHAR(10),
+  ADD COLUMN IF NOT EXISTS CEP VARCHAR(10),
+  ADD COLUMN IF NOT EXISTS Bairro VARCHAR(60),
+  ADD COLUMN IF NOT EXISTS CodigoMunicipio VARCHAR(10),
+  ADD COLUMN IF NOT EXISTS Municipio VARCHAR(60),
+  ADD COLUMN IF NOT EXISTS UF CHAR(2),
+  ADD COLUMN IF NOT EXISTS InscricaoEstadual VARCHAR(20),
+  ADD COLUMN IF NOT EXISTS ContribuinteICMS VARCHAR(5),
+  ADD COLUMN IF NOT EXISTS E_mail VARCHAR(100);
+ALTER TABLE produtos
+  ADD COLUMN IF NOT EXISTS CSOSN VARCHAR(4);
+ALTER TABLE tributacaoicms
+  ADD COLUMN IF NOT EXISTS PercICMSST DECIMAL(15,2) DEFAULT 0,
+  ADD COLUMN IF NOT EXISTS MVA DECIMAL(15,2) DEFAULT 0,
+  ADD COLUMN IF NOT EXISTS BaseICMSTrib DECIMAL(15,2) DEFAULT 100,
+  ADD COLUMN IF NOT EXISTS PercICMSTrib DECIMAL(15,2) DEFAULT 0;
+ALTER TABLE opinternac
+  ADD COLUMN IF NOT EXISTS CodigoLoja VARCHAR(6);
+ALTER TABLE opinternai
+  ADD COLUMN IF NOT EXISTS ProdutoServico CHAR(1) DEFAULT 'P',
+  ADD COLUMN IF NOT EXISTS Item INT,
+  ADD COLUMN IF NOT EXISTS DescricaoProduto VARCHAR(200),
+  ADD COLUMN IF NOT EXISTS Unidade VARCHAR(10),
+  ADD COLUMN IF NOT EXISTS Quantidade DECIMAL(15,3) DEFAULT 0,
+  ADD COLUMN IF NOT EXISTS ValorUnitario DECIMAL(15,3) DEFAULT 0,
+  ADD COLUMN IF NOT EXISTS Desconto_Perc DECIMAL(15,2) DEFAULT 0;
+-- Fiscal operations of the NF-e screen's buttons: 001 sale, 003 return from a customer, 015 return to a supplier.
+INSERT INTO operacoes (Codigo, Descricao, MovEstoque, TipoNF, TipoES, TipoPreco, CodigoCFOP, CodigoCFOPST, CodigoICFOP, CodigoICFOPST, CodigoCFOPPP, CodigoCFOPSTPP)
+  SELECT '001', 'Venda de Mercadorias', '1', '1', 'S', 'PVenda', '5102', '5405', '6102', '6404', '5101', '5401' FROM DUAL
+  WHERE NOT EXISTS (SELECT 1 FROM operacoes WHERE Codigo = '001');
+INSERT INTO operacoes (Codigo, Descricao, MovEstoque, TipoNF, TipoES, TipoPreco, CodigoCFOP, CodigoCFOPST, CodigoICFOP, CodigoICFOPST, CodigoCFOPPP, CodigoCFOPSTPP)
+  SELECT '003', 'Devolução de Venda', '1', '4', 'E', 'PVenda', '1202', '1411', '2202', '2411', '1201', '1410' FROM DUAL
+  WHERE NOT EXISTS (SELECT 1 FROM operacoes WHERE Codigo = '003');
+INSERT INTO operacoes (Codigo, Descricao, MovEstoque, TipoNF, TipoES, TipoPreco, CodigoCFOP, CodigoCFOPST, CodigoICFOP, CodigoICFOPST, CodigoCFOPPP, CodigoCFOPSTPP)
+  SELECT '015', 'Devolução a Fornecedor', '1', '4', 'S', 'UCusto', '5202', '5411', '6202', '6411', '5201', '5410' FROM DUAL
+  WHERE NOT EXISTS (SELECT 1 FROM operacoes WHERE Codigo = '015');
 
 
 -- ===== first-start rows =====

@@ -369,9 +369,9 @@ Partial Public Class NFe_VeltaTia
         ' O Mês de 1 à 9 requer um ZERO a esquerda.
         'Ex.: Se (Mês = 1) = “01” ou Se (Mês = 9) = “09”.
         Dim vCUF As String = Me.NFeEmitente.UF
-        ' Only RS is mapped to its numeric code; any other letter UF leaves ChaveDocumento as
-        ' "Erro-UF".
-        If vCUF = "RS" Then vCUF = "43"
+        ' The UF becomes its IBGE code (RS -> 43); an unknown UF leaves ChaveDocumento as "Erro-UF".
+        Dim vUFs As String = "RO11AC12AM13RR14PA15AP16TO17MA21PI22CE23RN24PB25PE26AL27SE28BA29MG31ES32RJ33SP35PR41SC42RS43MS50MT51GO52DF53"
+        If vCUF.Length = 2 AndAlso InStr(vUFs, vCUF) Mod 4 = 1 Then vCUF = Mid(vUFs, InStr(vUFs, vCUF) + 2, 2)
 
         Dim vAAMM As String = Format(CDate(Me.NFeIDE.DataHoraEmissao), "yyMM")
         Dim vCNPJ As String = Somente_Numero(Me.NFeEmitente.CNPJ, "")
