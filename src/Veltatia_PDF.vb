@@ -181,7 +181,7 @@ Public Class Veltatia_PDF
         Public _Left As Double = 0
         Public _Width As Double = 0
         Public _Height As Double = 0
-        Public _FontName As String = "Times New Roman"
+        Public _FontName As String = ""
         Public _FontSize As Double = 8
         Public _FontStyle As XFontStyleEx = XFontStyleEx.Regular
         Public _Alignment As XParagraphAlignment = XParagraphAlignment.Left
