@@ -396,8 +396,8 @@ Partial Public Class NFe_VeltaTia
         ConsWSAPI.URLWSDL = "https://nfe-mail.example/EnviaEmail"
         ConsWSAPI.ConteudoBody = ConsWSAPI.GetJSonStr
         JSonResult = ConsWSAPI.SendRequestPOST("application/json", 10000)
-        ' Only a response containing "400" counts as a failure here. Any other reply returns True.
-        If JSonResult.Contains("400") Then Return False
+        ' No answer, or a response containing "400", counts as a failure. Any other reply returns True.
+        If IsNothing(JSonResult) OrElse JSonResult.Contains("400") Then Return False
         Return True
     End Function
     ''' <summary>

@@ -677,12 +677,12 @@ Partial Public Class fConsultaEmissao
                     For ii = 0 To vConfPNFe.NFeProdutos.Count - 1
                         xProd = vConfPNFe.NFeProdutos(ii)
                         Dim vTipoES As String = "E"
-                        If vConfPNFe.NFeIDE.TipoES = "E" Then
+                        If vConfPNFe.NFeIDE.TipoES = "0" Then
                             vTipoES = "S"
                         End If
                         ' The stock reversal runs in the opposite direction to the invoice. An
-                        ' entry invoice ("E") is undone with an exit ("S"), and any other type is
-                        ' undone with an entry. The reference "DFE-" plus the item's invoice id
+                        ' entry invoice (TipoES "0", as DFe_LeBancoDados maps "E") is undone with an
+                        ' exit ("S"), and any other type is undone with an entry. The reference "DFE-" plus the item's invoice id
                         ' matches the key used in dfei.
                         cBDEstoque.Produtos_MovEstoque(vlADOCom, "DFE-" & xProd._DFeId, Date.Now, vgEmpresaCodigo, xProd.CodigoProduto, xProd.Quantidade, vTipoES, "NF-e",
                                             "Cancelamento " & Mid(vConfPNFe.NFeIDE.NaturezaOp, 1, 10) & " DF-e:" & vConfPNFe.NFeIDE.NumeroNFe, 0)
