@@ -585,7 +585,7 @@ INSERT INTO tributacaoicms (DescricaoICMS, Ordem, cstICMS) SELECT 'Tributado int
 
 -- Stock locations: every store is a column EstQuantidade_<empresas.Codigo>; the look-ups show
 -- ApelidoPasta. 000001 is the shop, 000002 the warehouse that purchase entry posts to.
-ALTER TABLE empresas ADD COLUMN IF NOT EXISTS ApelidoPasta VARCHAR(60) DEFAULT 'Loja';
+ALTER TABLE empresas ALTER COLUMN ApelidoPasta SET DEFAULT 'Loja';
 INSERT IGNORE INTO empresas (Id, Codigo, Ativo, Nome, NomeFantasia, ApelidoPasta) VALUES (2, '000002', '1', 'Depósito', 'Depósito', 'Depósito');
 -- The till that stock write-offs post to (cCaixa.LancaCaixaDemontrativo, CodigoCaixa 'Estoque').
 ALTER TABLE caixas MODIFY COLUMN CodigoCaixa VARCHAR(20);
