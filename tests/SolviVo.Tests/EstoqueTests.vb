@@ -1,0 +1,62 @@
+Imports System.Reflection
+Imports MySql.Data.MySqlClient
+
+''' <summary>
+''' Stock, products and purchases: the program's own forms (default instances) and cBDEstoque
+''' against MariaDB.
+''' </summary>
+Public Class EstoqueTests
+
+    Private Shared Function Executa(vObj As Object, vMetodo As String, ParamArray vArgs() As Object) As Object
+        Return vObj.GetType().GetMethod(vMetodo, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(vObj, vArgs)
+    End Function
+
+    Private Shared Function Le(vSQL As String, ParamArray vValores() As Object) As Object
+        vgADOComLoc.OpenBD()
+        Dim vCmd As New MySqlCommand(vSQL, vgADOComLoc.vADOComLoc)
+        For i = 0 To vValores.Length - 1
+            vCmd.Parameters.AddWithValue("@p" & i, vValores(i))
+        Next
+        Return vCmd.ExecuteScalar()
+    End Function
+
+    ''' <summary>A product of the register, with its stock in both locations.</summary>
+    Private Shared Sub NovoProduto(vCodigo As String, vLoja As Double, vDeposito As Double, Optional vCusto As Double = 2)
+        Le("Delete from produtos Where CodigoProduto = @p0", vCodigo)
+        Le("Delete from produtos_movestoquef Where CodigoProduto = @p0", vCodigo)
+        Le("Insert into produtos (CodigoProduto, CodigoBarras, Descricao, Unidade, TipoItem, Ativo, PrecoVenda, UCusto_NotaFiscalGeral, EstQuantidade_000001, EstQuantidade_000002) " &
+           "Values (@p0, @p1, @p2, 'UN', '00', 1, 10, @p3, @p4, @p5)", vCodigo, "789" & vCodigo, "Produto " & vCodigo, vCusto, vLoja, vDeposito)
+    End Sub
+
+    Private Shared Function Estoque(vCodigo As String, vLoja As String) As Double
+        Return CDbl(Le("Select EstQuantidade_" & vLoja & " from produtos Where CodigoProduto = @p0", vCodigo))
+    End Function
+
+    Private Shared Sub Abre(f As Form)
+        mForms.cForms.openChildForm(f)
+        For i = 1 To 20
+            Application.DoEvents()
+        Next
+    End Sub
+
+    ' The core rule: E adds, S subtracts, C sets the count, A logs the count and leaves the register.
+    <Fact>
+    Public Sub MovEstoque_EntradaSaidaCorrecaoAcerto()
+        TestDb.Inicia()
+        NovoProduto("990001", 0, 0)
+
+        cBDEstoque.Produtos_MovEstoque(vgADOComLoc, "T-1", Now, "000001", "990001", 10, "E", "Teste", "")
+        Assert.Equal(10.0, Estoque("990001", "000001"))
+        cBDEstoque.Produtos_MovEstoque(vgADOComLoc, "T-2", Now, "000001", "990001", 3, "S", "Teste", "", 2.5)
+        Assert.Equal(7.0, Estoque("990001", "000001"))
+        cBDEstoque.Produtos_MovEstoque(vgADOComLoc, "T-3", Now, "000001", "990001", 5, "C", "Teste", "")
+        Assert.Equal(5.0, Estoque("990001", "000001"))
+        cBDEstoque.Produtos_MovEstoque(vgADOComLoc, "T-4", Now, "000001", "990001", 8, "A", "Teste", "")
+        Assert.Equal(5.0, Estoque("990001", "000001"))
+
+        Assert.Equal(8.0, CDbl(Le("Select Calc_SaldoEstoque from produtos_movestoquef Where ID_Referencia = 'T-4'")))
+        Assert.Equal(2.5, CDbl(Le("Select CustoFiscal from produtos_movestoquef Where ID_Referencia = 'T-2'")))
+        Assert.Equal(0.0, CDbl(Le("Select CustoFiscal from produtos_movestoquef Where ID_Referencia = 'T-1'")))
+    End Sub
+
+End Class
