@@ -24,8 +24,10 @@ Public Class EstoqueTests
     Private Shared Sub NovoProduto(vCodigo As String, vLoja As Double, vDeposito As Double, Optional vCusto As Double = 2)
         Le("Delete from produtos Where CodigoProduto = @p0", vCodigo)
         Le("Delete from produtos_movestoquef Where CodigoProduto = @p0", vCodigo)
-        Le("Insert into produtos (CodigoProduto, CodigoBarras, Descricao, Unidade, TipoItem, Ativo, PrecoVenda, UCusto_NotaFiscalGeral, EstQuantidade_000001, EstQuantidade_000002) " &
-           "Values (@p0, @p1, @p2, 'UN', '00', 1, 10, @p3, @p4, @p5)", vCodigo, "789" & vCodigo, "Produto " & vCodigo, vCusto, vLoja, vDeposito)
+        ' The register keeps Id equal to the code (fProdutosCad refuses a product where they differ).
+        Le("Delete from produtos Where Id = @p0", CInt(vCodigo))
+        Le("Insert into produtos (Id, CodigoProduto, CodigoBarras, Descricao, Unidade, TipoItem, Ativo, PrecoVenda, UCusto_NotaFiscalGeral, EstQuantidade_000001, EstQuantidade_000002) " &
+           "Values (@p6, @p0, @p1, @p2, 'UN', '00', 1, 10, @p3, @p4, @p5)", vCodigo, "789" & vCodigo, "Produto " & vCodigo, vCusto, vLoja, vDeposito, CInt(vCodigo))
     End Sub
 
     Private Shared Function Estoque(vCodigo As String, vLoja As String) As Double
@@ -57,6 +59,54 @@ Public Class EstoqueTests
         Assert.Equal(8.0, CDbl(Le("Select Calc_SaldoEstoque from produtos_movestoquef Where ID_Referencia = 'T-4'")))
         Assert.Equal(2.5, CDbl(Le("Select CustoFiscal from produtos_movestoquef Where ID_Referencia = 'T-2'")))
         Assert.Equal(0.0, CDbl(Le("Select CustoFiscal from produtos_movestoquef Where ID_Referencia = 'T-1'")))
+    End Sub
+
+    ' Register a product, correct its count and transfer part of it to the warehouse; a transfer
+    ' to the same place is refused.
+    <Fact>
+    Public Sub ProdutosCad_GravaCorrigeETransfere()
+        TestDb.Inicia()
+        Le("Delete from produtos Where CodigoBarras = '7890000000017'")
+        Dim f = SolviVo.My.MyProject.Forms.fProdutosCad
+        Abre(f)
+
+        f.txtCodigoBarras.Text = "7890000000017"
+        f.txtDescricao.Text = "Parafuso de teste"
+        f.txtPrecoVenda.Text = "12,50"
+        f.btnGravar.PerformClick()
+        Dim vCodigo As String = Le("Select CodigoProduto from produtos Where CodigoBarras = '7890000000017'")
+        Assert.Equal(6, vCodigo.Length)
+        Assert.Equal("Cadastro", Le("Select CodigoHistorico from produtos_movestoquef Where ID_Referencia = @p0", "Cad-" & vCodigo))
+
+        f.txtCodigoProduto.Text = vCodigo
+        Executa(f, "Procura_Registro")
+        Assert.Equal("Parafuso de teste", f.txtDescricao.Text)
+        f.btnAEstoque.PerformClick()
+        f.btnEAlteracao.PerformClick()
+        f.txtECLocal.Text = "000001"
+        Executa(f, "txtECLocal_TextChangeComplete", f.txtECLocal, EventArgs.Empty)
+        f.txtECEstoqueCont.Text = "20"
+        f.btnECCorrigir.PerformClick()
+        Assert.Equal(20.0, Estoque(vCodigo, "000001"))
+
+        f.txtCodigoProduto.Text = vCodigo
+        Executa(f, "Procura_Registro")
+        f.btnAEstoque.PerformClick()
+        f.btnETransferir.PerformClick()
+        f.txtETLocalOrig.Text = "000001"
+        Executa(f, "txtETLocalOrig_TextChangeComplete", f.txtETLocalOrig, EventArgs.Empty)
+        f.txtETLocalDest.Text = "000001"
+        Executa(f, "txtETLocalDest_TextChangeComplete", f.txtETLocalDest, EventArgs.Empty)
+        f.txtETQuantidade.Text = "5"
+        f.btnETTransferir.PerformClick()
+        Assert.Equal(20.0, Estoque(vCodigo, "000001"))
+
+        f.txtETLocalDest.Text = "000002"
+        Executa(f, "txtETLocalDest_TextChangeComplete", f.txtETLocalDest, EventArgs.Empty)
+        f.btnETTransferir.PerformClick()
+        Assert.Equal(15.0, Estoque(vCodigo, "000001"))
+        Assert.Equal(5.0, Estoque(vCodigo, "000002"))
+        f.Close()
     End Sub
 
 End Class
