@@ -191,7 +191,7 @@ Partial Public Class fEstoqueInv
             Dim vValorCusto As Double = 0
             Dim vValorQuant As Double = 0
 
-            vValorQuant = vDT.Rows(i).Item("EstQuantidade_000001").ToString
+            If IsNumeric(vDT.Rows(i).Item("EstQuantidade_000001").ToString) Then vValorQuant = vDT.Rows(i).Item("EstQuantidade_000001").ToString
 
             ' Matches the open ('A') row for this store, product and date. Quotes are doubled and
             ' the date is written as yyyy-MM-dd.
@@ -204,7 +204,7 @@ Partial Public Class fEstoqueInv
             row("CodigoProduto") = vDT.Rows(i).Item("CodigoProduto").ToString
             row("Unidade") = vDT.Rows(i).Item("Unidade").ToString
             row("EstoqueContado") = vValorQuant * 1
-            vValorCusto = vDT.Rows(i).Item("UCusto_NotaFiscalGeral").ToString
+            If IsNumeric(vDT.Rows(i).Item("UCusto_NotaFiscalGeral").ToString) Then vValorCusto = vDT.Rows(i).Item("UCusto_NotaFiscalGeral").ToString
             row("Custo_NF") = vValorCusto * 1
 
             ' The row is saved before reading its ID, because the movement below uses "INV-" plus

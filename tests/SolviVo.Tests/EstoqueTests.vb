@@ -26,8 +26,8 @@ Public Class EstoqueTests
         Le("Delete from produtos_movestoquef Where CodigoProduto = @p0", vCodigo)
         ' The register keeps Id equal to the code (fProdutosCad refuses a product where they differ).
         Le("Delete from produtos Where Id = @p0", CInt(vCodigo))
-        Le("Insert into produtos (Id, CodigoProduto, CodigoBarras, Descricao, Unidade, TipoItem, Ativo, PrecoVenda, UCusto_NotaFiscalGeral, EstQuantidade_000001, EstQuantidade_000002) " &
-           "Values (@p6, @p0, @p1, @p2, 'UN', '00', 1, 10, @p3, @p4, @p5)", vCodigo, "789" & vCodigo, "Produto " & vCodigo, vCusto, vLoja, vDeposito, CInt(vCodigo))
+        Le("Insert into produtos (Id, CodigoProduto, CodigoBarras, Descricao, Unidade, TipoItem, Ativo, PrecoVenda, UCusto_NotaFiscalGeral, MCusto_NotaFiscalGeral, EstQuantidade_000001, EstQuantidade_000002) " &
+           "Values (@p6, @p0, @p1, @p2, 'UN', '00', 1, 10, @p3, @p3, @p4, @p5)", vCodigo, "789" & vCodigo, "Produto " & vCodigo, vCusto, vLoja, vDeposito, CInt(vCodigo))
     End Sub
 
     Private Shared Function Estoque(vCodigo As String, vLoja As String) As Double
@@ -106,6 +106,37 @@ Public Class EstoqueTests
         f.btnETTransferir.PerformClick()
         Assert.Equal(15.0, Estoque(vCodigo, "000001"))
         Assert.Equal(5.0, Estoque(vCodigo, "000002"))
+        f.Close()
+    End Sub
+
+    ' An inventory generated from the movements at a month end, another from the register's
+    ' current stock, and the two compared.
+    <Fact>
+    Public Sub EstoqueInv_GeraEComparaInventarios()
+        TestDb.Inicia()
+        NovoProduto("990002", 0, 0)
+        Dim vMesFim As Date = cFuncoes.Data_MesFim(Date.Today.AddMonths(-2))
+        Le("Delete from produtos_inventario Where DataInventario in (@p0, @p1)", vMesFim, Date.Today)
+        cBDEstoque.Produtos_MovEstoque(vgADOComLoc, "T-INV", vMesFim.AddDays(-3), vgEmpresaCodigo, "990002", 10, "E", "Compra", "")
+        Le("Update produtos Set EstQuantidade_" & vgEmpresaCodigo & " = 7 Where CodigoProduto = '990002'")
+
+        Dim f = SolviVo.My.MyProject.Forms.fEstoqueInv
+        Abre(f)
+        f.btnAGerar.PerformClick()
+        f.dtpInventarioGerar.Value = vMesFim
+        f.btnGerar.PerformClick()
+        f.dtpInventarioGerar.Value = Date.Today
+        f.PN_BtnFA4.PerformClick()
+        Assert.Equal(10.0, CDbl(Le("Select EstoqueContado from produtos_inventario Where CodigoProduto = '990002' and DataInventario = @p0", vMesFim)))
+        Assert.Equal(7.0, CDbl(Le("Select EstoqueContado from produtos_inventario Where CodigoProduto = '990002' and DataInventario = @p0", Date.Today)))
+
+        f.btnAComparativo.PerformClick()
+        f.dtInventarioA.Value = vMesFim
+        f.dtInventarioB.Value = Date.Today
+        f.btnComparativo.PerformClick()
+        Dim vLinha = f.grdComparativo.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("colPCodigo").Value = "990002")
+        Assert.Equal(-3.0, CDbl(vLinha.Cells("colPQtdD").Value))
+        Assert.Equal(-6.0, CDbl(vLinha.Cells("colPCustoD").Value))
         f.Close()
     End Sub
 
