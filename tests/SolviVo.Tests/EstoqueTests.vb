@@ -140,4 +140,24 @@ Public Class EstoqueTests
         f.Close()
     End Sub
 
+    ' A sheet of three labels with their bar codes, written to PDF beside the template.
+    <Fact>
+    Public Sub Etiquetas_ImprimeUmaFolha()
+        TestDb.Inicia()
+        NovoProduto("990004", 1, 0)
+        Dim vPDF As String = IO.Path.Combine(Funcoes.App_Path(), "Relatorios", "Produtos", "PDF3P-Etiquetas.PDF")
+        If IO.File.Exists(vPDF) Then IO.File.Delete(vPDF)
+
+        Dim f = SolviVo.My.MyProject.Forms.fProdutosEtiquetas
+        Abre(f)
+        f.Procura_Produto("990004")
+        f.grdProdutos.Rows(0).Cells("colbQuantidade").Value = 3
+        f.chkVisualizar.Checked = False
+        f.btnImprimir.PerformClick()
+
+        Assert.True(IO.File.Exists(vPDF))
+        Assert.True(IO.File.Exists(IO.Path.Combine(Funcoes.App_Path(), "Relatorios", "Produtos", "CBarras-3.jpg")))
+        f.Close()
+    End Sub
+
 End Class
