@@ -1,0 +1,246 @@
+Imports MySql.Data.MySqlClient
+
+''' <summary>
+''' Payments, the till and cash, through the program's own forms (default instances) on MariaDB:
+''' fPagamentos, fCaixaPagamentos, fDemonstrativoCaixa, the TEF stand-in, ml_Recargas.
+''' </summary>
+Public Class CaixaTests
+
+    Private Shared Function Le(vSql As String, ParamArray vValores() As Object) As DataTable
+        Dim vCmd As New MySqlCommand(vSql, vgADOComLoc.vADOComLoc)
+        For i = 0 To vValores.Length - 1
+            vCmd.Parameters.AddWithValue("@p" & i, vValores(i))
+        Next
+        Dim vTabela As New DataTable
+        Using vAdapter As New MySqlDataAdapter(vCmd)
+            vAdapter.Fill(vTabela)
+        End Using
+        Return vTabela
+    End Function
+
+    Private Shared Function SaldoCaixa(vCaixa As String) As Decimal
+        Return CDec(Le("Select Valor from caixas Where CodigoCaixa = @p0", vCaixa).Rows(0)(0))
+    End Function
+
+    Private Shared Sub Cliente(vCodigo As String, vNome As String)
+        vgADOComLoc.Comando_SQL("Delete from clientes Where Codigo = '" & vCodigo & "'")
+        vgADOComLoc.Comando_SQL("Insert into clientes (Codigo, Nome, CPF) Values ('" & vCodigo & "', '" & vNome & "', '')")
+    End Sub
+
+    Private Shared Function AbrePagamentos(vValor As String) As fPagamentos
+        Dim f = SolviVo.My.MyProject.Forms.fPagamentos
+        f.vCaixa = "001"
+        f.lblValorBruto.Text = vValor
+        f.txtDescontoRS.Text = "0,00"
+        f.lblValorLiquido.Text = vValor
+        f.lblValorReceber.Text = vValor
+        f.lblDataPgto.Text = cFormat.Data(Date.Now)
+        f.txtCodigoCliente.Text = "000901"
+        f.lblOrigPagamento.Text = "Cta.Receber"
+        f.lblTipoES.Text = "E"
+        f.lblDocOrigem.Text = ""
+        f.lblVendedor.Text = ""
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    ' A receivable of 100,00: 50,00 in two instalments, then 60,00 cash for the other 50,00 (10,00
+    ' change). Grava_PagamentosMFP writes the payments, the till movement and the receivables.
+    <Fact>
+    Public Sub Pagamento_MetadeDinheiroComTroco_MetadeEmDuasParcelas()
+        TestDb.Inicia()
+        Cliente("000901", "Cliente Caixa")
+        mBDRaldevel.Config_VeltaTia2("Pagamentos.Prazo", "1", False, True)
+        Dim vRef As String = "CR-T" & Date.Now.Ticks
+        Dim vSaldo As Decimal = SaldoCaixa("001")
+
+        Dim f = AbrePagamentos("100,00")
+        f.btnAPrazo.PerformClick()
+        f.txtValorTotal.Text = "50,00"
+        f.txtParcelas.Text = "2"
+        f.btnGerar.PerformClick()
+        f.btnConfirmaPrz.PerformClick()
+        Assert.Equal("50,00", f.lblValorReceber.Text)
+
+        f.btnADinheiro.PerformClick()
+        f.txtDinRecebido.Text = "60,00"
+        f.btnConfirmaDin.PerformClick()
+        Assert.Equal("10,00", f.lblTroco.Text)
+        Assert.Equal("True", f.LblConfirmado.Text)
+
+        f.Grava_PagamentosMFP(vRef)
+        f.Close()
+
+        Dim vPag = Le("Select CodigoPagamento, Valor, TipoES from pagamentos Where Id_Referencia = @p0 Order by CodigoPagamento", vRef)
+        Assert.Equal(2, vPag.Rows.Count)
+        Assert.Equal("Din", vPag.Rows(0)("CodigoPagamento"))
+        Assert.Equal(50D, vPag.Rows(0)("Valor"))
+        Assert.Equal("Prz", vPag.Rows(1)("CodigoPagamento"))
+        Assert.Equal(50D, vPag.Rows(1)("Valor"))
+        Dim vContas = Le("Select ValorParcela, Parcela, TotalParcelas, TipoRP from contas_rp Where Id_Referencia = @p0 Order by Parcela", vRef)
+        Assert.Equal(2, vContas.Rows.Count)
+        Assert.Equal(25D, vContas.Rows(0)("ValorParcela"))
+        Assert.Equal(25D, vContas.Rows(1)("ValorParcela"))
+        Assert.Equal("R", vContas.Rows(1)("TipoRP"))
+        Assert.Equal(50D, Le("Select Valor from caixa_demonstrativo Where ID_Referencia = @p0", vRef).Rows(0)(0))
+        Assert.Equal(vSaldo + 50D, SaldoCaixa("001"))
+    End Sub
+
+    ' No change is given on a card: a card payment above what is owed is refused, and three
+    ' instalments split the cents onto the last one.
+    <Fact>
+    Public Sub Pagamento_CartaoAcimaDoDevido_Recusado_ParcelasFechamOTotal()
+        TestDb.Inicia()
+        Cliente("000901", "Cliente Caixa")
+        mBDRaldevel.Config_VeltaTia2("Pagamentos.Prazo", "1", False, True)
+        Dim f = AbrePagamentos("100,00")
+
+        f.btnACartaoC.PerformClick()
+        f.cboBandeiras.SelectedIndex = 0
+        f.txtValorCartao.Text = "150,00"
+        f.btnConfirmaCart.PerformClick()
+        Assert.Equal("100,00", f.lblValorReceber.Text)
+        Assert.Equal(0, f.grdPgtos.Rows.Count)
+
+        f.btnAPrazo.PerformClick()
+        f.txtParcelas.Text = "3"
+        f.btnGerar.PerformClick()
+        Assert.Equal(3, f.grdContasInc.Rows.Count)
+        Assert.Equal("33,34", f.grdContasInc.Rows(2).Cells("cValor").FormattedValue)
+        Assert.Equal("100,00", f.lblTotalParcelado.Text)
+        f.btnFechar.PerformClick()
+    End Sub
+
+    ' The card through TEF: the stand-in terminal program approves the amount it was sent.
+    <Fact>
+    Public Sub Pagamento_TEF_AprovadoPeloTerminal()
+        TestDb.Inicia()
+        Cliente("000901", "Cliente Caixa")
+        mBDRaldevel.Config_VeltaTia2("Pagamentos.TEF", "1", False, True)
+        Dim f = AbrePagamentos("42,50")
+        Try
+            f.btnTEF.PerformClick()
+            f.cboTEFPgto.SelectedIndex = 1
+            f.btnConfirmaTEF.PerformClick()
+            Assert.Equal("0,00", f.lblValorReceber.Text)
+            Assert.Equal("TEF", f.grdPgtos.Rows(0).Cells("pTipo").FormattedValue)
+            Assert.Equal("42,50", f.grdPgtos.Rows(0).Cells("pValor").FormattedValue)
+            Assert.Equal("04", f.grdPgtos.Rows(0).Cells("pcolXML").FormattedValue)
+            Assert.Equal("DEBITO", f.lblTEFCartao.Text)
+        Finally
+            mBDRaldevel.Config_VeltaTia2("Pagamentos.TEF", "0", False, True)
+            f.btnFechar.PerformClick()
+            EncerraTEFApp()
+        End Try
+    End Sub
+
+    ' The stand-in started by cTEF for this test, found by its command line and working folder.
+    Private Shared Sub EncerraTEFApp()
+        Dim vPasta As String = IO.Path.Combine(App_Path(), "TEF-App")
+        For Each vProc As Process In Process.GetProcesses()
+            Try
+                Dim vLinha As String = IO.File.ReadAllText("/proc/" & vProc.Id & "/cmdline")
+                If vLinha.Contains("Veltatia-TEF.exe") AndAlso vLinha.Contains(vPasta) Then vProc.Kill()
+            Catch ex As Exception
+            End Try
+        Next
+    End Sub
+
+    ' A withdrawal to the safe (010) and a supply back from it, with both balances read back; a
+    ' withdrawal of zero is refused.
+    <Fact>
+    Public Sub Caixa_RetiradaESuprimento_MovemOsDoisCaixas()
+        TestDb.Inicia()
+        Dim vSaldo001 As Decimal = SaldoCaixa("001")
+        Dim vSaldo010 As Decimal = SaldoCaixa("010")
+        Dim f = SolviVo.My.MyProject.Forms.fCaixaPagamentos
+        f.Show()
+        Application.DoEvents()
+        Dim vSeq As Integer = CInt(f.lblSequencia.Text)
+        Dim vAntes As Integer = Le("Select Count(*) from pagamentos Where Caixa = '001'").Rows(0)(0)
+
+        f.btnARetirada.PerformClick()
+        f.txtRRetirada.Text = "0"
+        f.btnRetirar.PerformClick()
+        Assert.Equal(vAntes, CInt(Le("Select Count(*) from pagamentos Where Caixa = '001'").Rows(0)(0)))
+
+        f.txtRRetirada.Text = "30,00"
+        f.txtRMotivo.Text = "Sangria teste"
+        f.btnRetirar.PerformClick()
+        Assert.Equal(-30D, Le("Select Valor from pagamentos Where Caixa = '001' and OrigemPagamento = 'Retirada' and SequenciaCaixa = @p0 Order by Id Desc", vSeq).Rows(0)(0))
+        Assert.Equal(vSaldo001 - 30D, SaldoCaixa("001"))
+        Assert.Equal(vSaldo010 + 30D, SaldoCaixa("010"))
+
+        f.btnASuprimento.PerformClick()
+        f.txtSSuprimento.Text = "20,00"
+        f.btnSuprimento.PerformClick()
+        Assert.Equal(20D, Le("Select Valor from pagamentos Where Caixa = '001' and OrigemPagamento = 'Suprimento' Order by Id Desc").Rows(0)(0))
+        Assert.Equal(vSaldo001 - 10D, SaldoCaixa("001"))
+        Assert.Equal(vSaldo010 + 10D, SaldoCaixa("010"))
+        f.Close()
+    End Sub
+
+    ' Closing a session: an "Encerramento" of the counted cash in it and an "Abertura" of the
+    ' change that starts the next one, which the later payments join.
+    <Fact>
+    Public Sub Caixa_Encerramento_AbreAProximaSequencia()
+        TestDb.Inicia()
+        Dim f = SolviVo.My.MyProject.Forms.fCaixaPagamentos
+        f.Show()
+        Application.DoEvents()
+        f.btnAFechamento.PerformClick()
+        Dim vSeq As Integer = CInt(f.lblFecSequencia.Text)
+        Dim vSistema As String = f.Label12.Text
+        Dim vSaldo010 As Decimal = SaldoCaixa("010")
+
+        f.txtValorFisico.Text = "abc"
+        f.btnEncerrar.PerformClick()
+        Assert.Equal(vSeq, cCaixa.UltimaSequenciaCaixa("001", vgADOComLoc))
+
+        f.txtValorFisico.Text = vSistema
+        f.txtTrocoIni.Text = "0,00"
+        f.btnEncerrar.PerformClick()
+        Assert.True(f.btnSetaOK.Visible)
+        Assert.Equal(vSeq + 1, cCaixa.UltimaSequenciaCaixa("001", vgADOComLoc))
+        Assert.Equal(1, Le("Select Count(*) from pagamentos Where Caixa = '001' and OrigemPagamento = 'Encerramento' and SequenciaCaixa = @p0", vSeq).Rows(0)(0))
+        Assert.Equal(0D, Le("Select Valor from pagamentos Where Caixa = '001' and OrigemPagamento = 'Abertura' and SequenciaCaixa = @p0", vSeq + 1).Rows(0)(0))
+        Assert.Equal(vSaldo010 + CDec(vSistema), SaldoCaixa("010"))
+        Assert.Equal(CStr(vSeq + 1), f.lblSequencia.Text)
+        f.Close()
+    End Sub
+
+    ' A transfer between two tills on the statement screen: the pair of statement entries and the
+    ' balances of both; a transfer onto the same till is refused.
+    <Fact>
+    Public Sub Demonstrativo_TransferenciaEntreCaixas()
+        TestDb.Inicia()
+        Dim vSaldo001 As Decimal = SaldoCaixa("001")
+        Dim vSaldo010 As Decimal = SaldoCaixa("010")
+        Dim f = SolviVo.My.MyProject.Forms.fDemonstrativoCaixa
+        f.Show()
+        Application.DoEvents()
+        f.btnAOutros.PerformClick()
+        f.txtCaixaOrig.Text = "010"
+        f.txtCaixaDest.Text = "010"
+        f.Procura_Caixa(f.txtCaixaOrig, f.lblCaixaOrig, f.lblSaldoCaixOrig, , f.lblLojaOrigem)
+        f.Procura_Caixa(f.txtCaixaDest, f.lblCaixaDest, f.lblSaldoCaixDest, , f.lblLojaDestino)
+        f.txtTransfValor.Text = "15,00"
+        f.btnTransferir.PerformClick()
+        Assert.Equal(vSaldo010, SaldoCaixa("010"))
+
+        f.txtCaixaDest.Text = "001"
+        f.Procura_Caixa(f.txtCaixaDest, f.lblCaixaDest, f.lblSaldoCaixDest, , f.lblLojaDestino)
+        f.txtTransfValor.Text = "15,00"
+        f.txtTransfComp.Text = "Troco"
+        f.btnTransferir.PerformClick()
+        Assert.Equal(vSaldo010 - 15D, SaldoCaixa("010"))
+        Assert.Equal(vSaldo001 + 15D, SaldoCaixa("001"))
+        Dim vRef As String = Le("Select ID_Referencia from caixa_demonstrativo Where CodigoCaixa = '001' Order by Id Desc").Rows(0)(0)
+        Assert.StartsWith("TF-", vRef)
+        Assert.Equal(2, CInt(Le("Select Count(*) from caixa_demonstrativo Where ID_Referencia = @p0", vRef).Rows(0)(0)))
+        Assert.Equal("", f.txtTransfComp.Text)
+        f.Close()
+    End Sub
+
+End Class
