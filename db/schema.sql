@@ -257,6 +257,8 @@ CREATE INDEX IF NOT EXISTS ix_centrocusto_codigo ON centrocusto (Codigo);
 
 
 -- ===== payments, till and cash (issue 7) =====
+-- Tables other areas also read are declared by columns (ALTER ... ADD COLUMN IF NOT EXISTS), so every
+-- area's columns land whichever section creates the table first.
 CREATE TABLE IF NOT EXISTS pagamentos (Id INT AUTO_INCREMENT PRIMARY KEY) DEFAULT CHARSET=utf8mb4;
 ALTER TABLE pagamentos
   ADD COLUMN IF NOT EXISTS Id_Referencia VARCHAR(60),
