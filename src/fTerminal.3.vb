@@ -169,8 +169,9 @@ Partial Public Class fTerminal
             lblTerminal.Text = "---"
         End Try
 
-        vgPNAuth.GetCliente(txtCNPJ.Text, "PI2")
-        If vgPNAuth.KeyID.Length > 20 And vgPNAuth.Situacao = "1" Then
+        Dim _cPNAuth As New cPNAuth
+        _cPNAuth.GetCliente(txtCNPJ.Text, "PI2")
+        If _cPNAuth.KeyID.Length > 20 And _cPNAuth.Situacao = "1" Then
             lblStatus.Text = "Terminal liberado"
             lblNomeFantasiaLib.Text = vgEmpresaDados.NomeFantasia
             lblNomeFantasiaLib.ForeColor = Color.Green
