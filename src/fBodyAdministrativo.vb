@@ -7,24 +7,14 @@ Imports MySql.Data.MySqlClient
 ''' </summary>
 Public Class fBodyAdministrativo
 
-    Dim vLoad As Boolean = False
     Dim vlADOCom As cBancoDados
 
-    Private Sub fMe_Activated(sender As Object, e As EventArgs) Handles Me.Activated
-        If varServidorWebBool Then
-            vlADOCom = vgADOComWeb
-        Else
-            vlADOCom = vgADOComLoc
-        End If
-        vlADOCom.OpenBD("")
-
-        If vLoad = False Then
-            vLoad = True
-            Me.Top = fPrincipal.Top + fPrincipal.pnlTitulo.Height + ((fPrincipal.pnlBody.Height - Me.Height) / 3)
-            Me.Left = fPrincipal.Left + fPrincipal.pnlMenuLFixo.Width + 20
-            Application.DoEvents()
-            Atualiza_Geral()
-        End If
+    ''' <summary>
+    ''' The page is docked in pnlBody, not a top-level window, so it is never activated: it loads
+    ''' its figures when it is first shown.
+    ''' </summary>
+    Private Sub fMe_Load(sender As Object, e As EventArgs) Handles Me.Load
+        Atualiza_Geral()
     End Sub
 
     Private Sub btnAtualizar_Click(sender As Object, e As EventArgs) Handles btnAtualizar.Click

@@ -99,11 +99,6 @@ Partial Public Class fTerminal
         End If
         lblTerminal.Text = vgNTerminal
         Carrega_InfoPC()
-    End Sub
-
-    Private Sub fMe_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
-        If vLoad Then Exit Sub
-        vLoad = True
         ' Without a connection the server fields open for editing, so the terminal can be pointed
         ' at another server.
         If IsNothing(vgADOComLoc) OrElse Not vgADOComLoc.OpenBD("") Then
@@ -115,6 +110,11 @@ Partial Public Class fTerminal
             LblMensagem.Text = vgPNAuth.MensagemAviso
             pnlMensagem.Visible = True
         End If
+    End Sub
+
+    Private Sub fMe_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        If vLoad Then Exit Sub
+        vLoad = True
         BuscaContaAPI()
     End Sub
 #End Region

@@ -6,7 +6,6 @@ Imports MySql.Data.MySqlClient
 ''' current company that cUsuario.Usuario_Acesso reads.
 ''' </summary>
 Public Class fUsuarios
-    Private vLoad As Boolean = False
     Private vlADOCom As cBancoDados
     Private vIdUsuario As String = ""
 
@@ -52,27 +51,23 @@ Public Class fUsuarios
         End If
     End Sub
 
-    Private Sub fMe_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+    ''' <summary>
+    ''' Runs once, after the form first shows: connection, access check, then the lists.
+    ''' </summary>
+    Private Sub fMe_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
         If Not vlADOCom.OpenBD("") Then
             MsgBox("Problemas ao conectar servidor de dados.", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Aviso")
             Me.Close()
             Exit Sub
         End If
-        If vLoad = False Then
-            vLoad = True
-            If Not cUsuario.Usuario_Acesso(vgEmpresaDados.CNPJ, lblTitulo.Text, "Usuarios.Acessar", vgUsuario, vlADOCom) Then
-                mPNAlert.ShowAlert("Usuário sem acesso.", mPNAlert.PNAlertType.Warning, "")
-                Me.Close()
-                Exit Sub
-            End If
-            Carrega_cboGrupo()
-            Preenche_grdUsuarios()
-            Limpa_Tela()
+        If Not cUsuario.Usuario_Acesso(vgEmpresaDados.CNPJ, lblTitulo.Text, "Usuarios.Acessar", vgUsuario, vlADOCom) Then
+            mPNAlert.ShowAlert("Usuário sem acesso.", mPNAlert.PNAlertType.Warning, "")
+            Me.Close()
+            Exit Sub
         End If
-    End Sub
-
-    Private Sub fMe_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
-        vLoad = False
+        Carrega_cboGrupo()
+        Preenche_grdUsuarios()
+        Limpa_Tela()
     End Sub
 
     Private Sub fMe_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
