@@ -400,6 +400,69 @@ INSERT INTO caixa_planocontas (Codigo, Descricao, TipoContaFC, TipoES)
 
 
 -- ===== finance (issue 8) =====
+-- contas_rp (payables 'P' and receivables 'R'): every column cContasRP.Grava_Conta writes and the
+-- finance grids read. Situacao 00 open, 80 deleted, 90 paid.
+CREATE TABLE IF NOT EXISTS contas_rp (Id INT AUTO_INCREMENT PRIMARY KEY) DEFAULT CHARSET=utf8mb4;
+ALTER TABLE contas_rp
+  ADD COLUMN IF NOT EXISTS BigKey VARCHAR(64),
+  ADD COLUMN IF NOT EXISTS Id_Referencia VARCHAR(60),
+  ADD COLUMN IF NOT EXISTS Empresa VARCHAR(6) NULL,
+  ADD COLUMN IF NOT EXISTS CodigoParticipante VARCHAR(12),
+  ADD COLUMN IF NOT EXISTS TipoOC CHAR(1),
+  ADD COLUMN IF NOT EXISTS ContaOrigem VARCHAR(40),
+  ADD COLUMN IF NOT EXISTS TipoRP CHAR(1),
+  ADD COLUMN IF NOT EXISTS DataFaturamento DATETIME NULL,
+  ADD COLUMN IF NOT EXISTS NumeroDocumento VARCHAR(60),
+  ADD COLUMN IF NOT EXISTS TipoCobranca VARCHAR(3),
+  ADD COLUMN IF NOT EXISTS BoletoMaos VARCHAR(3) NULL,
+  ADD COLUMN IF NOT EXISTS Parcela INT,
+  ADD COLUMN IF NOT EXISTS TotalParcelas INT,
+  ADD COLUMN IF NOT EXISTS Vencimento DATETIME NULL,
+  ADD COLUMN IF NOT EXISTS Situacao CHAR(2) DEFAULT '00',
+  ADD COLUMN IF NOT EXISTS ValorParcela DECIMAL(15,2) DEFAULT 0,
+  ADD COLUMN IF NOT EXISTS ValorRecebido DECIMAL(15,2) DEFAULT 0,
+  ADD COLUMN IF NOT EXISTS Desconto DECIMAL(15,2) NULL,
+  ADD COLUMN IF NOT EXISTS Acrescimo DECIMAL(15,2) NULL,
+  ADD COLUMN IF NOT EXISTS Responsavel VARCHAR(12),
+  ADD COLUMN IF NOT EXISTS CPlanoContas VARCHAR(20),
+  ADD COLUMN IF NOT EXISTS CCentroCusto VARCHAR(20),
+  ADD COLUMN IF NOT EXISTS Observacao TEXT,
+  ADD COLUMN IF NOT EXISTS NumeroFaturaBco VARCHAR(40),
+  ADD COLUMN IF NOT EXISTS DataPagamento DATETIME NULL,
+  ADD COLUMN IF NOT EXISTS Caixa VARCHAR(6),
+  ADD COLUMN IF NOT EXISTS CodigoMensal VARCHAR(20);
+
+-- Chart of accounts: 3-digit levels (100 = level 1, 100001 = level 2). TipoES E/S/A,
+-- TipoContaFC '0' = cash-flow only, Fixa '1' = fixed account (fPlanoContas won't change it).
+CREATE TABLE IF NOT EXISTS caixa_planocontas (Id INT AUTO_INCREMENT PRIMARY KEY) DEFAULT CHARSET=utf8mb4;
+ALTER TABLE caixa_planocontas
+  ADD COLUMN IF NOT EXISTS Codigo VARCHAR(20),
+  ADD COLUMN IF NOT EXISTS Descricao VARCHAR(60),
+  ADD COLUMN IF NOT EXISTS TipoES CHAR(1),
+  ADD COLUMN IF NOT EXISTS TipoContaFC CHAR(1),
+  ADD COLUMN IF NOT EXISTS Fixa CHAR(1) DEFAULT '0';
+
+-- Charge types offered to payables are those whose TipoCP holds 'C'.
+ALTER TABLE tipocobranca
+  ADD COLUMN IF NOT EXISTS TipoCP VARCHAR(2) DEFAULT 'C';
+
+-- Monthly bills (cContasRP.GeraMensais).
+CREATE TABLE IF NOT EXISTS contas_mensais (
+  Id INT AUTO_INCREMENT PRIMARY KEY,
+  CodigoParticipante VARCHAR(12),
+  TipoRP CHAR(1),
+  TipoCobranca VARCHAR(3),
+  CPlanoContas VARCHAR(20),
+  ValorParcela DECIMAL(15,2),
+  Observacao TEXT,
+  VencimentoInicial DATE
+) DEFAULT CHARSET=utf8mb4;
+
+-- First start: the top accounts of the plan (100 = sales, which the dashboard's "Vendas" card reads).
+INSERT INTO caixa_planocontas (Codigo, Descricao, TipoES, TipoContaFC, Fixa)
+  SELECT * FROM (SELECT '100' a, 'Receitas de Vendas' b, 'E' c, '1' d, '1' e
+    UNION ALL SELECT '200', 'Despesas Operacionais', 'S', '1', '1') t
+  WHERE NOT EXISTS (SELECT 1 FROM caixa_planocontas WHERE Codigo IN ('100', '200'));
 
 
 -- ===== stock, products and purchases (issue 9) =====

@@ -752,7 +752,7 @@ Partial Class fConsultaPagar
         '
         'cTipoConta
         '
-        Me.cTipoConta.DataPropertyName = "TipoCobranca"
+        Me.cTipoConta.DataPropertyName = "DescTipoCobranca"
         Me.cTipoConta.HeaderText = "Cobrança"
         Me.cTipoConta.Name = "cTipoConta"
         Me.cTipoConta.ReadOnly = True

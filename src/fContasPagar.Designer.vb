@@ -1419,7 +1419,7 @@ Partial Class fContasPagar
         '
         'colEdTitulo
         '
-        Me.colEdTitulo.DataPropertyName = "NCheque"
+        Me.colEdTitulo.DataPropertyName = "NumeroFaturaBco"
         Me.colEdTitulo.HeaderText = "Título"
         Me.colEdTitulo.Name = "colEdTitulo"
         Me.colEdTitulo.Width = 130
