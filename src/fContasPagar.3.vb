@@ -146,7 +146,7 @@ Partial Public Class fContasPagar
 
             varConta.Observacao = txtObservacao.Text
             varConta.Vencimento = CDate(grdContasInc.Rows(I).Cells("cVencimento").FormattedValue)
-            varConta.ValorParcela = grdContasInc.Rows(I).Cells("cValor").FormattedValue
+            varConta.ValorParcela = CDbl(grdContasInc.Rows(I).Cells("cValor").FormattedValue)
             varConta.NumeroTituloBco = grdContasInc.Rows(I).Cells("cTitulo").FormattedValue.ToString
 
             If cCombobox.GetTexto(cboPrazo) = "à Vista" Then

@@ -311,8 +311,8 @@ Partial Public Class fContasPagar
 
             Conta.Id = grdContasEd.Rows(i).Cells("colIdEd").FormattedValue
             Conta.NumeroDocumento = grdContasEd.Rows(i).Cells("colEdDocumento").FormattedValue
-            Conta.Vencimento = grdContasEd.Rows(i).Cells("colEdVencimento").FormattedValue
-            Conta.ValorParcela = grdContasEd.Rows(i).Cells("colEdValor").FormattedValue
+            Conta.Vencimento = CDate(grdContasEd.Rows(i).Cells("colEdVencimento").FormattedValue)
+            Conta.ValorParcela = CDbl(grdContasEd.Rows(i).Cells("colEdValor").FormattedValue)
 
             Conta.Observacao = grdContasEd.Rows(i).Cells("colEdObservacao").FormattedValue
 

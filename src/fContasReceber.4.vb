@@ -151,8 +151,8 @@ Partial Public Class fContasReceber
             vmConta.Observacao = txtObservacao.Text
             ' Due date and amount are taken from the displayed text, in the dd/MM/yyyy and
             ' currency formats set during editing.
-            vmConta.Vencimento = grdContasInc.Rows(i).Cells("cVencimento").FormattedValue
-            vmConta.ValorParcela = grdContasInc.Rows(i).Cells("cValor").FormattedValue
+            vmConta.Vencimento = CDate(grdContasInc.Rows(i).Cells("cVencimento").FormattedValue)
+            vmConta.ValorParcela = CDbl(grdContasInc.Rows(i).Cells("cValor").FormattedValue)
 
             Grava_Conta(vmConta, vlADOCom)
 

@@ -1,0 +1,269 @@
+Imports MySql.Data.MySqlClient
+Imports SolviVo.mForms
+
+''' <summary>
+''' Finance: payables and receivables entry, their queries, the plan of accounts and the dashboard,
+''' through the program's default form instances and the real database.
+''' </summary>
+Public Class FinanceiroTests
+
+    Private Const Fornecedor As String = "990001"
+    Private Const Cliente As String = "990002"
+
+    Private Shared Function Banco() As cBancoDados
+        TestDb.Inicia()
+        Dim vBD As cBancoDados = vgADOComLoc
+        vBD.Comando_SQL("Delete from contas_rp where CodigoParticipante in ('" & Fornecedor & "','" & Cliente & "')")
+        vBD.Comando_SQL("Delete from clientes where Codigo in ('" & Fornecedor & "','" & Cliente & "')")
+        vBD.Comando_SQL("Insert into clientes (Codigo, Nome, CPF, Ativo) values ('" & Fornecedor & "', 'Fornecedor Teste', '', '1'), ('" & Cliente & "', 'Cliente Teste', '', '1')")
+        Return vBD
+    End Function
+
+    Private Shared Function Contas(vBD As cBancoDados, vCodigo As String) As DataTable
+        Return vBD.FillTable("Select * from contas_rp where CodigoParticipante = '" & vCodigo & "' and Situacao <> '80' Order by Parcela")
+    End Function
+
+    ''' <summary>
+    ''' Answers every message box that opens while the job runs (the confirmations the code asks) and
+    ''' keeps their texts.
+    ''' </summary>
+    Private Class Resposta
+        Implements IDisposable
+        Public Textos As New List(Of String)
+        Private WithEvents vTimer As New Timer With {.Interval = 100}
+        Private ReadOnly vResp As DialogResult
+        Public Sub New(vResposta As DialogResult)
+            vResp = vResposta
+            vTimer.Start()
+        End Sub
+        Private Sub vTimer_Tick(sender As Object, e As EventArgs) Handles vTimer.Tick
+            For Each vF As Form In Application.OpenForms.Cast(Of Form).ToList
+                If vF.GetType.Name.Contains("MessageBox") Then
+                    Textos.Add(vF.Text & ": " & String.Join(" ", vF.Controls.Cast(Of Control).Select(Function(c) c.Text)))
+                    vF.DialogResult = If(vF.Controls.Cast(Of Control).Any(Function(c) c.Text.Contains("Yes") OrElse c.Text.Contains("Sim")), vResp, DialogResult.OK)
+                End If
+            Next
+        End Sub
+        Public Sub Dispose() Implements IDisposable.Dispose
+            vTimer.Stop()
+            vTimer.Dispose()
+        End Sub
+    End Class
+
+    ' As the user does: opens the form and lets its activation (where it loads) run.
+    Private Shared Function Abre(Of T As Form)(f As T) As T
+        cForms.openChildForm(f)
+        Espera(f)
+        Return f
+    End Function
+
+    Private Shared Sub Espera(f As Form)
+        For i = 1 To 60
+            Application.DoEvents()
+            If Form.ActiveForm Is f Then Exit For
+            Threading.Thread.Sleep(50)
+        Next
+        Application.DoEvents()
+    End Sub
+
+    ' Payables entry: 300,00 in three instalments of 30 days; without a supplier nothing is saved.
+    <Fact>
+    Public Sub ContasPagar_Inclui300EmTresParcelas_RecusaSemFornecedor()
+        Dim vBD = Banco()
+        Dim f = Abre(SolviVo.My.MyProject.Forms.fContasPagar)
+        Try
+            f.txtValorTotal.Text = "300,00"
+            f.txtParcelas.Text = "3"
+            f.cboPrazo.SelectedIndex = 0
+            f.btnGerar.PerformClick()
+            Assert.Equal(3, f.grdContasInc.Rows.Count)
+            Assert.Equal("300,00", f.lblTotalParcelado.Text)
+            f.btnGravar.PerformClick()
+            Assert.Equal(0, Contas(vBD, Fornecedor).Rows.Count)
+
+            f.txtCodigoCliente.Text = Fornecedor
+            f.Procura_ClienteId()
+            Assert.Equal("Fornecedor Teste", f.lblCliente.Text)
+            f.txtValorTotal.Text = "300,00"
+            f.txtParcelas.Text = "3"
+            f.cboPrazo.SelectedIndex = 0
+            f.btnGerar.PerformClick()
+            f.btnGravar.PerformClick()
+
+            Dim vT = Contas(vBD, Fornecedor)
+            Assert.Equal(3, vT.Rows.Count)
+            For i = 0 To 2
+                Assert.Equal("P", vT.Rows(i)("TipoRP"))
+                Assert.Equal("00", vT.Rows(i)("Situacao"))
+                Assert.Equal(100D, CDec(vT.Rows(i)("ValorParcela")))
+                Assert.Equal(3, CInt(vT.Rows(i)("TotalParcelas")))
+                Assert.Equal(Date.Today.AddDays(30 * (i + 1)), CDate(vT.Rows(i)("Vencimento")).Date)
+            Next
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    ' Payables query: lists the supplier's bills, refuses a settle date in the future, settles one
+    ' (till movement and payment), and fContasPagar undoes it.
+    <Fact>
+    Public Sub ConsultaPagar_LiquidaUmaParcela_ContasPagarDesfaz()
+        Dim vBD = Banco()
+        For i = 1 To 3
+            Dim vConta As New cContasRP.Conta With {.CodigoLoja = vgEmpresaCodigo, .CodigoParticipante = Fornecedor, .TipoRP = "P",
+                .Parcela = i, .TotalParcelas = 3, .Vencimento = Date.Today.AddDays(i - 2), .ValorParcela = 100}
+            cContasRP.Grava_Conta(vConta, vBD)
+        Next
+
+        Dim f = Abre(SolviVo.My.MyProject.Forms.fConsultaPagar)
+        Try
+            f.txtNomeCliente.Text = "Fornecedor Teste"
+            f.dtVDataInicio.Value = Date.Today.AddDays(-5)
+            f.btnAtualizar.PerformClick()
+            Assert.Equal(3, f.grdContas.Rows.Count)
+            Assert.Equal("300,00", f.lblTotalValor.Text)
+
+            f.btnALiquidar.PerformClick()
+            f.grdContas.Rows(0).Cells("cSel").Value = True
+            f.txtCaixa.Text = "001"
+            f.Procura_Caixa()
+            f.dtpPagamento.Value = Date.Today.AddDays(1)
+            Using r As New Resposta(DialogResult.Yes)
+                f.btnLiquidar.PerformClick()
+                Assert.Equal(0, Contas(vBD, Fornecedor).Select("Situacao = '90'").Length)
+
+                f.dtpPagamento.Value = Date.Today
+                f.btnLiquidar.PerformClick()
+            End Using
+            Dim vT = Contas(vBD, Fornecedor)
+            Assert.Equal("90", vT.Rows(0)("Situacao"))
+            Assert.Equal("001", vT.Rows(0)("Caixa"))
+            Dim vId As String = vT.Rows(0)("Id").ToString
+            Assert.Equal(-100D, CDec(vBD.FillTable("Select Valor from caixa_demonstrativo where ID_Referencia = 'CP-" & vId & "'").Rows(0)(0)))
+        Finally
+            f.Close()
+        End Try
+
+        Dim fp = Abre(SolviVo.My.MyProject.Forms.fContasPagar)
+        Try
+            fp.txtCodigoCliente.Text = Fornecedor
+            fp.chkCPagas.Checked = True
+            fp.Procura_ClienteId()
+            fp.btnAEditar.PerformClick()
+            For Each vLinha As DataGridViewRow In fp.grdContasEd.Rows
+                vLinha.Cells("cSel").Value = (vLinha.Cells("colSituacao").FormattedValue = "90")
+            Next
+            Using r As New Resposta(DialogResult.Yes)
+                fp.btnDesfazer.PerformClick()
+            End Using
+            Dim vT = Contas(vBD, Fornecedor)
+            Assert.Equal(3, vT.Select("Situacao = '00'").Length)
+            Assert.True(IsDBNull(vT.Rows(0)("DataPagamento")))
+        Finally
+            fp.Close()
+        End Try
+    End Sub
+
+    ' Receivables entry: instalments "Dia do mês" on day 10; without a charge type chosen, the
+    ' "(Indefinida)" one is saved.
+    <Fact>
+    Public Sub ContasReceber_IncluiParcelasNoDiaDoMes()
+        Dim vBD = Banco()
+        Dim f = Abre(SolviVo.My.MyProject.Forms.fContasReceber)
+        Try
+            f.txtCodigoCliente.Text = Cliente
+            f.Procura_ClienteId()
+            f.txtValorTotal.Text = "100,00"
+            f.txtParcelas.Text = "3"
+            f.cboPrazo.SelectedIndex = 1
+            f.txtDia.Text = "10"
+            f.btnGerar.PerformClick()
+            Assert.Equal({"33,33", "33,33", "33,34"}, f.grdContasInc.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("cValor").Value)).ToArray)
+            f.btnGravar.PerformClick()
+
+            Dim vT = Contas(vBD, Cliente)
+            Assert.Equal(3, vT.Rows.Count)
+            Assert.Equal("R", vT.Rows(0)("TipoRP"))
+            Dim vMes = Date.Today.AddMonths(1)
+            Assert.Equal(New Date(vMes.Year, vMes.Month, 10), CDate(vT.Rows(0)("Vencimento")).Date)
+            Assert.Equal(33.34D, CDec(vT.Rows(2)("ValorParcela")))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    ' Receivables query: the dashboard's "vencidas" card opens the query with its dates set, and the
+    ' query lists the rows the card counts; Procura_PlanoContas and Procura_Vendedor, called by the
+    ' other screens, fill their labels.
+    <Fact>
+    Public Sub ConsultaReceber_DoPainel_ListaAsContasDoCartao()
+        Dim vBD = Banco()
+        Dim vConta As New cContasRP.Conta With {.CodigoLoja = vgEmpresaCodigo, .CodigoParticipante = Cliente, .TipoRP = "R",
+            .Parcela = 1, .TotalParcelas = 1, .Vencimento = Date.Today.AddDays(-3), .ValorParcela = 55.5, .CPlanoContas = "100"}
+        cContasRP.Grava_Conta(vConta, vBD)
+
+        Dim fb = SolviVo.My.MyProject.Forms.fBodyFinanceiro
+        ' fPrincipal's Financeiro button: the dashboard embedded in pnlBody, then refreshed.
+        cForms.openChildForm(fb, SolviVo.My.MyProject.Forms.fPrincipal.pnlBody)
+        fb.Atualiza_Geral()
+        Dim vQtd As Integer = CInt(fb.lblQtdReceberVencidas.Text)
+        Assert.True(vQtd >= 1)
+        ' The user's click on the card.
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(fb.lblQtdReceberVencidas, {EventArgs.Empty})
+
+        Dim f = SolviVo.My.MyProject.Forms.fConsultaReceber
+        Espera(f)
+        Try
+            Assert.Equal(vQtd, f.grdContas.Rows.Count)
+            Assert.Contains(f.grdContas.Rows.Cast(Of DataGridViewRow), Function(r) CStr(r.Cells("cNomeCliente").Value) = "Cliente Teste")
+
+            f.txtCodigoPC.Text = "100"
+            f.Procura_PlanoContas()
+            Assert.Equal("Receitas de Vendas", f.lblPlanoContas.Text)
+            f.cboFormato.SelectedIndex = 1
+            f.btnAtualizar.PerformClick()
+            Assert.Contains(f.grdContas.Rows.Cast(Of DataGridViewRow), Function(r) CStr(r.Cells("cNomeCliente").Value) = "Total Geral")
+        Finally
+            f.Close()
+            fb.Close()
+        End Try
+    End Sub
+
+    ' Plan of accounts: saves an account, the picker finds it, and deleting it takes its
+    ' sub-accounts too.
+    <Fact>
+    Public Sub PlanoContas_GravaPesquisaEExclui()
+        Dim vBD = Banco()
+        vBD.Comando_SQL("Delete from caixa_planocontas where Codigo like '990%'")
+        Dim f = Abre(SolviVo.My.MyProject.Forms.fPlanoContas)
+        Try
+            f.txtCodigo.Text = "990"
+            f.Procura_GrupoFilho()
+            f.txtDescricao.Text = "Despesas Teste"
+            cCombobox.SetIndex(f.cboTipoC, "S1", -1)
+            f.btnGravar.PerformClick()
+            vBD.Comando_SQL("Insert into caixa_planocontas (Codigo, Descricao, TipoES, Fixa) values ('990001', 'Sub Teste', 'S', '0')")
+            Assert.Equal("S", vBD.FillTable("Select TipoES from caixa_planocontas where Codigo = '990'").Rows(0)(0))
+
+            Dim p = SolviVo.My.MyProject.Forms.fPlanoContasCons
+            p.Show()
+            Application.DoEvents()
+            p.txtPesquisa.Text = "Despesas Teste"
+            p.Processa_Pesquisa()
+            Assert.Equal("990", p.lblCodigo.Text)
+            p.Hide()
+            p.Dispose()
+
+            f.txtCodigo.Text = "990"
+            f.Procura_GrupoFilho()
+            Assert.Equal("Despesas Teste", f.txtDescricao.Text)
+            Using r As New Resposta(DialogResult.Yes)
+                f.btnExcluir.PerformClick()
+            End Using
+            Assert.Equal(0, vBD.FillTable("Select Id from caixa_planocontas where Codigo like '990%'").Rows.Count)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+End Class
