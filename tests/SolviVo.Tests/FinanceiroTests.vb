@@ -118,11 +118,15 @@ Public Class FinanceiroTests
         Dim f = Abre(SolviVo.My.MyProject.Forms.fConsultaPagar)
         Try
             f.txtNomeCliente.Text = "Fornecedor Teste"
+            f.chkCAbertas.Checked = True
+            f.chkCPagas.Checked = False
+            f.dtVDataInicio.Checked = True
             f.dtVDataInicio.Value = Date.Today.AddDays(-5)
             f.btnAtualizar.PerformClick()
             Assert.Equal(3, f.grdContas.Rows.Count)
             Assert.Equal("300,00", f.lblTotalValor.Text)
 
+            f.btnMenuH.PerformClick()
             f.btnALiquidar.PerformClick()
             f.grdContas.Rows(0).Cells("cSel").Value = True
             f.txtCaixa.Text = "001"
