@@ -608,6 +608,156 @@ INSERT INTO tributacaoicms (DescricaoICMS, Ordem, cstICMS) SELECT 'Tributado int
 
 
 -- ===== service orders and maintenance (issue 10) =====
+-- Service orders (fOSAdd, fOSConsulta, fBodyOS): OSNumero is the typed number ('<n>-Can<key>' once
+-- cancelled), Situacao 0 open / 9 billed / 8 cancelled; the lines are keyed 'OSC-' + OSNumero, Item 1..n.
+CREATE TABLE IF NOT EXISTS osc (
+  Id INT AUTO_INCREMENT PRIMARY KEY,
+  OSNumero VARCHAR(40),
+  DataInclusao DATETIME NULL,
+  DataAtualizacao DATETIME NULL,
+  DataFaturamento DATETIME NULL,
+  ParticipanteId VARCHAR(6),
+  ParticipanteCPFCNPJ VARCHAR(20),
+  Situacao CHAR(1) DEFAULT '0',
+  ValorTotal DECIMAL(15,2) DEFAULT 0,
+  Observacao TEXT,
+  KEY (OSNumero)
+) DEFAULT CHARSET=utf8mb4;
+CREATE TABLE IF NOT EXISTS osi (
+  Id INT AUTO_INCREMENT PRIMARY KEY,
+  Id_Referencia VARCHAR(60),
+  Item INT,
+  CodigoProduto VARCHAR(20),
+  Descricao VARCHAR(200),
+  CodigoTecnico VARCHAR(3),
+  CodCentroCusto VARCHAR(12),
+  CodPlanoContas VARCHAR(12),
+  Subtotal DECIMAL(15,2) DEFAULT 0,
+  KEY (Id_Referencia)
+) DEFAULT CHARSET=utf8mb4;
+
+-- Maintenance (fManutencao): product and client columns only its imports write, the NCM list and the
+-- cash forecast its recoding touches.
+ALTER TABLE produtos
+  ADD COLUMN IF NOT EXISTS CustoInicial DECIMAL(15,3) NULL,
+  ADD COLUMN IF NOT EXISTS Grupo_Z VARCHAR(10) NULL;
+ALTER TABLE clientes
+  ADD COLUMN IF NOT EXISTS KeyDate DATETIME NULL;
+CREATE TABLE IF NOT EXISTS ncm_lista (
+  Id INT AUTO_INCREMENT PRIMARY KEY,
+  Codigo VARCHAR(10),
+  Descricao VARCHAR(255),
+  VigenciaInicio DATE NULL,
+  VigenciaFim DATE NULL,
+  Unidade VARCHAR(10),
+  KEY (Codigo)
+) DEFAULT CHARSET=utf8mb4;
+CREATE TABLE IF NOT EXISTS caixa_previsto (
+  Id INT AUTO_INCREMENT PRIMARY KEY,
+  CodigoParticipante VARCHAR(12)
+) DEFAULT CHARSET=utf8mb4;
+
+-- Staging tables the migrations read (data converted from the former system, dates as text).
+-- _ctareceber/_ctapagar: Pago 'S'/'N', VencimentoIND = the due date's digits.
+CREATE TABLE IF NOT EXISTS _ctareceber (
+  Id INT AUTO_INCREMENT PRIMARY KEY,
+  Pago CHAR(1) DEFAULT 'N',
+  CodigoCliente VARCHAR(12),
+  DataFatura VARCHAR(20),
+  DocumentoOrigem VARCHAR(40),
+  Vencimento VARCHAR(20),
+  VencimentoIND VARCHAR(20),
+  Valor VARCHAR(20),
+  CodigoHistorico VARCHAR(12),
+  CentroCusto VARCHAR(12),
+  Observacao TEXT
+) DEFAULT CHARSET=utf8mb4;
+CREATE TABLE IF NOT EXISTS _ctapagar (
+  Id INT AUTO_INCREMENT PRIMARY KEY,
+  Pago CHAR(1) DEFAULT 'N',
+  CodigoCedente VARCHAR(12),
+  DataFatura VARCHAR(20),
+  DocumentoOrigem VARCHAR(40),
+  Vencimento VARCHAR(20),
+  VencimentoIND VARCHAR(20),
+  Valor VARCHAR(20),
+  CodigoHistorico VARCHAR(12),
+  CentroCusto VARCHAR(12),
+  Observacao TEXT
+) DEFAULT CHARSET=utf8mb4;
+-- _produtos: produtos' own columns are copied by name; GrupoF and EstMinimo_000001 under other names;
+-- CodigoBarras may hold several codes as '|111||222|'.
+CREATE TABLE IF NOT EXISTS _produtos (
+  Id INT AUTO_INCREMENT PRIMARY KEY,
+  Ativo CHAR(1) DEFAULT '1',
+  CodigoProduto VARCHAR(20),
+  CodigoBarras VARCHAR(200),
+  Descricao VARCHAR(200),
+  Unidade VARCHAR(10),
+  PrecoVenda VARCHAR(20),
+  UCusto_NotaFiscalGeral VARCHAR(20),
+  EstQuantidade_000001 VARCHAR(20),
+  NCM_SH VARCHAR(12),
+  GrupoF VARCHAR(10),
+  EstMinimo_000001 VARCHAR(20)
+) DEFAULT CHARSET=utf8mb4;
+CREATE TABLE IF NOT EXISTS _clientes (
+  Id INT AUTO_INCREMENT PRIMARY KEY,
+  Codigo VARCHAR(12),
+  Nome VARCHAR(100),
+  NomeFantasia VARCHAR(100),
+  CPF VARCHAR(20),
+  InscricaoEstadual VARCHAR(20),
+  Telefone VARCHAR(20),
+  E_mail VARCHAR(100),
+  Endereco VARCHAR(100),
+  Numero VARCHAR(10),
+  Complemento VARCHAR(60),
+  Bairro VARCHAR(60),
+  Municipio VARCHAR(60),
+  UF CHAR(2),
+  CEP VARCHAR(10),
+  Ativo CHAR(1) DEFAULT '1'
+) DEFAULT CHARSET=utf8mb4;
+CREATE TABLE IF NOT EXISTS _fornecedores LIKE _clientes;
+CREATE TABLE IF NOT EXISTS _contas_rp (
+  Id INT AUTO_INCREMENT PRIMARY KEY,
+  Id_Referencia VARCHAR(60),
+  Empresa VARCHAR(6),
+  CodigoParticipante VARCHAR(12),
+  TipoOC CHAR(1),
+  TipoRP CHAR(1),
+  DataFaturamento DATETIME NULL,
+  NumeroDocumento VARCHAR(40),
+  Parcela INT,
+  TotalParcelas INT,
+  Vencimento DATE NULL,
+  Situacao CHAR(2) DEFAULT '00',
+  ValorParcela DECIMAL(15,2),
+  CPlanoContas VARCHAR(12),
+  CCentroCusto VARCHAR(12),
+  Observacao TEXT
+) DEFAULT CHARSET=utf8mb4;
+-- _pvendac/_pvendai: open pre-sales (Situacao '1'); items keyed 'VDC-' + ID_Chave.
+CREATE TABLE IF NOT EXISTS _pvendac (
+  Id INT AUTO_INCREMENT PRIMARY KEY,
+  Situacao CHAR(1) DEFAULT '1',
+  ID_Chave VARCHAR(40),
+  CodigoCliente VARCHAR(12),
+  NomeCliente VARCHAR(100),
+  Data DATETIME NULL,
+  ValorTotal DECIMAL(15,2)
+) DEFAULT CHARSET=utf8mb4;
+CREATE TABLE IF NOT EXISTS _pvendai (
+  Id INT AUTO_INCREMENT PRIMARY KEY,
+  Id_Referencia VARCHAR(60),
+  CodigoProduto VARCHAR(20),
+  Unidade VARCHAR(10),
+  Quantidade DECIMAL(15,3),
+  ValorUnitario DECIMAL(15,2),
+  PDesconto DECIMAL(15,2),
+  Subtotal DECIMAL(15,2)
+) DEFAULT CHARSET=utf8mb4;
 
 
 -- ===== fiscal documents (issue 11) =====

@@ -31,11 +31,11 @@ Partial Public Class fManutencao
         Me.Close()
     End Sub
 
-    Private Sub btnMFechar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnMFechar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMFechar.Click
         Me.pnlMenuL.Visible = False
     End Sub
 
-    Private Sub fMe_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub fMe_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         If mVariaveisG.varServidorWebBool Then
             vlADOCom = mVariaveisG.vgADOComWeb
         Else
@@ -59,7 +59,7 @@ Partial Public Class fManutencao
         End If
     End Sub
 
-    Private Sub fMe_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub fMe_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         If e.KeyChar = ChrW(Keys.Enter) Then
             If Me.ActiveControl.Name = "txtObservacao" Then Exit Sub
             Dim GetcontrolName As System.Windows.Forms.Control = sender
@@ -70,7 +70,7 @@ Partial Public Class fManutencao
         End If
     End Sub
 
-    Private Sub fMe_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub fMe_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Windows.Forms.Keys.Up And Me.ActiveControl.Name <> "txtObservacao" Then
             My.Computer.Keyboard.SendKeys("+{TAB}")
             e.Handled = True
@@ -90,6 +90,10 @@ Partial Public Class fManutencao
         Dim vSomaData As Integer
         vSomaData = ((vAno * 3) + (vMes * 75) + (((vDia + 14) * 34))) - (1975 + ((vDia + vMes)) - (vDia * 99))
         LblSenha.Text = vSomaData.ToString
+    End Sub
+
+    Private Sub btnAReparacao_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAReparacao.Click
+        tabAbas.SelectedTab = TabPage1
     End Sub
 
     Private Sub btnAMigracao_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAMigracao.Click
@@ -136,9 +140,9 @@ Partial Public Class fManutencao
     End Sub
 
     Private Sub PN_BtnFA1_Click(sender As Object, e As EventArgs) Handles PN_BtnFA1.Click
-        sender.Visible = False
         If Not chkTecnico.Checked Then Exit Sub
         If txtSenha.Text <> LblSenha.Text Then Exit Sub
+        sender.Visible = False
         Dim vSQL As String = "Update contas_rp set cplanocontas = mid(cplanocontas,2,99), ccentrocusto = mid(ccentrocusto,2,99) where cplanocontas like 'G%'"
         vlADOCom.Comando_SQL(vSQL, False)
         lblStatus.Text = "OK, codificação feita."

@@ -61,12 +61,8 @@ Partial Public Class fManutencao
             lblStatus.Text = "Corrigindo codificação... " & (vlDataTable.Rows.Count - vLinha)
             Application.DoEvents()
             '
-            If vCodigo = vCorreto Then
-                ' Não precisa alterar
-                Continue For
-            End If
-            ' The new code also gets the X prefix here. Only rows still carrying 'Ant-' plus this
-            ' client's old code are rewritten.
+            ' The new code also gets the X prefix here, also when it equals the old one, so the
+            ' 'Ant-' references of every client get their code back.
             Sql = "Update contas_rp set CodigoParticipante = 'X" & vCorreto & "' Where CodigoParticipante = 'Ant-" & vCodigoSql & "'"
             vlADOCom.Comando_SQL(Sql, False)
             '

@@ -474,8 +474,9 @@ FimRepetiAte2:
         lblStatus.Text = "OK, comando executado. " & Now
     End Sub
 
-    Private Sub btnImpExecl1_Click(sender As Object, e As EventArgs) Handles btnImpExecl1.Click
-        Dim varExcel As New cExcel("C:\Color\estoque2.xlsx")
+    Private Sub btnImpExecl1_Click(sender As Object, e As EventArgs) Handles btnImpExecl1.Click, PN_BtnFA20.Click
+        ' PN_BtnFA20, under its own "Estoque.xlsx" label, reads C:\Color\Estoque.xlsx in the same layout.
+        Dim varExcel As New cExcel(If(sender Is PN_BtnFA20, "C:\Color\Estoque.xlsx", "C:\Color\estoque2.xlsx"))
         ' Row 1 is the header. Reading stops at the first row with no product code, or after row
         ' 99999. Columns 1, 2, 3 and 8 are name, code, barcode and initial cost.
         Dim varRow As Integer = 2

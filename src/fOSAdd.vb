@@ -330,7 +330,7 @@ Inclui_Produto:
         vlRows.Item("Situacao") = "0"
         vlRows.Item("ValorTotal") = lblTotalLiquido.Text
         vlRows.Item("Observacao") = txtObservacao.Text
-        vgADOComLoc.UpdateRow(Nothing)
+        vlADOCom.UpdateRow(Nothing)
 
         Dim vlItem = 0
         For linha = 0 To grdProdutos.Rows.Count - 1
@@ -342,12 +342,13 @@ Inclui_Produto:
                 Continue For
             End If
 
-            vlRows = vlADOCom.FindRow("osi", "Id_Referencia = 'OSC-" & SqlTexto(txtOSNum.Text) & "' And Item = '" & (linha + 1) & "'")
+            vlItem += 1
+            vlRows = vlADOCom.FindRow("osi", "Id_Referencia = 'OSC-" & SqlTexto(txtOSNum.Text) & "' And Item = '" & vlItem & "'")
 
             vlRows.Item("Id_Referencia") = "OSC-" & txtOSNum.Text
-            ' Item is the grid row index plus one. Saving again finds and overwrites the stored
-            ' line with the same position.
-            vlRows.Item("Item") = (linha + 1)
+            ' Item numbers the saved lines 1, 2, 3... Saving again finds and overwrites the stored
+            ' line with the same number, and the lines above the last one are deleted below.
+            vlRows.Item("Item") = vlItem
             vlRows.Item("CodigoProduto") = grdProdutos.Rows(linha).Cells("colbCodigoProduto").FormattedValue
             vlRows.Item("Descricao") = grdProdutos.Rows(linha).Cells("colbDescricao").FormattedValue
             vlRows.Item("CodigoTecnico") = grdProdutos.Rows(linha).Cells("colbCodTecnico").FormattedValue
@@ -362,7 +363,6 @@ Inclui_Produto:
                 vlRows.Item("Subtotal") = "0"
             End If
             vlADOCom.UpdateRow(Nothing)
-            vlItem += 1
             If IsNumeric(grdProdutos.Rows(linha).Cells("colRecorrencia").FormattedValue) Then
                 'e retonar com o ID da tabela i OSI e Cartao de tarefas respectivamente para gerar relativo
                 Dim vlNumTarefa As Integer = vlADOCom.GetRowID
@@ -391,6 +391,9 @@ Inclui_Produto:
 #End Region
 
 #Region "Cliente"
+    Private Sub btnAddCliente_Click(sender As Object, e As EventArgs) Handles btnAddCliente.Click
+        cForms.openChildForm(fClientesCad)
+    End Sub
     Private Sub txtOSNum_TextChangeComplete(sender As Object, e As EventArgs) Handles txtOSNum.TextChangeComplete
         Procura_Registro()
     End Sub
@@ -662,7 +665,7 @@ Inclui_Produto:
                 Dim vlRows As DataRow = vlADOCom.FindRow("osc", "OSNumero = '" & SqlTexto(txtOSNum.Text) & "'")
                 vlRows.Item("DataFaturamento") = Date.Now
                 vlRows.Item("Situacao") = "9"
-                vgADOComLoc.UpdateRow(Nothing)
+                vlADOCom.UpdateRow(Nothing)
                 fPagamentos.lblDocOrigem.Text = "OS-" & txtOSNum.Text
                 fPagamentos.Grava_PagamentosMFP("OSC-" & txtOSNum.Text)
 

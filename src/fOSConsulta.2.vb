@@ -211,6 +211,7 @@ Partial Public Class fOSConsulta
 
     Private Sub grdOperacoes_SelectionChanged(sender As Object, e As EventArgs) Handles grdOperacoes.SelectionChanged
         Procura_Servicos()
+        If IsNothing(grdOperacoes.CurrentRow) Then Exit Sub
         ' This relies on Pinta_grdOperacoes having already turned code "8" into "Can".
         If grdOperacoes.CurrentRow.Cells.Item("cSituacao").FormattedValue <> "Can" Then
             btnCancelar.Enabled = True
