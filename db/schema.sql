@@ -125,20 +125,6 @@ ALTER TABLE usu_logus
   ADD COLUMN IF NOT EXISTS CodigoUtilizacao VARCHAR(60),
   ADD COLUMN IF NOT EXISTS Complemento TEXT;
 
--- Cash registers and payment forms (CodigoLoja '*' = every company).
-CREATE TABLE IF NOT EXISTS caixas (Id INT AUTO_INCREMENT PRIMARY KEY) DEFAULT CHARSET=utf8mb4;
-ALTER TABLE caixas
-  ADD COLUMN IF NOT EXISTS CodigoLoja VARCHAR(6),
-  ADD COLUMN IF NOT EXISTS CodigoCaixa VARCHAR(3),
-  ADD COLUMN IF NOT EXISTS Descricao VARCHAR(60),
-  ADD COLUMN IF NOT EXISTS Valor DECIMAL(15,2) DEFAULT 0,
-  ADD COLUMN IF NOT EXISTS UltimaAtualizacao DATETIME NULL;
-
-CREATE TABLE IF NOT EXISTS pagamentos_formas (Id INT AUTO_INCREMENT PRIMARY KEY) DEFAULT CHARSET=utf8mb4;
-ALTER TABLE pagamentos_formas
-  ADD COLUMN IF NOT EXISTS CodigoPagamento VARCHAR(10),
-  ADD COLUMN IF NOT EXISTS Descricao VARCHAR(60);
-
 -- The landing page (fBodyFinanceiro, and the hidden fConsultaOperacoes it fills from) reads these.
 CREATE TABLE IF NOT EXISTS clientes (Id INT AUTO_INCREMENT PRIMARY KEY) DEFAULT CHARSET=utf8mb4;
 ALTER TABLE clientes
@@ -149,18 +135,6 @@ ALTER TABLE clientes
   ADD COLUMN IF NOT EXISTS Telefone VARCHAR(20),
   ADD COLUMN IF NOT EXISTS Endereco VARCHAR(100),
   ADD COLUMN IF NOT EXISTS Ativo CHAR(1) DEFAULT '1';
-
-CREATE TABLE IF NOT EXISTS contas_rp (Id INT AUTO_INCREMENT PRIMARY KEY) DEFAULT CHARSET=utf8mb4;
-ALTER TABLE contas_rp
-  ADD COLUMN IF NOT EXISTS Empresa VARCHAR(6) NULL,
-  ADD COLUMN IF NOT EXISTS CodigoParticipante VARCHAR(6),
-  ADD COLUMN IF NOT EXISTS TipoRP CHAR(1),
-  ADD COLUMN IF NOT EXISTS Vencimento DATETIME,
-  ADD COLUMN IF NOT EXISTS Situacao CHAR(2) DEFAULT '00',
-  ADD COLUMN IF NOT EXISTS ValorParcela DECIMAL(15,2) DEFAULT 0,
-  ADD COLUMN IF NOT EXISTS ValorRecebido DECIMAL(15,2) DEFAULT 0,
-  ADD COLUMN IF NOT EXISTS CPlanoContas VARCHAR(20),
-  ADD COLUMN IF NOT EXISTS DataPagamento DATETIME NULL;
 
 CREATE TABLE IF NOT EXISTS opinternac (Id INT AUTO_INCREMENT PRIMARY KEY) DEFAULT CHARSET=utf8mb4;
 ALTER TABLE opinternac
@@ -185,13 +159,6 @@ ALTER TABLE opinternai
   ADD COLUMN IF NOT EXISTS CodigoTecnico VARCHAR(3),
   ADD COLUMN IF NOT EXISTS Subtotal DECIMAL(15,2) DEFAULT 0,
   ADD COLUMN IF NOT EXISTS ItemAdicional INT DEFAULT 0;
-
-CREATE TABLE IF NOT EXISTS produtos (Id INT AUTO_INCREMENT PRIMARY KEY) DEFAULT CHARSET=utf8mb4;
-ALTER TABLE produtos
-  ADD COLUMN IF NOT EXISTS CodigoProduto VARCHAR(20),
-  ADD COLUMN IF NOT EXISTS Grupo VARCHAR(20),
-  ADD COLUMN IF NOT EXISTS TipoItem VARCHAR(2) DEFAULT '00',
-  ADD COLUMN IF NOT EXISTS Ativo INT DEFAULT 1;
 
 
 -- admin (issue 5)
@@ -971,18 +938,6 @@ INSERT IGNORE INTO configpn (Id, N_Terminal, Codigo, Valor) VALUES
 INSERT IGNORE INTO usu_grupos (Id, Grupo) VALUES (1, 'Administração'), (2, 'Vendas'), (3, 'Técnicos');
 INSERT IGNORE INTO usuarios (Id, Codigo, Nome, Senha, Setor, Administrador, Grupo, Ativo, Vendedor, DataCadastro)
 VALUES (1, '001', 'Administrador', '3Nn0M', 'Administração', '1', '1', '1', '1', NOW());
-
-INSERT IGNORE INTO caixas (Id, CodigoLoja, CodigoCaixa, Descricao, Valor) VALUES
-  (1, '*', '001', 'Caixa 001', 0);
-
-INSERT IGNORE INTO pagamentos_formas (Id, CodigoPagamento, Descricao) VALUES
-  (1, 'Din', 'Dinheiro'),
-  (2, 'Crt', 'Cartão'),
-  (3, 'TEF', 'Cartão TEF'),
-  (4, 'PIX', 'PIX'),
-  (5, 'Dep', 'Depósito bancário'),
-  (6, 'Prz', 'A prazo'),
-  (7, 'Vale', 'Vale');
 
 -- ===== database user that cBancoDados.OpenBD uses by default =====
 -- With no BDLogin in Veltatia.ini, OpenBD logs on as usuario_bd with its built-in password.

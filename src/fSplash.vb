@@ -61,7 +61,7 @@ Public Class fSplash
         fUsuarioLogon.varAcessoCod = ""
         OpenModal(fUsuarioLogon)
         fUsuarioLogon.Close()
-        If IsNothing(vgUsuario) Then
+        If IsNothing(vgUsuario) OrElse vgUsuario.Id = "" Then
             Me.Close()
             Exit Sub
         End If

@@ -9,7 +9,8 @@ Public Class StartTests
     <Fact>
     Public Sub Logon_RecusaSenhaErrada_AceitaACerta()
         TestDb.Inicia()
-        MUsuarios.vgUsuario = Nothing
+        Dim vSemLogon As New cUsuario
+        MUsuarios.vgUsuario = vSemLogon
 
         Dim f = SolviVo.My.MyProject.Forms.fUsuarioLogon
         f.varAcessoCod = ""
@@ -17,7 +18,7 @@ Public Class StartTests
         f.txtUsuario.Text = TestDb.AdminCodigo
         f.txtSenha.Text = "errada"
         f.btnEntrar.PerformClick()
-        Assert.Null(MUsuarios.vgUsuario)
+        Assert.Same(vSemLogon, MUsuarios.vgUsuario)
         Assert.False(f.IsDisposed)
         Assert.NotEqual("", f.lblMensagem.Text)
 

@@ -10,7 +10,8 @@ Public Module TestDb
     Public Const AdminSenha As String = "admin"
 
     Public Sub Inicia()
-        If Not IsNothing(vgADOComLoc) AndAlso Not IsNothing(MUsuarios.vgUsuario) Then Return
+        If Not IsNothing(vgADOComLoc) AndAlso Not IsNothing(vgEmpresaDados) AndAlso
+           Not IsNothing(MUsuarios.vgUsuario) AndAlso MUsuarios.vgUsuario.Id <> "" Then Return
 
         vgVersaoNome = "SolviVo"
         vgVersaoBuild = GetType(cBancoDados).Assembly.GetName.Version.ToString
