@@ -921,23 +921,23 @@ VALUES (1, '000001', '1', '11.222.333/0001-81', 'Empresa Modelo Ltda', 'Empresa 
         '(85) 3333-0000', '60000-000', 'Rua Principal', '100', 'Centro', 'Fortaleza', 'CE', '1', '4', '');
 
 -- A few municipalities: Codigo = 4 characters + cFuncoes.Cripto(IBGE code).
-INSERT IGNORE INTO nfe_municipios (Id, Codigo, Nome, SiglaUF, NomeUF) VALUES
-  (1, '2300Vn1Mdq7', 'Fortaleza', 'CE', 'Ceará'),
-  (2, '2200Vm2JZq8', 'Teresina', 'PI', 'Piauí'),
-  (3, '3500Wp6IcqF', 'São Paulo', 'SP', 'São Paulo'),
-  (4, '3300Wn1MevE', 'Rio de Janeiro', 'RJ', 'Rio de Janeiro'),
-  (5, '4200Xm2Ofq9', 'São José', 'SC', 'Santa Catarina');
+INSERT INTO nfe_municipios (Codigo, Nome, SiglaUF, NomeUF)
+  SELECT * FROM (SELECT '2300Vn1Mdq7' a, 'Fortaleza' b, 'CE' c, 'Ceará' d UNION ALL SELECT '2200Vm2JZq8', 'Teresina', 'PI', 'Piauí'
+    UNION ALL SELECT '3500Wp6IcqF', 'São Paulo', 'SP', 'São Paulo' UNION ALL SELECT '3300Wn1MevE', 'Rio de Janeiro', 'RJ', 'Rio de Janeiro'
+    UNION ALL SELECT '4200Xm2Ofq9', 'São José', 'SC', 'Santa Catarina') t
+  WHERE NOT EXISTS (SELECT 1 FROM nfe_municipios m WHERE m.SiglaUF = t.c AND m.Nome = t.b);
 
 -- Settings read on the first screens (Config_VeltaTia2 adds the others with their defaults).
-INSERT IGNORE INTO configpn (Id, N_Terminal, Codigo, Valor) VALUES
-  (1, '*', 'CtasRec.porLoja', '0'),
-  (2, '*', 'CtasRP.porLoja', '0'),
-  (3, '001', 'CaixaPDV.CxPadrao', '001');
+INSERT INTO configpn (N_Terminal, Codigo, Valor)
+  SELECT * FROM (SELECT '*' a, 'CtasRec.porLoja' b, '0' c UNION ALL SELECT '*', 'CtasRP.porLoja', '0'
+    UNION ALL SELECT '001', 'CaixaPDV.CxPadrao', '001') t
+  WHERE NOT EXISTS (SELECT 1 FROM configpn k WHERE k.N_Terminal = t.a AND k.Codigo = t.b);
 
 -- The administrator: code 001, password admin (Senha = cFuncoes.Cripto("admin")).
 INSERT IGNORE INTO usu_grupos (Id, Grupo) VALUES (1, 'Administração'), (2, 'Vendas'), (3, 'Técnicos');
-INSERT IGNORE INTO usuarios (Id, Codigo, Nome, Senha, Setor, Administrador, Grupo, Ativo, Vendedor, DataCadastro)
-VALUES (1, '001', 'Administrador', '3Nn0M', 'Administração', '1', '1', '1', '1', NOW());
+INSERT INTO usuarios (Codigo, Nome, Senha, Setor, Administrador, Grupo, Ativo, Vendedor, DataCadastro)
+  SELECT '001', 'Administrador', '3Nn0M', 'Administração', '1', '1', '1', '1', NOW() FROM DUAL
+  WHERE NOT EXISTS (SELECT 1 FROM usuarios WHERE Codigo = '001');
 
 -- ===== database user that cBancoDados.OpenBD uses by default =====
 -- With no BDLogin in Veltatia.ini, OpenBD logs on as usuario_bd with its built-in password.
