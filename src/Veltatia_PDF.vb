@@ -65,8 +65,11 @@ Public Class Veltatia_PDF
         Return True
     End Function
 
+    ''' <summary>
+    ''' Texto em WinAnsi (o português cabe nele), fonte embutida, como as fontes Arial do DANFE.
+    ''' </summary>
     Private Function FonteAtual() As XFont
-        Return New XFont(PDFText._FontName, PDFText._FontSize, PDFText._FontStyle)
+        Return New XFont(PDFText._FontName, PDFText._FontSize, PDFText._FontStyle, New XPdfFontOptions(PdfFontEncoding.WinAnsi, PdfFontEmbedding.Always))
     End Function
 
     ''' <summary>

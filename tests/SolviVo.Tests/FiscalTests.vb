@@ -1,0 +1,159 @@
+Imports System.Reflection
+Imports MySql.Data.MySqlClient
+Imports PdfSharp.Pdf
+Imports PdfSharp.Pdf.IO
+
+''' <summary>
+''' Fiscal documents through the program's own forms (default instances) on MariaDB: fEmissaoNFe,
+''' fConsultaEmissao and NFe_VeltaTia, sent to the SEFAZ relay stand-in (stubs/SefazRelay), which
+''' the hosts file puts at ws1..ws4.example on this machine.
+''' </summary>
+Public Class FiscalTests
+
+    Private Shared Function Le(vSQL As String, ParamArray vValores() As Object) As Object
+        vgADOComLoc.OpenBD()
+        Dim vCmd As New MySqlCommand(vSQL, vgADOComLoc.vADOComLoc)
+        For i = 0 To vValores.Length - 1
+            vCmd.Parameters.AddWithValue("@p" & i, vValores(i))
+        Next
+        Return vCmd.ExecuteScalar()
+    End Function
+
+    Private Shared Function Executa(vObj As Object, vMetodo As String, ParamArray vArgs() As Object) As Object
+        Return vObj.GetType().GetMethod(vMetodo, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(vObj, vArgs)
+    End Function
+
+    Private Shared Sub Abre(f As Form)
+        mForms.cForms.openChildForm(f)
+        For i = 1 To 20
+            Application.DoEvents()
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Runs vAcao answering every message box with its first button (Yes or OK); returns their texts.
+    ''' </summary>
+    Private Shared Function Respondendo(vAcao As Action) As List(Of String)
+        Dim vTextos As New List(Of String)
+        Dim vTimer As New Timer With {.Interval = 100}
+        AddHandler vTimer.Tick,
+            Sub()
+                For Each vForm As Form In Application.OpenForms.Cast(Of Form).ToList
+                    If Not vForm.GetType.Name.Contains("MessageBox") Then Continue For
+                    Dim vCampo As FieldInfo = vForm.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                    vTextos.Add(If(IsNothing(vCampo), vForm.Text, CStr(vCampo.GetValue(vForm))))
+                    vForm.Controls.OfType(Of Button).First.PerformClick()
+                Next
+            End Sub
+        vTimer.Start()
+        Try
+            vAcao()
+        Finally
+            vTimer.Stop()
+        End Try
+        Return vTextos
+    End Function
+
+    ''' <summary>
+    ''' Starts the relay stand-in placed beside the program when nothing answers at ws1.example.
+    ''' </summary>
+    Private Shared Sub Relay()
+        If Responde() Then Return
+        Process.Start(New ProcessStartInfo("mono", """" & Funcoes.App_Path() & "/SefazRelay/SefazRelay.exe"" 80,81") With {.UseShellExecute = False})
+        For i = 1 To 50
+            If Responde() Then Return
+            Threading.Thread.Sleep(100)
+        Next
+    End Sub
+    Private Shared Function Responde() As Boolean
+        Try
+            Using vTcp As New Net.Sockets.TcpClient("ws1.example", 80)
+                Return True
+            End Using
+        Catch ex As Exception
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' A client with CPF and address (000951), one without CPF (000952), two products.
+    ''' </summary>
+    Private Shared Sub Cadastros()
+        Le("Delete from clientes Where Codigo in ('000951', '000952') or Id in (951, 952)")
+        Le("Insert into clientes (Id, Codigo, Nome, CPF, Endereco, Numero, Bairro, CEP, Municipio, CodigoMunicipio, UF, ContribuinteICMS, E_mail, Ativo) Values " &
+           "(951, '000951', 'Cliente Fiscal', '529.982.247-25', 'Rua das Notas', '10', 'Centro', '60000-000', 'Fortaleza', '2304400', 'CE', 'False', '', '1')," &
+           "(952, '000952', 'Cliente Sem Documento', '', 'Rua Sem Nome', '1', 'Centro', '60000-000', 'Fortaleza', '2304400', 'CE', 'False', '', '1')")
+        Le("Delete from produtos Where CodigoProduto in ('995001', '995002') or Id in (995001, 995002)")
+        Le("Insert into produtos (Id, CodigoProduto, CodigoBarras, Descricao, Unidade, TipoItem, Ativo, PrecoVenda, NCM_SH, CSOSN, EstQuantidade_000001) Values " &
+           "(995001, '995001', '', 'Caneta Azul Fiscal', 'UN', '00', 1, 2.5, '96081000', '0102', 100)," &
+           "(995002, '995002', '', 'Caderno Fiscal 96 Folhas', 'UN', '00', 1, 12.9, '48202000', '0102', 100)")
+    End Sub
+
+    Private Shared Sub Produto(f As fEmissaoNFe, vCodigo As String, vQuantidade As String)
+        f.grdProdutos.CurrentCell = f.grdProdutos.Rows(f.grdProdutos.Rows.Count - 1).Cells("colbCodigoProduto")
+        Dim vLinha As Integer = f.grdProdutos.CurrentRow.Index
+        Executa(f, "Procura_Produto", vCodigo)
+        f.grdProdutos.Rows(vLinha).Cells("colbQuantidade").Value = vQuantidade
+        Executa(f, "Calcula_SubTotalItem", vLinha)
+    End Sub
+
+    Private Shared Function TextoPDF(vArquivo As String) As String
+        Dim vTexto As New Text.StringBuilder
+        Using vDoc As PdfDocument = PdfReader.Open(vArquivo, PdfDocumentOpenMode.Import)
+            For Each vPagina As PdfPage In vDoc.Pages
+                For i = 0 To vPagina.Contents.Elements.Count - 1
+                    vTexto.Append(Text.Encoding.GetEncoding(1252).GetString(vPagina.Contents.Elements.GetDictionary(i).Stream.UnfilteredValue))
+                Next
+            Next
+        End Using
+        Return vTexto.ToString
+    End Function
+
+    Private Shared Function DigitoOK(vChave As String) As Boolean
+        Dim vSoma As Integer = 0, vPeso As Integer = 2
+        For i = 42 To 0 Step -1
+            vSoma += CInt(vChave.Substring(i, 1)) * vPeso
+            vPeso = If(vPeso = 9, 2, vPeso + 1)
+        Next
+        Return (If(11 - vSoma Mod 11 >= 10, 0, 11 - vSoma Mod 11)).ToString = vChave.Substring(43)
+    End Function
+
+    ' An NF-e of two products to a made-up client: saved, numbered, authorised by the relay and
+    ' drawn on the DANFE with its products, total and access key.
+    <Fact>
+    Public Sub NFe_DoisProdutos_AutorizadaComDANFE()
+        TestDb.Inicia()
+        Relay()
+        Cadastros()
+        Dim f = SolviVo.My.MyProject.Forms.fEmissaoNFe
+        Abre(f)
+        f.Limpa_Tela()
+        f.txtCodigoCliente.Text = "000951"
+        Executa(f, "Procura_DestinatarioCod")
+        Produto(f, "995001", "4")
+        Produto(f, "995002", "1")
+        Assert.Equal("22,90", f.lblTotalLiquido.Text)
+        Dim vUltimo As Integer = CInt(If(Le("Select Max(Id) from dfec"), 0))
+
+        Dim vMensagens = Respondendo(Sub() f.btnImprimir.PerformClick())
+        Assert.Empty(vMensagens.Skip(1))
+
+        Dim vId As Integer = CInt(Le("Select Max(Id) from dfec Where TipoDFe = 'NFe' and ParticipanteId = '000951'"))
+        Assert.True(vId > vUltimo)
+        Assert.Equal("00", Le("Select Situacao from dfec Where Id = @p0", vId))
+        Assert.Equal(2L, Le("Select Count(*) from dfei Where Id_Referencia = @p0", "DFE-" & vId))
+        Dim vChave As String = Le("Select ChaveDFe from dfec Where Id = @p0", vId)
+        Assert.Equal(44, vChave.Length)
+        Assert.True(DigitoOK(vChave))
+
+        Dim vNumero As String = Le("Select NumeroDFe from dfec Where Id = @p0", vId)
+        Dim vDANFE = System.IO.Directory.GetFiles("/PNConector/Conector/Arquivos", "NFe-" & vNumero & "-*.pdf", System.IO.SearchOption.AllDirectories)
+        Assert.Single(vDANFE)
+        Dim vTexto As String = TextoPDF(vDANFE(0))
+        Assert.Contains("(Caneta Azul Fiscal)", vTexto)
+        Assert.Contains("(Caderno Fiscal 96 Folhas)", vTexto)
+        Assert.Contains("(22,90)", vTexto)
+        Assert.Contains("(" & vChave & ")", vTexto)
+    End Sub
+
+End Class
