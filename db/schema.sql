@@ -583,6 +583,17 @@ INSERT INTO tributacaoicms (DescricaoICMS, Ordem, cstICMS) SELECT 'Tributado int
 
 
 
+-- A supplier is created in clientes by purchase entry from its NF-e (fComprasAdd.Grava_Registro).
+ALTER TABLE clientes
+  ADD COLUMN IF NOT EXISTS Numero VARCHAR(20),
+  ADD COLUMN IF NOT EXISTS Complemento VARCHAR(100),
+  ADD COLUMN IF NOT EXISTS Bairro VARCHAR(100),
+  ADD COLUMN IF NOT EXISTS Municipio VARCHAR(100),
+  ADD COLUMN IF NOT EXISTS UF VARCHAR(2),
+  ADD COLUMN IF NOT EXISTS CEP VARCHAR(10),
+  ADD COLUMN IF NOT EXISTS InscricaoMunicipal VARCHAR(20),
+  ADD COLUMN IF NOT EXISTS InscricaoEstadual VARCHAR(20),
+  ADD COLUMN IF NOT EXISTS E_mail VARCHAR(100);
 -- Stock locations: every store is a column EstQuantidade_<empresas.Codigo>; the look-ups show
 -- ApelidoPasta. 000001 is the shop, 000002 the warehouse that purchase entry posts to.
 ALTER TABLE empresas ALTER COLUMN ApelidoPasta SET DEFAULT 'Loja';

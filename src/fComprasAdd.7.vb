@@ -61,6 +61,8 @@ Partial Public Class fComprasAdd
             'Para que a linha não fique com fundo vermelho na exibição
             'se o produto não estiver cadastrado
             grdProdutos.Rows.Add()
+            ' Under Mono a grid on a tab not yet shown gets no current cell from Rows.Add.
+            If IsNothing(grdProdutos.CurrentRow) Then grdProdutos.CurrentCell = grdProdutos.Rows(0).Cells(1)
             If grdProdutos.CurrentRow.Index <> 0 Then grdProdutos.CurrentCell = grdProdutos.Rows(grdProdutos.CurrentRow.Index - 1).Cells(1)
             '---------------------------------------
 

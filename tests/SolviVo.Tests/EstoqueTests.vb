@@ -160,4 +160,89 @@ Public Class EstoqueTests
         f.Close()
     End Sub
 
+    Private Shared Function Item(n As Integer, vCodigo As String, vQtd As String, vUnit As String, vTotal As String) As String
+        Return "<det nItem=""" & n & """><prod><cProd>F" & vCodigo & "</cProd><cEAN>789" & vCodigo & "</cEAN><xProd>ITEM " & vCodigo & "</xProd>" &
+               "<NCM>73181500</NCM><CFOP>5102</CFOP><uCom>UN</uCom><qCom>" & vQtd & "</qCom><vUnCom>" & vUnit & "</vUnCom><vProd>" & vTotal & "</vProd>" &
+               "<cEANTrib>789" & vCodigo & "</cEANTrib><uTrib>UN</uTrib><qTrib>" & vQtd & "</qTrib><vUnTrib>" & vUnit & "</vUnTrib><indTot>1</indTot></prod>" &
+               "<imposto><ICMS><ICMS00><orig>0</orig><CST>00</CST><modBC>3</modBC><vBC>" & vTotal & "</vBC><pICMS>18.00</pICMS><vICMS>0.00</vICMS></ICMS00></ICMS>" &
+               "<PIS><PISAliq><CST>01</CST><vBC>" & vTotal & "</vBC><pPIS>0.65</pPIS><vPIS>0.00</vPIS></PISAliq></PIS>" &
+               "<COFINS><COFINSAliq><CST>01</CST><vBC>" & vTotal & "</vBC><pCOFINS>3.00</pCOFINS><vCOFINS>0.00</vCOFINS></COFINSAliq></COFINS></imposto></det>"
+    End Function
+
+    ''' <summary>A supplier's NF-e of two products (10 x 990005 at 2,50 and 4 x 990006 at 5,00).</summary>
+    Private Shared Function NotaCompra() As String
+        Dim vChave As String = "23261299888777000166550010000047111000047110"
+        Dim vXml As String = "<?xml version=""1.0"" encoding=""UTF-8""?><nfeProc xmlns=""http://www.portalfiscal.inf.br/nfe"" versao=""4.00"">" &
+            "<NFe><infNFe Id=""NFe" & vChave & """ versao=""4.00"">" &
+            "<ide><cUF>23</cUF><cNF>00004711</cNF><natOp>VENDA</natOp><mod>55</mod><serie>1</serie><nNF>4711</nNF>" &
+            "<dhEmi>" & Format(Date.Today, "yyyy-MM-dd") & "T10:00:00-03:00</dhEmi><tpNF>1</tpNF><idDest>1</idDest><cMunFG>2304400</cMunFG>" &
+            "<tpImp>1</tpImp><tpEmis>1</tpEmis><cDV>0</cDV><tpAmb>2</tpAmb><finNFe>1</finNFe><indFinal>0</indFinal><indPres>0</indPres><procEmi>0</procEmi><verProc>1.0</verProc></ide>" &
+            "<emit><CNPJ>99888777000166</CNPJ><xNome>FORNECEDOR DE TESTE LTDA</xNome><xFant>FORNECEDOR TESTE</xFant>" &
+            "<enderEmit><xLgr>RUA A</xLgr><nro>10</nro><xBairro>CENTRO</xBairro><cMun>2304400</cMun><xMun>Fortaleza</xMun><UF>CE</UF><CEP>60000000</CEP></enderEmit>" &
+            "<IE>123456789</IE><CRT>3</CRT></emit>" &
+            "<dest><CNPJ>11222333000181</CNPJ><xNome>EMPRESA MODELO LTDA</xNome><enderDest><xLgr>RUA PRINCIPAL</xLgr><nro>100</nro><xBairro>CENTRO</xBairro>" &
+            "<cMun>2304400</cMun><xMun>Fortaleza</xMun><UF>CE</UF><CEP>60000000</CEP></enderDest><indIEDest>9</indIEDest></dest>" &
+            Item(1, "990005", "10.0000", "2.5000", "25.00") & Item(2, "990006", "4.0000", "5.0000", "20.00") &
+            "<total><ICMSTot><vBC>45.00</vBC><vICMS>0.00</vICMS><vICMSDeson>0.00</vICMSDeson><vFCP>0.00</vFCP><vBCST>0.00</vBCST><vST>0.00</vST>" &
+            "<vFCPST>0.00</vFCPST><vFCPSTRet>0.00</vFCPSTRet><vProd>45.00</vProd><vFrete>0.00</vFrete><vSeg>0.00</vSeg><vDesc>0.00</vDesc><vII>0.00</vII>" &
+            "<vIPI>0.00</vIPI><vIPIDevol>0.00</vIPIDevol><vPIS>0.00</vPIS><vCOFINS>0.00</vCOFINS><vOutro>0.00</vOutro><vNF>45.00</vNF></ICMSTot></total>" &
+            "<transp><modFrete>9</modFrete></transp>" &
+            "<cobr><fat><nFat>4711</nFat><vOrig>45.00</vOrig><vLiq>45.00</vLiq></fat>" &
+            "<dup><nDup>001</nDup><dVenc>" & Format(Date.Today.AddDays(30), "yyyy-MM-dd") & "</dVenc><vDup>45.00</vDup></dup></cobr>" &
+            "<pag><detPag><tPag>15</tPag><vPag>45.00</vPag></detPag></pag></infNFe></NFe>" &
+            "<protNFe versao=""4.00""><infProt><tpAmb>2</tpAmb><verAplic>1</verAplic><chNFe>" & vChave & "</chNFe><dhRecbto>" & Format(Date.Today, "yyyy-MM-dd") & "T10:05:00-03:00</dhRecbto>" &
+            "<nProt>123000000004711</nProt><digVal>x</digVal><cStat>100</cStat><xMotivo>Autorizado o uso da NF-e</xMotivo></infProt></protNFe></nfeProc>"
+        Dim vArquivo As String = IO.Path.Combine(IO.Path.GetTempPath(), "NFe" & vChave & ".xml")
+        IO.File.WriteAllText(vArquivo, vXml)
+        Return vArquivo
+    End Function
+
+    ''' <summary>The purchase wizard from an XML up to the save: taxes, prices, summary, instalments.</summary>
+    Private Shared Sub LancaCompra(f As fComprasAdd, vArquivo As String)
+        Executa(f, "Processa_Xml", vArquivo)
+        mForms.cCombobox.SetIndex(f.cboEntrada, "Compra")
+        f.btnProximoInicio.PerformClick()
+        ' After a save the products step still shows its tax page; "Voltar" leads back to the list.
+        f.btnVoltarT.PerformClick()
+        f.btnProximoB.PerformClick()
+        f.btnProximoT.PerformClick()
+        f.btnProximoF.PerformClick()
+        f.txtParcelas.Text = "3"
+        f.btnGerar.PerformClick()
+        f.cboFormaPgto.SelectedIndex = 1
+        f.btnGravar.PerformClick()
+    End Sub
+
+    ' A supplier's XML of two products: the warehouse stock rises, the invoice and its three
+    ' payables are written; the same invoice a second time is refused.
+    <Fact>
+    Public Sub ComprasAdd_NotaXmlEntraNoEstoqueEGeraContas()
+        TestDb.Inicia()
+        NovoProduto("990005", 0, 1)
+        NovoProduto("990006", 0, 0)
+        Dim vFornecedor As Object = Le("Select Codigo from clientes Where CPF = '99.888.777/0001-66'")
+        If Not IsNothing(vFornecedor) Then Le("Delete from fiscalc Where CodigoParticipante = @p0", vFornecedor)
+        Le("Delete from clientes Where CPF = '99.888.777/0001-66'")
+        Dim vArquivo As String = NotaCompra()
+
+        Dim f = SolviVo.My.MyProject.Forms.fComprasAdd
+        f.vLoja = "000002"
+        Abre(f)
+        LancaCompra(f, vArquivo)
+
+        Assert.Equal(11.0, Estoque("990005", "000002"))
+        Assert.Equal(4.0, Estoque("990006", "000002"))
+        vFornecedor = Le("Select Codigo from clientes Where CPF = '99.888.777/0001-66'")
+        Dim vIdNota As Object = Le("Select Id from fiscalc Where CodigoParticipante = @p0 and NumeroNFe = '004711'", vFornecedor)
+        Assert.Equal(45.0, CDbl(Le("Select TotalNotaFiscal from fiscalc Where Id = @p0", vIdNota)))
+        Assert.Equal(2L, CLng(Le("Select count(*) from fiscali Where Id_Referencia = @p0", "NFC-" & vIdNota)))
+        Assert.Equal(3L, CLng(Le("Select count(*) from contas_rp Where Id_Referencia = @p0", "OFC-" & vIdNota)))
+        Assert.Equal(45.0, CDbl(Le("Select sum(ValorParcela) from contas_rp Where Id_Referencia = @p0", "OFC-" & vIdNota)))
+
+        LancaCompra(f, vArquivo)
+        Assert.Equal(1L, CLng(Le("Select count(*) from fiscalc Where CodigoParticipante = @p0 and NumeroNFe = '004711'", vFornecedor)))
+        Assert.Equal(11.0, Estoque("990005", "000002"))
+        f.Close()
+    End Sub
+
 End Class
