@@ -245,4 +245,30 @@ Public Class EstoqueTests
         f.Close()
     End Sub
 
+    ' Stock by group, the group's products in detail and their printout.
+    <Fact>
+    Public Sub Estoque_PorGrupoDetalheEImpressao()
+        TestDb.Inicia()
+        NovoProduto("990007", 3, 2)
+        Le("Update produtos Set Grupo = '099' Where CodigoProduto = '990007'")
+        Le("Delete from produtos_grupos Where Codigo = '099'")
+        Le("Insert into produtos_grupos (Codigo, Descricao, GMargem) Values ('099', 'Grupo de teste', 30)")
+        Dim vPDF As String = IO.Path.Combine(Funcoes.App_Path(), "Relatorios", "Produtos", "PDF3-EstDetalhado.PDF")
+        If IO.File.Exists(vPDF) Then IO.File.Delete(vPDF)
+
+        Dim f = SolviVo.My.MyProject.Forms.fEstoque
+        Abre(f)
+        f.btnAEstoque.PerformClick()
+        Dim vGrupo = f.grdEstoque.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("coleCodGrupo").FormattedValue = "099")
+        Assert.Equal("Grupo de teste", vGrupo.Cells("coleGrupo").FormattedValue)
+        f.grdEstoque.CurrentCell = vGrupo.Cells("coleGrupo")
+        f.btnDetEstoque.PerformClick()
+        Dim vProduto = f.grdEDetalhado.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("coldCodProd").FormattedValue = "990007")
+        Assert.Equal(5.0, CDbl(vProduto.Cells("coldProdEstoque").FormattedValue))
+
+        f.btnImpEstDetalhado.PerformClick()
+        Assert.True(IO.File.Exists(vPDF))
+        f.Close()
+    End Sub
+
 End Class
