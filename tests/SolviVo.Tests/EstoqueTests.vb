@@ -271,4 +271,41 @@ Public Class EstoqueTests
         f.Close()
     End Sub
 
+    ' A write-off from the register lowers the stock, posts its cost to the "Estoque" till and is
+    ' listed among fEstoque's write-offs.
+    <Fact>
+    Public Sub Baixa_LancaNoCaixaEApareceNasBaixas()
+        TestDb.Inicia()
+        NovoProduto("990009", 10, 0, 3)
+        Le("Delete from caixa_demonstrativo Where NumeroDocumento = '990009'")
+        Le("Delete from centrocusto Where Codigo = '099'")
+        Le("Insert into centrocusto (Codigo, Descricao) Values ('099', 'Centro de teste')")
+
+        Dim f = SolviVo.My.MyProject.Forms.fProdutosCad
+        Abre(f)
+        f.txtCodigoProduto.Text = "990009"
+        Executa(f, "Procura_Registro")
+        f.btnAEstoque.PerformClick()
+        f.btnBaixar.PerformClick()
+        f.txtEBPlanoContas.Text = "200"
+        Executa(f, "txtEBPlanoContas_TextChangeComplete", f.txtEBPlanoContas, EventArgs.Empty)
+        f.txtEBCentroCusto.Text = "099"
+        Executa(f, "txtEBCentroCusto_TextChangeComplete", f.txtEBCentroCusto, EventArgs.Empty)
+        f.txtEBLocal.Text = "000001"
+        Executa(f, "txtEBLocal_TextChangeComplete", f.txtEBLocal, EventArgs.Empty)
+        f.txtEBQuantidade.Text = "4"
+        f.txtEBMotivo.Text = "Avaria"
+        f.btnEBBaixar.PerformClick()
+        f.Close()
+
+        Assert.Equal(6.0, Estoque("990009", "000001"))
+        Assert.Equal(12.0, Math.Abs(CDbl(Le("Select Valor from caixa_demonstrativo Where CodigoCaixa = 'Estoque' and NumeroDocumento = '990009'"))))
+
+        Dim e = SolviVo.My.MyProject.Forms.fEstoque
+        Abre(e)
+        e.btnABaixas.PerformClick()
+        Assert.Contains(e.grdBaixas.Rows.Cast(Of DataGridViewRow), Function(r) r.Cells("Column1").FormattedValue = "990009")
+        e.Close()
+    End Sub
+
 End Class
