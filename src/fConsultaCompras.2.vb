@@ -156,7 +156,7 @@ Partial Public Class fConsultaCompras
             vlWhere += "And fiscalc.DataEntrada >= '" & cFormat.DataMySQL(dtCDataInicio.Value) & "' "
         End If
         If dtCDataFinal.Checked = True Then
-            vlWhere += "And fiscalc.DataEntrada <= '" & cFormat.DataMySQL(dtCDataFinal.Value) & "' "
+            vlWhere += "And fiscalc.DataEntrada <= '" & cFormat.DataMySQL(dtCDataFinal.Value) & " 23:59:59' "
         End If
 
         ' This filter names fiscali, so every query that uses this clause must bring fiscali into

@@ -308,4 +308,35 @@ Public Class EstoqueTests
         e.Close()
     End Sub
 
+    ' A purchase found by its invoice number, printed, then deleted: its items leave the
+    ' warehouse again and its payables are marked cancelled ("80").
+    <Fact>
+    Public Sub ConsultaCompras_ImprimeEExcluiCompra()
+        TestDb.Inicia()
+        NovoProduto("990010", 0, 3)
+        Le("Delete from fiscalc Where NumeroNFe = '009990'")
+        Le("Insert into fiscalc (CodigoLoja, TipoES, TipoOperacao, CodigoParticipante, NomeParticipante, DataEntrada, NumeroNFe, TotalNotaFiscal) " &
+           "Values ('000001', 'E', 'Compra', '000999', 'Fornecedor da consulta', Now(), '009990', 30)")
+        Dim vId As Object = Le("Select Id from fiscalc Where NumeroNFe = '009990'")
+        Le("Insert into fiscali (Id_Referencia, Item, TipoES, CodigoProduto, Descricao, Quantidade, QuantidadeEmbalagem) Values (@p0, 1, 'E', '990010', 'Produto 990010', 3, 1)", "NFC-" & vId)
+        Le("Insert into contas_rp (Id_Referencia, TipoRP, Situacao, ValorParcela, Vencimento) Values (@p0, 'P', '00', 30, Now())", "OFC-" & vId)
+        Dim vPDF As String = IO.Path.Combine(Funcoes.App_Path(), "Relatorios", "Estoque", "PDF3-Compras.PDF")
+        If IO.File.Exists(vPDF) Then IO.File.Delete(vPDF)
+
+        Dim f = SolviVo.My.MyProject.Forms.fConsultaCompras
+        f.vLoja = "000002"
+        Abre(f)
+        f.txtNotaFiscal.Text = "009990"
+        f.btnAtualizar.PerformClick()
+        Assert.Equal(1, f.grdCompras.Rows.Count)
+        f.btnAImprimir.PerformClick()
+        Assert.True(IO.File.Exists(vPDF))
+
+        Executa(f, "ExcluirCompra", vId.ToString)
+        Assert.Null(Le("Select Id from fiscalc Where NumeroNFe = '009990'"))
+        Assert.Equal(0.0, Estoque("990010", "000002"))
+        Assert.Equal("80", Le("Select Situacao from contas_rp Where Id_Referencia = @p0", "OFC-" & vId))
+        f.Close()
+    End Sub
+
 End Class
