@@ -339,4 +339,31 @@ Public Class EstoqueTests
         f.Close()
     End Sub
 
+    ' A shortage is included, listed, printed and deleted by ticking its row.
+    <Fact>
+    Public Sub Faltas_IncluiImprimeEExclui()
+        TestDb.Inicia()
+        NovoProduto("990011", 0, 0)
+        Le("Delete from pedfornfaltas Where CodigoProduto = '990011'")
+        Dim vPDF As String = IO.Path.Combine(Funcoes.App_Path(), "Relatorios", "Produtos", "PDF3-Faltas.PDF")
+        If IO.File.Exists(vPDF) Then IO.File.Delete(vPDF)
+
+        Dim f = SolviVo.My.MyProject.Forms.fProdutosFaltas
+        Abre(f)
+        f.txtProduto.Text = "990011"
+        Executa(f, "txtProduto_TextChangeComplete", f.txtProduto, EventArgs.Empty)
+        f.txtQuantidade.Text = "2"
+        f.btnIncluir.PerformClick()
+        Assert.Equal(2.0, CDbl(Le("Select Quantidade from pedfornfaltas Where CodigoProduto = '990011'")))
+
+        f.btnImprimir.PerformClick()
+        Assert.True(IO.File.Exists(vPDF))
+
+        Dim vLinha = f.grdProdutos.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("colpCodigo").FormattedValue = "990011")
+        vLinha.Cells("colpSel").Value = True
+        f.btnExcluir.PerformClick()
+        Assert.Null(Le("Select Id from pedfornfaltas Where CodigoProduto = '990011'"))
+        f.Close()
+    End Sub
+
 End Class
