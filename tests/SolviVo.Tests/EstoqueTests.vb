@@ -366,4 +366,56 @@ Public Class EstoqueTests
         f.Close()
     End Sub
 
+    ' The product look-up finds by description, shows fractional stock as stock and hands the
+    ' chosen code back.
+    <Fact>
+    Public Sub ConsultaProdutos_AchaEDevolveOCodigo()
+        TestDb.Inicia()
+        NovoProduto("990012", 0.4, 0)
+        Le("Update produtos Set Descricao = 'Queijo fracionado de teste' Where CodigoProduto = '990012'")
+
+        Dim f = SolviVo.My.MyProject.Forms.fConsultaProdutos
+        f.Show()
+        Application.DoEvents()
+        f.txtDescricao.Text = "Queijo fracionado de teste"
+        f.btnAtualizar.PerformClick()
+        Assert.Equal(1, f.grdProdutos.Rows.Count)
+        Assert.Equal(0.4, CDbl(f.grdProdutos.Rows(0).Cells("cEstTotal").Value))
+        Assert.NotEqual(Drawing.Color.Silver, f.grdProdutos.Rows(0).DefaultCellStyle.ForeColor)
+
+        f.grdProdutos.CurrentCell = f.grdProdutos.Rows(0).Cells("cDescricao")
+        f.btnSelecionar.PerformClick()
+        Assert.Equal("990012", f.lblCodigo.Text)
+        Assert.False(f.Visible)
+    End Sub
+
+    ' Product groups from the register's "+" button: saved, then changed in place; a group
+    ' without a description is refused.
+    <Fact>
+    Public Sub ProdutosGrupos_GravaEAltera()
+        TestDb.Inicia()
+        Le("Delete from produtos_grupos Where Codigo = '098'")
+        Dim vCad = SolviVo.My.MyProject.Forms.fProdutosCad
+        Abre(vCad)
+        vCad.btnAddGrupo.PerformClick()
+        Dim f = SolviVo.My.MyProject.Forms.fProdutosGrupos
+        Assert.True(f.Visible)
+
+        f.txtCodigo.Text = "098"
+        f.btnGravar.PerformClick()
+        Assert.Null(Le("Select Id from produtos_grupos Where Codigo = '098'"))
+
+        f.txtDescricao.Text = "Ferragens"
+        f.txtGMargem.Text = "35"
+        f.btnGravar.PerformClick()
+        f.txtCodigo.Text = "098"
+        f.txtDescricao.Text = "Ferragens"
+        f.txtGMargem.Text = "40"
+        f.btnGravar.PerformClick()
+        Assert.Equal(1L, CLng(Le("Select count(*) from produtos_grupos Where Codigo = '098'")))
+        Assert.Equal(40.0, CDbl(Le("Select GMargem from produtos_grupos Where Codigo = '098'")))
+        f.Close()
+        vCad.Close()
+    End Sub
+
 End Class
