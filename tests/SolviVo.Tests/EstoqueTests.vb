@@ -418,4 +418,21 @@ Public Class EstoqueTests
         vCad.Close()
     End Sub
 
+    ' fPrincipal's Estoque button docks the stock menu and body page; the menu opens the stock query.
+    <Fact>
+    Public Sub Menu_EstoqueAbreMenuCorpoEConsulta()
+        TestDb.Inicia()
+        Dim p = SolviVo.My.MyProject.Forms.fPrincipal
+        Abre(p)
+        p.btnMEstoque.PerformClick()
+        Application.DoEvents()
+        Assert.Same(p.pnlMenuL, SolviVo.My.MyProject.Forms.ml_Estoque.Parent)
+        Assert.Same(p.pnlBody, SolviVo.My.MyProject.Forms.fBodyEstoque.Parent)
+
+        SolviVo.My.MyProject.Forms.ml_Estoque.btnLAConsEstoque.PerformClick()
+        Application.DoEvents()
+        Assert.True(SolviVo.My.MyProject.Forms.fEstoque.Visible)
+        SolviVo.My.MyProject.Forms.fEstoque.Close()
+    End Sub
+
 End Class
