@@ -435,4 +435,40 @@ Public Class EstoqueTests
         SolviVo.My.MyProject.Forms.fEstoque.Close()
     End Sub
 
+    ' A product's movements, the negative-stock list and the promotions, each printed.
+    <Fact>
+    Public Sub Estoque_MovimentosNegativosEPromocoes()
+        TestDb.Inicia()
+        NovoProduto("990013", -2, 0)
+        Le("Update produtos Set PrecoPromocao = 8, DataEntradaPromocao = Now() Where CodigoProduto = '990013'")
+        cBDEstoque.Produtos_MovEstoque(vgADOComLoc, "T-MOV", Now, "000001", "990013", 3, "E", "Compra", "Teste de movimento")
+        Dim vPasta As String = IO.Path.Combine(Funcoes.App_Path(), "Relatorios", "Produtos")
+        For Each vPDF In {"PDF3-EstoqueMovimentacao.PDF", "PDF3-EstNegativos.PDF", "PDF2-Promocao.PDF"}
+            If IO.File.Exists(IO.Path.Combine(vPasta, vPDF)) Then IO.File.Delete(IO.Path.Combine(vPasta, vPDF))
+        Next
+
+        Dim f = SolviVo.My.MyProject.Forms.fEstoque
+        Abre(f)
+        f.btnAMovimentacao.PerformClick()
+        f.txtCodigoProduto.Text = "990013"
+        Executa(f, "txtCodigoProduto_TextChangeComplete", f.txtCodigoProduto, EventArgs.Empty)
+        f.btnAtualizarMov.PerformClick()
+        Assert.Equal("Teste de movimento", f.grdMovimentos.Rows(0).Cells("colmComplemento").FormattedValue)
+        Assert.Equal(1.0, CDbl(f.grdMovimentos.Rows(0).Cells("colmSaldo").FormattedValue))
+        f.btnImpMov.PerformClick()
+        Assert.True(IO.File.Exists(IO.Path.Combine(vPasta, "PDF3-EstoqueMovimentacao.PDF")))
+
+        Le("Update produtos Set EstQuantidade_000001 = -2 Where CodigoProduto = '990013'")
+        f.btnANegativos.PerformClick()
+        Assert.Contains(f.grdNegativos.Rows.Cast(Of DataGridViewRow), Function(r) r.Cells("DataGridViewTextBoxColumn1").FormattedValue = "990013")
+        f.btnImpNegativos.PerformClick()
+        Assert.True(IO.File.Exists(IO.Path.Combine(vPasta, "PDF3-EstNegativos.PDF")))
+
+        f.btnAPromo.PerformClick()
+        Assert.Contains(f.grdPromocoes.Rows.Cast(Of DataGridViewRow), Function(r) r.Cells("colPCodigo").FormattedValue = "990013")
+        f.btnImprimir.PerformClick()
+        Assert.True(IO.File.Exists(IO.Path.Combine(vPasta, "PDF2-Promocao.PDF")))
+        f.Close()
+    End Sub
+
 End Class
