@@ -645,6 +645,8 @@ ALTER TABLE fiscali
   ADD COLUMN IF NOT EXISTS ValorIPI DECIMAL(15,3) NULL,
   ADD COLUMN IF NOT EXISTS ValorFrete DECIMAL(15,3) NULL;
 INSERT INTO tributacaoicms (DescricaoICMS, Ordem, cstICMS) SELECT 'Tributado integralmente', 1, '00' FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM tributacaoicms);
+-- The tax group fProdutosS21 stores in produtos.GrupoF (Raldevel.Compativel = 1).
+INSERT INTO grupo_fiscal (Codigo, Descricao) SELECT '001', 'Tributado integralmente' FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM grupo_fiscal);
 
 
 

@@ -471,4 +471,33 @@ Public Class EstoqueTests
         f.Close()
     End Sub
 
+    ' With Raldevel.Compativel = 1 the register opens as fProdutosS21, which saves a product
+    ' active (Ativo 1), with its barcode between bars and its tax group.
+    <Fact>
+    Public Sub ProdutosS21_CompativelGravaProduto()
+        TestDb.Inicia()
+        Le("Delete from produtos Where CodigoBarras = '|7890000000024|'")
+        Le("Delete from configpn Where N_Terminal = '*' and Codigo = 'Raldevel.Compativel'")
+        Le("Insert into configpn (N_Terminal, Codigo, Valor) Values ('*', 'Raldevel.Compativel', '1')")
+        Try
+            Dim vCad = SolviVo.My.MyProject.Forms.fProdutosCad
+            Abre(vCad)
+            Dim f = SolviVo.My.MyProject.Forms.fProdutosS21
+            For i = 1 To 20
+                Application.DoEvents()
+            Next
+            Assert.True(f.Visible)
+
+            f.txtCodigoBarras.Text = "7890000000024"
+            f.txtDescricao.Text = "Arruela de teste"
+            f.txtPrecoVenda.Text = "1,50"
+            f.btnGravar.PerformClick()
+            Assert.Equal(1, CInt(Le("Select Ativo from produtos Where CodigoBarras = '|7890000000024|'")))
+            Assert.Equal("001", Le("Select GrupoF from produtos Where CodigoBarras = '|7890000000024|'"))
+            f.Close()
+        Finally
+            Le("Update configpn Set Valor = '0' Where N_Terminal = '*' and Codigo = 'Raldevel.Compativel'")
+        End Try
+    End Sub
+
 End Class
