@@ -612,9 +612,22 @@ ALTER TABLE fiscali
   ADD COLUMN IF NOT EXISTS ValorIPI DECIMAL(15,3) NULL,
   ADD COLUMN IF NOT EXISTS ValorFrete DECIMAL(15,3) NULL;
 INSERT INTO tributacaoicms (DescricaoICMS, Ordem, cstICMS) SELECT 'Tributado integralmente', 1, '00' FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM tributacaoicms);
+-- The tax group fProdutosS21 stores in produtos.GrupoF (Raldevel.Compativel = 1).
+INSERT INTO grupo_fiscal (Codigo, Descricao) SELECT '001', 'Tributado integralmente' FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM grupo_fiscal);
 
 
 
+-- A supplier is created in clientes by purchase entry from its NF-e (fComprasAdd.Grava_Registro).
+ALTER TABLE clientes
+  ADD COLUMN IF NOT EXISTS Numero VARCHAR(20),
+  ADD COLUMN IF NOT EXISTS Complemento VARCHAR(100),
+  ADD COLUMN IF NOT EXISTS Bairro VARCHAR(100),
+  ADD COLUMN IF NOT EXISTS Municipio VARCHAR(100),
+  ADD COLUMN IF NOT EXISTS UF VARCHAR(2),
+  ADD COLUMN IF NOT EXISTS CEP VARCHAR(10),
+  ADD COLUMN IF NOT EXISTS InscricaoMunicipal VARCHAR(20),
+  ADD COLUMN IF NOT EXISTS InscricaoEstadual VARCHAR(20),
+  ADD COLUMN IF NOT EXISTS E_mail VARCHAR(100);
 -- Stock locations: every store is a column EstQuantidade_<empresas.Codigo>; the look-ups show
 -- ApelidoPasta. 000001 is the shop, 000002 the warehouse that purchase entry posts to.
 ALTER TABLE empresas ALTER COLUMN ApelidoPasta SET DEFAULT 'Loja';
