@@ -26,8 +26,8 @@ Module TEFApp
         End Try
         Dim vUltimo As DateTime = DateTime.Now
 
-        ' Idle for an hour with no request: the stand-in ends by itself.
-        While (DateTime.Now - vUltimo).TotalMinutes < 60
+        ' Idle for ten minutes with no request: the stand-in ends by itself.
+        While (DateTime.Now - vUltimo).TotalMinutes < 10
             For Each vArquivo As String In Directory.GetFiles(vEntrada, "*.txt")
                 Try
                     Responde(vArquivo, vSaida, vPasta)
