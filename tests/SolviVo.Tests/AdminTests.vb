@@ -1,0 +1,258 @@
+Imports System.Reflection
+Imports MySql.Data.MySqlClient
+
+''' <summary>
+''' The administrative side (fPrincipal's Adm button and ml_Inicio): body page, users and rights,
+''' settings, company, sales goals, tasks, terminal and alerts, through the default form instances
+''' and the real database.
+''' </summary>
+Public Class AdminTests
+
+    ' Under Xvfb with no window manager no window is ever activated; the screens that load on
+    ' Activated get the event here as a window manager would raise it.
+    Private Shared Sub Abre(f As Form)
+        f.Show()
+        Application.DoEvents()
+        If Not Form.ActiveForm Is f Then
+            GetType(Form).GetMethod("OnActivated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {EventArgs.Empty})
+        End If
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Function Le(vSQL As String, ParamArray vValores() As Object) As DataTable
+        Dim vCom As New MySqlCommand(vSQL, vgADOComLoc.vADOComLoc)
+        For i = 0 To vValores.Length - 1
+            vCom.Parameters.AddWithValue("@p" & i, vValores(i))
+        Next
+        Dim vTab As New DataTable
+        Call New MySqlDataAdapter(vCom).Fill(vTab)
+        Return vTab
+    End Function
+
+    ' Answers (OK) the message boxes a job opens and keeps their texts.
+    Private Class Mensagens
+        Implements IDisposable
+        Public Textos As New List(Of String)
+        Private WithEvents vTimer As New Timer With {.Interval = 100}
+        Public Sub New()
+            vTimer.Start()
+        End Sub
+        Private Sub vTimer_Tick(sender As Object, e As EventArgs) Handles vTimer.Tick
+            For Each vF As Form In Application.OpenForms.Cast(Of Form).ToList
+                If vF.GetType.Name.Contains("MessageBox") Then
+                    Textos.Add(CStr(vF.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(vF)))
+                    vF.DialogResult = DialogResult.OK
+                End If
+            Next
+        End Sub
+        Public Sub Dispose() Implements IDisposable.Dispose
+            vTimer.Dispose()
+        End Sub
+    End Class
+
+    <Fact>
+    Public Sub Administrativo_BotaoAdm_MostraMetaDoMes()
+        TestDb.Inicia()
+        Dim vMes As New Date(Date.Now.Year, Date.Now.Month, 1)
+        Le("Delete from vendametageral Where Data = @p0", vMes)
+        Le("Insert into vendametageral (Data, Valor) Values (@p0, 2500.5)", vMes)
+
+        Dim vForms = SolviVo.My.MyProject.Forms
+        vForms.fPrincipal.Show()
+        Application.DoEvents()
+        vForms.fPrincipal.btnMAdm.PerformClick()
+        Application.DoEvents()
+
+        Assert.Same(vForms.fBodyAdministrativo, vForms.fPrincipal.pnlBody.Tag)
+        Assert.Same(vForms.ml_Inicio, vForms.fPrincipal.pnlMenuL.Tag)
+        Assert.Equal("2.500,50", vForms.fBodyAdministrativo.lblValorMeta.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Usuarios_NovoUsuario_LogaComOsDireitosMarcados()
+        TestDb.Inicia()
+        Dim vNome As String = "Usuario Adm " & Date.Now.Ticks
+        ' Two functions known to the rights tables, as Usuario_Acesso registers them.
+        Le("Insert into usu_telas (NomeTela) Select 'Teste Admin' From Dual Where Not Exists (Select 1 From usu_telas Where NomeTela = 'Teste Admin')")
+        Dim vTela = Le("Select Id From usu_telas Where NomeTela = 'Teste Admin'").Rows(0)(0)
+        For Each vFuncao In {"TesteAdm.Liberada", "TesteAdm.Negada"}
+            Le("Insert into usu_funcoes (TelaId, CodigoFuncao, Descricao, ValorPadrao) Select @p0, @p1, @p1, '0' From Dual Where Not Exists (Select 1 From usu_funcoes Where CodigoFuncao = @p1)", vTela, vFuncao)
+        Next
+
+        Dim f = SolviVo.My.MyProject.Forms.fUsuarios
+        f.Show()
+        Application.DoEvents()
+        Dim vQtd As Integer = f.grdUsuarios.Rows.Count
+        Assert.True(vQtd > 0)
+
+        ' An empty name is refused.
+        f.btnNovo.PerformClick()
+        f.txtSenha.Text = "s3nha"
+        f.btnGravar.PerformClick()
+        Assert.Equal(vQtd, f.grdUsuarios.Rows.Count)
+
+        f.txtNome.Text = vNome
+        For Each vLinha As DataGridViewRow In f.grdAcessos.Rows
+            vLinha.Cells("colAAcesso").Value = (vLinha.Cells("colAFuncao").Value = "TesteAdm.Liberada")
+        Next
+        f.btnGravar.PerformClick()
+        Assert.Equal(vQtd + 1, f.grdUsuarios.Rows.Count)
+        Dim vCodigo As String = f.txtCodigo.Text
+        f.Close()
+
+        Dim vUsuario = cUsuario.LoginCodigo(vCodigo, "s3nha", vgADOComLoc)
+        Assert.Equal(vNome, vUsuario.Nome)
+        Assert.False(vUsuario.ADM)
+        Assert.True(cUsuario.Usuario_Acesso(vgEmpresaDados.CNPJ, "Teste Admin", "TesteAdm.Liberada", vUsuario, vgADOComLoc))
+        Assert.False(cUsuario.Usuario_Acesso(vgEmpresaDados.CNPJ, "Teste Admin", "TesteAdm.Negada", vUsuario, vgADOComLoc))
+        Assert.Null(cUsuario.LoginCodigo(vCodigo, "errada", vgADOComLoc))
+    End Sub
+
+    <Fact>
+    Public Sub Config_Vendas_GravaERecarrega_NumeracaoMenorRecusada()
+        TestDb.Inicia()
+        Dim f = SolviVo.My.MyProject.Forms.fConfig
+        Abre(f)
+        f.btnLAVendas.PerformClick()
+        f.txtDesconto.Text = "7"
+        f.chkPgtoPIX.Checked = True
+        f.btnGravarVd.PerformClick()
+        f.Close()
+        Assert.Equal("7", mBDRaldevel.Config_VeltaTia2("DescontoMaximo", "10", False, False))
+
+        f = SolviVo.My.MyProject.Forms.fConfig
+        Abre(f)
+        f.btnLAVendas.PerformClick()
+        Assert.Equal("7", f.txtDesconto.Text)
+        Assert.True(f.chkPgtoPIX.Checked)
+
+        ' A number lower than the next one shown is refused: no placeholder row is written.
+        f.btnNum.PerformClick()
+        Dim vQtd = Le("Select count(*) From dfec").Rows(0)(0)
+        f.txtPNumNFe.Text = cFormat.Digito6(f.txtPNumNFeAt.Text * 1 - 1)
+        f.PN_BtnFA2.PerformClick()
+        Assert.Equal(vQtd, Le("Select count(*) From dfec").Rows(0)(0))
+
+        ' The A4 test print is made as a PDF and sent to the chosen printer.
+        Dim vPDF As String = IO.Path.Combine(Funcoes.App_Path(), "Relatorios", "Teste-A4.PDF")
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(vPDF))
+        If IO.File.Exists(vPDF) Then IO.File.Delete(vPDF)
+        f.btnACadastro.PerformClick()
+        f.btnImpA4.PerformClick()
+        Assert.True(IO.File.Exists(vPDF))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Empresa_Grava_RecusaCNPJInvalido()
+        TestDb.Inicia()
+        Dim f = SolviVo.My.MyProject.Forms.fEmpresaCad
+        Abre(f)
+        Dim vQtd = Le("Select count(*) From empresas").Rows(0)(0)
+
+        f.txtCPF.SetFocus()
+        f.txtCPF.Text = "11.111.111/1111-11"
+        f.txtNome.SetFocus()
+        f.txtNome.Text = "Filial Teste"
+        Using vMsg As New Mensagens
+            f.btnGravar.PerformClick()
+            Assert.Contains("Erro no CPF ou CNPJ do cliente.", vMsg.Textos)
+        End Using
+        Assert.Equal(vQtd, Le("Select count(*) From empresas").Rows(0)(0))
+
+        Dim vCNPJ As String = "45.723.174/0001-10"
+        Le("Delete from empresas Where CPF = @p0", vCNPJ)
+        f.btnDesfazer.PerformClick()
+        f.txtCPF.SetFocus()
+        f.txtCPF.Text = vCNPJ
+        f.txtNome.SetFocus()
+        f.txtNome.Text = "Filial Teste"
+        f.txtNomeFantasia.Text = "Filial"
+        mForms.cCombobox.SetIndex(f.cboUF, "CE", -1)
+        mForms.cCombobox.SetIndex(f.cboMunicipio, "Fortaleza", -1)
+        f.btnGravar.PerformClick()
+        f.Close()
+
+        Dim vEmp = Le("Select Codigo, Nome, UF, Municipio From empresas Where CPF = @p0", vCNPJ)
+        Assert.Equal(1, vEmp.Rows.Count)
+        Assert.Equal("Filial Teste", vEmp.Rows(0)("Nome"))
+        Assert.Equal("Fortaleza", vEmp.Rows(0)("Municipio"))
+        Assert.Equal(6, vEmp.Rows(0)("Codigo").ToString.Length)
+    End Sub
+
+    <Fact>
+    Public Sub VendaMeta_Distribui_GravaERecarregaOMesEscolhido()
+        TestDb.Inicia()
+        Dim vMes As New Date(2031, 3, 1)
+        Le("Delete from vendametageral Where Data = @p0", vMes)
+        Dim vVendedores As Integer = Le("Select count(*) From usuarios Where Vendedor = '1' and Ativo = '1'").Rows(0)(0)
+
+        Dim f = SolviVo.My.MyProject.Forms.fVendaMeta
+        Abre(f)
+        f.dtDataMes.Value = New Date(2031, 3, 15)
+        f.txtValor.Text = "10.000,00"
+        f.btnDistribuir.PerformClick()
+        Assert.Equal(vVendedores, f.grdVendaMeta.Rows.Count)
+        f.btnGravar.PerformClick()
+
+        Assert.Equal(10000D, CDec(Le("Select Valor From vendametageral Where Data = @p0", vMes).Rows(0)(0)))
+        Assert.Equal(100D, CDec(Le("Select sum(Participacao) From vendametavendedor Where Data = @p0", vMes).Rows(0)(0)), 0)
+
+        f.dtDataMes.Value = New Date(2031, 3, 15)
+        f.btnAtualizar.PerformClick()
+        Assert.Equal(vVendedores, f.grdVendaMeta.Rows.Count)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Atividades_TarefaAtrasada_MarcadaEExecutada()
+        TestDb.Inicia()
+        Dim vDescricao As String = "Tarefa adm " & Date.Now.Ticks
+        Le("Insert into tarefa_cartao (Id_Referencia, DataInclusao, Fase, LembrarEm, Titulo, Descricao) Values ('T-ADM', NOW(), 'Aberta', @p0, 'Teste', @p1)", Date.Now.AddDays(-3), vDescricao)
+
+        Dim f = SolviVo.My.MyProject.Forms.fAtividades
+        Abre(f)
+        f.txtDescricao.Text = vDescricao
+        f.btnAtualizar.PerformClick()
+        Assert.Equal(1, f.grdTarefas.Rows.Count)
+        Assert.Equal("Atrasado", f.grdTarefas.Rows(0).Cells("colcDataPraz").Value)
+
+        f.grdTarefas.CurrentCell = f.grdTarefas.Rows(0).Cells("colcSituacao")
+        f.btnExecutada.PerformClick()
+        f.Close()
+        Assert.Equal("Executada", Le("Select Fase From tarefa_cartao Where Descricao = @p0", vDescricao).Rows(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub Terminal_Registro_RecusaCNPJInvalido_LicencaNaoLiberada()
+        TestDb.Inicia()
+        Dim f = SolviVo.My.MyProject.Forms.fTerminal
+        f.Show()
+        Application.DoEvents()
+
+        f.txtCNPJ.Text = "11.111.111/1111-11"
+        f.btnProximoInicio.PerformClick()
+        Assert.Equal("CNPJ inválido", f.lblNomeFantasiaLib.Text)
+
+        f.txtCNPJ.Text = vgEmpresaDados.CNPJ
+        f.btnProximoInicio.PerformClick()
+        Assert.Equal(vgNTerminal, f.lblTerminal.Text)
+        Assert.Equal("Terminal não liberado", f.lblStatus.Text)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Alerta_AbreEFechaSozinho()
+        mPNAlert.ShowAlert("Teste de alerta", mPNAlert.PNAlertType.Success, "")
+        Application.DoEvents()
+        Dim vAlerta = Application.OpenForms.OfType(Of PN_Alert).FirstOrDefault
+        Assert.NotNull(vAlerta)
+        Dim vFim As Date = Date.Now.AddSeconds(10)
+        While Not vAlerta.IsDisposed And Date.Now < vFim
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+        Assert.True(vAlerta.IsDisposed)
+    End Sub
+
+End Class
