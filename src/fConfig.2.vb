@@ -100,6 +100,7 @@ Partial Public Class fConfig
         If Not cUsuario.Usuario_Acesso(vgEmpresaDados.CNPJ, lblTitulo.Text, "Config.Acessar", vgUsuario, vlADOCom) Then
             mPNAlert.ShowAlert("Usuário sem acesso.", mPNAlert.PNAlertType.Warning, "")
             Me.Close()
+            Exit Sub
         End If
         btnACadastro.PN_Checked = True
 

@@ -49,21 +49,21 @@ Partial Public Class fConfig
         txtPNSerieNFCe.Text = Config_VeltaTia2("NFCe.Serie", "001", True, False)
         Dim vResSQL As DataRow
         ' The box shows the next number, one above the highest stored for this store, type and
-        ' series. A non-numeric maximum, such as an empty result, is first replaced by 000001; a
-        ' maximum of 000149 shows as 000150.
+        ' series. A non-numeric maximum, such as an empty result, counts as 000000, so the first
+        ' number is 000001; a maximum of 000149 shows as 000150.
         vResSQL = vlADOCom.FindRow("Select Max(NumeroDFe) as 'MaxNumeroDFe' from dfec Where CodigoLoja = '" & vgEmpresaDados.CNPJ & "' and TipoDFe = 'NFe' and SerieDFe = '" & Replace(txtPNSerieNFe.Text, "'", "''") & "' ")
         ' vIDNew must be read straight after the FindRow it belongs to, because each call on
         ' vlADOCom sets it again. When no row comes back, the box keeps whatever text it already
         ' had.
         If vlADOCom.vIDNew = False And IsNothing(vResSQL) = False Then
             txtPNumNFe.Text = vResSQL.Item("MaxNumeroDFe").ToString()
-            If IsNumeric(txtPNumNFe.Text) = False Then txtPNumNFe.Text = "000001"
+            If IsNumeric(txtPNumNFe.Text) = False Then txtPNumNFe.Text = "000000"
             txtPNumNFe.Text = cFormat.Digito6(txtPNumNFe.Text * 1 + 1)
         End If
         vResSQL = vlADOCom.FindRow("Select Max(NumeroDFe) as 'MaxNumeroDFe' from dfec Where CodigoLoja = '" & vgEmpresaDados.CNPJ & "' and TipoDFe = 'NFCe' and SerieDFe = '" & Replace(txtPNSerieNFCe.Text, "'", "''") & "' ")
         If vlADOCom.vIDNew = False And IsNothing(vResSQL) = False Then
             txtPNumNFCe.Text = vResSQL.Item("MaxNumeroDFe").ToString()
-            If IsNumeric(txtPNumNFCe.Text) = False Then txtPNumNFCe.Text = "000001"
+            If IsNumeric(txtPNumNFCe.Text) = False Then txtPNumNFCe.Text = "000000"
             txtPNumNFCe.Text = cFormat.Digito6(txtPNumNFCe.Text * 1 + 1)
         End If
         ' These hidden copies keep the loaded values so that saving can refuse a number lower than

@@ -79,6 +79,7 @@ Partial Public Class fEmpresaCad
             ' This check runs after setup, so the form is already filled when it closes.
             mPNAlert.ShowAlert("Usuário sem acesso.", mPNAlert.PNAlertType.Warning, "")
             Me.Close()
+            Exit Sub
         End If
 
         ' Only user code "000" may edit this field.

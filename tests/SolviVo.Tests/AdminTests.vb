@@ -66,6 +66,11 @@ Public Class AdminTests
         Assert.Same(vForms.fBodyAdministrativo, vForms.fPrincipal.pnlBody.Tag)
         Assert.Same(vForms.ml_Inicio, vForms.fPrincipal.pnlMenuL.Tag)
         Assert.Equal("2.500,50", vForms.fBodyAdministrativo.lblValorMeta.Text)
+
+        ' ml_Inicio's vendor page: the licence server refuses, so the licence is unknown.
+        vForms.ml_Inicio.btnVeltatia.PerformClick()
+        Assert.Same(vForms.fBodyVeltatia, vForms.fPrincipal.pnlBody.Tag)
+        Assert.Equal("Desconhecida", vForms.fBodyVeltatia.lblLicenca.Text)
     End Sub
 
     <Fact>
@@ -126,8 +131,14 @@ Public Class AdminTests
         Assert.Equal("7", f.txtDesconto.Text)
         Assert.True(f.chkPgtoPIX.Checked)
 
-        ' A number lower than the next one shown is refused: no placeholder row is written.
+        ' A series with no notes yet starts at 000001; a number lower than the next one shown is
+        ' refused: no placeholder row is written.
+        Dim vSerie As String = mBDRaldevel.Config_VeltaTia2("NFe.Serie", "001", False, False)
+        mBDRaldevel.Config_VeltaTia2("NFe.Serie", "987", False, True)
         f.btnNum.PerformClick()
+        mBDRaldevel.Config_VeltaTia2("NFe.Serie", vSerie, False, True)
+        Assert.Equal("000001", f.txtPNumNFe.Text)
+        f.btnReloadNum.PerformClick()
         Dim vQtd = Le("Select count(*) From dfec").Rows(0)(0)
         f.txtPNumNFe.Text = cFormat.Digito6(f.txtPNumNFeAt.Text * 1 - 1)
         f.PN_BtnFA2.PerformClick()
