@@ -144,14 +144,20 @@ Public Class AdminTests
         f.PN_BtnFA2.PerformClick()
         Assert.Equal(vQtd, Le("Select count(*) From dfec").Rows(0)(0))
 
-        ' The A4 test print is made as a PDF and sent to the chosen printer.
+        ' The A4 test print is made as a PDF and sent to the chosen printer (the printing program's
+        ' stand-in spools it).
         Dim vPDF As String = IO.Path.Combine(Funcoes.App_Path(), "Relatorios", "Teste-A4.PDF")
+        Dim vSpool As String = IO.Path.Combine(Funcoes.App_Path(), "P.Auxiliares", "SumatraPDF", "Impressoes", "Padrao")
+        ' cFile.MKDirSub makes no folder under a path with a dot in it (SolviVo.Tests): the folders
+        ' the installed program has are made here.
         IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(vPDF))
-        If IO.File.Exists(vPDF) Then IO.File.Delete(vPDF)
+        IO.Directory.CreateDirectory(IO.Path.Combine(Funcoes.App_Path(), "PDFs"))
+        If IO.Directory.Exists(vSpool) Then IO.Directory.Delete(vSpool, True)
         f.btnACadastro.PerformClick()
+        f.cboImpA4.SelectedIndex = -1
         f.btnImpA4.PerformClick()
-        Assert.True(IO.File.Exists(vPDF))
         f.Close()
+        Assert.Equal(New IO.FileInfo(vPDF).Length, New IO.FileInfo(IO.Directory.GetFiles(vSpool).Single).Length)
     End Sub
 
     <Fact>
