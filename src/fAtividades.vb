@@ -280,6 +280,10 @@ Public Class fAtividades
 
     End Sub
 
+    Private Sub btnACadastro_Click(sender As Object, e As EventArgs) Handles btnACadastro.Click
+        tabAbas.SelectedTab = TabPage1
+    End Sub
+
     Private Sub btnVoltarG_Click(sender As Object, e As EventArgs) Handles btnVoltarG.Click
         tabAbas.SelectedTab = TabPage1
     End Sub

@@ -201,6 +201,7 @@ Partial Class fConfig
         Me.picIcon.BackColor = System.Drawing.Color.Transparent
         Me.picIcon.Dock = System.Windows.Forms.DockStyle.Left
         Me.picIcon.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.picIcon.FlatAppearance.BorderSize = 0
         Me.picIcon.IconChar = FontAwesome.Sharp.IconChar.Cogs
         Me.picIcon.IconColor = System.Drawing.Color.White
         Me.picIcon.IconSize = 54
@@ -316,6 +317,7 @@ Partial Class fConfig
         Me.btnTitMenuL.BackColor = System.Drawing.Color.Transparent
         Me.btnTitMenuL.Dock = System.Windows.Forms.DockStyle.Top
         Me.btnTitMenuL.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnTitMenuL.FlatAppearance.BorderSize = 0
         Me.btnTitMenuL.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Bold)
         Me.btnTitMenuL.ForeColor = System.Drawing.Color.White
         Me.btnTitMenuL.IconChar = FontAwesome.Sharp.IconChar.Bars
@@ -494,6 +496,7 @@ Partial Class fConfig
         Me.btnTitMenuH.BackColor = System.Drawing.Color.Transparent
         Me.btnTitMenuH.Dock = System.Windows.Forms.DockStyle.Top
         Me.btnTitMenuH.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnTitMenuH.FlatAppearance.BorderSize = 0
         Me.btnTitMenuH.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Bold)
         Me.btnTitMenuH.ForeColor = System.Drawing.Color.White
         Me.btnTitMenuH.IconChar = FontAwesome.Sharp.IconChar.EllipsisV

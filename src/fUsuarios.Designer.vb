@@ -97,6 +97,7 @@ Partial Class fUsuarios
         '
         Me.pnlBody.Controls.Add(Me.btnGravar)
         Me.pnlBody.Controls.Add(Me.btnNovo)
+        Me.pnlBody.Controls.Add(Me.grdAcessos)
         Me.pnlBody.Controls.Add(Me.lblAcessos)
         Me.pnlBody.Controls.Add(Me.chkAdministrador)
         Me.pnlBody.Controls.Add(Me.chkVendedor)
@@ -113,6 +114,7 @@ Partial Class fUsuarios
         Me.pnlBody.Controls.Add(Me.lblNome)
         Me.pnlBody.Controls.Add(Me.txtCodigo)
         Me.pnlBody.Controls.Add(Me.lblCodigo)
+        Me.pnlBody.Controls.Add(Me.grdUsuarios)
         Me.pnlBody.Name = "pnlBody"
         Me.pnlBody.BackColor = System.Drawing.Color.WhiteSmoke
         Me.pnlBody.Dock = System.Windows.Forms.DockStyle.Fill

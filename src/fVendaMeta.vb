@@ -371,6 +371,10 @@ Public Class fVendaMeta
         Pinta_grdFeriados()
     End Sub
 
+    Private Sub btnACadastro_Click(sender As Object, e As EventArgs) Handles btnACadastro.Click
+        tabAbas.SelectedTab = TabPage1
+    End Sub
+
     Private Sub btnVoltarG_Click(sender As Object, e As EventArgs) Handles btnVoltarG.Click
         tabAbas.SelectedTab = TabPage1
     End Sub
