@@ -270,4 +270,33 @@ Public Class FinanceiroTests
         End Try
     End Sub
 
+    ' Receivables settle: a settle date in the future is refused before the payment dialog opens.
+    <Fact>
+    Public Sub ContasReceber_Liquidar_RecusaDataFutura()
+        Dim vBD = Banco()
+        Dim vConta As New cContasRP.Conta With {.CodigoLoja = vgEmpresaCodigo, .CodigoParticipante = Cliente, .TipoRP = "R",
+            .Parcela = 1, .TotalParcelas = 1, .Vencimento = Date.Today, .ValorParcela = 80}
+        cContasRP.Grava_Conta(vConta, vBD)
+
+        Dim f = Abre(SolviVo.My.MyProject.Forms.fContasReceber)
+        Try
+            f.txtCodigoCliente.Text = Cliente
+            f.Procura_ClienteId()
+            f.btnALiquidar.PerformClick()
+            f.grdContasEd.Rows(0).Cells("cSel").Value = True
+            f.txtCaixa.Text = "001"
+            f.Procura_Caixa()
+            f.dtpPagamento.Value = Date.Today.AddDays(1)
+            Assert.NotEqual("", f.lblCaixa.Text)
+            Using r As New Resposta(DialogResult.Yes)
+                f.btnLiquidar.PerformClick()
+                Assert.Single(r.Textos)
+                Assert.StartsWith("Aviso", r.Textos(0))
+            End Using
+            Assert.Equal("00", Contas(vBD, Cliente).Rows(0)("Situacao"))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
 End Class
