@@ -151,8 +151,9 @@ Public Class FinanceiroTests
         Dim fp = Abre(SolviVo.My.MyProject.Forms.fContasPagar)
         Try
             fp.txtCodigoCliente.Text = Fornecedor
-            fp.chkCPagas.Checked = True
             fp.Procura_ClienteId()
+            fp.chkCAbertas.Checked = True
+            fp.chkCPagas.Checked = True
             fp.btnAEditar.PerformClick()
             For Each vLinha As DataGridViewRow In fp.grdContasEd.Rows
                 vLinha.Cells("cSel").Value = (vLinha.Cells("colSituacao").FormattedValue = "90")
