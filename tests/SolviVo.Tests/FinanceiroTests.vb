@@ -32,12 +32,27 @@ Public Class FinanceiroTests
         Public Textos As New List(Of String)
         Private WithEvents vTimer As New Timer With {.Interval = 100}
         Private ReadOnly vResp As DialogResult
-        Public Sub New(vResposta As DialogResult)
+        Private ReadOnly vDialogo As String
+        Private vAcao As Action(Of Object)
+        Public Sub New(vResposta As DialogResult, Optional vNomeDialogo As String = "", Optional vAcaoDialogo As Action(Of Object) = Nothing)
             vResp = vResposta
+            vDialogo = vNomeDialogo
+            vAcao = vAcaoDialogo
             vTimer.Start()
         End Sub
         Private Sub vTimer_Tick(sender As Object, e As EventArgs) Handles vTimer.Tick
             For Each vF As Form In Application.OpenForms.Cast(Of Form).ToList
+                ' The user's part in a dialog the job opens (fPagamentos), once it shows.
+                If vF.Name = vDialogo AndAlso vF.Visible AndAlso Not IsNothing(vAcao) Then
+                    Dim vA = vAcao
+                    vAcao = Nothing
+                    Try
+                        vA(vF)
+                    Catch ex As Exception
+                        Textos.Add(ex.ToString)
+                    End Try
+                    If vF.Visible Then vF.Hide()
+                End If
                 If vF.GetType.Name.Contains("MessageBox") Then
                     Textos.Add(vF.Text & ": " & String.Join(" ", vF.Controls.Cast(Of Control).Select(Function(c) c.Text)))
                     vF.DialogResult = If(vF.Controls.Cast(Of Control).Any(Function(c) c.Text.Contains("Yes") OrElse c.Text.Contains("Sim")), vResp, DialogResult.OK)
@@ -178,6 +193,7 @@ Public Class FinanceiroTests
         Try
             f.txtCodigoCliente.Text = Cliente
             f.Procura_ClienteId()
+            f.btnAIncluir.PerformClick()
             f.txtValorTotal.Text = "100,00"
             f.txtParcelas.Text = "3"
             f.cboPrazo.SelectedIndex = 1
@@ -271,9 +287,10 @@ Public Class FinanceiroTests
         End Try
     End Sub
 
-    ' Receivables settle: a settle date in the future is refused before the payment dialog opens.
+    ' Receivables settle through the payment dialog (cash in fPagamentos); a settle date in the
+    ' future is refused.
     <Fact>
-    Public Sub ContasReceber_Liquidar_RecusaDataFutura()
+    Public Sub ContasReceber_LiquidaPeloDialogoDePagamento_RecusaDataFutura()
         Dim vBD = Banco()
         Dim vConta As New cContasRP.Conta With {.CodigoLoja = vgEmpresaCodigo, .CodigoParticipante = Cliente, .TipoRP = "R",
             .Parcela = 1, .TotalParcelas = 1, .Vencimento = Date.Today, .ValorParcela = 80}
@@ -295,6 +312,24 @@ Public Class FinanceiroTests
                 Assert.StartsWith("Aviso", r.Textos(0))
             End Using
             Assert.Equal("00", Contas(vBD, Cliente).Rows(0)("Situacao"))
+
+            f.dtpPagamento.Value = Date.Today
+            Using r As New Resposta(DialogResult.Yes, "fPagamentos", Sub(vF)
+                                                                         Dim fPag As fPagamentos = vF
+                                                                         If Not fPag.pnlMenuL.Visible Then fPag.btnMenuH.PerformClick()
+                                                                         fPag.btnADinheiro.PerformClick()
+                                                                         fPag.btnConfirmaDin.PerformClick()
+                                                                         fPag.btnAutoFechar.PerformClick()
+                                                                     End Sub)
+                f.btnLiquidar.PerformClick()
+                Assert.DoesNotContain(r.Textos, Function(t) t.Contains("Exception"))
+            End Using
+            Dim vT = Contas(vBD, Cliente)
+            Assert.Equal("90", vT.Rows(0)("Situacao"))
+            Assert.Equal("001", vT.Rows(0)("Caixa"))
+            Dim vPg = vBD.FillTable("Select CodigoPagamento, Valor from pagamentos where Id_Referencia = 'CR-" & vT.Rows(0)("Id").ToString & "'")
+            Assert.Equal(1, vPg.Rows.Count)
+            Assert.Equal(80D, CDec(vPg.Rows(0)("Valor")))
         Finally
             f.Close()
         End Try
