@@ -335,4 +335,34 @@ Public Class FinanceiroTests
         End Try
     End Sub
 
+    ' Payables query print (PDF from Relatorios\ContasPagar\PDF2-Consulta.html) and Excel export.
+    <Fact>
+    Public Sub ConsultaPagar_ImprimeEExportaExcel()
+        Dim vBD = Banco()
+        Dim vConta As New cContasRP.Conta With {.CodigoLoja = vgEmpresaCodigo, .CodigoParticipante = Fornecedor, .TipoRP = "P",
+            .Parcela = 1, .TotalParcelas = 1, .Vencimento = Date.Today, .ValorParcela = 42.5}
+        cContasRP.Grava_Conta(vConta, vBD)
+        Dim vPDF As String = IO.Path.Combine(Funcoes.App_Path(), "Relatorios", "ContasPagar", "PDF2-Consulta.PDF")
+        If IO.File.Exists(vPDF) Then IO.File.Delete(vPDF)
+        Dim vXLSX As String = IO.Path.Combine(Funcoes.App_Path(), "XLSX")
+        Dim vAntes As Integer = If(IO.Directory.Exists(vXLSX), IO.Directory.GetFiles(vXLSX, "CP-*.xlsx").Length, 0)
+
+        Dim f = Abre(SolviVo.My.MyProject.Forms.fConsultaPagar)
+        Try
+            f.txtNomeCliente.Text = "Fornecedor Teste"
+            f.chkCAbertas.Checked = True
+            f.btnAtualizar.PerformClick()
+            Assert.Equal(1, f.grdContas.Rows.Count)
+            Using r As New Resposta(DialogResult.OK)
+                f.btnImprimir.PerformClick()
+                f.btnMenuH.PerformClick()
+                f.btnAExcel.PerformClick()
+            End Using
+            Assert.True(IO.File.Exists(vPDF))
+            Assert.Equal(vAntes + 1, IO.Directory.GetFiles(vXLSX, "CP-*.xlsx").Length)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
 End Class
