@@ -1,4 +1,3 @@
-Imports MySql.Data.MySqlClient
 Imports SolviVo.mForms
 
 ''' <summary>
