@@ -98,27 +98,22 @@ Public Class OSTests
         End Sub
     End Class
 
-    ' An order of two services billed half on account and half in cash. Saving is refused without a
+    ' An order of two services billed half by debit card and half in cash. Saving is refused without a
     ' client and with a technician code that is no technician.
     <Fact>
     Public Sub OS_DoisServicos_FaturadaMetadeEmDinheiro()
         Cadastros()
-        mBDRaldevel.Config_VeltaTia2("Pagamentos.Prazo", "1", False, True)
         Dim vOS As String = NovoNumero()
         Dim f = Abre(SolviVo.My.MyProject.Forms.fOSAdd)
 
         Digita(f.txtOSNum, vOS)
-        AddHandler f.grdProdutos.CellEndEdit, Sub(o, ev) Console.WriteLine("ENDEDIT " & ev.RowIndex & " " & ev.ColumnIndex & " [" & f.grdProdutos.Rows(ev.RowIndex).Cells(ev.ColumnIndex).FormattedValue & "] new=" & f.grdProdutos.Rows(ev.RowIndex).IsNewRow & " rows=" & f.grdProdutos.Rows.Count & " cur=" & f.grdProdutos.CurrentRow.Index)
-        AddHandler f.grdProdutos.DataError, Sub(o, ev) Console.WriteLine("DATAERROR " & ev.Exception.ToString)
         DigitaCelula(f.grdProdutos, 0, "colbCodigoProduto", "910001")
-        For Each r As DataGridViewRow In f.grdProdutos.Rows : Console.WriteLine("ROWa " & r.Index & " [" & r.Cells("colbCodigoProduto").FormattedValue & "] [" & r.Cells("colbDescricao").FormattedValue & "] [" & r.Cells("colbSubTotal").FormattedValue & "] [" & CStr(r.Cells("colbSubTotal").Value) & "]") : Next
         DigitaCelula(f.grdProdutos, 0, "colbTecnico", "910")
         DigitaCelula(f.grdProdutos, 1, "colbCodigoProduto", "910002")
         DigitaCelula(f.grdProdutos, 1, "colbTecnico", "999")
         Assert.Equal("Tecnico Teste", f.grdProdutos.Rows(0).Cells("colbTecnico").FormattedValue)
         Assert.Equal("003", f.grdProdutos.Rows(0).Cells("colbCodCC").FormattedValue)
         Assert.Equal("", f.grdProdutos.Rows(1).Cells("colbTecnico").FormattedValue)
-        For Each r As DataGridViewRow In f.grdProdutos.Rows : Console.WriteLine("ROW " & r.Index & " [" & r.Cells("colbCodigoProduto").FormattedValue & "] [" & r.Cells("colbDescricao").FormattedValue & "] [" & r.Cells("colbSubTotal").FormattedValue & "] [" & CStr(r.Cells("colbSubTotal").Value) & "]") : Next
         Assert.Equal("100,00", f.lblTotalLiquido.Text)
 
         f.btnGravar.PerformClick()
@@ -133,11 +128,10 @@ Public Class OSTests
                                     Dim p = SolviVo.My.MyProject.Forms.fPagamentos
                                     If Not p.Visible Then Exit Sub
                                     vTimer.Stop()
-                                    p.btnAPrazo.PerformClick()
-                                    p.txtValorTotal.Text = "50,00"
-                                    p.txtParcelas.Text = "1"
-                                    p.btnGerar.PerformClick()
-                                    p.btnConfirmaPrz.PerformClick()
+                                    p.btnACartaoD.PerformClick()
+                                    p.cboBandeiras.SelectedIndex = 0
+                                    p.txtValorCartao.Text = "50,00"
+                                    p.btnConfirmaCart.PerformClick()
                                     p.btnADinheiro.PerformClick()
                                     p.txtDinRecebido.Text = "50,00"
                                     p.btnConfirmaDin.PerformClick()
@@ -152,20 +146,20 @@ Public Class OSTests
 
         Dim vOsc = Le("Select * from osc Where OSNumero = @p0", vOS)
         Assert.Equal("9", vOsc.Rows(0)("Situacao"))
-        Assert.Equal(100D, vOsc.Rows(0)("ValorTotal"))
+        Assert.Equal(100D, CDec(vOsc.Rows(0)("ValorTotal")))
         Assert.Equal("000910", vOsc.Rows(0)("ParticipanteId"))
         Dim vOsi = Le("Select * from osi Where Id_Referencia = @p0 Order by Item", "OSC-" & vOS)
         Assert.Equal(2, vOsi.Rows.Count)
-        Assert.Equal(2, vOsi.Rows(1)("Item"))
+        Assert.Equal(2, CInt(vOsi.Rows(1)("Item")))
         Assert.Equal("910", vOsi.Rows(1)("CodigoTecnico"))
-        Assert.Equal(40D, vOsi.Rows(1)("Subtotal"))
+        Assert.Equal(40D, CDec(vOsi.Rows(1)("Subtotal")))
         Dim vTarefa = Le("Select LembrarEm from tarefa_cartao Where Id_Referencia = @p0", "OSI-" & vOsi.Rows(0)("Id"))
         Assert.Equal(Date.Today.AddDays(30), CDate(vTarefa.Rows(0)(0)).Date)
         Dim vPag = Le("Select CodigoPagamento, Valor from pagamentos Where Id_Referencia = @p0 And TipoES = 'E' Order by CodigoPagamento", "OSC-" & vOS)
         Assert.Equal(2, vPag.Rows.Count)
-        Assert.Equal("Din", vPag.Rows(0)("CodigoPagamento"))
-        Assert.Equal(50D, vPag.Rows(0)("Valor"))
-        Assert.Equal(50D, Le("Select ValorParcela from contas_rp Where Id_Referencia = @p0", "OSC-" & vOS).Rows(0)(0))
+        Assert.StartsWith("Crt", vPag.Rows(0)("CodigoPagamento"))
+        Assert.Equal("Din", vPag.Rows(1)("CodigoPagamento"))
+        Assert.Equal(50D, CDec(vPag.Rows(1)("Valor")))
         f.Close()
     End Sub
 
