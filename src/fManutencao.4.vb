@@ -476,7 +476,8 @@ FimRepetiAte2:
 
     Private Sub btnImpExecl1_Click(sender As Object, e As EventArgs) Handles btnImpExecl1.Click, PN_BtnFA20.Click
         ' PN_BtnFA20, under its own "Estoque.xlsx" label, reads C:\Color\Estoque.xlsx in the same layout.
-        Dim varExcel As New cExcel(If(sender Is PN_BtnFA20, "C:\Color\Estoque.xlsx", "C:\Color\estoque2.xlsx"))
+        ' Forward slashes: Mono's File.Exists takes a relative path with backslashes as one file name.
+        Dim varExcel As New cExcel(If(sender Is PN_BtnFA20, "C:\Color\Estoque.xlsx", "C:\Color\estoque2.xlsx").Replace("\", "/"))
         ' Row 1 is the header. Reading stops at the first row with no product code, or after row
         ' 99999. Columns 1, 2, 3 and 8 are name, code, barcode and initial cost.
         Dim varRow As Integer = 2

@@ -380,7 +380,7 @@ Partial Public Class fManutencao
     Private Sub PN_BtnFA17_Click(sender As Object, e As EventArgs) Handles PN_BtnFA17.Click
 
         Dim FileName As String = "c:\color\TabelaNCM.xlsx"
-        Dim Excel As cExcel = New cExcel(FileName)
+        Dim Excel As cExcel = New cExcel(FileName.Replace("\", "/"))
 
         ' Only rows 2 to 10517 of the sheet are read. Rows after that are ignored.
         For I = 2 To 10517
@@ -410,7 +410,7 @@ Partial Public Class fManutencao
     Private Sub PN_BtnFA18_Click(sender As Object, e As EventArgs) Handles PN_BtnFA18.Click
 
         Dim FileName As String = "c:\color\TabelaNCMVigente.xlsx"
-        Dim Excel As cExcel = New cExcel(FileName)
+        Dim Excel As cExcel = New cExcel(FileName.Replace("\", "/"))
 
         For I = 6 To 15080
             Dim NCM As String = Excel.CellGetValue(I, 1)

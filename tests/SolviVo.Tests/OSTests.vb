@@ -163,4 +163,151 @@ Public Class OSTests
         f.Close()
     End Sub
 
+    ' A billed order (50,00 in cash, 50,00 on account) found by its billing date and cancelled: the
+    ' number and items carry the cancel mark, each payment gets its reversal, the cash leaves till
+    ' 001 and the receivable is cancelled.
+    <Fact>
+    Public Sub OS_Faturada_EncontradaECancelada()
+        Cadastros()
+        Dim vOS As String = NovoNumero()
+        Dim vRef As String = "OSC-" & vOS
+        Executa("Insert into osc (OSNumero, DataInclusao, DataFaturamento, ParticipanteId, Situacao, ValorTotal) Values (@p0, Now(), Now(), '000910', '9', 100)", vOS)
+        Executa("Insert into osi (Id_Referencia, Item, CodigoProduto, Descricao, CodigoTecnico, CodCentroCusto, Subtotal) Values (@p0, 1, '910001', 'Revisão Teste', '910', '003', 60), (@p0, 2, '910002', 'Limpeza Teste', '910', '003', 40)", vRef)
+        Executa("Insert into pagamentos (Id_Referencia, Caixa, TipoES, OrigemPagamento, DataMovimento, CodigoPagamento, DescricaoPagamento, Valor) Values (@p0, '001', 'E', 'OS', Now(), 'Din', 'Dinheiro', 50), (@p0, '001', 'E', 'OS', Now(), 'Prz', 'A prazo', 50)", vRef)
+        Executa("Insert into contas_rp (Id_Referencia, CodigoParticipante, TipoRP, Parcela, TotalParcelas, Vencimento, Situacao, ValorParcela) Values (@p0, '000910', 'R', 1, 1, CurDate() + Interval 30 Day, '00', 50)", vRef)
+        Dim vSaidas As Integer = Le("Select * from caixa_demonstrativo Where ID_Referencia = @p0", vRef).Rows.Count
+
+        Dim f = Abre(SolviVo.My.MyProject.Forms.fOSConsulta)
+        f.dtFatDataInicio.Checked = True
+        f.dtFatDataFinal.Checked = True
+        f.btnAtualizar.PerformClick()
+        Dim vLinha = f.grdOperacoes.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("colOS").FormattedValue) = vOS)
+        f.grdOperacoes.CurrentCell = vLinha.Cells("colOS")
+        Assert.Equal(2, f.grdProdutos.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+        Using New Resposta(DialogResult.Yes)
+            f.btnCancelar.PerformClick()
+        End Using
+
+        Dim vOsc = Le("Select * from osc Where OSNumero like @p0", vOS & "-Can%")
+        Assert.Equal("8", vOsc.Rows(0)("Situacao"))
+        Assert.Equal(2, Le("Select * from osi Where Id_Referencia = @p0", "OSC-" & vOsc.Rows(0)("OSNumero")).Rows.Count)
+        Dim vEstornos = Le("Select CodigoPagamento, Valor from pagamentos Where Id_Referencia = @p0 And TipoES = 'S' Order by CodigoPagamento", vRef)
+        Assert.Equal(2, vEstornos.Rows.Count)
+        Assert.Equal(-50D, CDec(vEstornos.Rows(0)("Valor")))
+        Dim vCaixa = Le("Select CodigoCaixa, TipoES from caixa_demonstrativo Where ID_Referencia = @p0", vRef)
+        Assert.Equal(vSaidas + 1, vCaixa.Rows.Count)
+        Assert.Equal("001", vCaixa.Rows(vCaixa.Rows.Count - 1)("CodigoCaixa"))
+        Assert.Equal("80", Le("Select Situacao from contas_rp Where Id_Referencia = @p0", vRef).Rows(0)(0))
+        Dim vCan = f.grdOperacoes.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("cId").FormattedValue) = CStr(vOsc.Rows(0)("Id")))
+        Assert.Equal("Can", vCan.Cells("cSituacao").FormattedValue)
+        f.Close()
+    End Sub
+
+    ' The dashboard: orders billed this month by cost centre (count, total, average ticket), by
+    ' technician, and the services of one technician; a cancelled order is left out.
+    <Fact>
+    Public Sub OS_Painel_PorCentroDeCustoTecnicoEServico()
+        Cadastros()
+        Executa("Delete from usuarios Where Codigo = '911'")
+        Executa("Insert into usuarios (Codigo, Nome, Ativo) Values ('911', 'Tecnico Painel', '1')")
+        Executa("Delete from centrocusto Where Codigo = '913'")
+        Executa("Insert into centrocusto (Codigo, Descricao) Values ('913', 'Centro Painel')")
+        Executa("Delete from osi Where CodCentroCusto = '913'")
+        For Each vPar In {({"9", "100"}), ({"9", "200"}), ({"8", "500"})}
+            Dim vOS As String = NovoNumero() & vPar(1)
+            Executa("Insert into osc (OSNumero, DataInclusao, DataFaturamento, ParticipanteId, Situacao, ValorTotal) Values (@p0, Now(), Now(), '000910', @p1, @p2)", vOS, vPar(0), vPar(1))
+            Executa("Insert into osi (Id_Referencia, Item, CodigoProduto, Descricao, CodigoTecnico, CodCentroCusto, Subtotal) Values (@p0, 1, '910001', 'Revisão Teste', '911', '913', @p1)", "OSC-" & vOS, vPar(1))
+        Next
+
+        Dim f = Abre(SolviVo.My.MyProject.Forms.fBodyOS)
+        f.Atualiza_Geral()
+        Dim vCC = f.grdCentroCusto.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("colCCId").FormattedValue) = "913")
+        Assert.Equal("Centro Painel", vCC.Cells("colCCCentroCusto").FormattedValue)
+        Assert.Equal("2", CStr(vCC.Cells("colCCQuantidade").FormattedValue))
+        Assert.Equal("300,00", vCC.Cells("colCCValorTotal").FormattedValue)
+        Assert.Equal("150,00", vCC.Cells("colmTicketM").FormattedValue)
+
+        Dim vTec = f.grdTecnicos.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("ccolCodTec").FormattedValue) = "911")
+        f.grdTecnicos.CurrentCell = vTec.Cells("ccolNomeTec")
+        f.btnFiltroTecnico.PerformClick()
+        Assert.Equal("Tecnico", f.btnFiltroTecnico.Text)
+        Dim vServicos = f.grdServicos.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).ToList
+        Assert.Single(vServicos)
+        Assert.Equal("2", CStr(vServicos(0).Cells("DataGridViewTextBoxColumn8").FormattedValue))
+        f.Close()
+    End Sub
+
+    ' The daily technician code is computed when the screen opens; the receivables migration
+    ' (_ctareceber into contas_rp) refuses a wrong code and imports the open entries with the right one.
+    <Fact>
+    Public Sub Manutencao_MigraReceber_SoComACodigoDoDia()
+        Cadastros()
+        Executa("Delete from _ctareceber")
+        Executa("Insert into _ctareceber (Pago, CodigoCliente, DataFatura, DocumentoOrigem, Vencimento, VencimentoIND, Valor, CodigoHistorico, CentroCusto, Observacao) Values " &
+                "('N', '000910', '05/01/2027', 'DOC-1', '10/02/2027', '10022027', '150,50', '101', '003', 'Migrada'), " &
+                "('S', '000910', '05/01/2027', 'DOC-2', '10/01/2027', '10012027', '99,00', '101', '003', 'Paga')")
+        Dim vId As String = CStr(Le("Select Id from _ctareceber Where Pago = 'N'").Rows(0)(0))
+        Executa("Delete from contas_rp Where Id_Referencia like 'IMP-%'")
+
+        Dim f = Abre(SolviVo.My.MyProject.Forms.fManutencao)
+        Assert.True(IsNumeric(f.LblSenha.Text))
+        Using New Resposta(DialogResult.Yes)
+            f.btnAMigracao.PerformClick()
+        End Using
+        f.chkTecnico.Checked = True
+        f.PN_Tab1.SelectedTab = f.TabPage4
+        Application.DoEvents()
+        f.txtSenha.Text = "0"
+        f.btnMigReceber.PerformClick()
+        Assert.Equal(0, Le("Select * from contas_rp Where Id_Referencia like 'IMP-%'").Rows.Count)
+
+        f.txtSenha.Text = f.LblSenha.Text
+        f.btnMigReceber.PerformClick()
+        Dim vConta = Le("Select * from contas_rp Where Id_Referencia like 'IMP-%'")
+        Assert.Equal(1, vConta.Rows.Count)
+        Assert.Equal("IMP-" & vId, vConta.Rows(0)("Id_Referencia"))
+        Assert.Equal("R", vConta.Rows(0)("TipoRP"))
+        Assert.Equal(150.5D, CDec(vConta.Rows(0)("ValorParcela")))
+        Assert.Equal(New Date(2027, 2, 10), CDate(vConta.Rows(0)("Vencimento")))
+        f.Close()
+    End Sub
+
+    ' The stock spreadsheet under "Estoque.xlsx" (PN_BtnFA20): name, code, bar code and initial cost
+    ' per row; a row whose bar code is no EAN-13 is not imported. Here the Windows path
+    ' C:\Color\Estoque.xlsx is the folder C:/Color under the working folder.
+    <Fact>
+    Public Sub Manutencao_PlanilhaEstoque_ImportaProdutos()
+        TestDb.Inicia()
+        Dim vArquivo As String = "C:/Color/Estoque.xlsx"
+        IO.File.Delete(vArquivo)
+        Executa("Delete from produtos Where CodigoProduto in ('920001', '920002', '920003')")
+        Dim vPlanilha As New cExcel(vArquivo)
+        vPlanilha.CellSetValue(1, 1, "Nome") : vPlanilha.CellSetValue(1, 2, "Codigo") : vPlanilha.CellSetValue(1, 3, "EAN") : vPlanilha.CellSetValue(1, 8, "Custo")
+        For Each vLinha In {({"2", "Parafuso Planilha", "920001", "7891234567895", "12,50"}), ({"3", "Porca Planilha", "920002", "123", "1,00"}), ({"4", "Arruela Planilha", "920003", "7890000000017", "0,75"})}
+            vPlanilha.CellSetValue(CInt(vLinha(0)), 1, vLinha(1))
+            vPlanilha.CellSetValue(CInt(vLinha(0)), 2, vLinha(2))
+            vPlanilha.CellSetValue(CInt(vLinha(0)), 3, "'" & vLinha(3))
+            vPlanilha.CellSetValue(CInt(vLinha(0)), 8, vLinha(4))
+        Next
+        vPlanilha.Save()
+        vPlanilha.Close()
+        Try
+            Dim f = Abre(SolviVo.My.MyProject.Forms.fManutencao)
+            Using New Resposta(DialogResult.Yes)
+                f.btnImportar.PerformClick()
+            End Using
+            f.PN_BtnFA20.PerformClick()
+
+            Dim vProdutos = Le("Select CodigoProduto, CodigoBarras, Descricao, CustoInicial from produtos Where CodigoProduto in ('920001', '920002', '920003') Order by CodigoProduto")
+            Assert.Equal(2, vProdutos.Rows.Count)
+            Assert.Equal("7891234567895", vProdutos.Rows(0)("CodigoBarras"))
+            Assert.Equal("Parafuso Planilha", vProdutos.Rows(0)("Descricao"))
+            Assert.Equal(12.5D, CDec(vProdutos.Rows(0)("CustoInicial")))
+            Assert.Equal("920003", vProdutos.Rows(1)("CodigoProduto"))
+            f.Close()
+        Finally
+            IO.File.Delete(vArquivo)
+        End Try
+    End Sub
+
 End Class
