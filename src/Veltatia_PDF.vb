@@ -65,8 +65,11 @@ Public Class Veltatia_PDF
         Return True
     End Function
 
+    ''' <summary>
+    ''' Texto em WinAnsi (o português cabe nele), fonte embutida, como as fontes Arial do DANFE.
+    ''' </summary>
     Private Function FonteAtual() As XFont
-        Return New XFont(PDFText._FontName, PDFText._FontSize, PDFText._FontStyle)
+        Return New XFont(PDFText._FontName, PDFText._FontSize, PDFText._FontStyle, New XPdfFontOptions(PdfFontEncoding.WinAnsi, PdfFontEmbedding.Always))
     End Function
 
     ''' <summary>
@@ -181,7 +184,7 @@ Public Class Veltatia_PDF
         Public _Left As Double = 0
         Public _Width As Double = 0
         Public _Height As Double = 0
-        Public _FontName As String = "Times New Roman"
+        Public _FontName As String = ""
         Public _FontSize As Double = 8
         Public _FontStyle As XFontStyleEx = XFontStyleEx.Regular
         Public _Alignment As XParagraphAlignment = XParagraphAlignment.Left
