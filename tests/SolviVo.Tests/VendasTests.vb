@@ -41,6 +41,53 @@ Public Class VendasTests
         vGrade.EndEdit()
     End Sub
 
+    ' What the user does on leaving a PN_Text (LostFocus2).
+    Private Shared Sub Sai(vCampo As PN_Text)
+        Dim vCaixa As TextBox = vCampo.Controls.OfType(Of TextBox).First
+        GetType(Control).GetMethod("OnLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(vCaixa, {EventArgs.Empty})
+    End Sub
+
+    ' Runs vAcao answering every message box with its first button; returns their texts.
+    Private Shared Function Respondendo(vAcao As Action) As List(Of String)
+        Dim vTextos As New List(Of String)
+        Dim vTimer As New Timer With {.Interval = 100}
+        AddHandler vTimer.Tick,
+            Sub()
+                For Each vForm As Form In Application.OpenForms.Cast(Of Form).ToList
+                    If Not vForm.GetType.Name.Contains("MessageBox") Then Continue For
+                    Dim vCampo As FieldInfo = vForm.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                    vTextos.Add(If(IsNothing(vCampo), vForm.Text, CStr(vCampo.GetValue(vForm))))
+                    vForm.Controls.OfType(Of Button).First.PerformClick()
+                Next
+            End Sub
+        vTimer.Start()
+        Try
+            vAcao()
+        Finally
+            vTimer.Stop()
+        End Try
+        Return vTextos
+    End Function
+
+    ' Starts the CEP stand-in placed beside the program (WSPN.ini points the look-up at it).
+    Private Shared Sub CepLocal()
+        If Responde(8095) Then Return
+        Process.Start(New ProcessStartInfo("mono", """" & Funcoes.App_Path() & "/CepLocal/CepLocal.exe"" 8095") With {.UseShellExecute = False})
+        For i = 1 To 50
+            If Responde(8095) Then Return
+            Threading.Thread.Sleep(100)
+        Next
+    End Sub
+    Private Shared Function Responde(vPorta As Integer) As Boolean
+        Try
+            Using vTcp As New Net.Sockets.TcpClient("127.0.0.1", vPorta)
+                Return True
+            End Using
+        Catch ex As Exception
+            Return False
+        End Try
+    End Function
+
     Private Shared Function Abre(Of T As Form)(f As T) As T
         SolviVo.mForms.cForms.openChildForm(f)
         For i = 1 To 20
@@ -108,6 +155,54 @@ Public Class VendasTests
         Dim vPag = Le("Select CodigoPagamento, Valor from pagamentos Where Id_Referencia = @p0", "OPC-" & vId)
         Assert.Equal(1, vPag.Rows.Count)
         Assert.Equal(54.9D, CDec(vPag.Rows(0)("Valor")))
+        f.Close()
+    End Sub
+
+    ' A client with a CPF, an address from the CEP look-up and a contact is saved, then found again
+    ' by code and by CPF. An invalid CPF is refused.
+    <Fact>
+    Public Sub Cliente_GravaEAchaDeNovo_RecusaCPFInvalido()
+        TestDb.Inicia()
+        CepLocal()
+        vgADOComLoc.Comando_SQL("Delete from clientes Where CPF = '390.533.447-05' or Nome = 'Cliente CPF Errado'")
+
+        Dim f = Abre(SolviVo.My.MyProject.Forms.fClientesCad)
+        Digita(f.txtCPF, "123.456.789-00")
+        Sai(f.txtCPF)
+        f.txtNome.Text = "Cliente CPF Errado"
+        Dim vAvisos = Respondendo(Sub() f.btnGravar.PerformClick())
+        Assert.Contains("Erro no CPF ou CNPJ do cliente.", vAvisos)
+        Assert.Equal(0, CInt(Le("Select count(*) from clientes Where Nome = 'Cliente CPF Errado'").Rows(0)(0)))
+
+        f.btnDesfazer.PerformClick()
+        Digita(f.txtCPF, "39053344705")
+        Sai(f.txtCPF)
+        Assert.Equal("390.533.447-05", f.txtCPF.Text)
+        f.txtNome.Text = "Cliente Teste Vendas"
+        Digita(f.txtCEP, "60110001")
+        Sai(f.txtCEP)
+        Assert.Equal("Avenida Santos Dumont", f.txtEndereco.Text)
+        Assert.Equal("Aldeota", f.txtBairro.Text)
+        f.txtNumero.Text = "500"
+        f.grdContatos.Rows.Add("Maria Teste", "Esposa", "01/02/1980", "(85) 99999-0000", "maria@exemplo.example")
+        Respondendo(Sub() f.btnGravar.PerformClick())
+
+        Dim vCli = Le("Select * from clientes Where CPF = '390.533.447-05'")
+        Assert.Equal(1, vCli.Rows.Count)
+        Dim vCodigo As String = Format(CInt(vCli.Rows(0)("Id")), "000000")
+        Assert.Equal(vCodigo, vCli.Rows(0)("Codigo"))
+        Assert.Equal("Avenida Santos Dumont", vCli.Rows(0)("Endereco"))
+        Assert.Equal("Fortaleza", vCli.Rows(0)("Municipio"))
+        Assert.Equal("Maria Teste", Le("Select Nome from clientes_contatos Where CodigoCliente = @p0", vCli.Rows(0)("Id").ToString).Rows(0)(0))
+
+        Digita(f.txtCodigoCliente, CInt(vCodigo).ToString)
+        Sai(f.txtCodigoCliente)
+        Assert.Equal("Cliente Teste Vendas", f.txtNome.Text)
+        Assert.Equal("Maria Teste", f.grdContatos.Rows(0).Cells("cNome").Value)
+        f.btnDesfazer.PerformClick()
+        Digita(f.txtCPF, "390.533.447-05")
+        Sai(f.txtCPF)
+        Assert.Equal(vCodigo, f.txtCodigoCliente.Text)
         f.Close()
     End Sub
 
