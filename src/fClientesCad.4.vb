@@ -285,7 +285,7 @@ Partial Public Class fClientesCad
     End Sub
 
 
-    Private Sub txtEsporte_LostFocus2(sender As Object, e As EventArgs)
+    Private Sub txtEsporte_LostFocus2(sender As Object, e As EventArgs) Handles txtEsporte.LostFocus2
         Procura_Esporte
     End Sub
 
@@ -295,7 +295,7 @@ Partial Public Class fClientesCad
         fCadastroSimples.Show()
         fCadastroSimples.Select()
     End Sub
-    Private Sub btnAddEsporte_Click(sender As Object, e As EventArgs)
+    Private Sub btnAddEsporte_Click(sender As Object, e As EventArgs) Handles btnAddEsporte.Click
         fCadastroSimples.lblTitulo.Text = "Cadastro de Esportes"
         fCadastroSimples.vTabela = "clientes_esportes"
         fCadastroSimples.Show()
