@@ -334,7 +334,7 @@ Public Class fConsultaPedidos
         ' The product filter applies only once a code has been found and named. An unknown code
         ' typed in filters nothing.
         If lblProduto.Text <> "" And txtProduto.Text <> "" Then Config_Where = Config_Where & "And pedforni.CodigoProduto = '" & SqlTexto(txtProduto.Text) & "' "
-        If lblFornecedor.Text <> "" And lblFornecedor.Text <> "" Then Config_Where = Config_Where & "And CodigoFornecedor = '" & SqlTexto(txtFornecedor.Text) & "' "
+        If lblFornecedor.Text <> "" And txtFornecedor.Text <> "" Then Config_Where = Config_Where & "And CodigoFornecedor = '" & SqlTexto(txtFornecedor.Text) & "' "
 
         If cCombobox.GetValue(cboSituacao) <> "T" Then Config_Where = Config_Where & "And pedfornc.Situacao = '" & cCombobox.GetValue(cboSituacao) & "' "
 

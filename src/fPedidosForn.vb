@@ -238,7 +238,8 @@ Public Class fPedidosForn
         Dim varColName As String = grdProdutos.Columns(vCol).Name
         Dim vVlCampo As String = grdProdutos.Rows(vRow).Cells(vCol).FormattedValue
 
-        If varColName = "colbCodigoProduto" Then Procura_Produto(grdProdutos.Rows(vRow).Cells("colbCodigoProduto").FormattedValue)
+        If vVlCampo = "" Then vVlCampo = varValorNovaLinha
+        If varColName = "colbCodigoProduto" Then Procura_Produto(vVlCampo)
         If varColName = "colbQuantidade" Then
             If Not IsNumeric(grdProdutos.Rows(vRow).Cells("colbQuantidade").FormattedValue.ToString) Then
                 grdProdutos.Rows(vRow).Cells("colbQuantidade").Value = 1
@@ -254,6 +255,17 @@ Public Class fPedidosForn
 
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' Under Mono a grid's new row keeps no value until the edit that fills it has ended, so a
+    ''' code typed into it and closed with Enter reads empty in CellEndEdit. The typed text is kept
+    ''' here for it.
+    ''' </summary>
+    Dim varValorNovaLinha As String = ""
+    Private Sub grdProdutos_CellValidating(sender As Object, e As DataGridViewCellValidatingEventArgs) Handles grdProdutos.CellValidating
+        varValorNovaLinha = ""
+        If grdProdutos.Rows(e.RowIndex).IsNewRow Then varValorNovaLinha = CStr(e.FormattedValue)
     End Sub
 
     Function Procura_Produto(varCodigo As String) As Integer
@@ -564,8 +576,9 @@ Public Class fPedidosForn
             For vLn As Integer = 0 To vItens.Rows.Count - 1
                 vRow = vItens.Rows(vLn)
                 Procura_Produto(vRow("CodigoProduto").ToString)
-                ' Procura_Produto has already reset quantity and discount, so the saved values are
-                ' written back here and the subtotal is recomputed.
+                ' Procura_Produto has already reset price, quantity and discount, so the saved values
+                ' are written back here and the subtotal is recomputed.
+                grdProdutos.Rows(vLn).Cells("colbValorUnitario").Value = Moeda(vRow("ValorUnitario").ToString, "0,00", -1)
                 grdProdutos.Rows(vLn).Cells("colbQuantidade").Value = vRow("Quantidade").ToString
                 grdProdutos.Rows(vLn).Cells("colbDesconto").Value = Moeda(vRow("DescontoPerc").ToString, "0,00", -1)
                 Calcula_SubTotalItem(vLn)

@@ -206,4 +206,42 @@ Public Class VendasTests
         f.Close()
     End Sub
 
+    ' A supplier order with two lines is saved, listed in the order query and marked as placed.
+    <Fact>
+    Public Sub PedidoFornecedor_GravaListaEMudaSituacao()
+        TestDb.Inicia()
+        Produto("990001", "Produto Teste A", "10.00")
+        Produto("990002", "Produto Teste B", "25.50")
+        vgADOComLoc.Comando_SQL("Delete from clientes Where Codigo = '000961'")
+        vgADOComLoc.Comando_SQL("Insert into clientes (Codigo, Nome, CPF, Ativo) Values ('000961', 'Fornecedor Teste', '', '1')")
+
+        Dim f = Abre(SolviVo.My.MyProject.Forms.fPedidosForn)
+        Digita(f.txtCodigoForn, "961")
+        Assert.Equal("Fornecedor Teste", f.lblFornecedor.Text)
+        DigitaCelula(f.grdProdutos, 0, "colbCodigoProduto", "990001")
+        DigitaCelula(f.grdProdutos, 0, "colbQuantidade", "5")
+        DigitaCelula(f.grdProdutos, 1, "colbCodigoProduto", "990002")
+        f.btnGravar.PerformClick()
+
+        Dim vPed = Le("Select * from pedfornc Order by Id Desc Limit 1")
+        Dim vId As Integer = vPed.Rows(0)("Id")
+        Assert.Equal("000961", vPed.Rows(0)("CodigoFornecedor"))
+        Assert.Equal("E", vPed.Rows(0)("Situacao"))
+        Assert.Equal(75.5D, CDec(vPed.Rows(0)("TotalPedido")))
+        Dim vItens = Le("Select * from pedforni Where Id_Referencia = @p0 Order by Item", "PDC-" & vId)
+        Assert.Equal(2, vItens.Rows.Count)
+        Assert.Equal(5D, CDec(vItens.Rows(0)("Quantidade")))
+
+        Dim c = Abre(SolviVo.My.MyProject.Forms.fConsultaPedidos)
+        c.btnAtualizar.PerformClick()
+        Dim vLinha = c.grdPedidosC.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("colcId").Value) = vId.ToString)
+        c.grdPedidosC.CurrentCell = vLinha.Cells("colcId")
+        Assert.Equal("Edição", vLinha.Cells("colcSituacao").FormattedValue)
+        Assert.Equal(2, c.grdPedidosI.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+        c.btnEfetuado.PerformClick()
+        Assert.Equal("A", Le("Select Situacao from pedfornc Where Id = @p0", vId).Rows(0)(0))
+        c.Close()
+        f.Close()
+    End Sub
+
 End Class
