@@ -91,6 +91,7 @@ Public Class fBodyVendas
         ' processes pending clicks, which is why btnAtualizar hides itself during a refresh.
         System.Windows.Forms.Application.DoEvents()
         vConsVendas.Show()
+        System.Windows.Forms.Application.DoEvents()
         vConsVendas.Visible = False
         System.Windows.Forms.Application.DoEvents()
 

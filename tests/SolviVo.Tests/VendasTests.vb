@@ -244,4 +244,59 @@ Public Class VendasTests
         f.Close()
     End Sub
 
+    ' An operation of seller 001 with one item paid in cash, written as fOperacoesInt writes it.
+    Private Shared Function Operacao(vTipo As String, vTotal As String) As Integer
+        Produto("990003", "Produto Teste C", vTotal)
+        vgADOComLoc.Comando_SQL("Insert into opinternac (CodigoTipoOp, CodigoLoja, CodigoVendedor, CodigoCliente, NomeCliente, DataOperacao, TotalBruto, TotalLiquido, Situacao, PossuiProdutos) Values ('" & vTipo & "', '000001', '001', '', '', Now(), " & vTotal & ", " & vTotal & ", '1', 1)")
+        Dim vId As Integer = CInt(Le("Select Max(Id) from opinternac").Rows(0)(0))
+        vgADOComLoc.Comando_SQL("Insert into opinternai (Id_Referencia, ProdutoServico, Item, CodigoProduto, DescricaoProduto, Quantidade, ValorUnitario, Subtotal, CodigoVendedor, ItemAdicional) Values ('OPC-" & vId & "', 'P', 1, '990003', 'Produto Teste C', 1, " & vTotal & ", " & vTotal & ", '001', 0)")
+        vgADOComLoc.Comando_SQL("Insert into pagamentos (Id_Referencia, TipoES, Caixa, OrigemPagamento, CodigoPagamento, DescricaoPagamento, Valor, DataMovimento) Values ('OPC-" & vId & "', 'E', '001', 'Venda', 'Din', 'Dinheiro', " & vTotal & ", Now())")
+        Return vId
+    End Function
+
+    ' The operations query lists a Pedido; cancelling it puts the stock back and reverses the payment.
+    <Fact>
+    Public Sub ConsultaOperacoes_ListaECancelaPedido()
+        TestDb.Inicia()
+        Dim vId As Integer = Operacao("VND", "30.00")
+
+        Dim f = Abre(SolviVo.My.MyProject.Forms.fConsultaOperacoes)
+        SolviVo.mForms.cCombobox.SetIndex(f.cboTipo, "VND", -1)
+        f.btnAtualizar.PerformClick()
+        Dim vLinha = f.grdOperacoes.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("cId").Value) = vId.ToString)
+        f.grdOperacoes.CurrentCell = vLinha.Cells("cTotalLiquido")
+        Assert.Equal("30,00", vLinha.Cells("cTotalLiquido").FormattedValue)
+        Assert.True(f.btnCancelar.Enabled)
+
+        Respondendo(Sub() f.btnCancelar.PerformClick())
+        Assert.Equal("2", Le("Select Situacao from opinternac Where Id = @p0", vId).Rows(0)(0))
+        Assert.Equal(11D, CDec(Le("Select EstQuantidade_000001 from produtos Where CodigoProduto = '990003'").Rows(0)(0)))
+        Assert.Equal(-30D, CDec(Le("Select Sum(Valor) from pagamentos Where Id_Referencia = @p0 and TipoES = 'S'", "OPC-" & vId).Rows(0)(0)))
+        Assert.False(f.grdOperacoes.Rows.Cast(Of DataGridViewRow).Any(Function(r) CStr(r.Cells("cId").Value) = vId.ToString))
+        f.Close()
+    End Sub
+
+    ' The sales dashboard shows this user's reserve sales and the day's goal of each seller.
+    <Fact>
+    Public Sub PainelVendas_MostraReservasEMetas()
+        TestDb.Inicia()
+        Operacao("VDR", "40.00")
+        Dim vQtd As Integer = CInt(Le("Select count(*) from opinternac Where CodigoTipoOp = 'VDR' and CodigoVendedor = '001' and Situacao = '1'").Rows(0)(0))
+        Dim vInicio As New Date(Date.Now.Year, Date.Now.Month, 1)
+        vgADOComLoc.Comando_SQL("Delete from vendametavendedor Where Id_Referencia in (Select Id from vendametageral Where Data = '" & cFormat.DataMySQL(vInicio) & "')")
+        vgADOComLoc.Comando_SQL("Delete from vendametageral Where Data = '" & cFormat.DataMySQL(vInicio) & "'")
+        vgADOComLoc.Comando_SQL("Insert into vendametageral (Data, Valor) Values ('" & cFormat.DataMySQL(vInicio) & "', 3000)")
+        vgADOComLoc.Comando_SQL("Insert into vendametavendedor (Id_Referencia, IdVendedor, MetaDiaria, Participacao) Values ((Select Max(Id) from vendametageral), '1', 100, 100)")
+
+        Dim p = Abre(SolviVo.My.MyProject.Forms.fPrincipal)
+        p.btnMVendas.PerformClick()
+        For i = 1 To 20
+            Application.DoEvents()
+        Next
+        Dim f = SolviVo.My.MyProject.Forms.fBodyVendas
+        Assert.Equal(vQtd.ToString, f.lblQtdCondicional.Text)
+        Assert.True(f.grdVendaDiario.Rows.Cast(Of DataGridViewRow).Any(Function(r) CStr(r.Cells("colmMetaDiaria").FormattedValue) = "100,00"))
+        f.Close()
+    End Sub
+
 End Class
