@@ -103,7 +103,8 @@ Public Class VendasTests
                                     Dim f = SolviVo.My.MyProject.Forms.fPagamentos
                                     If Not f.Visible Then Exit Sub
                                     f.btnConfirmaDin.PerformClick()
-                                    If f.LblConfirmado.Text = "True" Then f.btnAutoFechar.PerformClick()
+                                    ' Not paid after the click: the screen is closed so the test fails instead of waiting.
+                                    If f.LblConfirmado.Text = "True" Then f.btnAutoFechar.PerformClick() Else f.Close()
                                 End Sub
         vTimer.Start()
         Return vTimer
