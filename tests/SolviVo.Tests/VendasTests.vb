@@ -300,4 +300,26 @@ Public Class VendasTests
         f.Close()
     End Sub
 
+    ' The client search finds a client by name; its list is printed to PDF and exported to Excel.
+    <Fact>
+    Public Sub ConsultaClientes_AchaImprimeEExporta()
+        TestDb.Inicia()
+        vgADOComLoc.Comando_SQL("Delete from clientes Where Codigo = '000971'")
+        vgADOComLoc.Comando_SQL("Insert into clientes (Codigo, Nome, CPF, Telefone, Ativo) Values ('000971', 'Cliente Pesquisa Vendas', '', '(85) 3333-1111', '1')")
+        Dim vInicio As Date = Date.Now.AddSeconds(-1)
+
+        Dim f = Abre(SolviVo.My.MyProject.Forms.fConsultaClientes)
+        f.txtNome.Text = "Pesquisa Vendas"
+        f.btnAtualizar.PerformClick()
+        Assert.Equal(1, f.grdClientes.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+        Assert.Equal("000971", f.grdClientes.Rows(0).Cells("cCodigo").FormattedValue)
+
+        f.btnImprimir.PerformClick()
+        Dim vPDF As String = IO.Path.Combine(Funcoes.App_Path(), "Relatorios", "Clientes", "PDF3-Clientes-SV.PDF")
+        Assert.True(IO.File.Exists(vPDF) AndAlso IO.File.GetLastWriteTime(vPDF) >= vInicio)
+        f.btnExcel.PerformClick()
+        Assert.True(IO.Directory.GetFiles(IO.Path.Combine(Funcoes.App_Path(), "XLSX"), "CF-*.xlsx").Any(Function(a) IO.File.GetLastWriteTime(a) >= vInicio))
+        f.Close()
+    End Sub
+
 End Class
