@@ -9,8 +9,13 @@ Partial Public Class fOperacoesInt
         Dim varValorF As String = grdProdutos.Rows(vRIndex).Cells(vCIndex).FormattedValue
 
         If varCampo = "colbCodigoProduto" Then
-            If varValorF = "" Then varValorF = varValorNovaLinha
-            Call Procura_Produto(varValorF, -1)
+            If grdProdutos.Rows(vRIndex).IsNewRow Then
+                ' Under Mono the new row becomes a row, with the typed code, only after this event.
+                Dim varCodigoNovaLinha As String = varValorNovaLinha
+                Me.BeginInvoke(Sub() Procura_Produto(varCodigoNovaLinha, vRIndex))
+            Else
+                Call Procura_Produto(grdProdutos.Rows(vRIndex).Cells("colbCodigoProduto").FormattedValue, -1)
+            End If
         End If
 
         If varCampo = "colbQuantidade" Then

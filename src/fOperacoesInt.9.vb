@@ -68,9 +68,9 @@ Partial Public Class fOperacoesInt
     End Function
 
     ''' <summary>
-    ''' Under Mono a grid's new row keeps no value until the edit that fills it has ended, so a
-    ''' code typed into it and closed with Enter reads empty in CellEndEdit. The typed text is kept
-    ''' here for it.
+    ''' Under Mono a grid's new row keeps no value until the edit that fills it has ended (the row is
+    ''' added after CellEndEdit), so a code typed into it and closed with Enter reads empty in
+    ''' CellEndEdit. The typed text is kept here for it.
     ''' </summary>
     Dim varValorNovaLinha As String = ""
     Private Sub grdProdutos_CellValidating(sender As Object, e As DataGridViewCellValidatingEventArgs) Handles grdProdutos.CellValidating

@@ -238,8 +238,18 @@ Public Class fPedidosForn
         Dim varColName As String = grdProdutos.Columns(vCol).Name
         Dim vVlCampo As String = grdProdutos.Rows(vRow).Cells(vCol).FormattedValue
 
-        If vVlCampo = "" Then vVlCampo = varValorNovaLinha
-        If varColName = "colbCodigoProduto" Then Procura_Produto(vVlCampo)
+        If varColName = "colbCodigoProduto" Then
+            If grdProdutos.Rows(vRow).IsNewRow Then
+                ' Under Mono the new row becomes a row, with the typed code, only after this event.
+                Dim varCodigoNovaLinha As String = varValorNovaLinha
+                Me.BeginInvoke(Sub()
+                                   grdProdutos.CurrentCell = grdProdutos.Rows(vRow).Cells("colbCodigoProduto")
+                                   Procura_Produto(varCodigoNovaLinha)
+                               End Sub)
+            Else
+                Procura_Produto(grdProdutos.Rows(vRow).Cells("colbCodigoProduto").FormattedValue)
+            End If
+        End If
         If varColName = "colbQuantidade" Then
             If Not IsNumeric(grdProdutos.Rows(vRow).Cells("colbQuantidade").FormattedValue.ToString) Then
                 grdProdutos.Rows(vRow).Cells("colbQuantidade").Value = 1
@@ -258,9 +268,9 @@ Public Class fPedidosForn
     End Sub
 
     ''' <summary>
-    ''' Under Mono a grid's new row keeps no value until the edit that fills it has ended, so a
-    ''' code typed into it and closed with Enter reads empty in CellEndEdit. The typed text is kept
-    ''' here for it.
+    ''' Under Mono a grid's new row keeps no value until the edit that fills it has ended (the row is
+    ''' added after CellEndEdit), so a code typed into it and closed with Enter reads empty in
+    ''' CellEndEdit. The typed text is kept here for it.
     ''' </summary>
     Dim varValorNovaLinha As String = ""
     Private Sub grdProdutos_CellValidating(sender As Object, e As DataGridViewCellValidatingEventArgs) Handles grdProdutos.CellValidating

@@ -39,6 +39,7 @@ Public Class VendasTests
         vGrade.BeginEdit(True)
         vGrade.EditingControl.Text = vTexto
         vGrade.EndEdit()
+        Application.DoEvents()
     End Sub
 
     ' What the user does on leaving a PN_Text (LostFocus2).
@@ -115,8 +116,8 @@ Public Class VendasTests
     <Fact>
     Public Sub Venda_DoisProdutosComDesconto_GravaItensEstoqueEPagamento()
         TestDb.Inicia()
-        Produto("990001", "Produto Teste A", "10.00")
-        Produto("990002", "Produto Teste B", "25.50")
+        Produto("996001", "Produto Teste A", "10.00")
+        Produto("996002", "Produto Teste B", "25.50")
         mBDRaldevel.Config_VeltaTia2("DescontoMaximo", "10", False, True)
 
         Dim f = Abre(SolviVo.My.MyProject.Forms.fOperacoesInt)
@@ -128,8 +129,8 @@ Public Class VendasTests
 
         Digita(f.txtVendedor, "1")
         Assert.Equal("Administrador", f.lblVendedor.Text)
-        DigitaCelula(f.grdProdutos, 0, "colbCodigoProduto", "990001")
-        DigitaCelula(f.grdProdutos, 1, "colbCodigoProduto", "990002")
+        DigitaCelula(f.grdProdutos, 0, "colbCodigoProduto", "996001")
+        DigitaCelula(f.grdProdutos, 1, "colbCodigoProduto", "996002")
         DigitaCelula(f.grdProdutos, 1, "colbQuantidade", "2")
         Assert.Equal("61,00", f.lblSubTotal.Text)
 
@@ -150,9 +151,9 @@ Public Class VendasTests
         Assert.Equal(54.9D, CDec(vOp.Rows(0)("TotalLiquido")))
         Dim vItens = Le("Select * from opinternai Where Id_Referencia = @p0 Order by Item", "OPC-" & vId)
         Assert.Equal(2, vItens.Rows.Count)
-        Assert.Equal("990002", vItens.Rows(1)("CodigoProduto"))
+        Assert.Equal("996002", vItens.Rows(1)("CodigoProduto"))
         Assert.Equal(45.9D, CDec(vItens.Rows(1)("SubTotal")))
-        Assert.Equal(8D, CDec(Le("Select EstQuantidade_000001 from produtos Where CodigoProduto = '990002'").Rows(0)(0)))
+        Assert.Equal(8D, CDec(Le("Select EstQuantidade_000001 from produtos Where CodigoProduto = '996002'").Rows(0)(0)))
         Dim vPag = Le("Select CodigoPagamento, Valor from pagamentos Where Id_Referencia = @p0", "OPC-" & vId)
         Assert.Equal(1, vPag.Rows.Count)
         Assert.Equal(54.9D, CDec(vPag.Rows(0)("Valor")))
@@ -211,17 +212,17 @@ Public Class VendasTests
     <Fact>
     Public Sub PedidoFornecedor_GravaListaEMudaSituacao()
         TestDb.Inicia()
-        Produto("990001", "Produto Teste A", "10.00")
-        Produto("990002", "Produto Teste B", "25.50")
+        Produto("996001", "Produto Teste A", "10.00")
+        Produto("996002", "Produto Teste B", "25.50")
         vgADOComLoc.Comando_SQL("Delete from clientes Where Codigo = '000961'")
         vgADOComLoc.Comando_SQL("Insert into clientes (Codigo, Nome, CPF, Ativo) Values ('000961', 'Fornecedor Teste', '', '1')")
 
         Dim f = Abre(SolviVo.My.MyProject.Forms.fPedidosForn)
         Digita(f.txtCodigoForn, "961")
         Assert.Equal("Fornecedor Teste", f.lblFornecedor.Text)
-        DigitaCelula(f.grdProdutos, 0, "colbCodigoProduto", "990001")
+        DigitaCelula(f.grdProdutos, 0, "colbCodigoProduto", "996001")
         DigitaCelula(f.grdProdutos, 0, "colbQuantidade", "5")
-        DigitaCelula(f.grdProdutos, 1, "colbCodigoProduto", "990002")
+        DigitaCelula(f.grdProdutos, 1, "colbCodigoProduto", "996002")
         f.btnGravar.PerformClick()
 
         Dim vPed = Le("Select * from pedfornc Order by Id Desc Limit 1")
@@ -247,10 +248,10 @@ Public Class VendasTests
 
     ' An operation of seller 001 with one item paid in cash, written as fOperacoesInt writes it.
     Private Shared Function Operacao(vTipo As String, vTotal As String) As Integer
-        Produto("990003", "Produto Teste C", vTotal)
+        Produto("996003", "Produto Teste C", vTotal)
         vgADOComLoc.Comando_SQL("Insert into opinternac (CodigoTipoOp, CodigoLoja, CodigoVendedor, CodigoCliente, NomeCliente, DataOperacao, TotalBruto, TotalLiquido, Situacao, PossuiProdutos) Values ('" & vTipo & "', '000001', '001', '', '', Now(), " & vTotal & ", " & vTotal & ", '1', 1)")
         Dim vId As Integer = CInt(Le("Select Max(Id) from opinternac").Rows(0)(0))
-        vgADOComLoc.Comando_SQL("Insert into opinternai (Id_Referencia, ProdutoServico, Item, CodigoProduto, DescricaoProduto, Quantidade, ValorUnitario, Subtotal, CodigoVendedor, ItemAdicional) Values ('OPC-" & vId & "', 'P', 1, '990003', 'Produto Teste C', 1, " & vTotal & ", " & vTotal & ", '001', 0)")
+        vgADOComLoc.Comando_SQL("Insert into opinternai (Id_Referencia, ProdutoServico, Item, CodigoProduto, DescricaoProduto, Quantidade, ValorUnitario, Subtotal, CodigoVendedor, ItemAdicional) Values ('OPC-" & vId & "', 'P', 1, '996003', 'Produto Teste C', 1, " & vTotal & ", " & vTotal & ", '001', 0)")
         vgADOComLoc.Comando_SQL("Insert into pagamentos (Id_Referencia, TipoES, Caixa, OrigemPagamento, CodigoPagamento, DescricaoPagamento, Valor, DataMovimento) Values ('OPC-" & vId & "', 'E', '001', 'Venda', 'Din', 'Dinheiro', " & vTotal & ", Now())")
         Return vId
     End Function
@@ -271,7 +272,7 @@ Public Class VendasTests
 
         Respondendo(Sub() f.btnCancelar.PerformClick())
         Assert.Equal("2", Le("Select Situacao from opinternac Where Id = @p0", vId).Rows(0)(0))
-        Assert.Equal(11D, CDec(Le("Select EstQuantidade_000001 from produtos Where CodigoProduto = '990003'").Rows(0)(0)))
+        Assert.Equal(11D, CDec(Le("Select EstQuantidade_000001 from produtos Where CodigoProduto = '996003'").Rows(0)(0)))
         Assert.Equal(-30D, CDec(Le("Select Sum(Valor) from pagamentos Where Id_Referencia = @p0 and TipoES = 'S'", "OPC-" & vId).Rows(0)(0)))
         Assert.False(f.grdOperacoes.Rows.Cast(Of DataGridViewRow).Any(Function(r) CStr(r.Cells("cId").Value) = vId.ToString))
         f.Close()
@@ -319,6 +320,28 @@ Public Class VendasTests
         Assert.True(IO.File.Exists(vPDF) AndAlso IO.File.GetLastWriteTime(vPDF) >= vInicio)
         f.btnExcel.PerformClick()
         Assert.True(IO.Directory.GetFiles(IO.Path.Combine(Funcoes.App_Path(), "XLSX"), "CF-*.xlsx").Any(Function(a) IO.File.GetLastWriteTime(a) >= vInicio))
+        f.Close()
+    End Sub
+
+    ' A reserve sale is saved and printed by Imprimir: it takes the stock out and its slip is written.
+    <Fact>
+    Public Sub VendaReserva_ImprimirGravaBaixaEstoqueEImprime()
+        TestDb.Inicia()
+        Produto("996004", "Produto Teste D", "7.00")
+        Dim vInicio As Date = Date.Now.AddSeconds(-1)
+
+        Dim f = Abre(SolviVo.My.MyProject.Forms.fOperacoesInt)
+        f.btnAReserva.PerformClick()
+        DigitaCelula(f.grdProdutos, 0, "colbCodigoProduto", "996004")
+        DigitaCelula(f.grdProdutos, 0, "colbQuantidade", "3")
+        f.btnImprimir.PerformClick()
+
+        Dim vOp = Le("Select * from opinternac Order by Id Desc Limit 1")
+        Assert.Equal("VDR", vOp.Rows(0)("CodigoTipoOp"))
+        Assert.Equal(21D, CDec(vOp.Rows(0)("TotalLiquido")))
+        Assert.Equal(7D, CDec(Le("Select EstQuantidade_000001 from produtos Where CodigoProduto = '996004'").Rows(0)(0)))
+        Dim vPDF As String = IO.Path.Combine(Funcoes.App_Path(), "Relatorios", "Operacoes", "PDF3-VendaReservaA4.PDF")
+        Assert.True(IO.File.Exists(vPDF) AndAlso IO.File.GetLastWriteTime(vPDF) >= vInicio)
         f.Close()
     End Sub
 
