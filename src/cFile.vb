@@ -7,10 +7,10 @@ Public Class cFile
         Dim vArquivoTXT As String
         Dim vReader As IO.StreamWriter
 
-        ' "\\" here is two literal backslashes, a UNC prefix. A path with neither that nor a drive
-        ' colon is taken as relative to App_Path, including one with single backslashes like
-        ' "Logs\a.txt".
-        If InStr(varArquivoTXT, "\\") = 0 And InStr(varArquivoTXT, ":") = 0 Then
+        ' "\\" here is two literal backslashes, a UNC prefix. A path with neither that, a drive
+        ' colon nor a leading "/" (a full path here) is taken as relative to App_Path, including one
+        ' with single backslashes like "Logs\a.txt".
+        If InStr(varArquivoTXT, "\\") = 0 And InStr(varArquivoTXT, ":") = 0 And Left(varArquivoTXT, 1) <> "/" Then
             vArquivoTXT = Funcoes.App_Path() & "\" & varArquivoTXT
         Else
             vArquivoTXT = varArquivoTXT

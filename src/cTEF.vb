@@ -396,9 +396,10 @@ Public Class cTEF
     End Function
     Public Function LeRetorno(vFullpath As String) As List(Of String)
 
-        ' A value without a drive colon is taken as a bare file name inside Comunica\Saida.
-        If Not vFullpath.Contains(":") Then
-            vFullpath = vcPathTEFexe & "\Comunica\Saida\" & vFullpath
+        ' A value without a drive colon or a leading "/" is taken as a bare file name inside
+        ' Comunica/Saida, written with "/" so the move to Processados below finds that part.
+        If Not vFullpath.Contains(":") And Not vFullpath.StartsWith("/") Then
+            vFullpath = vcPathTEFexe & "/Comunica/Saida/" & vFullpath
         End If
 
         If cFile.Exists(vFullpath) Then

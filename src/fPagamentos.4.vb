@@ -174,8 +174,9 @@ Partial Public Class fPagamentos
             If lblPlanoContas.Text <> "" Then ContasRP.CPlanoContas = txtPlanoContas.Text
             If lblCentroCusto.Text <> "" Then ContasRP.CCentroCusto = txtCentroCusto.Text
             ContasRP.Observacao = txtObservacao.Text
-            ContasRP.Vencimento = grdContasInc.Rows(vIdP).Cells("cVencimento").FormattedValue
-            ContasRP.ValorParcela = grdContasInc.Rows(vIdP).Cells("cValor").FormattedValue
+            ' The cells hold text: converted here, as a Date? or Double? field takes no text as is.
+            ContasRP.Vencimento = CDate(grdContasInc.Rows(vIdP).Cells("cVencimento").FormattedValue)
+            ContasRP.ValorParcela = CDbl(grdContasInc.Rows(vIdP).Cells("cValor").FormattedValue)
 
             cContasRP.Grava_Conta(ContasRP, vlADOCom)
         Next

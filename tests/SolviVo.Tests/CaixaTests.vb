@@ -1,3 +1,4 @@
+Imports System.Reflection
 Imports MySql.Data.MySqlClient
 
 ''' <summary>
@@ -5,6 +6,17 @@ Imports MySql.Data.MySqlClient
 ''' fPagamentos, fCaixaPagamentos, fDemonstrativoCaixa, the TEF stand-in, ml_Recargas.
 ''' </summary>
 Public Class CaixaTests
+
+    ' Under Xvfb with no window manager no window is activated; the screens that load on Activated
+    ' get the event here as a window manager would raise it.
+    Private Shared Sub Abre(f As Form)
+        f.Show()
+        Application.DoEvents()
+        If Not Form.ActiveForm Is f Then
+            GetType(Form).GetMethod("OnActivated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {EventArgs.Empty})
+        End If
+        Application.DoEvents()
+    End Sub
 
     Private Shared Function Le(vSql As String, ParamArray vValores() As Object) As DataTable
         Dim vCmd As New MySqlCommand(vSql, vgADOComLoc.vADOComLoc)
@@ -40,8 +52,7 @@ Public Class CaixaTests
         f.lblTipoES.Text = "E"
         f.lblDocOrigem.Text = ""
         f.lblVendedor.Text = ""
-        f.Show()
-        Application.DoEvents()
+        Abre(f)
         Return f
     End Function
 
@@ -74,16 +85,16 @@ Public Class CaixaTests
 
         Dim vPag = Le("Select CodigoPagamento, Valor, TipoES from pagamentos Where Id_Referencia = @p0 Order by CodigoPagamento", vRef)
         Assert.Equal(2, vPag.Rows.Count)
-        Assert.Equal("Din", vPag.Rows(0)("CodigoPagamento"))
-        Assert.Equal(50D, vPag.Rows(0)("Valor"))
-        Assert.Equal("Prz", vPag.Rows(1)("CodigoPagamento"))
-        Assert.Equal(50D, vPag.Rows(1)("Valor"))
+        Assert.Equal("Din", CStr(vPag.Rows(0)("CodigoPagamento")))
+        Assert.Equal(50D, CDec(vPag.Rows(0)("Valor")))
+        Assert.Equal("Prz", CStr(vPag.Rows(1)("CodigoPagamento")))
+        Assert.Equal(50D, CDec(vPag.Rows(1)("Valor")))
         Dim vContas = Le("Select ValorParcela, Parcela, TotalParcelas, TipoRP from contas_rp Where Id_Referencia = @p0 Order by Parcela", vRef)
         Assert.Equal(2, vContas.Rows.Count)
-        Assert.Equal(25D, vContas.Rows(0)("ValorParcela"))
-        Assert.Equal(25D, vContas.Rows(1)("ValorParcela"))
-        Assert.Equal("R", vContas.Rows(1)("TipoRP"))
-        Assert.Equal(50D, Le("Select Valor from caixa_demonstrativo Where ID_Referencia = @p0", vRef).Rows(0)(0))
+        Assert.Equal(25D, CDec(vContas.Rows(0)("ValorParcela")))
+        Assert.Equal(25D, CDec(vContas.Rows(1)("ValorParcela")))
+        Assert.Equal("R", CStr(vContas.Rows(1)("TipoRP")))
+        Assert.Equal(50D, CDec(Le("Select Valor from caixa_demonstrativo Where ID_Referencia = @p0", vRef).Rows(0)(0)))
         Assert.Equal(vSaldo + 50D, SaldoCaixa("001"))
     End Sub
 
@@ -107,7 +118,7 @@ Public Class CaixaTests
         f.txtParcelas.Text = "3"
         f.btnGerar.PerformClick()
         Assert.Equal(3, f.grdContasInc.Rows.Count)
-        Assert.Equal("33,34", f.grdContasInc.Rows(2).Cells("cValor").FormattedValue)
+        Assert.Equal("33,34", f.grdContasInc.Rows(2).Cells("cValor").FormattedValue.ToString)
         Assert.Equal("100,00", f.lblTotalParcelado.Text)
         f.btnFechar.PerformClick()
     End Sub
@@ -124,9 +135,9 @@ Public Class CaixaTests
             f.cboTEFPgto.SelectedIndex = 1
             f.btnConfirmaTEF.PerformClick()
             Assert.Equal("0,00", f.lblValorReceber.Text)
-            Assert.Equal("TEF", f.grdPgtos.Rows(0).Cells("pTipo").FormattedValue)
-            Assert.Equal("42,50", f.grdPgtos.Rows(0).Cells("pValor").FormattedValue)
-            Assert.Equal("04", f.grdPgtos.Rows(0).Cells("pcolXML").FormattedValue)
+            Assert.Equal("TEF", f.grdPgtos.Rows(0).Cells("pTipo").FormattedValue.ToString)
+            Assert.Equal("42,50", f.grdPgtos.Rows(0).Cells("pValor").FormattedValue.ToString)
+            Assert.Equal("04", f.grdPgtos.Rows(0).Cells("pcolXML").FormattedValue.ToString)
             Assert.Equal("DEBITO", f.lblTEFCartao.Text)
         Finally
             mBDRaldevel.Config_VeltaTia2("Pagamentos.TEF", "0", False, True)
@@ -155,8 +166,7 @@ Public Class CaixaTests
         Dim vSaldo001 As Decimal = SaldoCaixa("001")
         Dim vSaldo010 As Decimal = SaldoCaixa("010")
         Dim f = SolviVo.My.MyProject.Forms.fCaixaPagamentos
-        f.Show()
-        Application.DoEvents()
+        Abre(f)
         Dim vSeq As Integer = CInt(f.lblSequencia.Text)
         Dim vAntes As Integer = Le("Select Count(*) from pagamentos Where Caixa = '001'").Rows(0)(0)
 
@@ -168,14 +178,14 @@ Public Class CaixaTests
         f.txtRRetirada.Text = "30,00"
         f.txtRMotivo.Text = "Sangria teste"
         f.btnRetirar.PerformClick()
-        Assert.Equal(-30D, Le("Select Valor from pagamentos Where Caixa = '001' and OrigemPagamento = 'Retirada' and SequenciaCaixa = @p0 Order by Id Desc", vSeq).Rows(0)(0))
+        Assert.Equal(-30D, CDec(Le("Select Valor from pagamentos Where Caixa = '001' and OrigemPagamento = 'Retirada' and SequenciaCaixa = @p0 Order by Id Desc", vSeq).Rows(0)(0)))
         Assert.Equal(vSaldo001 - 30D, SaldoCaixa("001"))
         Assert.Equal(vSaldo010 + 30D, SaldoCaixa("010"))
 
         f.btnASuprimento.PerformClick()
         f.txtSSuprimento.Text = "20,00"
         f.btnSuprimento.PerformClick()
-        Assert.Equal(20D, Le("Select Valor from pagamentos Where Caixa = '001' and OrigemPagamento = 'Suprimento' Order by Id Desc").Rows(0)(0))
+        Assert.Equal(20D, CDec(Le("Select Valor from pagamentos Where Caixa = '001' and OrigemPagamento = 'Suprimento' Order by Id Desc").Rows(0)(0)))
         Assert.Equal(vSaldo001 - 10D, SaldoCaixa("001"))
         Assert.Equal(vSaldo010 + 10D, SaldoCaixa("010"))
         f.Close()
@@ -187,8 +197,7 @@ Public Class CaixaTests
     Public Sub Caixa_Encerramento_AbreAProximaSequencia()
         TestDb.Inicia()
         Dim f = SolviVo.My.MyProject.Forms.fCaixaPagamentos
-        f.Show()
-        Application.DoEvents()
+        Abre(f)
         f.btnAFechamento.PerformClick()
         Dim vSeq As Integer = CInt(f.lblFecSequencia.Text)
         Dim vSistema As String = f.Label12.Text
@@ -203,8 +212,8 @@ Public Class CaixaTests
         f.btnEncerrar.PerformClick()
         Assert.True(f.btnSetaOK.Visible)
         Assert.Equal(vSeq + 1, cCaixa.UltimaSequenciaCaixa("001", vgADOComLoc))
-        Assert.Equal(1, Le("Select Count(*) from pagamentos Where Caixa = '001' and OrigemPagamento = 'Encerramento' and SequenciaCaixa = @p0", vSeq).Rows(0)(0))
-        Assert.Equal(0D, Le("Select Valor from pagamentos Where Caixa = '001' and OrigemPagamento = 'Abertura' and SequenciaCaixa = @p0", vSeq + 1).Rows(0)(0))
+        Assert.Equal(1, CInt(Le("Select Count(*) from pagamentos Where Caixa = '001' and OrigemPagamento = 'Encerramento' and SequenciaCaixa = @p0", vSeq).Rows(0)(0)))
+        Assert.Equal(0D, CDec(Le("Select Valor from pagamentos Where Caixa = '001' and OrigemPagamento = 'Abertura' and SequenciaCaixa = @p0", vSeq + 1).Rows(0)(0)))
         Assert.Equal(vSaldo010 + CDec(vSistema), SaldoCaixa("010"))
         Assert.Equal(CStr(vSeq + 1), f.lblSequencia.Text)
         f.Close()
@@ -218,8 +227,7 @@ Public Class CaixaTests
         Dim vSaldo001 As Decimal = SaldoCaixa("001")
         Dim vSaldo010 As Decimal = SaldoCaixa("010")
         Dim f = SolviVo.My.MyProject.Forms.fDemonstrativoCaixa
-        f.Show()
-        Application.DoEvents()
+        Abre(f)
         f.btnAOutros.PerformClick()
         f.txtCaixaOrig.Text = "010"
         f.txtCaixaDest.Text = "010"
