@@ -498,6 +498,10 @@ Partial Public Class fCaixaPagamentos
         tabAbas.SelectedTab = TabPage5
         LblTituloAba.Text = "Fechamento da sequência"
         Carrega_Fechamento()
+        btnSetaOK.Visible = False
+        btnSetaBan.Visible = False
+        txtValorFisico.Text = ""
+        If txtTrocoIni.Text = "" Then txtTrocoIni.Text = "0,00"
     End Sub
 
     Private Sub Carrega_Fechamento()
@@ -507,10 +511,6 @@ Partial Public Class fCaixaPagamentos
         Dim vCaixa As New cCaixa
         vCaixa.vcsADOCom = vlADOCom
         Label12.Text = cFormat.Moeda(vCaixa.CaixaPagamento_GetDinheiro(vgEmpresaCodigo, txtCaixa.Text), "", -1)
-        btnSetaOK.Visible = False
-        btnSetaBan.Visible = False
-        txtValorFisico.Text = ""
-        If txtTrocoIni.Text = "" Then txtTrocoIni.Text = "0,00"
     End Sub
 
     ''' <summary>
@@ -535,7 +535,6 @@ Partial Public Class fCaixaPagamentos
         End If
 
         Carrega_Fechamento()
-        txtValorFisico.Text = cFormat.Moeda(vFisico, "", -1)
         Dim vSistema As Double = Label12.Text
         btnSetaOK.Visible = (Math.Round(vSistema, 2) = Math.Round(vFisico, 2))
         btnSetaBan.Visible = Not btnSetaOK.Visible

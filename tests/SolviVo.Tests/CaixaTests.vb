@@ -151,8 +151,8 @@ Public Class CaixaTests
         Dim vPasta As String = IO.Path.Combine(App_Path(), "TEF-App")
         For Each vProc As Process In Process.GetProcesses()
             Try
-                Dim vLinha As String = IO.File.ReadAllText("/proc/" & vProc.Id & "/cmdline")
-                If vLinha.Contains("Veltatia-TEF.exe") AndAlso vLinha.Contains(vPasta) Then vProc.Kill()
+                Dim vLinha As String = IO.File.ReadAllText("/proc/" & vProc.Id & "/cmdline").Replace("\", "/")
+                If vLinha.Contains(vPasta & "/Veltatia-TEF.exe") Then vProc.Kill()
             Catch ex As Exception
             End Try
         Next
