@@ -141,7 +141,7 @@ Public Class CaixaTests
             Assert.Equal("DEBITO", f.lblTEFCartao.Text)
         Finally
             mBDRaldevel.Config_VeltaTia2("Pagamentos.TEF", "0", False, True)
-            f.btnFechar.PerformClick()
+            f.Close()
             EncerraTEFApp()
         End Try
     End Sub
@@ -198,6 +198,9 @@ Public Class CaixaTests
         TestDb.Inicia()
         Dim f = SolviVo.My.MyProject.Forms.fCaixaPagamentos
         Abre(f)
+        f.btnASuprimento.PerformClick()
+        f.txtSSuprimento.Text = "100,00"
+        f.btnSuprimento.PerformClick()
         f.btnAFechamento.PerformClick()
         Dim vSeq As Integer = CInt(f.lblFecSequencia.Text)
         Dim vSistema As String = f.Label12.Text
