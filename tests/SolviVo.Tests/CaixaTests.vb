@@ -254,4 +254,82 @@ Public Class CaixaTests
         f.Close()
     End Sub
 
+    ' A manual expense on the safe: the paid payable, the cash payment and the statement entry with
+    ' the balance, then the statement of that till lists it and prints.
+    <Fact>
+    Public Sub Demonstrativo_LancamentoManual_NoExtratoEImpresso()
+        TestDb.Inicia()
+        Cliente("000901", "Cliente Caixa")
+        Dim vSaldo010 As Decimal = SaldoCaixa("010")
+        Dim f = SolviVo.My.MyProject.Forms.fDemonstrativoCaixa
+        Abre(f)
+        f.btnIncluir.PerformClick()
+        f.btnDesfazer.PerformClick()
+        f.txtCodigoCliente.Text = "000901"
+        f.Procura_ClienteId()
+        f.cboTipoES.SelectedIndex = 1
+        f.txtDocumentoAdd.Text = "NF-77"
+        f.txtValorAdd.Text = "12,00"
+        f.btnGravar.PerformClick()
+
+        Assert.Equal(vSaldo010 - 12D, SaldoCaixa("010"))
+        Dim vConta = Le("Select Id, TipoRP, Situacao from contas_rp Where NumeroDocumento = 'NF-77' Order by Id Desc")
+        Assert.Equal("P", CStr(vConta.Rows(0)("TipoRP")))
+        Assert.Equal("90", CStr(vConta.Rows(0)("Situacao")))
+        Dim vRef As String = "CP-" & vConta.Rows(0)("Id").ToString
+        Assert.Equal(-12D, CDec(Le("Select Valor from caixa_demonstrativo Where ID_Referencia = @p0 and CodigoCaixa = '010'", vRef).Rows(0)(0)))
+        Assert.Equal(-12D, CDec(Le("Select Valor from pagamentos Where Id_Referencia = @p0", vRef).Rows(0)(0)))
+
+        f.txtCaixa.Text = "010"
+        f.btnAtualizar.PerformClick()
+        Assert.Contains(f.grdCaixa.Rows.Cast(Of DataGridViewRow), Function(r) r.Cells("colIdReferencia").FormattedValue.ToString = vRef)
+        Dim vPDF As String = IO.Path.Combine(App_Path(), "Relatorios", "Caixa", "PDF3-Demonstrativo.PDF")
+        If IO.File.Exists(vPDF) Then IO.File.Delete(vPDF)
+        f.btnImprimir.PerformClick()
+        Assert.True(IO.File.Exists(vPDF))
+        f.Close()
+    End Sub
+
+    ' The payments query sums each form of payment over the period, leaving out pre-payments.
+    <Fact>
+    Public Sub PagamentosCons_ResumoSomaOPeriodo()
+        TestDb.Inicia()
+        Dim f = SolviVo.My.MyProject.Forms.fPagamentosCons
+        Abre(f)
+        f.cboFOrigemPag.SelectedIndex = 0
+        f.txtSequencia.Text = ""
+        f.btnAtualizar.PerformClick()
+        Dim vTotal = Le("Select Sum(Valor) from pagamentos Where TipoES <> 'P' and DataMovimento >= @p0 and DataMovimento <= @p1",
+                        f.dtPDataInicio.Value.Date, f.dtPDataFinal.Value.Date.AddDays(1).AddSeconds(-1)).Rows(0)(0)
+        Assert.Equal(cFormat.Moeda(If(IsDBNull(vTotal), 0, vTotal), "", -1), f.lblTotResumo.Text)
+        Assert.True(f.grdCaixaResumo.Rows.Count > 0)
+        f.Close()
+    End Sub
+
+    ' Today's pre-sales on the till's body page.
+    <Fact>
+    Public Sub BodyCaixa_ListaAsPreVendasDoDia()
+        TestDb.Inicia()
+        vgADOComLoc.Comando_SQL("Insert into opinternac (CodigoTipoOp, DataOperacao, CodigoCliente, NomeCliente, TotalLiquido, Situacao) Values ('PRE', Now(), '000901', 'Cliente Caixa', 33.5, '1')")
+        Dim vId As String = Le("Select Max(Id) from opinternac").Rows(0)(0).ToString
+        vgADOComLoc.Comando_SQL("Insert into opinternai (Id_Referencia, CodigoProduto, Subtotal) Values ('OPC-" & vId & "', '000001', 33.5)")
+        Dim f = SolviVo.My.MyProject.Forms.fBodyCaixa
+        Abre(f)
+        f.btnAtualizar.PerformClick()
+        Assert.Contains(f.grdOperacoes.Rows.Cast(Of DataGridViewRow), Function(r) r.Cells("cId").FormattedValue.ToString = vId)
+        f.Close()
+    End Sub
+
+    ' The Recargas menu opens its intake screen.
+    <Fact>
+    Public Sub Recargas_MenuAbreALancamento()
+        TestDb.Inicia()
+        Dim m = SolviVo.My.MyProject.Forms.ml_Recargas
+        m.Show()
+        m.btnLRecargas.PerformClick()
+        Assert.True(SolviVo.My.MyProject.Forms.fRecargas.Visible)
+        SolviVo.My.MyProject.Forms.fRecargas.Close()
+        m.Close()
+    End Sub
+
 End Class
