@@ -25,22 +25,26 @@ Public Class cProcessos
         Dim processes() As Process = Process.GetProcesses()
 
         For Each xProc As Process In processes
-            Dim xNome As String = xProc.ProcessName
-            ' InStr returns 0 when the text is absent, and any other position converts to True.
-            If InStr(Trim(xNome).ToLower, varProcesso) Then
-                Return xProc.Id
-            Else
-                If xProc.MainWindowTitle <> "" Then        'procurando por label tamb
-                    xNome = xProc.MainWindowTitle
-                    Dim xID As Integer = xProc.Id
-
-                    If InStr(Trim(xNome).ToLower, varProcesso) Then
-                        Return xProc.Id
-                    End If
+            ' A process that ends while the list is read is skipped.
+            Try
+                Dim xNome As String = xProc.ProcessName
+                ' InStr returns 0 when the text is absent, and any other position converts to True.
+                If InStr(Trim(xNome).ToLower, varProcesso) Then
+                    Return xProc.Id
                 Else
+                    If xProc.MainWindowTitle <> "" Then        'procurando por label tamb
+                        xNome = xProc.MainWindowTitle
+                        Dim xID As Integer = xProc.Id
 
+                        If InStr(Trim(xNome).ToLower, varProcesso) Then
+                            Return xProc.Id
+                        End If
+                    Else
+
+                    End If
                 End If
-            End If
+            Catch ex As InvalidOperationException
+            End Try
 
         Next
 

@@ -281,7 +281,8 @@ Public Class CaixaTests
         Assert.Equal(-12D, CDec(Le("Select Valor from pagamentos Where Id_Referencia = @p0", vRef).Rows(0)(0)))
 
         f.txtCaixa.Text = "010"
-        f.btnAtualizar.PerformClick()
+        f.Procura_Caixa(f.txtCaixa, f.lblCaixa, f.LblSaldoCx)
+        f.btnADemonstrativo.PerformClick()
         Assert.Contains(f.grdCaixa.Rows.Cast(Of DataGridViewRow), Function(r) r.Cells("colIdReferencia").FormattedValue.ToString = vRef)
         Dim vPDF As String = IO.Path.Combine(App_Path(), "Relatorios", "Caixa", "PDF3-Demonstrativo.PDF")
         If IO.File.Exists(vPDF) Then IO.File.Delete(vPDF)
