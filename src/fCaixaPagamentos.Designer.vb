@@ -237,7 +237,6 @@ Partial Class fCaixaPagamentos
         Me.btnAdd.Visible = False
         Me.PN_BtnFA7.Visible = False
         Layout_Label(Me.LblSaldoCx, "LblSaldoCx", "0,00", 640, 52, 240, 34, Me.pnlBody)
-        Me.LblSaldoCx.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right
         Me.LblSaldoCx.Font = New System.Drawing.Font("Segoe UI", 15.75!)
         Me.LblSaldoCx.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.tabAbas.Dock = System.Windows.Forms.DockStyle.Bottom
