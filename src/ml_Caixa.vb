@@ -32,6 +32,13 @@ Public Class ml_Caixa
         mForms.cForms.openChildForm(fCaixaPagamentos)
     End Sub
 
+    ''' <summary>
+    ''' The "Receber" under Consultas, as in the finance menu.
+    ''' </summary>
+    Private Sub IconButton5_Click(sender As Object, e As EventArgs) Handles IconButton5.Click
+        mForms.cForms.openChildForm(fConsultaReceber)
+    End Sub
+
     Private Sub btnLNFe_Click(sender As Object, e As EventArgs) Handles btnLNFe.Click
         mForms.cForms.openChildForm(fEmissaoNFe)
     End Sub
