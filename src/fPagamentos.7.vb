@@ -90,6 +90,19 @@ Partial Public Class fPagamentos
         End If
     End Sub
 
+    Private Sub PN_BtnFA8_Click(sender As Object, e As EventArgs) Handles PN_BtnFA8.Click
+        ' The "+" beside the plan of accounts: its register, as on the statement screen.
+        cForms.openChildForm(fPlanoContas)
+    End Sub
+
+    Private Sub PN_BtnFA7_Click(sender As Object, e As EventArgs) Handles PN_BtnFA7.Click
+        ' The "+" beside the cost centre: its simple register, as on the statement screen.
+        Dim vForm = New fCadastroSimples()
+        vForm.vTabela = "centrocusto"
+        vForm.lblTitulo.Text = "Centro de Custo"
+        cForms.openChildForm(vForm)
+    End Sub
+
     ''' <summary>
     ''' The instalments generated (and possibly edited) in grdContasInc become one "Prz" row;
     ''' Grava_Prazo writes them to contas_rp. A total above the amount still owed is refused.
