@@ -99,12 +99,13 @@ Public Class CaixaTests
     End Sub
 
     ' No change is given on a card: a card payment above what is owed is refused, and three
-    ' instalments split the cents onto the last one.
+    ' instalments split the cents onto the last one. With no PIX bank set, PIX is confirmed by hand.
     <Fact>
     Public Sub Pagamento_CartaoAcimaDoDevido_Recusado_ParcelasFechamOTotal()
         TestDb.Inicia()
         Cliente("000901", "Cliente Caixa")
         mBDRaldevel.Config_VeltaTia2("Pagamentos.Prazo", "1", False, True)
+        mBDRaldevel.Config_VeltaTia2("Pagamentos.PIX", "1", False, True)
         Dim f = AbrePagamentos("100,00")
 
         f.btnACartaoC.PerformClick()
@@ -120,6 +121,12 @@ Public Class CaixaTests
         Assert.Equal(3, f.grdContasInc.Rows.Count)
         Assert.Equal("33,34", f.grdContasInc.Rows(2).Cells("cValor").FormattedValue.ToString)
         Assert.Equal("100,00", f.lblTotalParcelado.Text)
+
+        f.btnAPIX.PerformClick()
+        f.btnConfirmaPIX.PerformClick()
+        Assert.Equal("0,00", f.lblValorReceber.Text)
+        Assert.Equal("17", f.grdPgtos.Rows(0).Cells("pcolXML").FormattedValue.ToString)
+        Assert.Equal("True", f.LblConfirmado.Text)
         f.btnFechar.PerformClick()
     End Sub
 
