@@ -223,7 +223,7 @@ Public Class cCaixa
         ' The description is looked up only when it is Nothing. An empty string skips the lookup.
         If vPagamento.DescricaoPagamento <> "Troco" And Mid(vPagamento.CodigoPagamento, 1, 3) <> "Crt" And IsNothing(vPagamento.DescricaoPagamento) Then
             Dim vLinhaForma As DataRow = vlADOCom.FindRow("pagamentos_formas", "CodigoPagamento = '" & SqlTexto(vPagamento.CodigoPagamento) & "'")
-            vPagamento.DescricaoPagamento = vLinhaForma("Descricao")
+            vPagamento.DescricaoPagamento = vLinhaForma("Descricao").ToString
         End If
 
         If vPagamento.OrigemPagamento = "" Then

@@ -151,7 +151,7 @@ Partial Public Class fPagamentosCons
         cboFFormaPagamento.Items.Clear()
 
         Dim wrWhere As String = "Where pagamentos.id <> '' "
-        wrWhere &= "Group By pagamentos_formas.CodigoPagamento "
+        wrWhere &= "Group By pagamentos.CodigoPagamento "
 
         Dim wrJoin As String = "Left Join pagamentos_formas On pagamentos_formas.CodigoPagamento = pagamentos.CodigoPagamento "
 
