@@ -26,6 +26,18 @@ Partial Public Class fPagamentos
         ' double the payments. This must run before the loop, or the rows just inserted would be
         ' renamed too.
         vlADOCom.Comando_SQL("Update pagamentos set Id_Referencia = concat(Id_Referencia, 'x'), Complemento = concat('*(Re-editado-', TipoES, ')* ', Complemento) where Id_Referencia = '" & MySqlHelper.EscapeString(If(varIdR, "")) & "'", False)
+        ' The till movements and open receivables of the earlier recording are undone as well, or
+        ' the till balance and the receivables would count them twice.
+        Dim vAnteriores As New DataTable
+        Dim vCmd As New MySqlCommand("Select Id from caixa_demonstrativo Where ID_Referencia = @ref and CodigoCaixa not like 'Exc-%'", vlADOCom.vADOComLoc)
+        vCmd.Parameters.AddWithValue("@ref", If(varIdR, ""))
+        Call New MySqlDataAdapter(vCmd).Fill(vAnteriores)
+        For Each vAnterior As DataRow In vAnteriores.Rows
+            cCaixa.ExcluiCaixaDemontrativo(New cCaixa.Movimento With {.Id = vAnterior("Id").ToString}, vlADOCom)
+        Next
+        vCmd = New MySqlCommand("Update contas_rp Set Situacao = '80' Where Id_Referencia = @ref and Situacao = '00'", vlADOCom.vADOComLoc)
+        vCmd.Parameters.AddWithValue("@ref", If(varIdR, ""))
+        vCmd.ExecuteNonQuery()
 
         For r = 0 To grdPgtos.Rows.Count - 1
             Dim MoviCaixa As New cCaixa.Pagamento

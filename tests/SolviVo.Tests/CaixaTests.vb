@@ -81,7 +81,6 @@ Public Class CaixaTests
         Assert.Equal("True", f.LblConfirmado.Text)
 
         f.Grava_PagamentosMFP(vRef)
-        f.Close()
 
         Dim vPag = Le("Select CodigoPagamento, Valor, TipoES from pagamentos Where Id_Referencia = @p0 Order by CodigoPagamento", vRef)
         Assert.Equal(2, vPag.Rows.Count)
@@ -96,6 +95,13 @@ Public Class CaixaTests
         Assert.Equal("R", CStr(vContas.Rows(1)("TipoRP")))
         Assert.Equal(50D, CDec(Le("Select Valor from caixa_demonstrativo Where ID_Referencia = @p0", vRef).Rows(0)(0)))
         Assert.Equal(vSaldo + 50D, SaldoCaixa("001"))
+
+        ' Recording the same receivable again replaces the first recording instead of adding to it.
+        f.Grava_PagamentosMFP(vRef)
+        Assert.Equal(2, CInt(Le("Select Count(*) from pagamentos Where Id_Referencia = @p0", vRef).Rows(0)(0)))
+        Assert.Equal(2, CInt(Le("Select Count(*) from contas_rp Where Id_Referencia = @p0 and Situacao = '00'", vRef).Rows(0)(0)))
+        Assert.Equal(vSaldo + 50D, SaldoCaixa("001"))
+        f.Close()
     End Sub
 
     ' No change is given on a card: a card payment above what is owed is refused, and three
