@@ -30,6 +30,7 @@ Namespace mForms
                 Else
                     varForm.Show()
                     varForm.BringToFront()
+                    frmEsperaAtivar(varForm)
                 End If
                 Exit Sub
             End If
@@ -58,8 +59,30 @@ Namespace mForms
                 varForm.TopLevel = True
             End If
             If varForm.Visible Then varForm.Hide()
-            Return varForm.ShowDialog()
+            ' O Mono deixa desabilitadas as telas de trás quando o diálogo se esconde: volta o que estava habilitado.
+            Dim vHabilitadas As New List(Of Form)
+            For Each vF As Form In Application.OpenForms
+                If vF.Enabled AndAlso Not vF Is varForm Then vHabilitadas.Add(vF)
+            Next
+            Dim vRet As DialogResult = varForm.ShowDialog()
+            For Each vF As Form In vHabilitadas
+                If Not vF.IsDisposed Then vF.Enabled = True
+            Next
+            Return vRet
         End Function
+
+        ''' <summary>
+        ''' Como no Windows, a tela aberta já carregou (Activated) quando Show volta: o Mono ativa
+        ''' a janela depois, pela fila de mensagens, e quem abriu a tela e logo preenche os filtros
+        ''' os veria apagados pela carga atrasada.
+        ''' </summary>
+        Private Sub frmEsperaAtivar(ByVal varForm As Form)
+            Dim vLimite As Date = Now.AddSeconds(3)
+            Do While Not Form.ActiveForm Is varForm AndAlso Now < vLimite AndAlso Not varForm.IsDisposed
+                Application.DoEvents()
+                Threading.Thread.Sleep(10)
+            Loop
+        End Sub
 
         Private Function frmE_PN_Text(ByVal varControle As Control) As Boolean
             Return varControle.GetType.Name = "PN_Text"
@@ -105,8 +128,6 @@ Namespace mForms
                     Dim vCbo As ComboBox = CType(vC, ComboBox)
                     vCbo.SelectedIndex = -1
                     If vCbo.DropDownStyle <> ComboBoxStyle.DropDownList Then vCbo.Text = ""
-                ElseIf TypeOf vC Is CheckBox Then
-                    CType(vC, CheckBox).Checked = False
                 ElseIf TypeOf vC Is DataGridView Then
                     Try
                         CType(vC, DataGridView).Rows.Clear()
@@ -122,8 +143,8 @@ Namespace mForms
         End Sub
 
         ''' <summary>
-        ''' Esvazia os campos da tela: textos, PN_Text, combos (sem seleção), caixas de marcar,
-        ''' linhas das grades e as caixas de resultado (ver frmE_LabelResultado).
+        ''' Esvazia os campos da tela: textos, PN_Text, combos (sem seleção),
+        ''' linhas das grades (as caixas de marcar ficam como a tela as pôs) e as caixas de resultado (ver frmE_LabelResultado).
         ''' </summary>
         Public Sub Clear(ByVal varForm As Object)
             Dim vControle As Control = TryCast(varForm, Control)
