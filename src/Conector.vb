@@ -11,7 +11,8 @@ Public Class Conector
     Public Doc_PNxml As XDocument
     Public Doc_PNParametros As XDocument
     Public ChaveMigrateComunicacao As String = ""
-    Public Path_Conector As String = "C:\PNConector"
+    ' Where there are no drive letters (Mono on Linux) the connector folder sits beside the program.
+    Public Path_Conector As String = If(IO.Path.DirectorySeparatorChar = "\"c, "C:\PNConector", Funcoes.App_Path() & "\PNConector")
     Public varDestinoWS As String = ""
     ''' <summary>
     ''' Milliseconds, kept as text because it is read from Conector.ini. EnviaXML resets a
@@ -292,13 +293,13 @@ Public Class Conector
     End Function
 
     ''' <summary>
-    ''' GetFullPath resolves ".." segments before the prefix test. The base ends in a backslash, so
-    ''' a sibling folder such as "Arquivos2" does not pass. The path is returned as given, not
-    ''' normalized.
+    ''' GetFullPath resolves ".." segments before the prefix test, both paths written with the
+    ''' system's separator. The base ends in a separator, so a sibling folder such as "Arquivos2"
+    ''' does not pass. The path is returned as given, not normalized.
     ''' </summary>
     Private Function ValidaCaminhoArquivos(varCaminho As String) As String
-        Dim vBase As String = Path.GetFullPath(Me.Path_Conector & "\Conector\Arquivos\")
-        Dim vCompleto As String = Path.GetFullPath(varCaminho)
+        Dim vBase As String = Path.GetFullPath((Me.Path_Conector & "\Conector\Arquivos\").Replace("\"c, Path.DirectorySeparatorChar))
+        Dim vCompleto As String = Path.GetFullPath(varCaminho.Replace("\"c, Path.DirectorySeparatorChar))
         If Not vCompleto.StartsWith(vBase, StringComparison.OrdinalIgnoreCase) Then
             Throw New IOException("Caminho de arquivo fora da pasta de arquivos: " & varCaminho)
         End If

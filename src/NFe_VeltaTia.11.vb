@@ -364,15 +364,14 @@ Partial Public Class NFe_VeltaTia : Implements IDisposable
             End If
         End If
 
-        ' The QR image is written beside the PDF with the same name. Every "pdf" in the lowercased
-        ' path becomes "png", not only the extension.
-        PathImagemBarras = Conector.Path_DocumentoPDF.ToLower.Replace("pdf", "png")
+        ' The QR image is written beside the PDF with the same name.
+        PathImagemBarras = Conector.Path_DocumentoPDF.Replace(".pdf", ".png")
 
         Dim encoder As New QRCodeEncoder
         Dim img As Bitmap = encoder.Encode(NFeIDE.QRCode)
 
         ' Bitmap.Save needs that folder to exist.
-        img.Save(PathImagemBarras)
+        cFile.SalvaImagem(img, PathImagemBarras)
 
         ' 80x80 box at x 72, so its centre (112) matches the middle of the 11 to 212 separators.
         varDesenho = New XRect(72, varDesenho.Y + 14, 80, 80)

@@ -511,7 +511,7 @@ Partial Public Class NFe_VeltaTia
             ' Replace is case-sensitive and replaces every occurrence. If the path has no
             ' lowercase ".xml", the image is saved to the XML path itself.
             PathImagemBarras = Me.Conector.Path_DocumentoXML.Replace(".xml", ".png")
-            vImagemCodBarras.Save(PathImagemBarras)
+            cFile.SalvaImagem(vImagemCodBarras, PathImagemBarras)
             ' Releases the in-memory bitmap only; the saved PNG stays on disk.
             vImagemCodBarras.Dispose()
         End If

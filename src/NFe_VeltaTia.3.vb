@@ -244,16 +244,16 @@ Partial Public Class NFe_VeltaTia
         pdf.Imprime_Texto("Chave de Acesso " & NFeIDE.ChaveDocumento, pdf_Text, cPDF.RecPosition.ProximaLinha, 10, 2, 20, 206)
 
 
-        ' The QR image is written beside the PDF with the whole path lower-cased. For example,
-        ' ...\NFCe-123-1.pdf becomes ...\nfce-123-1.png. The file is not removed after use.
-        Dim varPathFotoQRCode As String = Conector.Path_DocumentoPDF.ToLower.Replace(".pdf", ".png")
+        ' The QR image is written beside the PDF with the same name. For example,
+        ' ...\NFCe-123-1.pdf becomes ...\NFCe-123-1.png. The file is not removed after use.
+        Dim varPathFotoQRCode As String = Conector.Path_DocumentoPDF.Replace(".pdf", ".png")
 
         'GERAR QRCODE DA URL
         Dim Qrcode = New MessagingToolkit.QRCode.Codec.QRCodeEncoder()
         Dim varImagePng As Bitmap = Qrcode.Encode(NFeIDE.QRCode)
 
         ' The image must be on disk before Imprime_Imagem reads it by path.
-        varImagePng.Save(varPathFotoQRCode)
+        cFile.SalvaImagem(varImagePng, varPathFotoQRCode)
 
         pdf.Imprime_Imagem(cPDF.RecPosition.ProximaLinha, 10, 76, 70, 70, varPathFotoQRCode)
 

@@ -242,10 +242,10 @@ Partial Public Class NFe_VeltaTia : Implements IDisposable
 
         '========================================================================================
         'Insere QRCode do documento
-        Dim NewQRCodeName As String = Me.Conector.Path_DocumentoPDF.ToLower.Replace(".pdf", ".png")
+        Dim NewQRCodeName As String = Me.Conector.Path_DocumentoPDF.Replace(".pdf", ".png")
         Dim qrcodeEncoder As QRCodeEncoder = New QRCodeEncoder
         Dim qrcodeImage As Bitmap = qrcodeEncoder.Encode(Me.NFeIDE.QRCode)
-        qrcodeImage.Save(NewQRCodeName)
+        cFile.SalvaImagem(qrcodeImage, NewQRCodeName)
         G_PDF.Imprime_Imagem(cPDF.RecPosition.ProximaLinha, 4, 5, 70, 70, NewQRCodeName)
         ' Each text call moves vgRetanguloAtual, so the QR code's rectangle is kept here and put
         ' back before every buyer line and before the complementary information. Without that,

@@ -994,10 +994,9 @@ Label01:
         MeuPDF.PDFSave(Conector.Path_DocumentoPDF)
 
         ' The barcode image is removed only after the PDF is saved, since every page header draws
-        ' it. Unlike the drawing step, this does not check that the file exists, and
-        ' My.Computer.FileSystem.DeleteFile throws when it is missing.
+        ' it.
         If PathImagemBarras <> "" Then
-            My.Computer.FileSystem.DeleteFile(PathImagemBarras)
+            cFile.Apaga_Arquivo(PathImagemBarras)
         End If
     End Sub
 

@@ -150,7 +150,7 @@ Partial Public Class NFe_VeltaTia
         vPDFCCe.PDFSave(Me.Conector.Path_DocumentoPDF)
         ' Deletion runs only after the save. If the save throws, the barcode image file stays on
         ' disk.
-        If PathImagemBarras <> "" Then My.Computer.FileSystem.DeleteFile(PathImagemBarras)
+        If PathImagemBarras <> "" Then cFile.Apaga_Arquivo(PathImagemBarras)
     End Sub
 
 
@@ -178,7 +178,7 @@ Partial Public Class NFe_VeltaTia
 
         vPDFDocNFCe.Save(Me.Conector.Path_DocumentoPDF)
         vPDFDocNFCe.Close()
-        If PathImagemBarras <> "" Then My.Computer.FileSystem.DeleteFile(PathImagemBarras)
+        If PathImagemBarras <> "" Then cFile.Apaga_Arquivo(PathImagemBarras)
 
     End Sub
 

@@ -28,6 +28,7 @@ Public Class Veltatia_PDF
     End Sub
 
     Public Sub PDFLoad(varMap As String)
+        varMap = CaminhoReal(varMap)
         If File.Exists(varMap) = True Then
             varDocument = PdfReader.Open(varMap, PdfDocumentOpenMode.Modify)
         Else
@@ -56,6 +57,7 @@ Public Class Veltatia_PDF
         End If
         If DocTitulo <> "" Then varDocument.Info.Title = DocTitulo
         Try
+            varPatch = CaminhoReal(varPatch)
             cFile.MKDirSub(varPatch, False)
             varDocument.Save(varPatch)
         Catch ex As Exception
@@ -68,6 +70,26 @@ Public Class Veltatia_PDF
     ''' <summary>
     ''' Texto em WinAnsi (o português cabe nele), fonte embutida, como as fontes Arial do DANFE.
     ''' </summary>
+    ''' <summary>
+    ''' Como no Windows, as pastas do caminho valem sem distinguir maiúsculas (o modelo do DANFE é
+    ''' copiado para um "-tmp" com o caminho todo em minúsculas).
+    ''' </summary>
+    Private Shared Function CaminhoReal(varCaminho As String) As String
+        If Path.DirectorySeparatorChar <> "/"c Then Return varCaminho
+        Dim vAtual As String = If(varCaminho.StartsWith("/"), "/", "")
+        For Each vParte As String In varCaminho.Replace("\", "/").Split("/"c)
+            If vParte = "" Then Continue For
+            Dim vPasta As String = If(vAtual = "", ".", vAtual)
+            Dim vProximo As String = Path.Combine(vAtual, vParte)
+            If Not File.Exists(vProximo) AndAlso Not Directory.Exists(vProximo) AndAlso Directory.Exists(vPasta) Then
+                Dim vAchado As String = Directory.GetFileSystemEntries(vPasta).FirstOrDefault(Function(e) String.Equals(Path.GetFileName(e), vParte, StringComparison.OrdinalIgnoreCase))
+                If Not IsNothing(vAchado) Then vProximo = Path.Combine(vAtual, Path.GetFileName(vAchado))
+            End If
+            vAtual = vProximo
+        Next
+        Return vAtual
+    End Function
+
     Private Function FonteAtual() As XFont
         Return New XFont(PDFText._FontName, PDFText._FontSize, PDFText._FontStyle, New XPdfFontOptions(PdfFontEncoding.WinAnsi, PdfFontEmbedding.Always))
     End Function
@@ -98,9 +120,9 @@ Public Class Veltatia_PDF
     Public Sub Imprime_Imagem(varPathImage As String, varRect As Rectangle)
         If IsNothing(gfx) Then PDFSetPage(0)
         If File.Exists(varPathImage) = False Then Exit Sub
-        Using img As XImage = XImage.FromFile(varPathImage)
-            gfx.DrawImage(img, PDFImg._Left, PDFImg._Top, varRect.Width, varRect.Height)
-        End Using
+        ' O PDFsharp lê a imagem ao gravar o documento: ela fica aberta até lá.
+        Dim img As XImage = XImage.FromStream(ImagemPNG(varPathImage))
+        gfx.DrawImage(img, PDFImg._Left, PDFImg._Top, varRect.Width, varRect.Height)
     End Sub
 
     ''' <summary>
@@ -110,10 +132,25 @@ Public Class Veltatia_PDF
     Public Sub Imprime_Imagem(varPathImage As String, varPercentual As Integer)
         If IsNothing(gfx) Then PDFSetPage(0)
         If File.Exists(varPathImage) = False Then Exit Sub
-        Using img As XImage = XImage.FromFile(varPathImage)
-            gfx.DrawImage(img, PDFImg._Left, PDFImg._Top, img.PixelWidth * varPercentual / 100, img.PixelHeight * varPercentual / 100)
-        End Using
+        Dim img As XImage = XImage.FromStream(ImagemPNG(varPathImage))
+        gfx.DrawImage(img, PDFImg._Left, PDFImg._Top, img.PixelWidth * varPercentual / 100, img.PixelHeight * varPercentual / 100)
     End Sub
+
+    ''' <summary>
+    ''' A imagem (jpg, png, bmp...) como PNG RGB de 24 bits sobre fundo branco, que o PDFsharp
+    ''' sempre lê.
+    ''' </summary>
+    Private Shared Function ImagemPNG(varPathImage As String) As MemoryStream
+        Dim vStream As New MemoryStream
+        Using vArquivo As FileStream = File.OpenRead(varPathImage), vImagem As Image = Image.FromStream(vArquivo),
+              vBitmap As New Bitmap(vImagem.Width, vImagem.Height, Imaging.PixelFormat.Format24bppRgb), g As Graphics = Graphics.FromImage(vBitmap)
+            g.Clear(Color.White)
+            g.DrawImage(vImagem, 0, 0, vImagem.Width, vImagem.Height)
+            vBitmap.Save(vStream, Imaging.ImageFormat.Png)
+        End Using
+        vStream.Position = 0
+        Return vStream
+    End Function
 
     Private Function Medidor() As XGraphics
         If Not IsNothing(gfx) Then Return gfx

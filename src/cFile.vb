@@ -228,6 +228,19 @@ Public Class cFile
     Public Shared Function MKDirSub(ByVal varPathCriar As String, Optional ByVal varTrataPontos As Boolean = False) As Boolean
         If IO.Directory.Exists(varPathCriar) Then Return True
 
+        ' Mono maps the "\" of a Windows path when a file is opened but not when a folder is made:
+        ' there the folders go through "/" (a last name with a dot is the file and is left out).
+        If IO.Path.DirectorySeparatorChar = "/"c Then
+            Dim vPasta As String = varPathCriar.Replace("\", "/").TrimEnd("/"c)
+            If InStr(IO.Path.GetFileName(vPasta), ".") > 0 And Not varTrataPontos Then vPasta = IO.Path.GetDirectoryName(vPasta)
+            Try
+                If vPasta <> "" Then IO.Directory.CreateDirectory(vPasta)
+            Catch ex As Exception
+                Return False
+            End Try
+            Return True
+        End If
+
         ' The trailing separator lets the loop find every segment and stop when the prefix equals
         ' the whole path.
         If Right(varPathCriar, 1) <> "\" Then varPathCriar &= "\"
@@ -278,6 +291,16 @@ Public Class cFile
         Return True
 
     End Function
+
+    ''' <summary>
+    ''' Saves the image as PNG through a file stream, so the path is opened as any other file
+    ''' (Mono's Image.Save hands the path to the native library as it is).
+    ''' </summary>
+    Public Shared Sub SalvaImagem(ByVal varImagem As Image, ByVal varPath As String)
+        Using vArquivo As New IO.FileStream(varPath, IO.FileMode.Create)
+            varImagem.Save(vArquivo, Imaging.ImageFormat.Png)
+        End Using
+    End Sub
 
     Public Shared Function Apaga_Arquivo(ByVal varPath As String) As Boolean
         Try

@@ -31,18 +31,23 @@ Public Class FiscalTests
     End Sub
 
     ''' <summary>
-    ''' Runs vAcao answering every message box with its first button (Yes or OK); returns their texts.
+    ''' Runs vAcao answering every message box with its first button (Yes or OK) and paying the
+    ''' sale's payment screen in cash; returns the texts of the message boxes.
     ''' </summary>
     Private Shared Function Respondendo(vAcao As Action) As List(Of String)
         Dim vTextos As New List(Of String)
-        Dim vTimer As New Timer With {.Interval = 100}
+        Dim vTimer As New Timer With {.Interval = 200}
         AddHandler vTimer.Tick,
             Sub()
                 For Each vForm As Form In Application.OpenForms.Cast(Of Form).ToList
-                    If Not vForm.GetType.Name.Contains("MessageBox") Then Continue For
-                    Dim vCampo As FieldInfo = vForm.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                    vTextos.Add(If(IsNothing(vCampo), vForm.Text, CStr(vCampo.GetValue(vForm))))
-                    vForm.Controls.OfType(Of Button).First.PerformClick()
+                    If vForm.GetType.Name.Contains("MessageBox") Then
+                        Dim vCampo As FieldInfo = vForm.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                        vTextos.Add(If(IsNothing(vCampo), vForm.Text, CStr(vCampo.GetValue(vForm))))
+                        vForm.Controls.OfType(Of Button).First.PerformClick()
+                    ElseIf TypeOf vForm Is fPagamentos AndAlso vForm.Visible Then
+                        Dim vPagamentos = CType(vForm, fPagamentos)
+                        If vPagamentos.btnAutoFechar.Visible Then vPagamentos.btnAutoFechar.PerformClick() Else vPagamentos.btnConfirmaDin.PerformClick()
+                    End If
                 Next
             End Sub
         vTimer.Start()
@@ -133,7 +138,7 @@ Public Class FiscalTests
         Produto(f, "995001", "4")
         Produto(f, "995002", "1")
         Assert.Equal("22,90", f.lblTotalLiquido.Text)
-        Dim vUltimo As Integer = CInt(If(Le("Select Max(Id) from dfec"), 0))
+        Dim vUltimo As Integer = CInt(Le("Select IfNull(Max(Id), 0) from dfec"))
 
         Dim vMensagens = Respondendo(Sub() f.btnImprimir.PerformClick())
         Assert.Empty(vMensagens.Skip(1))
@@ -147,12 +152,13 @@ Public Class FiscalTests
         Assert.True(DigitoOK(vChave))
 
         Dim vNumero As String = Le("Select NumeroDFe from dfec Where Id = @p0", vId)
-        Dim vDANFE = System.IO.Directory.GetFiles("/PNConector/Conector/Arquivos", "NFe-" & vNumero & "-*.pdf", System.IO.SearchOption.AllDirectories)
+        Dim vDANFE = System.IO.Directory.GetFiles(Funcoes.App_Path() & "/PNConector/Conector/Arquivos", "NFe-" & vNumero & "-*.pdf", System.IO.SearchOption.AllDirectories)
         Assert.Single(vDANFE)
         Dim vTexto As String = TextoPDF(vDANFE(0))
-        Assert.Contains("(Caneta Azul Fiscal)", vTexto)
-        Assert.Contains("(Caderno Fiscal 96 Folhas)", vTexto)
-        Assert.Contains("(22,90)", vTexto)
+        ' The DANFE writes its text word by word.
+        For Each vPalavra In {"Caneta", "Azul", "Caderno", "96", "Folhas", "2,50", "12,90", "22,90"}
+            Assert.Contains("(" & vPalavra & ")", vTexto)
+        Next
         Assert.Contains("(" & vChave & ")", vTexto)
     End Sub
 
