@@ -102,6 +102,52 @@ Public Class FiscalTests
         Executa(f, "Calcula_SubTotalItem", vLinha)
     End Sub
 
+    ' What the user does in a PN_Text: types the text and presses Enter.
+    Private Shared Sub Digita(vCampo As PN_Text, vTexto As String)
+        Dim vCaixa As TextBox = vCampo.Controls.OfType(Of TextBox).First
+        vCaixa.Text = vTexto
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(vCaixa, {New KeyEventArgs(Keys.Enter)})
+    End Sub
+
+    ' What the user does in a grid cell: types the value and leaves the cell.
+    Private Shared Sub DigitaCelula(vGrade As DataGridView, vLinha As Integer, vColuna As String, vTexto As String)
+        vGrade.CurrentCell = vGrade.Rows(vLinha).Cells(vColuna)
+        vGrade.BeginEdit(True)
+        vGrade.EditingControl.Text = vTexto
+        vGrade.EndEdit()
+    End Sub
+
+    ''' <summary>
+    ''' An entry NF-e (a return from the client, TipoES 0) that moves the stock itself, saved and
+    ''' authorised through NFe_VeltaTia as fEmissaoNFe does it; returns its dfec Id.
+    ''' </summary>
+    Private Shared Function EntradaAutorizada(vQuantidade As String) As Integer
+        Dim vNFe As New NFe_VeltaTia
+        vNFe.vcEmpresaDados = vgEmpresaDados
+        vNFe.NFeEmitente = vgEmpresaDados
+        vNFe.NFeIDE.NumeroNFe = "+"
+        vNFe.NFeIDE.SerieNFe = "001"
+        vNFe.NFeIDE.TipoDoc = "55"
+        vNFe.NFeIDE.TipoES = "0"
+        vNFe.NFeIDE.FinalidadeNFe = "1"
+        vNFe.NFeIDE._CodigoOperacao = "003"
+        vNFe.NFeIDE._DestinatarioId = "000951"
+        vNFe.NFeIDE.NaturezaOp = "Devolução de Venda"
+        vNFe.NFeIDE.DataHoraEmissao = CStr(Date.Now)
+        vNFe.NFeDestinatario = New NFeDestinatario With {.CPF = "529.982.247-25", .Nome = "Cliente Fiscal", .Logradouro = "Rua das Notas", .Numero = "10",
+                                                          .Bairro = "Centro", .Municipio = "Fortaleza", .CodigoMunicipio = "2304400", .UF = "CE", .CEP = "60000-000"}
+        vNFe.NFeProdutos.Add(New NFeProduto With {.CodigoProduto = "995001", .Descricao = "Caneta Azul Fiscal", .NCM = "96081000", .CST = "0102", .CFOP = "1202",
+                                                 .Quantidade = vQuantidade, .ValorUnitario = "2,50", .ValorTotal = CStr(CDbl(vQuantidade) * 2.5)})
+        vNFe.NFeTotalizador.ValorTotalNota = CStr(CDbl(vQuantidade) * 2.5)
+        Dim vId As Integer
+        Assert.True(vNFe.Grava_DFe(vgADOComLoc, vId, "", True))
+        Dim vMensagem As String = "", vXML As New XDocument
+        Assert.True(vNFe.Gera_DFe_XML(Funcoes.App_Path() & "\PNXML\DFe.xml", vMensagem, vXML), vMensagem)
+        vNFe.Conector.Envia_DFe(3)
+        vNFe.Grava_AtualizacaoSefaz(vgADOComLoc)
+        Return vId
+    End Function
+
     Private Shared Function TextoPDF(vArquivo As String) As String
         Dim vTexto As New Text.StringBuilder
         Using vDoc As PdfDocument = PdfReader.Open(vArquivo, PdfDocumentOpenMode.Import)
@@ -160,6 +206,63 @@ Public Class FiscalTests
             Assert.Contains("(" & vPalavra & ")", vTexto)
         Next
         Assert.Contains("(" & vChave & ")", vTexto)
+    End Sub
+
+    ' A client without CPF/CNPJ, and a document without products, are refused before anything is
+    ' saved or sent.
+    <Fact>
+    Public Sub NFe_SemCPFOuSemProdutos_Recusada()
+        TestDb.Inicia()
+        Cadastros()
+        Dim f = SolviVo.My.MyProject.Forms.fEmissaoNFe
+        Abre(f)
+        Dim vAntes As Long = Le("Select Count(*) from dfec")
+
+        f.Limpa_Tela()
+        f.txtCodigoCliente.Text = "000952"
+        Executa(f, "Procura_DestinatarioCod")
+        Produto(f, "995001", "1")
+        Dim vMensagens = Respondendo(Sub() f.btnImprimir.PerformClick())
+        Assert.Contains(vMensagens, Function(m) m.Contains("Destinatário sem CPF/CNPJ válido."))
+
+        f.Limpa_Tela()
+        f.txtCodigoCliente.Text = "000951"
+        Executa(f, "Procura_DestinatarioCod")
+        vMensagens = Respondendo(Sub() f.btnImprimir.PerformClick())
+        Assert.Contains(vMensagens, Function(m) m.Contains("DF-e sem produtos."))
+
+        Assert.Equal(vAntes, Le("Select Count(*) from dfec"))
+    End Sub
+
+    ' The DF-e list shows the document; its status at SEFAZ is consulted, then it is cancelled:
+    ' the entry it made in the stock goes out again.
+    <Fact>
+    Public Sub ConsultaEmissao_ConsultaECancela_EstornaAEntrada()
+        TestDb.Inicia()
+        Relay()
+        Cadastros()
+        Dim vId As Integer = EntradaAutorizada("3")
+        Assert.Equal(103D, CDec(Le("Select EstQuantidade_000001 from produtos Where CodigoProduto = '995001'")))
+        Le("Update dfec Set Situacao = null Where Id = @p0", vId)
+        Dim vNumero As String = Le("Select NumeroDFe from dfec Where Id = @p0", vId)
+
+        Dim f = SolviVo.My.MyProject.Forms.fConsultaEmissao
+        Abre(f)
+        f.txtNumDFe.Text = vNumero
+        f.btnAtualizar.PerformClick()
+        Dim vLinha = f.grdEmissao.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("coleId").FormattedValue.ToString = vId.ToString)
+        f.grdEmissao.CurrentCell = vLinha.Cells("coleNumeroDFe")
+
+        f.btnSituacao.PerformClick()
+        Assert.Equal("00", Le("Select Situacao from dfec Where Id = @p0", vId))
+        Assert.Equal("100", Le("Select CodigoRetornoSEFAZ from dfec Where Id = @p0", vId))
+
+        Respondendo(Sub() f.btnCancelar.PerformClick())
+        Assert.Equal("02", Le("Select Situacao from dfec Where Id = @p0", vId))
+        Assert.Equal(100D, CDec(Le("Select EstQuantidade_000001 from produtos Where CodigoProduto = '995001'")))
+
+        f.btnSituacao.PerformClick()
+        Assert.Equal("101", Le("Select CodigoRetornoSEFAZ from dfec Where Id = @p0", vId))
     End Sub
 
 End Class
