@@ -500,4 +500,35 @@ Public Class EstoqueTests
         End Try
     End Sub
 
+    ' The minimum stock recalculated from the period's sales (10 sold in 10 days, 20 days of
+    ' cover gives 20), saved to the register and printed.
+    <Fact>
+    Public Sub Estoque_MinimoRecalculaGravaEImprime()
+        TestDb.Inicia()
+        NovoProduto("990014", 3, 0)
+        Le("Update produtos Set EstoqueMinimo = 0 Where CodigoProduto = '990014'")
+        Le("Delete from opinternai Where CodigoProduto = '990014'")
+        Le("Insert into opinternac (CodigoTipoOp, DataOperacao, CodigoLoja, Situacao) Values ('VND', Now(), '000001', '1')")
+        Le("Insert into opinternai (Id_Referencia, CodigoProduto, Quantidade) Values (Concat('OPC-', (Select max(Id) from opinternac)), '990014', 10)")
+        Dim vPDF As String = IO.Path.Combine(Funcoes.App_Path(), "Relatorios", "Produtos", "PDF2-EstoqueMinimo.PDF")
+        If IO.File.Exists(vPDF) Then IO.File.Delete(vPDF)
+
+        Dim f = SolviVo.My.MyProject.Forms.fEstoque
+        Abre(f)
+        f.btnAMinimo.PerformClick()
+        f.btnAbaRecalcular.PerformClick()
+        f.dtMinDataInicio.Value = Date.Today.AddDays(-9)
+        f.dtMinDataFinal.Value = Date.Today
+        f.txtDiasMin.Text = "20"
+        f.btnRecalcular.PerformClick()
+        Dim vLinha = f.grdMinimos.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("colbCodigoProduto").FormattedValue = "990014")
+        Assert.Equal(20.0, CDbl(vLinha.Cells("colbEstoqueMinimo").FormattedValue))
+
+        f.btnGravar.PerformClick()
+        Assert.Equal(20.0, CDbl(Le("Select EstoqueMinimo from produtos Where CodigoProduto = '990014'")))
+        f.btnRelMinimo.PerformClick()
+        Assert.True(IO.File.Exists(vPDF))
+        f.Close()
+    End Sub
+
 End Class
