@@ -204,9 +204,22 @@ Public Class AdminTests
         Le("Delete from vendametageral Where Data = @p0", vMes)
         Dim vVendedores As Integer = Le("Select count(*) From usuarios Where Vendedor = '1' and Ativo = '1'").Rows(0)(0)
 
+        Le("Delete from feriados Where Data >= @p0", vMes)
+
         Dim f = SolviVo.My.MyProject.Forms.fVendaMeta
         Abre(f)
         f.dtDataMes.Value = New Date(2031, 3, 15)
+        Assert.Equal("26", f.lblDiaUteis.Text)
+
+        ' A holiday on a Monday takes one working day off the month (31 days, 5 Sundays).
+        f.btnFeriado.PerformClick()
+        Dim vLinha As Integer = f.grdFeriados.Rows.Add()
+        f.grdFeriados.Rows(vLinha).Cells("colFData").Value = "10/03/2031"
+        f.grdFeriados.Rows(vLinha).Cells("colfDescricao").Value = "Feriado teste"
+        f.btnSalvarFer.PerformClick()
+        Assert.Equal("Feriado teste", Le("Select Descricao From feriados Where Data = @p0", New Date(2031, 3, 10)).Rows(0)(0))
+        Assert.Equal("25", f.lblDiaUteis.Text)
+        f.btnVoltarG.PerformClick()
         f.txtValor.Text = "10.000,00"
         f.btnDistribuir.PerformClick()
         Assert.Equal(vVendedores, f.grdVendaMeta.Rows.Count)
