@@ -283,6 +283,12 @@ Public Class AdminTests
             Threading.Thread.Sleep(20)
         End While
         Assert.True(vAlerta.IsDisposed)
+
+        ' The timed alert is modal and closes itself when its count reaches zero.
+        Dim vInicio As Date = Date.Now
+        mPNAlert.ShowAlert(2, "Aviso", "Fecha sozinho")
+        Assert.False(SolviVo.My.MyProject.Forms.PN_AlertTimer.Visible)
+        Assert.InRange((Date.Now - vInicio).TotalSeconds, 1, 5)
     End Sub
 
 End Class
