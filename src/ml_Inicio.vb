@@ -33,4 +33,11 @@ Public Class ml_Inicio
     Private Sub btnATarefas_Click(sender As Object, e As EventArgs) Handles btnATarefas.Click
         mForms.cForms.openChildForm(fAtividades)
     End Sub
+
+    ''' <summary>
+    ''' "Vendas" under Consultas: the operations (sales) query, as ml_Vendas opens it.
+    ''' </summary>
+    Private Sub IconButton2_Click(sender As Object, e As EventArgs) Handles IconButton2.Click
+        mForms.cForms.openChildForm(fConsultaOperacoes)
+    End Sub
 End Class
