@@ -275,7 +275,7 @@ Public Class AdminTests
     Public Sub Alerta_AbreEFechaSozinho()
         mPNAlert.ShowAlert("Teste de alerta", mPNAlert.PNAlertType.Success, "")
         Application.DoEvents()
-        Dim vAlerta = Application.OpenForms.OfType(Of PN_Alert).FirstOrDefault
+        Dim vAlerta = Application.OpenForms.OfType(Of PN_Alert).LastOrDefault
         Assert.NotNull(vAlerta)
         Dim vFim As Date = Date.Now.AddSeconds(10)
         While Not vAlerta.IsDisposed And Date.Now < vFim
