@@ -9,7 +9,7 @@ Partial Public Class fTerminal
         btnServidor.Visible = True
     End Sub
 
-    Private Sub btnServidor_Click(sender As Object, e As EventArgs)
+    Private Sub btnServidor_Click(sender As Object, e As EventArgs) Handles btnServidor.Click
         Dim db As MsgBoxResult
         Dim sr As String
 
@@ -67,7 +67,7 @@ Partial Public Class fTerminal
         End If
     End Sub
 
-    Private Sub lblSite_Click(sender As Object, e As EventArgs)
+    Private Sub lblSite_Click(sender As Object, e As EventArgs) Handles lblSite.Click
         Dim senha As String
         Dim sistema As String
         Me.Hide()
@@ -76,7 +76,7 @@ Partial Public Class fTerminal
         Process.Start("Http://www.vendor.example/Boletos.aspx?CNPJ=" & cFormat.Somente_Numero(vgEmpresaDados.CNPJ, "") & "&Sistema=" & sistema & "&Senha=" & senha)
     End Sub
 
-    Private Sub lblModoTeste_Click(sender As Object, e As EventArgs)
+    Private Sub lblModoTeste_Click(sender As Object, e As EventArgs) Handles lblModoTeste.Click
         Dim sr As String
         Dim senhaC As String
 

@@ -49,18 +49,6 @@ Partial Public Class fTerminal
         Application.Exit()
     End Sub
 
-    Private Sub btnServidor_Click_H(sender As Object, e As EventArgs) Handles btnServidor.Click
-        btnServidor_Click(sender, e)
-    End Sub
-
-    Private Sub lblSite_Click_H(sender As Object, e As EventArgs) Handles lblSite.Click
-        lblSite_Click(sender, e)
-    End Sub
-
-    Private Sub lblModoTeste_Click_H(sender As Object, e As EventArgs) Handles lblModoTeste.Click
-        lblModoTeste_Click(sender, e)
-    End Sub
-
     Private Sub btnProximoInicio_Click(sender As Object, e As EventArgs) Handles btnProximoInicio.Click
         Registra_Terminal()
     End Sub
