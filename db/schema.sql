@@ -789,6 +789,11 @@ CREATE TABLE IF NOT EXISTS osi (
   KEY (Id_Referencia)
 ) DEFAULT CHARSET=utf8mb4;
 
+-- The client flags fOSAdd shows (as sales defines them).
+ALTER TABLE clientes
+  ADD COLUMN IF NOT EXISTS BloquearCredito CHAR(1) DEFAULT '0',
+  ADD COLUMN IF NOT EXISTS SubstitutoTributario TINYINT DEFAULT 0;
+
 -- Maintenance (fManutencao): product and client columns only its imports write, the NCM list and the
 -- cash forecast its recoding touches.
 ALTER TABLE produtos
