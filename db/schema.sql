@@ -801,6 +801,9 @@ ALTER TABLE produtos
   ADD COLUMN IF NOT EXISTS Grupo_Z VARCHAR(10) NULL;
 ALTER TABLE clientes
   ADD COLUMN IF NOT EXISTS KeyDate DATETIME NULL;
+-- Pre-sales migrated from _pvendac keep 'Imp-' + ID_Chave here, so a rerun skips them.
+ALTER TABLE opinternac
+  ADD COLUMN IF NOT EXISTS ID_Referencia VARCHAR(60) NULL;
 CREATE TABLE IF NOT EXISTS ncm_lista (
   Id INT AUTO_INCREMENT PRIMARY KEY,
   Codigo VARCHAR(10),
