@@ -429,6 +429,7 @@ ALTER TABLE pedforni
   ADD COLUMN IF NOT EXISTS Subtotal DECIMAL(15,2) DEFAULT 0;
 
 -- Read by fOperacoesInt with the product (Select produtos.*, tributacaoicms.*).
+CREATE TABLE IF NOT EXISTS produtos (Id INT AUTO_INCREMENT PRIMARY KEY) DEFAULT CHARSET=utf8mb4;
 ALTER TABLE produtos
   ADD COLUMN IF NOT EXISTS CST_PISs VARCHAR(2);
 
