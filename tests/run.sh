@@ -9,7 +9,8 @@ log=$(mktemp)
 cd tests/SolviVo.Tests/bin/Debug/net48
 # A window manager inside the X server: Mono raises Form.Activated, where most forms load, only under one.
 LANG=pt_BR.UTF-8 MONO_IOMAP=all timeout 45m xvfb-run -a bash -c "matchbox-window-manager -use_titlebar no >/dev/null 2>&1 & sleep 1; \
-    mono '$pkgs/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe' SolviVo.Tests.dll -noshadow -parallel none -verbose" 2>&1 | tee "$log"
+    mono '$pkgs/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe' SolviVo.Tests.dll -noshadow -parallel none -verbose" > "$log" 2>&1 < /dev/null
+cat "$log"
 line=$(grep -E "Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+" "$log" | tail -1)
 total=$(sed -E 's/.*Total: ([0-9]+).*/\1/' <<<"$line"); errors=$(sed -E 's/.*Errors: ([0-9]+).*/\1/' <<<"$line")
 failed=$(sed -E 's/.*Failed: ([0-9]+).*/\1/' <<<"$line"); skipped=$(sed -E 's/.*Skipped: ([0-9]+).*/\1/' <<<"$line")
