@@ -109,9 +109,8 @@ Partial Public Class fOperacoesInt
         Next
 
         varNFCe.NFeTotalizador.ValorFrete = "0"
-        ' Multiplying by 1 forces a numeric conversion, so non-numeric text in the discount box
-        ' raises an error here.
-        varNFCe.NFeTotalizador.ValorDesconto = txtDescontoRS.Text * 1
+        ' An empty discount box (a sale with no discount) counts as no discount.
+        varNFCe.NFeTotalizador.ValorDesconto = If(IsNumeric(txtDescontoRS.Text), txtDescontoRS.Text * 1, 0)
         varNFCe.NFeTotalizador.ValorTotalNota = lblTotalLiquido.Text  'Valor total da NFe
 
         Return varNFCe

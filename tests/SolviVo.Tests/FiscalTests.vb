@@ -265,4 +265,40 @@ Public Class FiscalTests
         Assert.Equal("101", Le("Select CodigoRetornoSEFAZ from dfec Where Id = @p0", vId))
     End Sub
 
+    ' An NFC-e from the sale screen: the sale is saved and paid, the NFC-e authorised and its roll
+    ' receipt drawn with the products and the QR code.
+    <Fact>
+    Public Sub NFCe_DaVenda_AutorizadaComCupom()
+        TestDb.Inicia()
+        Relay()
+        Cadastros()
+        Dim f = SolviVo.My.MyProject.Forms.fOperacoesInt
+        Abre(f)
+        f.btnAVender.PerformClick()
+        Assert.Equal("NFC-e", f.btnImprimir.Text)
+        Digita(f.txtVendedor, "1")
+        DigitaCelula(f.grdProdutos, 0, "colbCodigoProduto", "995001")
+        DigitaCelula(f.grdProdutos, 1, "colbCodigoProduto", "995002")
+        Dim vUltimo As Integer = CInt(Le("Select IfNull(Max(Id), 0) from dfec"))
+
+        Dim vMensagens = Respondendo(Sub() f.btnImprimir.PerformClick())
+
+        Dim vId As Integer = CInt(Le("Select IfNull(Max(Id), 0) from dfec Where TipoDFe = 'NFCe'"))
+        Assert.True(vId > vUltimo, String.Join(" / ", vMensagens))
+        Assert.Equal("00", Le("Select Situacao from dfec Where Id = @p0", vId))
+        Assert.StartsWith("OPC-", CStr(Le("Select Id_Referencia from dfec Where Id = @p0", vId)))
+        Dim vChave As String = Le("Select ChaveDFe from dfec Where Id = @p0", vId)
+        Assert.Equal("65", vChave.Substring(20, 2))
+        Assert.True(DigitoOK(vChave))
+
+        Dim vNumero As String = Le("Select NumeroDFe from dfec Where Id = @p0", vId)
+        Dim vCupom = System.IO.Directory.GetFiles(Funcoes.App_Path() & "/PNConector/Conector/Arquivos", "NFCe-" & vNumero & "-*.pdf", System.IO.SearchOption.AllDirectories)
+        Assert.Single(vCupom)
+        Dim vTexto As String = TextoPDF(vCupom(0))
+        For Each vPalavra In {"Caneta", "Caderno", "15,40"}
+            Assert.Contains(vPalavra, vTexto)
+        Next
+        Assert.Contains("/Subtype/Image", System.IO.File.ReadAllText(vCupom(0), Text.Encoding.GetEncoding(1252)))
+    End Sub
+
 End Class
