@@ -125,20 +125,6 @@ ALTER TABLE usu_logus
   ADD COLUMN IF NOT EXISTS CodigoUtilizacao VARCHAR(60),
   ADD COLUMN IF NOT EXISTS Complemento TEXT;
 
--- Cash registers and payment forms (CodigoLoja '*' = every company).
-CREATE TABLE IF NOT EXISTS caixas (Id INT AUTO_INCREMENT PRIMARY KEY) DEFAULT CHARSET=utf8mb4;
-ALTER TABLE caixas
-  ADD COLUMN IF NOT EXISTS CodigoLoja VARCHAR(6),
-  ADD COLUMN IF NOT EXISTS CodigoCaixa VARCHAR(3),
-  ADD COLUMN IF NOT EXISTS Descricao VARCHAR(60),
-  ADD COLUMN IF NOT EXISTS Valor DECIMAL(15,2) DEFAULT 0,
-  ADD COLUMN IF NOT EXISTS UltimaAtualizacao DATETIME NULL;
-
-CREATE TABLE IF NOT EXISTS pagamentos_formas (Id INT AUTO_INCREMENT PRIMARY KEY) DEFAULT CHARSET=utf8mb4;
-ALTER TABLE pagamentos_formas
-  ADD COLUMN IF NOT EXISTS CodigoPagamento VARCHAR(10),
-  ADD COLUMN IF NOT EXISTS Descricao VARCHAR(60);
-
 -- The landing page (fBodyFinanceiro, and the hidden fConsultaOperacoes it fills from) reads these.
 CREATE TABLE IF NOT EXISTS clientes (Id INT AUTO_INCREMENT PRIMARY KEY) DEFAULT CHARSET=utf8mb4;
 ALTER TABLE clientes
@@ -149,18 +135,6 @@ ALTER TABLE clientes
   ADD COLUMN IF NOT EXISTS Telefone VARCHAR(20),
   ADD COLUMN IF NOT EXISTS Endereco VARCHAR(100),
   ADD COLUMN IF NOT EXISTS Ativo CHAR(1) DEFAULT '1';
-
-CREATE TABLE IF NOT EXISTS contas_rp (Id INT AUTO_INCREMENT PRIMARY KEY) DEFAULT CHARSET=utf8mb4;
-ALTER TABLE contas_rp
-  ADD COLUMN IF NOT EXISTS Empresa VARCHAR(6) NULL,
-  ADD COLUMN IF NOT EXISTS CodigoParticipante VARCHAR(6),
-  ADD COLUMN IF NOT EXISTS TipoRP CHAR(1),
-  ADD COLUMN IF NOT EXISTS Vencimento DATETIME,
-  ADD COLUMN IF NOT EXISTS Situacao CHAR(2) DEFAULT '00',
-  ADD COLUMN IF NOT EXISTS ValorParcela DECIMAL(15,2) DEFAULT 0,
-  ADD COLUMN IF NOT EXISTS ValorRecebido DECIMAL(15,2) DEFAULT 0,
-  ADD COLUMN IF NOT EXISTS CPlanoContas VARCHAR(20),
-  ADD COLUMN IF NOT EXISTS DataPagamento DATETIME NULL;
 
 CREATE TABLE IF NOT EXISTS opinternac (Id INT AUTO_INCREMENT PRIMARY KEY) DEFAULT CHARSET=utf8mb4;
 ALTER TABLE opinternac
@@ -185,13 +159,6 @@ ALTER TABLE opinternai
   ADD COLUMN IF NOT EXISTS CodigoTecnico VARCHAR(3),
   ADD COLUMN IF NOT EXISTS Subtotal DECIMAL(15,2) DEFAULT 0,
   ADD COLUMN IF NOT EXISTS ItemAdicional INT DEFAULT 0;
-
-CREATE TABLE IF NOT EXISTS produtos (Id INT AUTO_INCREMENT PRIMARY KEY) DEFAULT CHARSET=utf8mb4;
-ALTER TABLE produtos
-  ADD COLUMN IF NOT EXISTS CodigoProduto VARCHAR(20),
-  ADD COLUMN IF NOT EXISTS Grupo VARCHAR(20),
-  ADD COLUMN IF NOT EXISTS TipoItem VARCHAR(2) DEFAULT '00',
-  ADD COLUMN IF NOT EXISTS Ativo INT DEFAULT 1;
 
 
 -- admin (issue 5)
@@ -224,6 +191,130 @@ ALTER TABLE tarefa_cartao
   ADD COLUMN IF NOT EXISTS Titulo VARCHAR(100) DEFAULT '',
   ADD COLUMN IF NOT EXISTS Descricao TEXT;
 
+-- Screens and functions that cUsuario.Usuario_Acesso checks, so fUsuarios lists them from the first start
+-- (Usuario_Acesso registers the same rows on first use; ValorPadrao 0 = denied until granted).
+INSERT INTO usu_telas (NomeTela)
+  SELECT t.NomeTela FROM (
+    SELECT 'Cadastro da Empresa' AS NomeTela
+    UNION ALL SELECT 'Cadastro de Clientes / Fornecedores'
+    UNION ALL SELECT 'Cadastro de Produtos'
+    UNION ALL SELECT 'Cadastro de Usuários'
+    UNION ALL SELECT 'Configurações'
+    UNION ALL SELECT 'Consulta Compras'
+    UNION ALL SELECT 'Consulta Contas Pagar'
+    UNION ALL SELECT 'Consulta Contas Receber'
+    UNION ALL SELECT 'Consulta Estoque'
+    UNION ALL SELECT 'Consulta Operações'
+    UNION ALL SELECT 'Consulta Pedidos'
+    UNION ALL SELECT 'Consulta de DF-e''s'
+    UNION ALL SELECT 'Consulta de O.S.'
+    UNION ALL SELECT 'Contas Pagar'
+    UNION ALL SELECT 'Contas Receber'
+    UNION ALL SELECT 'Demonstrativo de Caixa'
+    UNION ALL SELECT 'Emissão de NF-e'
+    UNION ALL SELECT 'Estoque - Inventários'
+    UNION ALL SELECT 'Etiquetas'
+    UNION ALL SELECT 'Faturamento de O.S.'
+    UNION ALL SELECT 'Lançamento de Compras'
+    UNION ALL SELECT 'Operações Internas'
+    UNION ALL SELECT 'Pedidos com Fornecedor'
+    UNION ALL SELECT 'Tarefas / atividades'
+  ) t WHERE NOT EXISTS (SELECT 1 FROM usu_telas u WHERE u.NomeTela = t.NomeTela);
+INSERT INTO usu_funcoes (TelaId, CodigoFuncao, Descricao, ValorPadrao)
+  SELECT u.Id, f.Codigo, f.Codigo, '0' FROM (
+    SELECT 'Cadastro da Empresa' AS NomeTela, 'Clientes.Acessar' AS Codigo
+    UNION ALL SELECT 'Cadastro da Empresa', 'Empresa.Ativo.Atualizar'
+    UNION ALL SELECT 'Cadastro da Empresa', 'Empresa.DadosBasicos.Atualizar'
+    UNION ALL SELECT 'Cadastro da Empresa', 'Empresa.Incluir'
+    UNION ALL SELECT 'Cadastro de Clientes / Fornecedores', 'Clientes.Acessar'
+    UNION ALL SELECT 'Cadastro de Clientes / Fornecedores', 'Clientes.Ativo.Atualizar'
+    UNION ALL SELECT 'Cadastro de Clientes / Fornecedores', 'Clientes.Credito.Atualizar'
+    UNION ALL SELECT 'Cadastro de Clientes / Fornecedores', 'Clientes.DadosBasicos.Atualizar'
+    UNION ALL SELECT 'Cadastro de Clientes / Fornecedores', 'Clientes.Incluir'
+    UNION ALL SELECT 'Cadastro de Produtos', 'ProdCad.Acessar'
+    UNION ALL SELECT 'Cadastro de Produtos', 'Produtos.Custo.Alterar'
+    UNION ALL SELECT 'Cadastro de Produtos', 'Produtos.Descricao.Alterar'
+    UNION ALL SELECT 'Cadastro de Produtos', 'Produtos.Fiscal.Alterar'
+    UNION ALL SELECT 'Cadastro de Produtos', 'Produtos.Grupos.Alterar'
+    UNION ALL SELECT 'Cadastro de Produtos', 'Produtos.Inativar'
+    UNION ALL SELECT 'Cadastro de Produtos', 'Produtos.Incluir'
+    UNION ALL SELECT 'Cadastro de Produtos', 'Produtos.Observacao.Alterar'
+    UNION ALL SELECT 'Cadastro de Produtos', 'Produtos.PrecoVenda.Alterar'
+    UNION ALL SELECT 'Cadastro de Produtos', 'Produtos.Promocao'
+    UNION ALL SELECT 'Cadastro de Usuários', 'Usuarios.Acessar'
+    UNION ALL SELECT 'Configurações', 'Config.Acessar'
+    UNION ALL SELECT 'Consulta Compras', 'Compras.Fornec.Consultar'
+    UNION ALL SELECT 'Consulta Contas Pagar', 'CtasPag.Acessar'
+    UNION ALL SELECT 'Consulta Contas Pagar', 'CtasPag.Liquidar'
+    UNION ALL SELECT 'Consulta Contas Receber', 'CtasRec.Acessar'
+    UNION ALL SELECT 'Consulta Estoque', 'Produtos.Estoque.Zerar'
+    UNION ALL SELECT 'Consulta Estoque', 'Produtos.EstornarBaixa'
+    UNION ALL SELECT 'Consulta Operações', 'OpInternas.Cancelar'
+    UNION ALL SELECT 'Consulta Operações', 'OpInternas.Consultar'
+    UNION ALL SELECT 'Consulta Pedidos', 'Pedidos.Fornec.AlterarStatus'
+    UNION ALL SELECT 'Consulta Pedidos', 'Pedidos.Fornec.Consultar'
+    UNION ALL SELECT 'Consulta Pedidos', 'Pedidos.Fornec.Editar'
+    UNION ALL SELECT 'Consulta de DF-e''s', 'DFe.Cancelar'
+    UNION ALL SELECT 'Consulta de O.S.', 'Clientes.Ativo.Atualizar'
+    UNION ALL SELECT 'Consulta de O.S.', 'Clientes.Credito.Atualizar'
+    UNION ALL SELECT 'Consulta de O.S.', 'Clientes.DadosBasicos.Atualizar'
+    UNION ALL SELECT 'Consulta de O.S.', 'Clientes.Incluir'
+    UNION ALL SELECT 'Consulta de O.S.', 'OServicos.Cancelar'
+    UNION ALL SELECT 'Contas Pagar', 'CtasPag.Acessar'
+    UNION ALL SELECT 'Contas Pagar', 'CtasPag.CaixaLiquidar.Alterar'
+    UNION ALL SELECT 'Contas Pagar', 'CtasPag.CentroCusto.Alterar'
+    UNION ALL SELECT 'Contas Pagar', 'CtasPag.DataPgt.Alterar'
+    UNION ALL SELECT 'Contas Pagar', 'CtasPag.Documento.Alterar'
+    UNION ALL SELECT 'Contas Pagar', 'CtasPag.Excluir'
+    UNION ALL SELECT 'Contas Pagar', 'CtasPag.FormaPgt.Alterar'
+    UNION ALL SELECT 'Contas Pagar', 'CtasPag.Historico.Acessar'
+    UNION ALL SELECT 'Contas Pagar', 'CtasPag.Incluir'
+    UNION ALL SELECT 'Contas Pagar', 'CtasPag.Liquidar'
+    UNION ALL SELECT 'Contas Pagar', 'CtasPag.Observacao.Alterar'
+    UNION ALL SELECT 'Contas Pagar', 'CtasPag.Pagamento.Desfazer'
+    UNION ALL SELECT 'Contas Pagar', 'CtasPag.PlanoContas.Alterar'
+    UNION ALL SELECT 'Contas Pagar', 'CtasPag.Valor.Alterar'
+    UNION ALL SELECT 'Contas Pagar', 'CtasPag.Vencimento.Alterar'
+    UNION ALL SELECT 'Contas Receber', 'CtasRec.Acessar'
+    UNION ALL SELECT 'Contas Receber', 'CtasRec.CentroCusto.Alterar'
+    UNION ALL SELECT 'Contas Receber', 'CtasRec.Documento.Alterar'
+    UNION ALL SELECT 'Contas Receber', 'CtasRec.Excluir'
+    UNION ALL SELECT 'Contas Receber', 'CtasRec.Incluir'
+    UNION ALL SELECT 'Contas Receber', 'CtasRec.Liquidar'
+    UNION ALL SELECT 'Contas Receber', 'CtasRec.Observacao.Alterar'
+    UNION ALL SELECT 'Contas Receber', 'CtasRec.Pagamento.Desfazer'
+    UNION ALL SELECT 'Contas Receber', 'CtasRec.PlanoContas.Alterar'
+    UNION ALL SELECT 'Contas Receber', 'CtasRec.TipoCob.Alterar'
+    UNION ALL SELECT 'Contas Receber', 'CtasRec.Valor.Alterar'
+    UNION ALL SELECT 'Contas Receber', 'CtasRec.Vencimento.Alterar'
+    UNION ALL SELECT 'Demonstrativo de Caixa', 'CaixaDemonstrativo.Excluir'
+    UNION ALL SELECT 'Demonstrativo de Caixa', 'DemonstCaixa.AcessarTela'
+    UNION ALL SELECT 'Emissão de NF-e', 'EmissaoNFe.Acessar'
+    UNION ALL SELECT 'Estoque - Inventários', 'Produtos.EstornarBaixa'
+    UNION ALL SELECT 'Etiquetas', 'Clientes.Ativo.Atualizar'
+    UNION ALL SELECT 'Etiquetas', 'Clientes.Credito.Atualizar'
+    UNION ALL SELECT 'Etiquetas', 'Clientes.DadosBasicos.Atualizar'
+    UNION ALL SELECT 'Etiquetas', 'Clientes.Incluir'
+    UNION ALL SELECT 'Faturamento de O.S.', 'Clientes.Ativo.Atualizar'
+    UNION ALL SELECT 'Faturamento de O.S.', 'Clientes.Credito.Atualizar'
+    UNION ALL SELECT 'Faturamento de O.S.', 'Clientes.DadosBasicos.Atualizar'
+    UNION ALL SELECT 'Faturamento de O.S.', 'Clientes.Incluir'
+    UNION ALL SELECT 'Faturamento de O.S.', 'Pgto.Dinheiro'
+    UNION ALL SELECT 'Lançamento de Compras', 'Compras.Fornec.Incluir'
+    UNION ALL SELECT 'Lançamento de Compras', 'ComprasAdd.Incluir'
+    UNION ALL SELECT 'Operações Internas', 'DescontoSuperior'
+    UNION ALL SELECT 'Operações Internas', 'NFCe-Impressao'
+    UNION ALL SELECT 'Operações Internas', 'OpInternas.Estornar'
+    UNION ALL SELECT 'Operações Internas', 'OpInternas.Incluir'
+    UNION ALL SELECT 'Pedidos com Fornecedor', 'Pedidos.Fornec.Incluir'
+    UNION ALL SELECT 'Tarefas / atividades', 'Tarefas.Aberta'
+    UNION ALL SELECT 'Tarefas / atividades', 'Tarefas.Excluída'
+    UNION ALL SELECT 'Tarefas / atividades', 'Tarefas.Executada'
+    UNION ALL SELECT 'Tarefas / atividades', 'Tarefas.Negada'
+    UNION ALL SELECT 'Tarefas / atividades', 'Tarefas.Negociação'
+  ) f JOIN usu_telas u ON u.NomeTela = f.NomeTela
+  WHERE NOT EXISTS (SELECT 1 FROM usu_funcoes x WHERE x.TelaId = u.Id AND x.CodigoFuncao = f.Codigo);
+
 
 -- ===== shared helpers and look-ups (issue 3) =====
 -- Code/description tables edited by fCadastroSimples and searched through pGeral.
@@ -254,6 +345,92 @@ CREATE INDEX IF NOT EXISTS ix_centrocusto_codigo ON centrocusto (Codigo);
 
 
 -- ===== sales and clients (issue 6) =====
+-- Clients and suppliers (fClientesCad, fConsultaClientes; Codigo = Id in 6 digits, CPF stored formatted).
+ALTER TABLE clientes
+  ADD COLUMN IF NOT EXISTS BloquearCredito CHAR(1) DEFAULT '0',
+  ADD COLUMN IF NOT EXISTS SubstitutoTributario TINYINT DEFAULT 0,
+  ADD COLUMN IF NOT EXISTS ContribuinteICMS CHAR(1) DEFAULT '',
+  ADD COLUMN IF NOT EXISTS InscricaoEstadual VARCHAR(20),
+  ADD COLUMN IF NOT EXISTS Numero VARCHAR(10),
+  ADD COLUMN IF NOT EXISTS Complemento VARCHAR(60),
+  ADD COLUMN IF NOT EXISTS Bairro VARCHAR(60),
+  ADD COLUMN IF NOT EXISTS CEP VARCHAR(10),
+  ADD COLUMN IF NOT EXISTS CodigoMunicipio VARCHAR(20),
+  ADD COLUMN IF NOT EXISTS Municipio VARCHAR(60),
+  ADD COLUMN IF NOT EXISTS UF CHAR(2),
+  ADD COLUMN IF NOT EXISTS DataNascimento DATE NULL,
+  ADD COLUMN IF NOT EXISTS E_mail VARCHAR(100),
+  ADD COLUMN IF NOT EXISTS Grupo VARCHAR(20) NULL,
+  ADD COLUMN IF NOT EXISTS TermoLGPD CHAR(1) DEFAULT '-',
+  ADD COLUMN IF NOT EXISTS LimiteCredito DECIMAL(15,2) NULL,
+  ADD COLUMN IF NOT EXISTS Profissao VARCHAR(20) NULL,
+  ADD COLUMN IF NOT EXISTS CodigoEsporte VARCHAR(20) NULL,
+  ADD COLUMN IF NOT EXISTS Observacao TEXT,
+  ADD COLUMN IF NOT EXISTS DataCadastro DATETIME NULL,
+  ADD COLUMN IF NOT EXISTS UltimaVenda DATETIME NULL;
+
+-- A client's contacts: CodigoCliente is clientes.Id, Item the grid position from 0.
+CREATE TABLE IF NOT EXISTS clientes_contatos (Id INT AUTO_INCREMENT PRIMARY KEY) DEFAULT CHARSET=utf8mb4;
+ALTER TABLE clientes_contatos
+  ADD COLUMN IF NOT EXISTS CodigoCliente VARCHAR(10),
+  ADD COLUMN IF NOT EXISTS Item INT DEFAULT 0,
+  ADD COLUMN IF NOT EXISTS Nome VARCHAR(100),
+  ADD COLUMN IF NOT EXISTS Relacao VARCHAR(60),
+  ADD COLUMN IF NOT EXISTS DataNascimento DATE NULL,
+  ADD COLUMN IF NOT EXISTS Telefone VARCHAR(20),
+  ADD COLUMN IF NOT EXISTS Email VARCHAR(100);
+
+CREATE TABLE IF NOT EXISTS clientes_grupos (Id INT AUTO_INCREMENT PRIMARY KEY) DEFAULT CHARSET=utf8mb4;
+ALTER TABLE clientes_grupos
+  ADD COLUMN IF NOT EXISTS Codigo VARCHAR(20) NOT NULL DEFAULT '',
+  ADD COLUMN IF NOT EXISTS Descricao VARCHAR(100) NOT NULL DEFAULT '';
+
+-- Internal operations (fOperacoesInt): PRE, ORC, VDR, VND, EST; items keyed 'OPC-<id>' + Item.
+ALTER TABLE opinternac
+  ADD COLUMN IF NOT EXISTS CodigoLoja VARCHAR(6),
+  ADD COLUMN IF NOT EXISTS PossuiProdutos TINYINT DEFAULT 0,
+  ADD COLUMN IF NOT EXISTS DataCancelamento DATETIME NULL;
+
+ALTER TABLE opinternai
+  ADD COLUMN IF NOT EXISTS ProdutoServico CHAR(1) DEFAULT 'P',
+  ADD COLUMN IF NOT EXISTS Item INT DEFAULT 0,
+  ADD COLUMN IF NOT EXISTS DescricaoProduto VARCHAR(150),
+  ADD COLUMN IF NOT EXISTS Unidade VARCHAR(6),
+  ADD COLUMN IF NOT EXISTS Quantidade DECIMAL(15,3) DEFAULT 0,
+  ADD COLUMN IF NOT EXISTS ValorUnitario DECIMAL(15,2) DEFAULT 0,
+  ADD COLUMN IF NOT EXISTS Desconto_Perc DECIMAL(15,2) DEFAULT 0,
+  ADD COLUMN IF NOT EXISTS Retorno DECIMAL(15,3) NULL;
+
+-- Supplier orders (fPedidosForn, fConsultaPedidos): Situacao E/A/R/C; items keyed 'PDC-<id>' + Item.
+CREATE TABLE IF NOT EXISTS pedfornc (Id INT AUTO_INCREMENT PRIMARY KEY) DEFAULT CHARSET=utf8mb4;
+ALTER TABLE pedfornc
+  ADD COLUMN IF NOT EXISTS Situacao CHAR(1) DEFAULT 'E',
+  ADD COLUMN IF NOT EXISTS CodigoLoja VARCHAR(6),
+  ADD COLUMN IF NOT EXISTS CodigoFornecedor VARCHAR(6),
+  ADD COLUMN IF NOT EXISTS NomeRepresentante VARCHAR(100),
+  ADD COLUMN IF NOT EXISTS CondicaoPagamento VARCHAR(100),
+  ADD COLUMN IF NOT EXISTS DataPedido DATETIME,
+  ADD COLUMN IF NOT EXISTS PrevisaoEntrega DATETIME NULL,
+  ADD COLUMN IF NOT EXISTS ValorFrete DECIMAL(15,2) DEFAULT 0,
+  ADD COLUMN IF NOT EXISTS TotalProdutos DECIMAL(15,2) DEFAULT 0,
+  ADD COLUMN IF NOT EXISTS TotalPedido DECIMAL(15,2) DEFAULT 0,
+  ADD COLUMN IF NOT EXISTS Observacao TEXT;
+
+CREATE TABLE IF NOT EXISTS pedforni (Id INT AUTO_INCREMENT PRIMARY KEY) DEFAULT CHARSET=utf8mb4;
+ALTER TABLE pedforni
+  ADD COLUMN IF NOT EXISTS Id_Referencia VARCHAR(40),
+  ADD COLUMN IF NOT EXISTS DataPedido DATETIME,
+  ADD COLUMN IF NOT EXISTS PrevisaoEntrega DATETIME NULL,
+  ADD COLUMN IF NOT EXISTS Item INT DEFAULT 0,
+  ADD COLUMN IF NOT EXISTS CodigoProduto VARCHAR(20),
+  ADD COLUMN IF NOT EXISTS Quantidade DECIMAL(15,3) DEFAULT 0,
+  ADD COLUMN IF NOT EXISTS ValorUnitario DECIMAL(15,2) DEFAULT 0,
+  ADD COLUMN IF NOT EXISTS DescontoPerc DECIMAL(15,2) DEFAULT 0,
+  ADD COLUMN IF NOT EXISTS Subtotal DECIMAL(15,2) DEFAULT 0;
+
+-- Read by fOperacoesInt with the product (Select produtos.*, tributacaoicms.*).
+ALTER TABLE produtos
+  ADD COLUMN IF NOT EXISTS CST_PISs VARCHAR(2);
 
 
 -- ===== payments, till and cash (issue 7) =====
@@ -645,9 +822,22 @@ ALTER TABLE fiscali
   ADD COLUMN IF NOT EXISTS ValorIPI DECIMAL(15,3) NULL,
   ADD COLUMN IF NOT EXISTS ValorFrete DECIMAL(15,3) NULL;
 INSERT INTO tributacaoicms (DescricaoICMS, Ordem, cstICMS) SELECT 'Tributado integralmente', 1, '00' FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM tributacaoicms);
+-- The tax group fProdutosS21 stores in produtos.GrupoF (Raldevel.Compativel = 1).
+INSERT INTO grupo_fiscal (Codigo, Descricao) SELECT '001', 'Tributado integralmente' FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM grupo_fiscal);
 
 
 
+-- A supplier is created in clientes by purchase entry from its NF-e (fComprasAdd.Grava_Registro).
+ALTER TABLE clientes
+  ADD COLUMN IF NOT EXISTS Numero VARCHAR(20),
+  ADD COLUMN IF NOT EXISTS Complemento VARCHAR(100),
+  ADD COLUMN IF NOT EXISTS Bairro VARCHAR(100),
+  ADD COLUMN IF NOT EXISTS Municipio VARCHAR(100),
+  ADD COLUMN IF NOT EXISTS UF VARCHAR(2),
+  ADD COLUMN IF NOT EXISTS CEP VARCHAR(10),
+  ADD COLUMN IF NOT EXISTS InscricaoMunicipal VARCHAR(20),
+  ADD COLUMN IF NOT EXISTS InscricaoEstadual VARCHAR(20),
+  ADD COLUMN IF NOT EXISTS E_mail VARCHAR(100);
 -- Stock locations: every store is a column EstQuantidade_<empresas.Codigo>; the look-ups show
 -- ApelidoPasta. 000001 is the shop, 000002 the warehouse that purchase entry posts to.
 ALTER TABLE empresas ALTER COLUMN ApelidoPasta SET DEFAULT 'Loja';
@@ -685,6 +875,11 @@ CREATE TABLE IF NOT EXISTS osi (
   KEY (Id_Referencia)
 ) DEFAULT CHARSET=utf8mb4;
 
+-- The client flags fOSAdd shows (as sales defines them).
+ALTER TABLE clientes
+  ADD COLUMN IF NOT EXISTS BloquearCredito CHAR(1) DEFAULT '0',
+  ADD COLUMN IF NOT EXISTS SubstitutoTributario TINYINT DEFAULT 0;
+
 -- Maintenance (fManutencao): product and client columns only its imports write, the NCM list and the
 -- cash forecast its recoding touches.
 ALTER TABLE produtos
@@ -692,6 +887,9 @@ ALTER TABLE produtos
   ADD COLUMN IF NOT EXISTS Grupo_Z VARCHAR(10) NULL;
 ALTER TABLE clientes
   ADD COLUMN IF NOT EXISTS KeyDate DATETIME NULL;
+-- Pre-sales migrated from _pvendac keep 'Imp-' + ID_Chave here, so a rerun skips them.
+ALTER TABLE opinternac
+  ADD COLUMN IF NOT EXISTS ID_Referencia VARCHAR(60) NULL;
 CREATE TABLE IF NOT EXISTS ncm_lista (
   Id INT AUTO_INCREMENT PRIMARY KEY,
   Codigo VARCHAR(10),
@@ -954,35 +1152,23 @@ VALUES (1, '000001', '1', '11.222.333/0001-81', 'Empresa Modelo Ltda', 'Empresa 
         '(85) 3333-0000', '60000-000', 'Rua Principal', '100', 'Centro', 'Fortaleza', 'CE', '1', '4', '');
 
 -- A few municipalities: Codigo = 4 characters + cFuncoes.Cripto(IBGE code).
-INSERT IGNORE INTO nfe_municipios (Id, Codigo, Nome, SiglaUF, NomeUF) VALUES
-  (1, '2300Vn1Mdq7', 'Fortaleza', 'CE', 'Ceará'),
-  (2, '2200Vm2JZq8', 'Teresina', 'PI', 'Piauí'),
-  (3, '3500Wp6IcqF', 'São Paulo', 'SP', 'São Paulo'),
-  (4, '3300Wn1MevE', 'Rio de Janeiro', 'RJ', 'Rio de Janeiro'),
-  (5, '4200Xm2Ofq9', 'São José', 'SC', 'Santa Catarina');
+INSERT INTO nfe_municipios (Codigo, Nome, SiglaUF, NomeUF)
+  SELECT * FROM (SELECT '2300Vn1Mdq7' a, 'Fortaleza' b, 'CE' c, 'Ceará' d UNION ALL SELECT '2200Vm2JZq8', 'Teresina', 'PI', 'Piauí'
+    UNION ALL SELECT '3500Wp6IcqF', 'São Paulo', 'SP', 'São Paulo' UNION ALL SELECT '3300Wn1MevE', 'Rio de Janeiro', 'RJ', 'Rio de Janeiro'
+    UNION ALL SELECT '4200Xm2Ofq9', 'São José', 'SC', 'Santa Catarina') t
+  WHERE NOT EXISTS (SELECT 1 FROM nfe_municipios m WHERE m.SiglaUF = t.c AND m.Nome = t.b);
 
 -- Settings read on the first screens (Config_VeltaTia2 adds the others with their defaults).
-INSERT IGNORE INTO configpn (Id, N_Terminal, Codigo, Valor) VALUES
-  (1, '*', 'CtasRec.porLoja', '0'),
-  (2, '*', 'CtasRP.porLoja', '0'),
-  (3, '001', 'CaixaPDV.CxPadrao', '001');
+INSERT INTO configpn (N_Terminal, Codigo, Valor)
+  SELECT * FROM (SELECT '*' a, 'CtasRec.porLoja' b, '0' c UNION ALL SELECT '*', 'CtasRP.porLoja', '0'
+    UNION ALL SELECT '001', 'CaixaPDV.CxPadrao', '001') t
+  WHERE NOT EXISTS (SELECT 1 FROM configpn k WHERE k.N_Terminal = t.a AND k.Codigo = t.b);
 
 -- The administrator: code 001, password admin (Senha = cFuncoes.Cripto("admin")).
 INSERT IGNORE INTO usu_grupos (Id, Grupo) VALUES (1, 'Administração'), (2, 'Vendas'), (3, 'Técnicos');
-INSERT IGNORE INTO usuarios (Id, Codigo, Nome, Senha, Setor, Administrador, Grupo, Ativo, Vendedor, DataCadastro)
-VALUES (1, '001', 'Administrador', '3Nn0M', 'Administração', '1', '1', '1', '1', NOW());
-
-INSERT IGNORE INTO caixas (Id, CodigoLoja, CodigoCaixa, Descricao, Valor) VALUES
-  (1, '*', '001', 'Caixa 001', 0);
-
-INSERT IGNORE INTO pagamentos_formas (Id, CodigoPagamento, Descricao) VALUES
-  (1, 'Din', 'Dinheiro'),
-  (2, 'Crt', 'Cartão'),
-  (3, 'TEF', 'Cartão TEF'),
-  (4, 'PIX', 'PIX'),
-  (5, 'Dep', 'Depósito bancário'),
-  (6, 'Prz', 'A prazo'),
-  (7, 'Vale', 'Vale');
+INSERT INTO usuarios (Codigo, Nome, Senha, Setor, Administrador, Grupo, Ativo, Vendedor, DataCadastro)
+  SELECT '001', 'Administrador', '3Nn0M', 'Administração', '1', '1', '1', '1', NOW() FROM DUAL
+  WHERE NOT EXISTS (SELECT 1 FROM usuarios WHERE Codigo = '001');
 
 -- ===== database user that cBancoDados.OpenBD uses by default =====
 -- With no BDLogin in Veltatia.ini, OpenBD logs on as usuario_bd with its built-in password.

@@ -1,3 +1,4 @@
+Imports System.Reflection
 Imports MySql.Data.MySqlClient
 
 ''' <summary>
@@ -5,6 +6,17 @@ Imports MySql.Data.MySqlClient
 ''' fPagamentos, fCaixaPagamentos, fDemonstrativoCaixa, the TEF stand-in, ml_Recargas.
 ''' </summary>
 Public Class CaixaTests
+
+    ' Under Xvfb with no window manager no window is activated; the screens that load on Activated
+    ' get the event here as a window manager would raise it.
+    Private Shared Sub Abre(f As Form)
+        f.Show()
+        Application.DoEvents()
+        If Not Form.ActiveForm Is f Then
+            GetType(Form).GetMethod("OnActivated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {EventArgs.Empty})
+        End If
+        Application.DoEvents()
+    End Sub
 
     Private Shared Function Le(vSql As String, ParamArray vValores() As Object) As DataTable
         Dim vCmd As New MySqlCommand(vSql, vgADOComLoc.vADOComLoc)
@@ -40,8 +52,7 @@ Public Class CaixaTests
         f.lblTipoES.Text = "E"
         f.lblDocOrigem.Text = ""
         f.lblVendedor.Text = ""
-        f.Show()
-        Application.DoEvents()
+        Abre(f)
         Return f
     End Function
 
@@ -74,26 +85,27 @@ Public Class CaixaTests
 
         Dim vPag = Le("Select CodigoPagamento, Valor, TipoES from pagamentos Where Id_Referencia = @p0 Order by CodigoPagamento", vRef)
         Assert.Equal(2, vPag.Rows.Count)
-        Assert.Equal("Din", vPag.Rows(0)("CodigoPagamento"))
-        Assert.Equal(50D, vPag.Rows(0)("Valor"))
-        Assert.Equal("Prz", vPag.Rows(1)("CodigoPagamento"))
-        Assert.Equal(50D, vPag.Rows(1)("Valor"))
+        Assert.Equal("Din", CStr(vPag.Rows(0)("CodigoPagamento")))
+        Assert.Equal(50D, CDec(vPag.Rows(0)("Valor")))
+        Assert.Equal("Prz", CStr(vPag.Rows(1)("CodigoPagamento")))
+        Assert.Equal(50D, CDec(vPag.Rows(1)("Valor")))
         Dim vContas = Le("Select ValorParcela, Parcela, TotalParcelas, TipoRP from contas_rp Where Id_Referencia = @p0 Order by Parcela", vRef)
         Assert.Equal(2, vContas.Rows.Count)
-        Assert.Equal(25D, vContas.Rows(0)("ValorParcela"))
-        Assert.Equal(25D, vContas.Rows(1)("ValorParcela"))
-        Assert.Equal("R", vContas.Rows(1)("TipoRP"))
-        Assert.Equal(50D, Le("Select Valor from caixa_demonstrativo Where ID_Referencia = @p0", vRef).Rows(0)(0))
+        Assert.Equal(25D, CDec(vContas.Rows(0)("ValorParcela")))
+        Assert.Equal(25D, CDec(vContas.Rows(1)("ValorParcela")))
+        Assert.Equal("R", CStr(vContas.Rows(1)("TipoRP")))
+        Assert.Equal(50D, CDec(Le("Select Valor from caixa_demonstrativo Where ID_Referencia = @p0", vRef).Rows(0)(0)))
         Assert.Equal(vSaldo + 50D, SaldoCaixa("001"))
     End Sub
 
     ' No change is given on a card: a card payment above what is owed is refused, and three
-    ' instalments split the cents onto the last one.
+    ' instalments split the cents onto the last one. With no PIX bank set, PIX is confirmed by hand.
     <Fact>
     Public Sub Pagamento_CartaoAcimaDoDevido_Recusado_ParcelasFechamOTotal()
         TestDb.Inicia()
         Cliente("000901", "Cliente Caixa")
         mBDRaldevel.Config_VeltaTia2("Pagamentos.Prazo", "1", False, True)
+        mBDRaldevel.Config_VeltaTia2("Pagamentos.PIX", "1", False, True)
         Dim f = AbrePagamentos("100,00")
 
         f.btnACartaoC.PerformClick()
@@ -107,8 +119,14 @@ Public Class CaixaTests
         f.txtParcelas.Text = "3"
         f.btnGerar.PerformClick()
         Assert.Equal(3, f.grdContasInc.Rows.Count)
-        Assert.Equal("33,34", f.grdContasInc.Rows(2).Cells("cValor").FormattedValue)
+        Assert.Equal("33,34", f.grdContasInc.Rows(2).Cells("cValor").FormattedValue.ToString)
         Assert.Equal("100,00", f.lblTotalParcelado.Text)
+
+        f.btnAPIX.PerformClick()
+        f.btnConfirmaPIX.PerformClick()
+        Assert.Equal("0,00", f.lblValorReceber.Text)
+        Assert.Equal("17", f.grdPgtos.Rows(0).Cells("pcolXML").FormattedValue.ToString)
+        Assert.Equal("True", f.LblConfirmado.Text)
         f.btnFechar.PerformClick()
     End Sub
 
@@ -124,13 +142,13 @@ Public Class CaixaTests
             f.cboTEFPgto.SelectedIndex = 1
             f.btnConfirmaTEF.PerformClick()
             Assert.Equal("0,00", f.lblValorReceber.Text)
-            Assert.Equal("TEF", f.grdPgtos.Rows(0).Cells("pTipo").FormattedValue)
-            Assert.Equal("42,50", f.grdPgtos.Rows(0).Cells("pValor").FormattedValue)
-            Assert.Equal("04", f.grdPgtos.Rows(0).Cells("pcolXML").FormattedValue)
+            Assert.Equal("TEF", f.grdPgtos.Rows(0).Cells("pTipo").FormattedValue.ToString)
+            Assert.Equal("42,50", f.grdPgtos.Rows(0).Cells("pValor").FormattedValue.ToString)
+            Assert.Equal("04", f.grdPgtos.Rows(0).Cells("pcolXML").FormattedValue.ToString)
             Assert.Equal("DEBITO", f.lblTEFCartao.Text)
         Finally
             mBDRaldevel.Config_VeltaTia2("Pagamentos.TEF", "0", False, True)
-            f.btnFechar.PerformClick()
+            f.Close()
             EncerraTEFApp()
         End Try
     End Sub
@@ -140,8 +158,8 @@ Public Class CaixaTests
         Dim vPasta As String = IO.Path.Combine(App_Path(), "TEF-App")
         For Each vProc As Process In Process.GetProcesses()
             Try
-                Dim vLinha As String = IO.File.ReadAllText("/proc/" & vProc.Id & "/cmdline")
-                If vLinha.Contains("Veltatia-TEF.exe") AndAlso vLinha.Contains(vPasta) Then vProc.Kill()
+                Dim vLinha As String = IO.File.ReadAllText("/proc/" & vProc.Id & "/cmdline").Replace("\", "/")
+                If vLinha.Contains(vPasta & "/Veltatia-TEF.exe") Then vProc.Kill()
             Catch ex As Exception
             End Try
         Next
@@ -155,8 +173,7 @@ Public Class CaixaTests
         Dim vSaldo001 As Decimal = SaldoCaixa("001")
         Dim vSaldo010 As Decimal = SaldoCaixa("010")
         Dim f = SolviVo.My.MyProject.Forms.fCaixaPagamentos
-        f.Show()
-        Application.DoEvents()
+        Abre(f)
         Dim vSeq As Integer = CInt(f.lblSequencia.Text)
         Dim vAntes As Integer = Le("Select Count(*) from pagamentos Where Caixa = '001'").Rows(0)(0)
 
@@ -168,14 +185,14 @@ Public Class CaixaTests
         f.txtRRetirada.Text = "30,00"
         f.txtRMotivo.Text = "Sangria teste"
         f.btnRetirar.PerformClick()
-        Assert.Equal(-30D, Le("Select Valor from pagamentos Where Caixa = '001' and OrigemPagamento = 'Retirada' and SequenciaCaixa = @p0 Order by Id Desc", vSeq).Rows(0)(0))
+        Assert.Equal(-30D, CDec(Le("Select Valor from pagamentos Where Caixa = '001' and OrigemPagamento = 'Retirada' and SequenciaCaixa = @p0 Order by Id Desc", vSeq).Rows(0)(0)))
         Assert.Equal(vSaldo001 - 30D, SaldoCaixa("001"))
         Assert.Equal(vSaldo010 + 30D, SaldoCaixa("010"))
 
         f.btnASuprimento.PerformClick()
         f.txtSSuprimento.Text = "20,00"
         f.btnSuprimento.PerformClick()
-        Assert.Equal(20D, Le("Select Valor from pagamentos Where Caixa = '001' and OrigemPagamento = 'Suprimento' Order by Id Desc").Rows(0)(0))
+        Assert.Equal(20D, CDec(Le("Select Valor from pagamentos Where Caixa = '001' and OrigemPagamento = 'Suprimento' Order by Id Desc").Rows(0)(0)))
         Assert.Equal(vSaldo001 - 10D, SaldoCaixa("001"))
         Assert.Equal(vSaldo010 + 10D, SaldoCaixa("010"))
         f.Close()
@@ -187,8 +204,10 @@ Public Class CaixaTests
     Public Sub Caixa_Encerramento_AbreAProximaSequencia()
         TestDb.Inicia()
         Dim f = SolviVo.My.MyProject.Forms.fCaixaPagamentos
-        f.Show()
-        Application.DoEvents()
+        Abre(f)
+        f.btnASuprimento.PerformClick()
+        f.txtSSuprimento.Text = "100,00"
+        f.btnSuprimento.PerformClick()
         f.btnAFechamento.PerformClick()
         Dim vSeq As Integer = CInt(f.lblFecSequencia.Text)
         Dim vSistema As String = f.Label12.Text
@@ -203,8 +222,8 @@ Public Class CaixaTests
         f.btnEncerrar.PerformClick()
         Assert.True(f.btnSetaOK.Visible)
         Assert.Equal(vSeq + 1, cCaixa.UltimaSequenciaCaixa("001", vgADOComLoc))
-        Assert.Equal(1, Le("Select Count(*) from pagamentos Where Caixa = '001' and OrigemPagamento = 'Encerramento' and SequenciaCaixa = @p0", vSeq).Rows(0)(0))
-        Assert.Equal(0D, Le("Select Valor from pagamentos Where Caixa = '001' and OrigemPagamento = 'Abertura' and SequenciaCaixa = @p0", vSeq + 1).Rows(0)(0))
+        Assert.Equal(1, CInt(Le("Select Count(*) from pagamentos Where Caixa = '001' and OrigemPagamento = 'Encerramento' and SequenciaCaixa = @p0", vSeq).Rows(0)(0)))
+        Assert.Equal(0D, CDec(Le("Select Valor from pagamentos Where Caixa = '001' and OrigemPagamento = 'Abertura' and SequenciaCaixa = @p0", vSeq + 1).Rows(0)(0)))
         Assert.Equal(vSaldo010 + CDec(vSistema), SaldoCaixa("010"))
         Assert.Equal(CStr(vSeq + 1), f.lblSequencia.Text)
         f.Close()
@@ -218,8 +237,7 @@ Public Class CaixaTests
         Dim vSaldo001 As Decimal = SaldoCaixa("001")
         Dim vSaldo010 As Decimal = SaldoCaixa("010")
         Dim f = SolviVo.My.MyProject.Forms.fDemonstrativoCaixa
-        f.Show()
-        Application.DoEvents()
+        Abre(f)
         f.btnAOutros.PerformClick()
         f.txtCaixaOrig.Text = "010"
         f.txtCaixaDest.Text = "010"
@@ -241,6 +259,85 @@ Public Class CaixaTests
         Assert.Equal(2, CInt(Le("Select Count(*) from caixa_demonstrativo Where ID_Referencia = @p0", vRef).Rows(0)(0)))
         Assert.Equal("", f.txtTransfComp.Text)
         f.Close()
+    End Sub
+
+    ' A manual expense on the safe: the paid payable, the cash payment and the statement entry with
+    ' the balance, then the statement of that till lists it and prints.
+    <Fact>
+    Public Sub Demonstrativo_LancamentoManual_NoExtratoEImpresso()
+        TestDb.Inicia()
+        Cliente("000901", "Cliente Caixa")
+        Dim vSaldo010 As Decimal = SaldoCaixa("010")
+        Dim f = SolviVo.My.MyProject.Forms.fDemonstrativoCaixa
+        Abre(f)
+        f.btnIncluir.PerformClick()
+        f.btnDesfazer.PerformClick()
+        f.txtCodigoCliente.Text = "000901"
+        f.Procura_ClienteId()
+        f.cboTipoES.SelectedIndex = 1
+        f.txtDocumentoAdd.Text = "NF-77"
+        f.txtValorAdd.Text = "12,00"
+        f.btnGravar.PerformClick()
+
+        Assert.Equal(vSaldo010 - 12D, SaldoCaixa("010"))
+        Dim vConta = Le("Select Id, TipoRP, Situacao from contas_rp Where NumeroDocumento = 'NF-77' Order by Id Desc")
+        Assert.Equal("P", CStr(vConta.Rows(0)("TipoRP")))
+        Assert.Equal("90", CStr(vConta.Rows(0)("Situacao")))
+        Dim vRef As String = "CP-" & vConta.Rows(0)("Id").ToString
+        Assert.Equal(-12D, CDec(Le("Select Valor from caixa_demonstrativo Where ID_Referencia = @p0 and CodigoCaixa = '010'", vRef).Rows(0)(0)))
+        Assert.Equal(-12D, CDec(Le("Select Valor from pagamentos Where Id_Referencia = @p0", vRef).Rows(0)(0)))
+
+        f.txtCaixa.Text = "010"
+        f.Procura_Caixa(f.txtCaixa, f.lblCaixa, f.LblSaldoCx)
+        f.btnADemonstrativo.PerformClick()
+        Assert.Contains(f.grdCaixa.Rows.Cast(Of DataGridViewRow), Function(r) r.Cells("colIdReferencia").FormattedValue.ToString = vRef)
+        Dim vPDF As String = IO.Path.Combine(App_Path(), "Relatorios", "Caixa", "PDF3-Demonstrativo.PDF")
+        If IO.File.Exists(vPDF) Then IO.File.Delete(vPDF)
+        f.btnImprimir.PerformClick()
+        Assert.True(IO.File.Exists(vPDF))
+        f.Close()
+    End Sub
+
+    ' The payments query sums each form of payment over the period, leaving out pre-payments.
+    <Fact>
+    Public Sub PagamentosCons_ResumoSomaOPeriodo()
+        TestDb.Inicia()
+        Dim f = SolviVo.My.MyProject.Forms.fPagamentosCons
+        Abre(f)
+        f.cboFOrigemPag.SelectedIndex = 0
+        f.txtSequencia.Text = ""
+        f.btnAtualizar.PerformClick()
+        Dim vTotal = Le("Select Sum(Valor) from pagamentos Where TipoES <> 'P' and DataMovimento >= @p0 and DataMovimento <= @p1",
+                        f.dtPDataInicio.Value.Date, f.dtPDataFinal.Value.Date.AddDays(1).AddSeconds(-1)).Rows(0)(0)
+        Assert.Equal(cFormat.Moeda(If(IsDBNull(vTotal), 0, vTotal), "", -1), f.lblTotResumo.Text)
+        Assert.True(f.grdCaixaResumo.Rows.Count > 0)
+        f.Close()
+    End Sub
+
+    ' Today's pre-sales on the till's body page.
+    <Fact>
+    Public Sub BodyCaixa_ListaAsPreVendasDoDia()
+        TestDb.Inicia()
+        vgADOComLoc.Comando_SQL("Insert into opinternac (CodigoTipoOp, DataOperacao, CodigoCliente, NomeCliente, TotalLiquido, Situacao) Values ('PRE', Now(), '000901', 'Cliente Caixa', 33.5, '1')")
+        Dim vId As String = Le("Select Max(Id) from opinternac").Rows(0)(0).ToString
+        vgADOComLoc.Comando_SQL("Insert into opinternai (Id_Referencia, CodigoProduto, Subtotal) Values ('OPC-" & vId & "', '000001', 33.5)")
+        Dim f = SolviVo.My.MyProject.Forms.fBodyCaixa
+        Abre(f)
+        f.btnAtualizar.PerformClick()
+        Assert.Contains(f.grdOperacoes.Rows.Cast(Of DataGridViewRow), Function(r) r.Cells("cId").FormattedValue.ToString = vId)
+        f.Close()
+    End Sub
+
+    ' The Recargas menu opens its intake screen.
+    <Fact>
+    Public Sub Recargas_MenuAbreALancamento()
+        TestDb.Inicia()
+        Dim m = SolviVo.My.MyProject.Forms.ml_Recargas
+        m.Show()
+        m.btnLRecargas.PerformClick()
+        Assert.True(SolviVo.My.MyProject.Forms.fRecargas.Visible)
+        SolviVo.My.MyProject.Forms.fRecargas.Close()
+        m.Close()
     End Sub
 
 End Class

@@ -1,4 +1,3 @@
-Imports MySql.Data.MySqlClient
 Imports SolviVo.mForms
 
 ''' <summary>
@@ -32,12 +31,27 @@ Public Class FinanceiroTests
         Public Textos As New List(Of String)
         Private WithEvents vTimer As New Timer With {.Interval = 100}
         Private ReadOnly vResp As DialogResult
-        Public Sub New(vResposta As DialogResult)
+        Private ReadOnly vDialogo As String
+        Private vAcao As Action(Of Object)
+        Public Sub New(vResposta As DialogResult, Optional vNomeDialogo As String = "", Optional vAcaoDialogo As Action(Of Object) = Nothing)
             vResp = vResposta
+            vDialogo = vNomeDialogo
+            vAcao = vAcaoDialogo
             vTimer.Start()
         End Sub
         Private Sub vTimer_Tick(sender As Object, e As EventArgs) Handles vTimer.Tick
             For Each vF As Form In Application.OpenForms.Cast(Of Form).ToList
+                ' The user's part in a dialog the job opens (fPagamentos), once it shows.
+                If vF.Name = vDialogo AndAlso vF.Visible AndAlso Not IsNothing(vAcao) Then
+                    Dim vA = vAcao
+                    vAcao = Nothing
+                    Try
+                        vA(vF)
+                    Catch ex As Exception
+                        Textos.Add(ex.ToString)
+                    End Try
+                    If vF.Visible Then vF.Hide()
+                End If
                 If vF.GetType.Name.Contains("MessageBox") Then
                     Textos.Add(vF.Text & ": " & String.Join(" ", vF.Controls.Cast(Of Control).Select(Function(c) c.Text)))
                     vF.DialogResult = If(vF.Controls.Cast(Of Control).Any(Function(c) c.Text.Contains("Yes") OrElse c.Text.Contains("Sim")), vResp, DialogResult.OK)
@@ -151,8 +165,9 @@ Public Class FinanceiroTests
         Dim fp = Abre(SolviVo.My.MyProject.Forms.fContasPagar)
         Try
             fp.txtCodigoCliente.Text = Fornecedor
-            fp.chkCPagas.Checked = True
             fp.Procura_ClienteId()
+            fp.chkCAbertas.Checked = True
+            fp.chkCPagas.Checked = True
             fp.btnAEditar.PerformClick()
             For Each vLinha As DataGridViewRow In fp.grdContasEd.Rows
                 vLinha.Cells("cSel").Value = (vLinha.Cells("colSituacao").FormattedValue = "90")
@@ -177,6 +192,7 @@ Public Class FinanceiroTests
         Try
             f.txtCodigoCliente.Text = Cliente
             f.Procura_ClienteId()
+            f.btnAIncluir.PerformClick()
             f.txtValorTotal.Text = "100,00"
             f.txtParcelas.Text = "3"
             f.cboPrazo.SelectedIndex = 1
@@ -265,6 +281,84 @@ Public Class FinanceiroTests
                 f.btnExcluir.PerformClick()
             End Using
             Assert.Equal(0, vBD.FillTable("Select Id from caixa_planocontas where Codigo like '990%'").Rows.Count)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    ' Receivables settle through the payment dialog (cash in fPagamentos); a settle date in the
+    ' future is refused.
+    <Fact>
+    Public Sub ContasReceber_LiquidaPeloDialogoDePagamento_RecusaDataFutura()
+        Dim vBD = Banco()
+        Dim vConta As New cContasRP.Conta With {.CodigoLoja = vgEmpresaCodigo, .CodigoParticipante = Cliente, .TipoRP = "R",
+            .Parcela = 1, .TotalParcelas = 1, .Vencimento = Date.Today, .ValorParcela = 80}
+        cContasRP.Grava_Conta(vConta, vBD)
+
+        Dim f = Abre(SolviVo.My.MyProject.Forms.fContasReceber)
+        Try
+            f.txtCodigoCliente.Text = Cliente
+            f.Procura_ClienteId()
+            f.btnALiquidar.PerformClick()
+            f.grdContasEd.Rows(0).Cells("cSel").Value = True
+            f.txtCaixa.Text = "001"
+            f.Procura_Caixa()
+            f.dtpPagamento.Value = Date.Today.AddDays(1)
+            Assert.NotEqual("", f.lblCaixa.Text)
+            Using r As New Resposta(DialogResult.Yes)
+                f.btnLiquidar.PerformClick()
+                Assert.Single(r.Textos)
+                Assert.StartsWith("Aviso", r.Textos(0))
+            End Using
+            Assert.Equal("00", Contas(vBD, Cliente).Rows(0)("Situacao"))
+
+            f.dtpPagamento.Value = Date.Today
+            Using r As New Resposta(DialogResult.Yes, "fPagamentos", Sub(vF)
+                                                                         Dim fPag As fPagamentos = vF
+                                                                         If Not fPag.pnlMenuL.Visible Then fPag.btnMenuH.PerformClick()
+                                                                         fPag.btnADinheiro.PerformClick()
+                                                                         fPag.btnConfirmaDin.PerformClick()
+                                                                         fPag.btnAutoFechar.PerformClick()
+                                                                     End Sub)
+                f.btnLiquidar.PerformClick()
+                Assert.DoesNotContain(r.Textos, Function(t) t.Contains("Exception"))
+            End Using
+            Dim vT = Contas(vBD, Cliente)
+            Assert.Equal("90", vT.Rows(0)("Situacao"))
+            Assert.Equal("001", vT.Rows(0)("Caixa"))
+            Dim vPg = vBD.FillTable("Select CodigoPagamento, Valor from pagamentos where Id_Referencia = 'CR-" & vT.Rows(0)("Id").ToString & "'")
+            Assert.Equal(1, vPg.Rows.Count)
+            Assert.Equal(80D, CDec(vPg.Rows(0)("Valor")))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    ' Payables query print (PDF from Relatorios\ContasPagar\PDF2-Consulta.html) and Excel export.
+    <Fact>
+    Public Sub ConsultaPagar_ImprimeEExportaExcel()
+        Dim vBD = Banco()
+        Dim vConta As New cContasRP.Conta With {.CodigoLoja = vgEmpresaCodigo, .CodigoParticipante = Fornecedor, .TipoRP = "P",
+            .Parcela = 1, .TotalParcelas = 1, .Vencimento = Date.Today, .ValorParcela = 42.5}
+        cContasRP.Grava_Conta(vConta, vBD)
+        Dim vPDF As String = IO.Path.Combine(Funcoes.App_Path(), "Relatorios", "ContasPagar", "PDF2-Consulta.PDF")
+        If IO.File.Exists(vPDF) Then IO.File.Delete(vPDF)
+        Dim vXLSX As String = IO.Path.Combine(Funcoes.App_Path(), "XLSX")
+        Dim vAntes As Integer = If(IO.Directory.Exists(vXLSX), IO.Directory.GetFiles(vXLSX, "CP-*.xlsx").Length, 0)
+
+        Dim f = Abre(SolviVo.My.MyProject.Forms.fConsultaPagar)
+        Try
+            f.txtNomeCliente.Text = "Fornecedor Teste"
+            f.chkCAbertas.Checked = True
+            f.btnAtualizar.PerformClick()
+            Assert.Equal(1, f.grdContas.Rows.Count)
+            Using r As New Resposta(DialogResult.OK)
+                f.btnImprimir.PerformClick()
+                f.btnMenuH.PerformClick()
+                f.btnAExcel.PerformClick()
+            End Using
+            Assert.True(IO.File.Exists(vPDF))
+            Assert.Equal(vAntes + 1, IO.Directory.GetFiles(vXLSX, "CP-*.xlsx").Length)
         Finally
             f.Close()
         End Try
