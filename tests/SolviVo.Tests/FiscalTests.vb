@@ -86,8 +86,8 @@ Public Class FiscalTests
     Private Shared Sub Cadastros()
         Le("Delete from clientes Where Codigo in ('000951', '000952') or Id in (951, 952)")
         Le("Insert into clientes (Id, Codigo, Nome, CPF, Endereco, Numero, Bairro, CEP, Municipio, CodigoMunicipio, UF, ContribuinteICMS, E_mail, Ativo) Values " &
-           "(951, '000951', 'Cliente Fiscal', '529.982.247-25', 'Rua das Notas', '10', 'Centro', '60000-000', 'Fortaleza', '2304400', 'CE', 'False', '', '1')," &
-           "(952, '000952', 'Cliente Sem Documento', '', 'Rua Sem Nome', '1', 'Centro', '60000-000', 'Fortaleza', '2304400', 'CE', 'False', '', '1')")
+           "(951, '000951', 'Cliente Fiscal', '529.982.247-25', 'Rua das Notas', '10', 'Centro', '60000-000', 'Fortaleza', '2304400', 'CE', '0', '', '1')," &
+           "(952, '000952', 'Cliente Sem Documento', '', 'Rua Sem Nome', '1', 'Centro', '60000-000', 'Fortaleza', '2304400', 'CE', '0', '', '1')")
         Le("Delete from produtos Where CodigoProduto in ('995001', '995002') or Id in (995001, 995002)")
         Le("Insert into produtos (Id, CodigoProduto, CodigoBarras, Descricao, Unidade, TipoItem, Ativo, PrecoVenda, NCM_SH, CSOSN, EstQuantidade_000001) Values " &
            "(995001, '995001', '', 'Caneta Azul Fiscal', 'UN', '00', 1, 2.5, '96081000', '0102', 100)," &
