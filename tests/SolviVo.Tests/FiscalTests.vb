@@ -64,7 +64,8 @@ Public Class FiscalTests
     ''' </summary>
     Private Shared Sub Relay()
         If Responde() Then Return
-        Process.Start(New ProcessStartInfo("mono", """" & Funcoes.App_Path() & "/SefazRelay/SefazRelay.exe"" 80,81") With {.UseShellExecute = False})
+        Dim vRelay As Process = Process.Start(New ProcessStartInfo("mono", """" & Funcoes.App_Path() & "/SefazRelay/SefazRelay.exe"" 80,81") With {.UseShellExecute = False})
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() If Not vRelay.HasExited Then vRelay.Kill()
         For i = 1 To 50
             If Responde() Then Return
             Threading.Thread.Sleep(100)
@@ -299,6 +300,40 @@ Public Class FiscalTests
             Assert.Contains(vPalavra, vTexto)
         Next
         Assert.Contains("/Subtype/Image", System.IO.File.ReadAllText(vCupom(0), Text.Encoding.GetEncoding(1252)))
+    End Sub
+
+    ' A supplier's authorised NF-e read back for a purchase: issuer, items with their taxes,
+    ' instalments, key and protocol.
+    <Fact>
+    Public Sub LeiaXML_NFeDeFornecedor()
+        Dim vArquivo As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "fornecedor-nfe.xml")
+        System.IO.File.WriteAllText(vArquivo,
+            "<?xml version=""1.0"" encoding=""UTF-8""?><nfeProc xmlns=""http://www.portalfiscal.inf.br/nfe"" versao=""4.00""><NFe xmlns=""http://www.portalfiscal.inf.br/nfe"">" &
+            "<infNFe Id=""NFe43261299888777000160550010000012341000012348"" versao=""4.00""><ide><cUF>43</cUF><cNF>00001234</cNF><natOp>Venda</natOp><mod>55</mod><serie>1</serie><nNF>1234</nNF>" &
+            "<dhEmi>2026-12-10T09:30:00-03:00</dhEmi><dhSaiEnt>2026-12-10T09:30:00-03:00</dhSaiEnt><tpNF>1</tpNF><idDest>2</idDest><cMunFG>4314902</cMunFG><tpImp>1</tpImp><tpEmis>1</tpEmis><cDV>8</cDV><tpAmb>1</tpAmb><finNFe>1</finNFe></ide>" &
+            "<emit><CNPJ>99888777000160</CNPJ><xNome>Fornecedor Sul Ltda</xNome><enderEmit><xLgr>Av. Ipiranga</xLgr><nro>500</nro><xBairro>Azenha</xBairro><cMun>4314902</cMun><xMun>Porto Alegre</xMun><UF>RS</UF><CEP>90160000</CEP></enderEmit><IE>0960000001</IE><CRT>3</CRT></emit>" &
+            "<dest><CNPJ>11222333000181</CNPJ><xNome>Empresa Modelo Ltda</xNome><IE>ISENTO</IE></dest>" &
+            "<det nItem=""1""><prod><cProd>A-10</cProd><cEAN>SEM GTIN</cEAN><xProd>Papel A4</xProd><NCM>48025610</NCM><CFOP>6102</CFOP><uCom>CX</uCom><qCom>1.5000</qCom><vUnCom>100.0000000000</vUnCom><vProd>150.00</vProd><indTot>1</indTot></prod>" &
+            "<imposto><ICMS><ICMS00><orig>0</orig><CST>00</CST><modBC>3</modBC><vBC>150.00</vBC><pICMS>12.0000</pICMS><vICMS>18.00</vICMS></ICMS00></ICMS><IPI><cEnq>999</cEnq><IPITrib><CST>50</CST><vBC>150.00</vBC><pIPI>5.0000</pIPI><vIPI>7.50</vIPI></IPITrib></IPI></imposto></det>" &
+            "<total><ICMSTot><vBC>150.00</vBC><vICMS>18.00</vICMS><vICMSDeson>0.00</vICMSDeson><vFCP>0.00</vFCP><vBCST>0.00</vBCST><vST>0.00</vST><vFCPST>0.00</vFCPST><vFCPSTRet>0.00</vFCPSTRet><vProd>150.00</vProd><vFrete>0.00</vFrete><vSeg>0.00</vSeg><vDesc>0.00</vDesc><vII>0.00</vII><vIPI>7.50</vIPI><vIPIDevol>0.00</vIPIDevol><vPIS>0.00</vPIS><vCOFINS>0.00</vCOFINS><vOutro>0.00</vOutro><vNF>157.50</vNF></ICMSTot></total>" &
+            "<transp><modFrete>0</modFrete></transp><cobr><fat><nFat>1234</nFat><vOrig>157.50</vOrig><vLiq>157.50</vLiq></fat><dup><nDup>001</nDup><dVenc>2027-01-10</dVenc><vDup>157.50</vDup></dup></cobr>" &
+            "<pag><detPag><indPag>1</indPag><tPag>15</tPag><vPag>157.50</vPag></detPag></pag></infNFe></NFe>" &
+            "<protNFe versao=""4.00""><infProt><tpAmb>1</tpAmb><verAplic>RS</verAplic><chNFe>43261299888777000160550010000012341000012348</chNFe><dhRecbto>2026-12-10T09:31:00-03:00</dhRecbto><nProt>143260000012345</nProt><cStat>100</cStat><xMotivo>Autorizado o uso da NF-e</xMotivo></infProt></protNFe></nfeProc>")
+
+        Dim vNFe As New NFe_VeltaTia
+        Assert.True(vNFe.LeiaXML(vArquivo))
+        Assert.Equal("Fornecedor Sul Ltda", vNFe.NFeEmitente.Nome)
+        Assert.Equal("001234", vNFe.NFeIDE.NumeroNFe)
+        Assert.Equal("43261299888777000160550010000012341000012348", vNFe.NFeIDE.ChaveDocumento)
+        Assert.Equal("143260000012345", vNFe.NFeIDE.NumeroProtocolo)
+        Assert.Equal(1, vNFe.NFeProdutos.Count)
+        Assert.Equal("1,500", vNFe.NFeProdutos(0).Quantidade)
+        Assert.Equal("000", vNFe.NFeProdutos(0).CST)
+        Assert.Equal("18,00", vNFe.NFeProdutos(0).ICMS_Normal_ValorICMS)
+        Assert.Equal("7,50", vNFe.NFeProdutos(0).ValorIPI)
+        Assert.Equal("157,50", vNFe.NFeTotalizador.ValorTotalNota)
+        Assert.Equal("10/01/2027", vNFe.NFeDuplicatas(0).DataVenc)
+        Assert.Equal("Boleto bancário", vNFe.NFePagamentos(0).DescricaoPagamento)
     End Sub
 
 End Class
