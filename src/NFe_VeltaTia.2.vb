@@ -289,9 +289,9 @@ Partial Public Class NFe_VeltaTia
             Dim vCSTICMS_CFOPST = "C010,C060,C0500,C0201,C0202,"
             Dim x As Integer
             For x = 0 To varDFe.NFeProdutos.Count - 1
-                ' InStr matches substrings, so a CST that is a prefix of a listed code, such as 01
-                ' inside C010, also takes the ST CFOP.
-                If InStr(vCSTICMS_CFOPST, "C" & varDFe.NFeProdutos(x).CST) Then
+                ' The trailing comma matches whole codes only, so a CST that is a prefix of a listed
+                ' code, such as 01 inside C010, keeps the normal CFOP.
+                If InStr(vCSTICMS_CFOPST, "C" & varDFe.NFeProdutos(x).CST & ",") Then
                     varDFe.NFeProdutos(x).CFOP = rowOperacao("CodigoCFOPST").ToString
                 Else
                     varDFe.NFeProdutos(x).CFOP = rowOperacao("CodigoCFOP").ToString

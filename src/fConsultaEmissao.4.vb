@@ -21,6 +21,8 @@ Partial Public Class fConsultaEmissao
     ''' </summary>
     Public Function DFe_Retransmite(ByVal vID As String) As Boolean
         Dim xDFeNovo As New NFe_VeltaTia
+        ' The company is needed while loading (an item without CST takes the product's by its CRT).
+        xDFeNovo.vcEmpresaDados = vgEmpresaDados
         ' The communication key is replaced after loading, so the loaded document's connector is
         ' the one that carries the configured key.
         xDFeNovo = xDFeNovo.DFe_LeBancoDados(vlADOCom, vID, "", "", "", True)
@@ -258,10 +260,9 @@ Partial Public Class fConsultaEmissao
             'Handler Verifica Tipo de CFOP (ST ou Não)
             Dim xVar As String = "C010,C060,C0500,C0201,C0202,"
             For i = 0 To varDFe.NFeProdutos.Count - 1
-                ' This is a substring match against a comma list. "060" finds "C060" and takes the
-                ' ST CFOP. "02" also counts, because "C02" is inside "C0201". An empty CST
-                ' searches for "C", which is always found.
-                Dim iAchou As Integer = InStr(xVar, "C" & varDFe.NFeProdutos(i).CST)
+                ' Whole codes of the comma list: "060" finds "C060," and takes the ST CFOP, while
+                ' "02" or an empty CST finds nothing.
+                Dim iAchou As Integer = InStr(xVar, "C" & varDFe.NFeProdutos(i).CST & ",")
                 If iAchou <> 0 Then 'st
                     varDFe.NFeProdutos(i).CFOP = xRow("CodigoCFOPST").ToString
                 Else
@@ -538,7 +539,7 @@ Partial Public Class fConsultaEmissao
         Next
         lblValorTotalG.Text = Moeda(vDRTT, "", -1)
         lblQtdGrupos.Text = "Total de " & grdGrupos.Rows.Count & " grupos, no valor de R$"
-        lblTotCustoGrupo.Text = "-"
+        lblTotCustoGrupo.Text = Moeda(lblTotCustoGrupo.Text, "", -1)
     End Sub
 
     Private Sub btnProdutosGp_Click(sender As Object, e As EventArgs) Handles btnProdutosGp.Click

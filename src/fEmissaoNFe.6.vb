@@ -54,6 +54,8 @@ Partial Public Class fEmissaoNFe
             End Try
         End If
         'Dados do Destinatario
+        ' With no client chosen the document goes on without one, and Verifica_Dados refuses it.
+        If IsNothing(varDestinatario) Then varDestinatario = New NFeDestinatario
         vcDFe.NFeDestinatario = varDestinatario
         ' Only interstate destinations set TipoOperacao; otherwise it keeps whatever value it
         ' already had.
