@@ -60,11 +60,15 @@ Public Class FiscalTests
     End Function
 
     ''' <summary>
-    ''' Starts the relay stand-in placed beside the program when nothing answers at ws1.example.
+    ''' Starts the relay stand-in placed beside the program when nothing answers at ws1.example
+    ''' (the hosts file puts ws1..ws4.example on this machine).
     ''' </summary>
     Private Shared Sub Relay()
         If Responde() Then Return
-        Dim vRelay As Process = Process.Start(New ProcessStartInfo("mono", """" & Funcoes.App_Path() & "/SefazRelay/SefazRelay.exe"" 80,81") With {.UseShellExecute = False})
+        ' A relay of its own, with an empty record of what it authorised.
+        Dim vInicio As New ProcessStartInfo("mono", """" & Funcoes.App_Path() & "/SefazRelay/SefazRelay.exe"" 80,81") With {.UseShellExecute = False}
+        vInicio.EnvironmentVariables("SEFAZRELAY_DADOS") = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "SefazRelay-" & Date.Now.Ticks)
+        Dim vRelay As Process = Process.Start(vInicio)
         AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() If Not vRelay.HasExited Then vRelay.Kill()
         For i = 1 To 50
             If Responde() Then Return
@@ -119,29 +123,30 @@ Public Class FiscalTests
     End Sub
 
     ''' <summary>
-    ''' An entry NF-e (a return from the client, TipoES 0) that moves the stock itself, saved and
-    ''' authorised through NFe_VeltaTia as fEmissaoNFe does it; returns its dfec Id.
+    ''' An NF-e of pens to client 000951, saved and authorised through NFe_VeltaTia as fEmissaoNFe
+    ''' does it; an entry (a return from the client, TipoES 0) moves the stock itself. Returns its
+    ''' dfec Id.
     ''' </summary>
-    Private Shared Function EntradaAutorizada(vQuantidade As String) As Integer
+    Private Shared Function Autorizada(vTipoES As String, vQuantidade As String) As Integer
         Dim vNFe As New NFe_VeltaTia
         vNFe.vcEmpresaDados = vgEmpresaDados
         vNFe.NFeEmitente = vgEmpresaDados
         vNFe.NFeIDE.NumeroNFe = "+"
         vNFe.NFeIDE.SerieNFe = "001"
         vNFe.NFeIDE.TipoDoc = "55"
-        vNFe.NFeIDE.TipoES = "0"
+        vNFe.NFeIDE.TipoES = vTipoES
         vNFe.NFeIDE.FinalidadeNFe = "1"
-        vNFe.NFeIDE._CodigoOperacao = "003"
+        vNFe.NFeIDE._CodigoOperacao = If(vTipoES = "0", "003", "001")
         vNFe.NFeIDE._DestinatarioId = "000951"
-        vNFe.NFeIDE.NaturezaOp = "Devolução de Venda"
+        vNFe.NFeIDE.NaturezaOp = If(vTipoES = "0", "Devolução de Venda", "Venda de Mercadorias")
         vNFe.NFeIDE.DataHoraEmissao = CStr(Date.Now)
         vNFe.NFeDestinatario = New NFeDestinatario With {.CPF = "529.982.247-25", .Nome = "Cliente Fiscal", .Logradouro = "Rua das Notas", .Numero = "10",
                                                           .Bairro = "Centro", .Municipio = "Fortaleza", .CodigoMunicipio = "2304400", .UF = "CE", .CEP = "60000-000"}
-        vNFe.NFeProdutos.Add(New NFeProduto With {.CodigoProduto = "995001", .Descricao = "Caneta Azul Fiscal", .NCM = "96081000", .CST = "0102", .CFOP = "1202",
+        vNFe.NFeProdutos.Add(New NFeProduto With {.CodigoProduto = "995001", .Descricao = "Caneta Azul Fiscal", .NCM = "96081000", .CST = "0102", .CFOP = If(vTipoES = "0", "1202", "5102"),
                                                  .Quantidade = vQuantidade, .ValorUnitario = "2,50", .ValorTotal = CStr(CDbl(vQuantidade) * 2.5)})
         vNFe.NFeTotalizador.ValorTotalNota = CStr(CDbl(vQuantidade) * 2.5)
         Dim vId As Integer
-        Assert.True(vNFe.Grava_DFe(vgADOComLoc, vId, "", True))
+        Assert.True(vNFe.Grava_DFe(vgADOComLoc, vId, "", vTipoES = "0"))
         Dim vMensagem As String = "", vXML As New XDocument
         Assert.True(vNFe.Gera_DFe_XML(Funcoes.App_Path() & "\PNXML\DFe.xml", vMensagem, vXML), vMensagem)
         vNFe.Conector.Envia_DFe(3)
@@ -242,7 +247,7 @@ Public Class FiscalTests
         TestDb.Inicia()
         Relay()
         Cadastros()
-        Dim vId As Integer = EntradaAutorizada("3")
+        Dim vId As Integer = Autorizada("0", "3")
         Assert.Equal(103D, CDec(Le("Select EstQuantidade_000001 from produtos Where CodigoProduto = '995001'")))
         Le("Update dfec Set Situacao = null Where Id = @p0", vId)
         Dim vNumero As String = Le("Select NumeroDFe from dfec Where Id = @p0", vId)
@@ -334,6 +339,42 @@ Public Class FiscalTests
         Assert.Equal("157,50", vNFe.NFeTotalizador.ValorTotalNota)
         Assert.Equal("10/01/2027", vNFe.NFeDuplicatas(0).DataVenc)
         Assert.Equal("Boleto bancário", vNFe.NFePagamentos(0).DescricaoPagamento)
+    End Sub
+
+    ' A return from the DF-e list: the sold NF-e opens on the NF-e screen as operation 003 with its
+    ' key referenced; the entry NF-e is authorised, puts the goods back in stock and prints the
+    ' client's credit voucher.
+    <Fact>
+    Public Sub Devolucao_DaLista_EntradaComValeCredito()
+        TestDb.Inicia()
+        Relay()
+        Cadastros()
+        Dim vVenda As Integer = Autorizada("1", "2")
+        Dim vChaveVenda As String = Le("Select ChaveDFe from dfec Where Id = @p0", vVenda)
+        Dim vVale As String = Funcoes.App_Path() & "/Relatorios/Operacoes/PDF3-ValeCredito48.PDF"
+        If System.IO.File.Exists(vVale) Then System.IO.File.Delete(vVale)
+
+        Dim fLista = SolviVo.My.MyProject.Forms.fConsultaEmissao
+        Abre(fLista)
+        fLista.txtNumDFe.Text = Le("Select NumeroDFe from dfec Where Id = @p0", vVenda)
+        fLista.btnAtualizar.PerformClick()
+        fLista.grdEmissao.CurrentCell = fLista.grdEmissao.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("coleId").FormattedValue.ToString = vVenda.ToString).Cells("coleNumeroDFe")
+        fLista.btnEstorno.PerformClick()
+
+        Dim f = SolviVo.My.MyProject.Forms.fEmissaoNFe
+        Assert.Equal("003", f.txtOpFiscal.Text)
+        Assert.Equal("000951", f.txtCodigoCliente.Text)
+        Assert.Equal("5,00", f.lblTotalLiquido.Text)
+        Respondendo(Sub() f.btnImprimir.PerformClick())
+
+        Dim vId As Integer = CInt(Le("Select Max(Id) from dfec"))
+        Assert.True(vId > vVenda)
+        Assert.Equal("00", Le("Select Situacao from dfec Where Id = @p0", vId))
+        Assert.Equal("E", Le("Select TipoES from dfec Where Id = @p0", vId))
+        Assert.Equal("4", Le("Select FinalidadeDFe from dfec Where Id = @p0", vId))
+        Assert.Equal(vChaveVenda, Le("Select ReferenciamentoChave from dfec Where Id = @p0", vId))
+        Assert.Equal(102D, CDec(Le("Select EstQuantidade_000001 from produtos Where CodigoProduto = '995001'")))
+        Assert.True(System.IO.File.Exists(vVale))
     End Sub
 
 End Class
