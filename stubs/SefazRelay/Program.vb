@@ -5,7 +5,7 @@
 ' CancelaNFe_Chave (cancel) and DFe_XML (fetch). A sent NF-e/NFC-e is authorised when it is
 ' well formed, its access key matches its own fields and check digit, and its totals add up; it
 ' then gets a protocol of this relay and comes back as the authorised nfeProc XML. What it
-' authorised and cancelled is kept in a folder (SEFAZRELAY_DADOS, default <temp>/SefazRelay).
+' authorised and cancelled is kept in a folder (SEFAZRELAY_DADOS, default <temp>/SefazRelay-<pid>).
 ' Usage: mono SefazRelay.exe [port,port...]
 Imports System.IO
 Imports System.Net
@@ -23,7 +23,7 @@ Module Program
 
     Sub Main(args As String())
         vPastaDados = Environment.GetEnvironmentVariable("SEFAZRELAY_DADOS")
-        If String.IsNullOrEmpty(vPastaDados) Then vPastaDados = Path.Combine(Path.GetTempPath(), "SefazRelay")
+        If String.IsNullOrEmpty(vPastaDados) Then vPastaDados = Path.Combine(Path.GetTempPath(), "SefazRelay-" & System.Diagnostics.Process.GetCurrentProcess().Id)
         Directory.CreateDirectory(vPastaDados)
         Dim vPortas As String = If(args.Length > 0, args(0), "80,81")
         Dim vOuvindo As Integer = 0
