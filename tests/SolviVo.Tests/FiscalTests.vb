@@ -377,4 +377,36 @@ Public Class FiscalTests
         Assert.True(System.IO.File.Exists(vVale))
     End Sub
 
+    ' A document that was saved but not sent (NT) is retransmitted from the DF-e list and
+    ' authorised with the same key.
+    <Fact>
+    Public Sub ConsultaEmissao_RetransmiteNaoTransmitida()
+        TestDb.Inicia()
+        Relay()
+        Cadastros()
+        Dim vNFe As New NFe_VeltaTia
+        vNFe.vcEmpresaDados = vgEmpresaDados
+        vNFe.NFeEmitente = vgEmpresaDados
+        vNFe.NFeIDE.NumeroNFe = "+" : vNFe.NFeIDE.SerieNFe = "001" : vNFe.NFeIDE.TipoDoc = "55" : vNFe.NFeIDE.TipoES = "1"
+        vNFe.NFeIDE.FinalidadeNFe = "1" : vNFe.NFeIDE._CodigoOperacao = "001" : vNFe.NFeIDE._DestinatarioId = "000951"
+        vNFe.NFeIDE.NaturezaOp = "Venda de Mercadorias" : vNFe.NFeIDE.DataHoraEmissao = CStr(Date.Now)
+        vNFe.NFeProdutos.Add(New NFeProduto With {.CodigoProduto = "995002", .Descricao = "Caderno Fiscal 96 Folhas", .NCM = "48202000", .CST = "0102", .CFOP = "5102",
+                                                 .Quantidade = "1", .ValorUnitario = "12,90", .ValorTotal = "12,90"})
+        vNFe.NFeTotalizador.ValorTotalNota = "12,90"
+        Dim vId As Integer
+        Assert.True(vNFe.Grava_DFe(vgADOComLoc, vId, "", False))
+        Le("Update dfec Set Situacao = 'NT' Where Id = @p0", vId)
+
+        Dim f = SolviVo.My.MyProject.Forms.fConsultaEmissao
+        Abre(f)
+        f.txtNumDFe.Text = vNFe.NFeIDE.NumeroNFe
+        f.btnAtualizar.PerformClick()
+        f.grdEmissao.CurrentCell = f.grdEmissao.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("coleId").FormattedValue.ToString = vId.ToString).Cells("coleNumeroDFe")
+        Assert.True(f.btnRetransmitir.Enabled)
+        f.btnRetransmitir.PerformClick()
+
+        Assert.Equal("00", Le("Select Situacao from dfec Where Id = @p0", vId))
+        Assert.Equal(vNFe.NFeIDE.ChaveDocumento, Le("Select ChaveDFe from dfec Where Id = @p0", vId))
+    End Sub
+
 End Class
