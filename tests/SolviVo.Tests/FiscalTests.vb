@@ -175,8 +175,8 @@ Public Class FiscalTests
         Return (If(11 - vSoma Mod 11 >= 10, 0, 11 - vSoma Mod 11)).ToString = vChave.Substring(43)
     End Function
 
-    ' An NF-e of two products to a made-up client: saved, numbered, authorised by the relay and
-    ' drawn on the DANFE with its products, total and access key.
+    ' An NF-e of two products to a made-up client, 10% off: saved, numbered, authorised by the
+    ' relay (whose totals must add up) and drawn on the DANFE with its products, totals and key.
     <Fact>
     Public Sub NFe_DoisProdutos_AutorizadaComDANFE()
         TestDb.Inicia()
@@ -190,6 +190,8 @@ Public Class FiscalTests
         Produto(f, "995001", "4")
         Produto(f, "995002", "1")
         Assert.Equal("22,90", f.lblTotalLiquido.Text)
+        Digita(f.txtDscntPrcnt, "10")
+        Assert.Equal("20,61", f.lblTotalLiquido.Text)
         Dim vUltimo As Integer = CInt(Le("Select IfNull(Max(Id), 0) from dfec"))
 
         Dim vMensagens = Respondendo(Sub() f.btnImprimir.PerformClick())
@@ -208,7 +210,7 @@ Public Class FiscalTests
         Assert.Single(vDANFE)
         Dim vTexto As String = TextoPDF(vDANFE(0))
         ' The DANFE writes its text word by word.
-        For Each vPalavra In {"Caneta", "Azul", "Caderno", "96", "Folhas", "2,50", "12,90", "22,90"}
+        For Each vPalavra In {"Caneta", "Azul", "Caderno", "96", "Folhas", "2,50", "12,90", "22,90", "20,61"}
             Assert.Contains("(" & vPalavra & ")", vTexto)
         Next
         Assert.Contains("(" & vChave & ")", vTexto)
