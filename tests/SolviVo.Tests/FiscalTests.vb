@@ -85,10 +85,21 @@ Public Class FiscalTests
         End Try
     End Function
 
+    ' A relay left running keeps the documents of an earlier run, whose database started the
+    ' numbers again: each run issues in a series of its own.
+    Private Shared ReadOnly vSerie As String = Format(100 + CInt((Date.Now.Ticks \ 10000000) Mod 800), "000")
+
     ''' <summary>
-    ''' A client with CPF and address (000951), one without CPF (000952), two products.
+    ''' A client with CPF and address (000951), one without CPF (000952), two products; the
+    ''' series of this run for NF-e and NFC-e (the screens read it when they are made).
     ''' </summary>
     Private Shared Sub Cadastros()
+        If mBDRaldevel.Config_VeltaTia2("NFe.Serie", "001", False, False) <> vSerie Then
+            mBDRaldevel.Config_VeltaTia2("NFe.Serie", vSerie, False, True)
+            mBDRaldevel.Config_VeltaTia2("NFCe.Serie", vSerie, True, True)
+            SolviVo.My.MyProject.Forms.fEmissaoNFe = Nothing
+            SolviVo.My.MyProject.Forms.fOperacoesInt = Nothing
+        End If
         Le("Delete from clientes Where Codigo in ('000951', '000952') or Id in (951, 952)")
         Le("Insert into clientes (Id, Codigo, Nome, CPF, Endereco, Numero, Bairro, CEP, Municipio, CodigoMunicipio, UF, ContribuinteICMS, E_mail, Ativo) Values " &
            "(951, '000951', 'Cliente Fiscal', '529.982.247-25', 'Rua das Notas', '10', 'Centro', '60000-000', 'Fortaleza', '2304400', 'CE', '0', '', '1')," &
@@ -132,7 +143,7 @@ Public Class FiscalTests
         vNFe.vcEmpresaDados = vgEmpresaDados
         vNFe.NFeEmitente = vgEmpresaDados
         vNFe.NFeIDE.NumeroNFe = "+"
-        vNFe.NFeIDE.SerieNFe = "001"
+        vNFe.NFeIDE.SerieNFe = vSerie
         vNFe.NFeIDE.TipoDoc = "55"
         vNFe.NFeIDE.TipoES = vTipoES
         vNFe.NFeIDE.FinalidadeNFe = "1"
@@ -206,7 +217,7 @@ Public Class FiscalTests
         Assert.True(DigitoOK(vChave))
 
         Dim vNumero As String = Le("Select NumeroDFe from dfec Where Id = @p0", vId)
-        Dim vDANFE = System.IO.Directory.GetFiles(Funcoes.App_Path() & "/PNConector/Conector/Arquivos", "NFe-" & vNumero & "-*.pdf", System.IO.SearchOption.AllDirectories)
+        Dim vDANFE = System.IO.Directory.GetFiles(Funcoes.App_Path() & "/PNConector/Conector/Arquivos", "NFe-" & vNumero & "-" & vSerie & ".pdf", System.IO.SearchOption.AllDirectories)
         Assert.Single(vDANFE)
         Dim vTexto As String = TextoPDF(vDANFE(0))
         ' The DANFE writes its text word by word.
@@ -265,6 +276,10 @@ Public Class FiscalTests
         Assert.Equal("00", Le("Select Situacao from dfec Where Id = @p0", vId))
         Assert.Equal("100", Le("Select CodigoRetornoSEFAZ from dfec Where Id = @p0", vId))
 
+        ' Listed again, the authorised row can be cancelled.
+        f.btnAtualizar.PerformClick()
+        f.grdEmissao.CurrentCell = f.grdEmissao.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("coleId").FormattedValue.ToString = vId.ToString).Cells("coleNumeroDFe")
+        Assert.True(f.btnCancelar.Enabled)
         Respondendo(Sub() f.btnCancelar.PerformClick())
         Assert.Equal("02", Le("Select Situacao from dfec Where Id = @p0", vId))
         Assert.Equal(100D, CDec(Le("Select EstQuantidade_000001 from produtos Where CodigoProduto = '995001'")))
@@ -300,7 +315,7 @@ Public Class FiscalTests
         Assert.True(DigitoOK(vChave))
 
         Dim vNumero As String = Le("Select NumeroDFe from dfec Where Id = @p0", vId)
-        Dim vCupom = System.IO.Directory.GetFiles(Funcoes.App_Path() & "/PNConector/Conector/Arquivos", "NFCe-" & vNumero & "-*.pdf", System.IO.SearchOption.AllDirectories)
+        Dim vCupom = System.IO.Directory.GetFiles(Funcoes.App_Path() & "/PNConector/Conector/Arquivos", "NFCe-" & vNumero & "-" & vSerie & ".pdf", System.IO.SearchOption.AllDirectories)
         Assert.Single(vCupom)
         Dim vTexto As String = TextoPDF(vCupom(0))
         For Each vPalavra In {"Caneta", "Caderno", "15,40"}
@@ -389,7 +404,7 @@ Public Class FiscalTests
         Dim vNFe As New NFe_VeltaTia
         vNFe.vcEmpresaDados = vgEmpresaDados
         vNFe.NFeEmitente = vgEmpresaDados
-        vNFe.NFeIDE.NumeroNFe = "+" : vNFe.NFeIDE.SerieNFe = "001" : vNFe.NFeIDE.TipoDoc = "55" : vNFe.NFeIDE.TipoES = "1"
+        vNFe.NFeIDE.NumeroNFe = "+" : vNFe.NFeIDE.SerieNFe = vSerie : vNFe.NFeIDE.TipoDoc = "55" : vNFe.NFeIDE.TipoES = "1"
         vNFe.NFeIDE.FinalidadeNFe = "1" : vNFe.NFeIDE._CodigoOperacao = "001" : vNFe.NFeIDE._DestinatarioId = "000951"
         vNFe.NFeIDE.NaturezaOp = "Venda de Mercadorias" : vNFe.NFeIDE.DataHoraEmissao = CStr(Date.Now)
         vNFe.NFeProdutos.Add(New NFeProduto With {.CodigoProduto = "995002", .Descricao = "Caderno Fiscal 96 Folhas", .NCM = "48202000", .CST = "0102", .CFOP = "5102",
