@@ -23,14 +23,17 @@ Partial Public Class NFe_VeltaTia : Implements IDisposable
         varModelo = varModelo.ToUpper
         If varModelo <> "C1" And varModelo <> "C2" Then
             Call GeraNFCePDF(NFe_VeltaTia.TipoCabechalhoNFCe.LogoEsquerdo, False)
+            Exit Sub
         End If
 
         ' concerta opção errada na escola
         If varModelo = "C1" And NFeProdutos.Count > 50 Then
             Call GeraNFCePDF(NFe_VeltaTia.TipoCabechalhoNFCe.LogoEsquerdo, False)
+            Exit Sub
         End If
         If varModelo = "C2" And NFeProdutos.Count > 75 Then
             Call GeraNFCePDF(NFe_VeltaTia.TipoCabechalhoNFCe.LogoEsquerdo, False)
+            Exit Sub
         End If
 
         If Me.Conector.Path_DocumentoPDF = "" Then
