@@ -60,11 +60,16 @@ Public Class FiscalTests
     End Function
 
     ''' <summary>
-    ''' Starts the relay stand-in placed beside the program when nothing answers at ws1.example.
+    ''' Starts the relay stand-in placed beside the program when nothing answers at ws1.example
+    ''' (the hosts file puts ws1..ws4.example on this machine).
     ''' </summary>
     Private Shared Sub Relay()
         If Responde() Then Return
-        Process.Start(New ProcessStartInfo("mono", """" & Funcoes.App_Path() & "/SefazRelay/SefazRelay.exe"" 80,81") With {.UseShellExecute = False})
+        ' A relay of its own, with an empty record of what it authorised.
+        Dim vInicio As New ProcessStartInfo("mono", """" & Funcoes.App_Path() & "/SefazRelay/SefazRelay.exe"" 80,81") With {.UseShellExecute = False}
+        vInicio.EnvironmentVariables("SEFAZRELAY_DADOS") = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "SefazRelay-" & Date.Now.Ticks)
+        Dim vRelay As Process = Process.Start(vInicio)
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() If Not vRelay.HasExited Then vRelay.Kill()
         For i = 1 To 50
             If Responde() Then Return
             Threading.Thread.Sleep(100)
@@ -80,14 +85,25 @@ Public Class FiscalTests
         End Try
     End Function
 
+    ' A relay left running keeps the documents of an earlier run, whose database started the
+    ' numbers again: each run issues in a series of its own.
+    Private Shared ReadOnly vSerie As String = Format(100 + CInt((Date.Now.Ticks \ 10000000) Mod 800), "000")
+
     ''' <summary>
-    ''' A client with CPF and address (000951), one without CPF (000952), two products.
+    ''' A client with CPF and address (000951), one without CPF (000952), two products; the
+    ''' series of this run for NF-e and NFC-e (the screens read it when they are made).
     ''' </summary>
     Private Shared Sub Cadastros()
+        If mBDRaldevel.Config_VeltaTia2("NFe.Serie", "001", False, False) <> vSerie Then
+            mBDRaldevel.Config_VeltaTia2("NFe.Serie", vSerie, False, True)
+            mBDRaldevel.Config_VeltaTia2("NFCe.Serie", vSerie, True, True)
+            SolviVo.My.MyProject.Forms.fEmissaoNFe = Nothing
+            SolviVo.My.MyProject.Forms.fOperacoesInt = Nothing
+        End If
         Le("Delete from clientes Where Codigo in ('000951', '000952') or Id in (951, 952)")
         Le("Insert into clientes (Id, Codigo, Nome, CPF, Endereco, Numero, Bairro, CEP, Municipio, CodigoMunicipio, UF, ContribuinteICMS, E_mail, Ativo) Values " &
-           "(951, '000951', 'Cliente Fiscal', '529.982.247-25', 'Rua das Notas', '10', 'Centro', '60000-000', 'Fortaleza', '2304400', 'CE', 'False', '', '1')," &
-           "(952, '000952', 'Cliente Sem Documento', '', 'Rua Sem Nome', '1', 'Centro', '60000-000', 'Fortaleza', '2304400', 'CE', 'False', '', '1')")
+           "(951, '000951', 'Cliente Fiscal', '529.982.247-25', 'Rua das Notas', '10', 'Centro', '60000-000', 'Fortaleza', '2304400', 'CE', '0', '', '1')," &
+           "(952, '000952', 'Cliente Sem Documento', '', 'Rua Sem Nome', '1', 'Centro', '60000-000', 'Fortaleza', '2304400', 'CE', '0', '', '1')")
         Le("Delete from produtos Where CodigoProduto in ('995001', '995002') or Id in (995001, 995002)")
         Le("Insert into produtos (Id, CodigoProduto, CodigoBarras, Descricao, Unidade, TipoItem, Ativo, PrecoVenda, NCM_SH, CSOSN, EstQuantidade_000001) Values " &
            "(995001, '995001', '', 'Caneta Azul Fiscal', 'UN', '00', 1, 2.5, '96081000', '0102', 100)," &
@@ -118,29 +134,30 @@ Public Class FiscalTests
     End Sub
 
     ''' <summary>
-    ''' An entry NF-e (a return from the client, TipoES 0) that moves the stock itself, saved and
-    ''' authorised through NFe_VeltaTia as fEmissaoNFe does it; returns its dfec Id.
+    ''' An NF-e of pens to client 000951, saved and authorised through NFe_VeltaTia as fEmissaoNFe
+    ''' does it; an entry (a return from the client, TipoES 0) moves the stock itself. Returns its
+    ''' dfec Id.
     ''' </summary>
-    Private Shared Function EntradaAutorizada(vQuantidade As String) As Integer
+    Private Shared Function Autorizada(vTipoES As String, vQuantidade As String) As Integer
         Dim vNFe As New NFe_VeltaTia
         vNFe.vcEmpresaDados = vgEmpresaDados
         vNFe.NFeEmitente = vgEmpresaDados
         vNFe.NFeIDE.NumeroNFe = "+"
-        vNFe.NFeIDE.SerieNFe = "001"
+        vNFe.NFeIDE.SerieNFe = vSerie
         vNFe.NFeIDE.TipoDoc = "55"
-        vNFe.NFeIDE.TipoES = "0"
+        vNFe.NFeIDE.TipoES = vTipoES
         vNFe.NFeIDE.FinalidadeNFe = "1"
-        vNFe.NFeIDE._CodigoOperacao = "003"
+        vNFe.NFeIDE._CodigoOperacao = If(vTipoES = "0", "003", "001")
         vNFe.NFeIDE._DestinatarioId = "000951"
-        vNFe.NFeIDE.NaturezaOp = "Devolução de Venda"
+        vNFe.NFeIDE.NaturezaOp = If(vTipoES = "0", "Devolução de Venda", "Venda de Mercadorias")
         vNFe.NFeIDE.DataHoraEmissao = CStr(Date.Now)
         vNFe.NFeDestinatario = New NFeDestinatario With {.CPF = "529.982.247-25", .Nome = "Cliente Fiscal", .Logradouro = "Rua das Notas", .Numero = "10",
                                                           .Bairro = "Centro", .Municipio = "Fortaleza", .CodigoMunicipio = "2304400", .UF = "CE", .CEP = "60000-000"}
-        vNFe.NFeProdutos.Add(New NFeProduto With {.CodigoProduto = "995001", .Descricao = "Caneta Azul Fiscal", .NCM = "96081000", .CST = "0102", .CFOP = "1202",
+        vNFe.NFeProdutos.Add(New NFeProduto With {.CodigoProduto = "995001", .Descricao = "Caneta Azul Fiscal", .NCM = "96081000", .CST = "0102", .CFOP = If(vTipoES = "0", "1202", "5102"),
                                                  .Quantidade = vQuantidade, .ValorUnitario = "2,50", .ValorTotal = CStr(CDbl(vQuantidade) * 2.5)})
         vNFe.NFeTotalizador.ValorTotalNota = CStr(CDbl(vQuantidade) * 2.5)
         Dim vId As Integer
-        Assert.True(vNFe.Grava_DFe(vgADOComLoc, vId, "", True))
+        Assert.True(vNFe.Grava_DFe(vgADOComLoc, vId, "", vTipoES = "0"))
         Dim vMensagem As String = "", vXML As New XDocument
         Assert.True(vNFe.Gera_DFe_XML(Funcoes.App_Path() & "\PNXML\DFe.xml", vMensagem, vXML), vMensagem)
         vNFe.Conector.Envia_DFe(3)
@@ -169,8 +186,8 @@ Public Class FiscalTests
         Return (If(11 - vSoma Mod 11 >= 10, 0, 11 - vSoma Mod 11)).ToString = vChave.Substring(43)
     End Function
 
-    ' An NF-e of two products to a made-up client: saved, numbered, authorised by the relay and
-    ' drawn on the DANFE with its products, total and access key.
+    ' An NF-e of two products to a made-up client, 10% off: saved, numbered, authorised by the
+    ' relay (whose totals must add up) and drawn on the DANFE with its products, totals and key.
     <Fact>
     Public Sub NFe_DoisProdutos_AutorizadaComDANFE()
         TestDb.Inicia()
@@ -184,6 +201,8 @@ Public Class FiscalTests
         Produto(f, "995001", "4")
         Produto(f, "995002", "1")
         Assert.Equal("22,90", f.lblTotalLiquido.Text)
+        Digita(f.txtDscntPrcnt, "10")
+        Assert.Equal("20,61", f.lblTotalLiquido.Text)
         Dim vUltimo As Integer = CInt(Le("Select IfNull(Max(Id), 0) from dfec"))
 
         Dim vMensagens = Respondendo(Sub() f.btnImprimir.PerformClick())
@@ -198,11 +217,11 @@ Public Class FiscalTests
         Assert.True(DigitoOK(vChave))
 
         Dim vNumero As String = Le("Select NumeroDFe from dfec Where Id = @p0", vId)
-        Dim vDANFE = System.IO.Directory.GetFiles(Funcoes.App_Path() & "/PNConector/Conector/Arquivos", "NFe-" & vNumero & "-*.pdf", System.IO.SearchOption.AllDirectories)
+        Dim vDANFE = System.IO.Directory.GetFiles(Funcoes.App_Path() & "/PNConector/Conector/Arquivos", "NFe-" & vNumero & "-" & vSerie & ".pdf", System.IO.SearchOption.AllDirectories)
         Assert.Single(vDANFE)
         Dim vTexto As String = TextoPDF(vDANFE(0))
         ' The DANFE writes its text word by word.
-        For Each vPalavra In {"Caneta", "Azul", "Caderno", "96", "Folhas", "2,50", "12,90", "22,90"}
+        For Each vPalavra In {"Caneta", "Azul", "Caderno", "96", "Folhas", "2,50", "12,90", "22,90", "20,61"}
             Assert.Contains("(" & vPalavra & ")", vTexto)
         Next
         Assert.Contains("(" & vChave & ")", vTexto)
@@ -241,7 +260,7 @@ Public Class FiscalTests
         TestDb.Inicia()
         Relay()
         Cadastros()
-        Dim vId As Integer = EntradaAutorizada("3")
+        Dim vId As Integer = Autorizada("0", "3")
         Assert.Equal(103D, CDec(Le("Select EstQuantidade_000001 from produtos Where CodigoProduto = '995001'")))
         Le("Update dfec Set Situacao = null Where Id = @p0", vId)
         Dim vNumero As String = Le("Select NumeroDFe from dfec Where Id = @p0", vId)
@@ -257,12 +276,154 @@ Public Class FiscalTests
         Assert.Equal("00", Le("Select Situacao from dfec Where Id = @p0", vId))
         Assert.Equal("100", Le("Select CodigoRetornoSEFAZ from dfec Where Id = @p0", vId))
 
+        ' Listed again, the authorised row can be cancelled.
+        f.btnAtualizar.PerformClick()
+        f.grdEmissao.CurrentCell = f.grdEmissao.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("coleId").FormattedValue.ToString = vId.ToString).Cells("coleNumeroDFe")
+        Assert.True(f.btnCancelar.Enabled)
         Respondendo(Sub() f.btnCancelar.PerformClick())
         Assert.Equal("02", Le("Select Situacao from dfec Where Id = @p0", vId))
         Assert.Equal(100D, CDec(Le("Select EstQuantidade_000001 from produtos Where CodigoProduto = '995001'")))
 
         f.btnSituacao.PerformClick()
         Assert.Equal("101", Le("Select CodigoRetornoSEFAZ from dfec Where Id = @p0", vId))
+    End Sub
+
+    ' An NFC-e from the sale screen: the sale is saved and paid, the NFC-e authorised and its roll
+    ' receipt drawn with the products and the QR code.
+    <Fact>
+    Public Sub NFCe_DaVenda_AutorizadaComCupom()
+        TestDb.Inicia()
+        Relay()
+        Cadastros()
+        Dim f = SolviVo.My.MyProject.Forms.fOperacoesInt
+        Abre(f)
+        f.btnAVender.PerformClick()
+        Assert.Equal("NFC-e", f.btnImprimir.Text)
+        Digita(f.txtVendedor, "1")
+        DigitaCelula(f.grdProdutos, 0, "colbCodigoProduto", "995001")
+        DigitaCelula(f.grdProdutos, 1, "colbCodigoProduto", "995002")
+        Dim vUltimo As Integer = CInt(Le("Select IfNull(Max(Id), 0) from dfec"))
+
+        Dim vMensagens = Respondendo(Sub() f.btnImprimir.PerformClick())
+
+        Dim vId As Integer = CInt(Le("Select IfNull(Max(Id), 0) from dfec Where TipoDFe = 'NFCe'"))
+        Assert.True(vId > vUltimo, String.Join(" / ", vMensagens))
+        Assert.Equal("00", Le("Select Situacao from dfec Where Id = @p0", vId))
+        Assert.StartsWith("OPC-", CStr(Le("Select Id_Referencia from dfec Where Id = @p0", vId)))
+        Dim vChave As String = Le("Select ChaveDFe from dfec Where Id = @p0", vId)
+        Assert.Equal("65", vChave.Substring(20, 2))
+        Assert.True(DigitoOK(vChave))
+
+        Dim vNumero As String = Le("Select NumeroDFe from dfec Where Id = @p0", vId)
+        Dim vCupom = System.IO.Directory.GetFiles(Funcoes.App_Path() & "/PNConector/Conector/Arquivos", "NFCe-" & vNumero & "-" & vSerie & ".pdf", System.IO.SearchOption.AllDirectories)
+        Assert.Single(vCupom)
+        Dim vTexto As String = TextoPDF(vCupom(0))
+        For Each vPalavra In {"Caneta", "Caderno", "15,40"}
+            Assert.Contains(vPalavra, vTexto)
+        Next
+        Assert.Contains("/Subtype/Image", System.IO.File.ReadAllText(vCupom(0), Text.Encoding.GetEncoding(1252)))
+    End Sub
+
+    ' A supplier's authorised NF-e read back for a purchase: issuer, items with their taxes,
+    ' instalments, key and protocol.
+    <Fact>
+    Public Sub LeiaXML_NFeDeFornecedor()
+        Dim vArquivo As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "fornecedor-nfe.xml")
+        System.IO.File.WriteAllText(vArquivo,
+            "<?xml version=""1.0"" encoding=""UTF-8""?><nfeProc xmlns=""http://www.portalfiscal.inf.br/nfe"" versao=""4.00""><NFe xmlns=""http://www.portalfiscal.inf.br/nfe"">" &
+            "<infNFe Id=""NFe43261299888777000160550010000012341000012348"" versao=""4.00""><ide><cUF>43</cUF><cNF>00001234</cNF><natOp>Venda</natOp><mod>55</mod><serie>1</serie><nNF>1234</nNF>" &
+            "<dhEmi>2026-12-10T09:30:00-03:00</dhEmi><dhSaiEnt>2026-12-10T09:30:00-03:00</dhSaiEnt><tpNF>1</tpNF><idDest>2</idDest><cMunFG>4314902</cMunFG><tpImp>1</tpImp><tpEmis>1</tpEmis><cDV>8</cDV><tpAmb>1</tpAmb><finNFe>1</finNFe></ide>" &
+            "<emit><CNPJ>99888777000160</CNPJ><xNome>Fornecedor Sul Ltda</xNome><enderEmit><xLgr>Av. Ipiranga</xLgr><nro>500</nro><xBairro>Azenha</xBairro><cMun>4314902</cMun><xMun>Porto Alegre</xMun><UF>RS</UF><CEP>90160000</CEP></enderEmit><IE>0960000001</IE><CRT>3</CRT></emit>" &
+            "<dest><CNPJ>11222333000181</CNPJ><xNome>Empresa Modelo Ltda</xNome><IE>ISENTO</IE></dest>" &
+            "<det nItem=""1""><prod><cProd>A-10</cProd><cEAN>SEM GTIN</cEAN><xProd>Papel A4</xProd><NCM>48025610</NCM><CFOP>6102</CFOP><uCom>CX</uCom><qCom>1.5000</qCom><vUnCom>100.0000000000</vUnCom><vProd>150.00</vProd><indTot>1</indTot></prod>" &
+            "<imposto><ICMS><ICMS00><orig>0</orig><CST>00</CST><modBC>3</modBC><vBC>150.00</vBC><pICMS>12.0000</pICMS><vICMS>18.00</vICMS></ICMS00></ICMS><IPI><cEnq>999</cEnq><IPITrib><CST>50</CST><vBC>150.00</vBC><pIPI>5.0000</pIPI><vIPI>7.50</vIPI></IPITrib></IPI></imposto></det>" &
+            "<total><ICMSTot><vBC>150.00</vBC><vICMS>18.00</vICMS><vICMSDeson>0.00</vICMSDeson><vFCP>0.00</vFCP><vBCST>0.00</vBCST><vST>0.00</vST><vFCPST>0.00</vFCPST><vFCPSTRet>0.00</vFCPSTRet><vProd>150.00</vProd><vFrete>0.00</vFrete><vSeg>0.00</vSeg><vDesc>0.00</vDesc><vII>0.00</vII><vIPI>7.50</vIPI><vIPIDevol>0.00</vIPIDevol><vPIS>0.00</vPIS><vCOFINS>0.00</vCOFINS><vOutro>0.00</vOutro><vNF>157.50</vNF></ICMSTot></total>" &
+            "<transp><modFrete>0</modFrete></transp><cobr><fat><nFat>1234</nFat><vOrig>157.50</vOrig><vLiq>157.50</vLiq></fat><dup><nDup>001</nDup><dVenc>2027-01-10</dVenc><vDup>157.50</vDup></dup></cobr>" &
+            "<pag><detPag><indPag>1</indPag><tPag>15</tPag><vPag>157.50</vPag></detPag></pag></infNFe></NFe>" &
+            "<protNFe versao=""4.00""><infProt><tpAmb>1</tpAmb><verAplic>RS</verAplic><chNFe>43261299888777000160550010000012341000012348</chNFe><dhRecbto>2026-12-10T09:31:00-03:00</dhRecbto><nProt>143260000012345</nProt><cStat>100</cStat><xMotivo>Autorizado o uso da NF-e</xMotivo></infProt></protNFe></nfeProc>")
+
+        Dim vNFe As New NFe_VeltaTia
+        Assert.True(vNFe.LeiaXML(vArquivo))
+        Assert.Equal("Fornecedor Sul Ltda", vNFe.NFeEmitente.Nome)
+        Assert.Equal("001234", vNFe.NFeIDE.NumeroNFe)
+        Assert.Equal("43261299888777000160550010000012341000012348", vNFe.NFeIDE.ChaveDocumento)
+        Assert.Equal("143260000012345", vNFe.NFeIDE.NumeroProtocolo)
+        Assert.Equal(1, vNFe.NFeProdutos.Count)
+        Assert.Equal("1,500", vNFe.NFeProdutos(0).Quantidade)
+        Assert.Equal("000", vNFe.NFeProdutos(0).CST)
+        Assert.Equal("18,00", vNFe.NFeProdutos(0).ICMS_Normal_ValorICMS)
+        Assert.Equal("7,50", vNFe.NFeProdutos(0).ValorIPI)
+        Assert.Equal("157,50", vNFe.NFeTotalizador.ValorTotalNota)
+        Assert.Equal("10/01/2027", vNFe.NFeDuplicatas(0).DataVenc)
+        Assert.Equal("Boleto bancário", vNFe.NFePagamentos(0).DescricaoPagamento)
+    End Sub
+
+    ' A return from the DF-e list: the sold NF-e opens on the NF-e screen as operation 003 with its
+    ' key referenced; the entry NF-e is authorised, puts the goods back in stock and prints the
+    ' client's credit voucher.
+    <Fact>
+    Public Sub Devolucao_DaLista_EntradaComValeCredito()
+        TestDb.Inicia()
+        Relay()
+        Cadastros()
+        Dim vVenda As Integer = Autorizada("1", "2")
+        Dim vChaveVenda As String = Le("Select ChaveDFe from dfec Where Id = @p0", vVenda)
+        Dim vVale As String = Funcoes.App_Path() & "/Relatorios/Operacoes/PDF3-ValeCredito48.PDF"
+        If System.IO.File.Exists(vVale) Then System.IO.File.Delete(vVale)
+
+        Dim fLista = SolviVo.My.MyProject.Forms.fConsultaEmissao
+        Abre(fLista)
+        fLista.txtNumDFe.Text = Le("Select NumeroDFe from dfec Where Id = @p0", vVenda)
+        fLista.btnAtualizar.PerformClick()
+        fLista.grdEmissao.CurrentCell = fLista.grdEmissao.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("coleId").FormattedValue.ToString = vVenda.ToString).Cells("coleNumeroDFe")
+        fLista.btnEstorno.PerformClick()
+
+        Dim f = SolviVo.My.MyProject.Forms.fEmissaoNFe
+        Assert.Equal("003", f.txtOpFiscal.Text)
+        Assert.Equal("000951", f.txtCodigoCliente.Text)
+        Assert.Equal("5,00", f.lblTotalLiquido.Text)
+        Respondendo(Sub() f.btnImprimir.PerformClick())
+
+        Dim vId As Integer = CInt(Le("Select Max(Id) from dfec"))
+        Assert.True(vId > vVenda)
+        Assert.Equal("00", Le("Select Situacao from dfec Where Id = @p0", vId))
+        Assert.Equal("E", Le("Select TipoES from dfec Where Id = @p0", vId))
+        Assert.Equal("4", Le("Select FinalidadeDFe from dfec Where Id = @p0", vId))
+        Assert.Equal(vChaveVenda, Le("Select ReferenciamentoChave from dfec Where Id = @p0", vId))
+        Assert.Equal(102D, CDec(Le("Select EstQuantidade_000001 from produtos Where CodigoProduto = '995001'")))
+        Assert.True(System.IO.File.Exists(vVale))
+    End Sub
+
+    ' A document that was saved but not sent (NT) is retransmitted from the DF-e list and
+    ' authorised with the same key.
+    <Fact>
+    Public Sub ConsultaEmissao_RetransmiteNaoTransmitida()
+        TestDb.Inicia()
+        Relay()
+        Cadastros()
+        Dim vNFe As New NFe_VeltaTia
+        vNFe.vcEmpresaDados = vgEmpresaDados
+        vNFe.NFeEmitente = vgEmpresaDados
+        vNFe.NFeIDE.NumeroNFe = "+" : vNFe.NFeIDE.SerieNFe = vSerie : vNFe.NFeIDE.TipoDoc = "55" : vNFe.NFeIDE.TipoES = "1"
+        vNFe.NFeIDE.FinalidadeNFe = "1" : vNFe.NFeIDE._CodigoOperacao = "001" : vNFe.NFeIDE._DestinatarioId = "000951"
+        vNFe.NFeIDE.NaturezaOp = "Venda de Mercadorias" : vNFe.NFeIDE.DataHoraEmissao = CStr(Date.Now)
+        vNFe.NFeProdutos.Add(New NFeProduto With {.CodigoProduto = "995002", .Descricao = "Caderno Fiscal 96 Folhas", .NCM = "48202000", .CST = "0102", .CFOP = "5102",
+                                                 .Quantidade = "1", .ValorUnitario = "12,90", .ValorTotal = "12,90"})
+        vNFe.NFeTotalizador.ValorTotalNota = "12,90"
+        Dim vId As Integer
+        Assert.True(vNFe.Grava_DFe(vgADOComLoc, vId, "", False))
+        Le("Update dfec Set Situacao = 'NT' Where Id = @p0", vId)
+
+        Dim f = SolviVo.My.MyProject.Forms.fConsultaEmissao
+        Abre(f)
+        f.txtNumDFe.Text = vNFe.NFeIDE.NumeroNFe
+        f.btnAtualizar.PerformClick()
+        f.grdEmissao.CurrentCell = f.grdEmissao.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("coleId").FormattedValue.ToString = vId.ToString).Cells("coleNumeroDFe")
+        Assert.True(f.btnRetransmitir.Enabled)
+        f.btnRetransmitir.PerformClick()
+
+        Assert.Equal("00", Le("Select Situacao from dfec Where Id = @p0", vId))
+        Assert.Equal(vNFe.NFeIDE.ChaveDocumento, Le("Select ChaveDFe from dfec Where Id = @p0", vId))
     End Sub
 
 End Class
