@@ -147,6 +147,9 @@ Public Class EstoqueTests
         NovoProduto("990004", 1, 0)
         Dim vPDF As String = IO.Path.Combine(Funcoes.App_Path(), "Relatorios", "Produtos", "PDF3P-Etiquetas.PDF")
         If IO.File.Exists(vPDF) Then IO.File.Delete(vPDF)
+        ' cPDF.PDFPrint copies the sheet into App_Path\PDFs, which cFile.MKDirSub does not create
+        ' under a path with a dot in it (this test folder, SolviVo.Tests).
+        IO.Directory.CreateDirectory(IO.Path.Combine(Funcoes.App_Path(), "PDFs"))
 
         Dim f = SolviVo.My.MyProject.Forms.fProdutosEtiquetas
         Abre(f)
