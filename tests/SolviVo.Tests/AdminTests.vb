@@ -204,9 +204,22 @@ Public Class AdminTests
         Le("Delete from vendametageral Where Data = @p0", vMes)
         Dim vVendedores As Integer = Le("Select count(*) From usuarios Where Vendedor = '1' and Ativo = '1'").Rows(0)(0)
 
+        Le("Delete from feriados Where Data >= @p0", vMes)
+
         Dim f = SolviVo.My.MyProject.Forms.fVendaMeta
         Abre(f)
         f.dtDataMes.Value = New Date(2031, 3, 15)
+        Assert.Equal("26", f.lblDiaUteis.Text)
+
+        ' A holiday on a Monday takes one working day off the month (31 days, 5 Sundays).
+        f.btnFeriado.PerformClick()
+        Dim vLinha As Integer = f.grdFeriados.Rows.Add()
+        f.grdFeriados.Rows(vLinha).Cells("colFData").Value = "10/03/2031"
+        f.grdFeriados.Rows(vLinha).Cells("colfDescricao").Value = "Feriado teste"
+        f.btnSalvarFer.PerformClick()
+        Assert.Equal("Feriado teste", Le("Select Descricao From feriados Where Data = @p0", New Date(2031, 3, 10)).Rows(0)(0))
+        Assert.Equal("25", f.lblDiaUteis.Text)
+        f.btnVoltarG.PerformClick()
         f.txtValor.Text = "10.000,00"
         f.btnDistribuir.PerformClick()
         Assert.Equal(vVendedores, f.grdVendaMeta.Rows.Count)
@@ -262,7 +275,7 @@ Public Class AdminTests
     Public Sub Alerta_AbreEFechaSozinho()
         mPNAlert.ShowAlert("Teste de alerta", mPNAlert.PNAlertType.Success, "")
         Application.DoEvents()
-        Dim vAlerta = Application.OpenForms.OfType(Of PN_Alert).FirstOrDefault
+        Dim vAlerta = Application.OpenForms.OfType(Of PN_Alert).LastOrDefault
         Assert.NotNull(vAlerta)
         Dim vFim As Date = Date.Now.AddSeconds(10)
         While Not vAlerta.IsDisposed And Date.Now < vFim
@@ -270,6 +283,12 @@ Public Class AdminTests
             Threading.Thread.Sleep(20)
         End While
         Assert.True(vAlerta.IsDisposed)
+
+        ' The timed alert is modal and closes itself when its count reaches zero.
+        Dim vInicio As Date = Date.Now
+        mPNAlert.ShowAlert(2, "Aviso", "Fecha sozinho")
+        Assert.False(SolviVo.My.MyProject.Forms.PN_AlertTimer.Visible)
+        Assert.InRange((Date.Now - vInicio).TotalSeconds, 1, 5)
     End Sub
 
 End Class
