@@ -519,6 +519,7 @@ Public Class EstoqueTests
         Dim f = SolviVo.My.MyProject.Forms.fEstoque
         Abre(f)
         f.btnAMinimo.PerformClick()
+        f.chkMinimos.Checked = False
         f.btnAbaRecalcular.PerformClick()
         f.dtMinDataInicio.Value = Date.Today.AddDays(-9)
         f.dtMinDataFinal.Value = Date.Today
@@ -530,6 +531,29 @@ Public Class EstoqueTests
         f.btnGravar.PerformClick()
         Assert.Equal(20.0, CDbl(Le("Select EstoqueMinimo from produtos Where CodigoProduto = '990014'")))
         f.btnRelMinimo.PerformClick()
+        Assert.True(IO.File.Exists(vPDF))
+        f.Close()
+    End Sub
+
+    ' Products without a sale since the chosen date are listed and printed; one sold since is not.
+    <Fact>
+    Public Sub Estoque_ParadosListaEImprime()
+        TestDb.Inicia()
+        NovoProduto("990015", 4, 0)
+        NovoProduto("990016", 4, 0)
+        cBDEstoque.Produtos_MovEstoque(vgADOComLoc, "T-PAR", Now, "000001", "990016", 1, "S", "Venda", "")
+        Dim vPDF As String = IO.Path.Combine(Funcoes.App_Path(), "Relatorios", "Produtos", "PDF3-EstParados.PDF")
+        If IO.File.Exists(vPDF) Then IO.File.Delete(vPDF)
+
+        Dim f = SolviVo.My.MyProject.Forms.fEstoque
+        Abre(f)
+        f.dtpParados.Value = Date.Today.AddDays(-30)
+        f.btnAParados.PerformClick()
+        f.btnAtuParados.PerformClick()
+        Dim vCodigos = f.grdParados.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("DataGridViewTextBoxColumn5").FormattedValue)).ToList()
+        Assert.Contains("990015", vCodigos)
+        Assert.DoesNotContain("990016", vCodigos)
+        f.btnImpParados.PerformClick()
         Assert.True(IO.File.Exists(vPDF))
         f.Close()
     End Sub
