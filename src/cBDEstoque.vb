@@ -171,6 +171,9 @@ Partial Public Class cBDEstoque
 
             vSQL = "Select * from produtos_movestoquef Where TipoES <> 'A' and CodigoLoja = '" & SqlTexto(varCodigoLoja) & "' and CodigoProduto = '" & SqlTexto(vCodigoProduto) & "' Order by DataMovimento"
             Dim vTBMovEstoque As DataTable = vcADOCom.FillTable(vSQL)
+            ' A product without movements has no months to write; vMesAno would still hold the
+            ' previous product's month, or Date.MinValue for the first one.
+            If vTBMovEstoque.Rows.Count = 0 Then Continue For
             Dim vMesAnoRef As String = ""
 
             vSaldoEstoque = 0.0

@@ -558,4 +558,23 @@ Public Class EstoqueTests
         f.Close()
     End Sub
 
+    ' Monthly snapshots from the movements: each month end up to last month gets the balance.
+    <Fact>
+    Public Sub EstoqueInv_FotosMensaisAteOMesPassado()
+        TestDb.Inicia()
+        NovoProduto("990017", 0, 0)
+        Dim vMes As Date = Date.Today.AddMonths(-2)
+        Le("Delete from produtos_inventario Where CodigoProduto = '990017'")
+        cBDEstoque.Produtos_MovEstoque(vgADOComLoc, "T-PI2", New Date(vMes.Year, vMes.Month, 10), vgEmpresaCodigo, "990017", 5, "E", "Compra", "", 20)
+
+        Dim f = SolviVo.My.MyProject.Forms.fEstoqueInv
+        Abre(f)
+        f.btnAGerar.PerformClick()
+        f.PN_BtnFA3.PerformClick()
+        Assert.Equal(5.0, CDbl(Le("Select EstoqueContado from produtos_inventario Where CodigoProduto = '990017' and DataInventario = @p0", cFuncoes.Data_MesFim(vMes))))
+        Assert.Equal(5.0, CDbl(Le("Select EstoqueContado from produtos_inventario Where CodigoProduto = '990017' and DataInventario = @p0", cFuncoes.Data_MesFim(Date.Today.AddMonths(-1)))))
+        Assert.Equal(2L, CLng(Le("Select count(*) from produtos_inventario Where CodigoProduto = '990017'")))
+        f.Close()
+    End Sub
+
 End Class
