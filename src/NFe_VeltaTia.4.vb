@@ -23,14 +23,17 @@ Partial Public Class NFe_VeltaTia : Implements IDisposable
         varModelo = varModelo.ToUpper
         If varModelo <> "C1" And varModelo <> "C2" Then
             Call GeraNFCePDF(NFe_VeltaTia.TipoCabechalhoNFCe.LogoEsquerdo, False)
+            Exit Sub
         End If
 
         ' concerta opção errada na escola
         If varModelo = "C1" And NFeProdutos.Count > 50 Then
             Call GeraNFCePDF(NFe_VeltaTia.TipoCabechalhoNFCe.LogoEsquerdo, False)
+            Exit Sub
         End If
         If varModelo = "C2" And NFeProdutos.Count > 75 Then
             Call GeraNFCePDF(NFe_VeltaTia.TipoCabechalhoNFCe.LogoEsquerdo, False)
+            Exit Sub
         End If
 
         If Me.Conector.Path_DocumentoPDF = "" Then
@@ -242,10 +245,10 @@ Partial Public Class NFe_VeltaTia : Implements IDisposable
 
         '========================================================================================
         'Insere QRCode do documento
-        Dim NewQRCodeName As String = Me.Conector.Path_DocumentoPDF.ToLower.Replace(".pdf", ".png")
+        Dim NewQRCodeName As String = Me.Conector.Path_DocumentoPDF.Replace(".pdf", ".png")
         Dim qrcodeEncoder As QRCodeEncoder = New QRCodeEncoder
         Dim qrcodeImage As Bitmap = qrcodeEncoder.Encode(Me.NFeIDE.QRCode)
-        qrcodeImage.Save(NewQRCodeName)
+        cFile.SalvaImagem(qrcodeImage, NewQRCodeName)
         G_PDF.Imprime_Imagem(cPDF.RecPosition.ProximaLinha, 4, 5, 70, 70, NewQRCodeName)
         ' Each text call moves vgRetanguloAtual, so the QR code's rectangle is kept here and put
         ' back before every buyer line and before the complementary information. Without that,

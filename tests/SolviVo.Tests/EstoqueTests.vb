@@ -147,6 +147,9 @@ Public Class EstoqueTests
         NovoProduto("990004", 1, 0)
         Dim vPDF As String = IO.Path.Combine(Funcoes.App_Path(), "Relatorios", "Produtos", "PDF3P-Etiquetas.PDF")
         If IO.File.Exists(vPDF) Then IO.File.Delete(vPDF)
+        ' cPDF.PDFPrint copies the sheet into App_Path\PDFs, which cFile.MKDirSub does not create
+        ' under a path with a dot in it (this test folder, SolviVo.Tests).
+        IO.Directory.CreateDirectory(IO.Path.Combine(Funcoes.App_Path(), "PDFs"))
 
         Dim f = SolviVo.My.MyProject.Forms.fProdutosEtiquetas
         Abre(f)
@@ -498,6 +501,80 @@ Public Class EstoqueTests
         Finally
             Le("Update configpn Set Valor = '0' Where N_Terminal = '*' and Codigo = 'Raldevel.Compativel'")
         End Try
+    End Sub
+
+    ' The minimum stock recalculated from the period's sales (10 sold in 10 days, 20 days of
+    ' cover gives 20), saved to the register and printed.
+    <Fact>
+    Public Sub Estoque_MinimoRecalculaGravaEImprime()
+        TestDb.Inicia()
+        NovoProduto("990014", 3, 0)
+        Le("Update produtos Set EstoqueMinimo = 0 Where CodigoProduto = '990014'")
+        Le("Delete from opinternai Where CodigoProduto = '990014'")
+        Le("Insert into opinternac (CodigoTipoOp, DataOperacao, CodigoLoja, Situacao) Values ('VND', Now(), '000001', '1')")
+        Le("Insert into opinternai (Id_Referencia, CodigoProduto, Quantidade) Values (Concat('OPC-', (Select max(Id) from opinternac)), '990014', 10)")
+        Dim vPDF As String = IO.Path.Combine(Funcoes.App_Path(), "Relatorios", "Produtos", "PDF2-EstoqueMinimo.PDF")
+        If IO.File.Exists(vPDF) Then IO.File.Delete(vPDF)
+
+        Dim f = SolviVo.My.MyProject.Forms.fEstoque
+        Abre(f)
+        f.btnAMinimo.PerformClick()
+        f.chkMinimos.Checked = False
+        f.btnAbaRecalcular.PerformClick()
+        f.dtMinDataInicio.Value = Date.Today.AddDays(-9)
+        f.dtMinDataFinal.Value = Date.Today
+        f.txtDiasMin.Text = "20"
+        f.btnRecalcular.PerformClick()
+        Dim vLinha = f.grdMinimos.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("colbCodigoProduto").FormattedValue = "990014")
+        Assert.Equal(20.0, CDbl(vLinha.Cells("colbEstoqueMinimo").FormattedValue))
+
+        f.btnGravar.PerformClick()
+        Assert.Equal(20.0, CDbl(Le("Select EstoqueMinimo from produtos Where CodigoProduto = '990014'")))
+        f.btnRelMinimo.PerformClick()
+        Assert.True(IO.File.Exists(vPDF))
+        f.Close()
+    End Sub
+
+    ' Products without a sale since the chosen date are listed and printed; one sold since is not.
+    <Fact>
+    Public Sub Estoque_ParadosListaEImprime()
+        TestDb.Inicia()
+        NovoProduto("990015", 4, 0)
+        NovoProduto("990016", 4, 0)
+        cBDEstoque.Produtos_MovEstoque(vgADOComLoc, "T-PAR", Now, "000001", "990016", 1, "S", "Venda", "")
+        Dim vPDF As String = IO.Path.Combine(Funcoes.App_Path(), "Relatorios", "Produtos", "PDF3-EstParados.PDF")
+        If IO.File.Exists(vPDF) Then IO.File.Delete(vPDF)
+
+        Dim f = SolviVo.My.MyProject.Forms.fEstoque
+        Abre(f)
+        f.dtpParados.Value = Date.Today.AddDays(-30)
+        f.btnAParados.PerformClick()
+        f.btnAtuParados.PerformClick()
+        Dim vCodigos = f.grdParados.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("DataGridViewTextBoxColumn5").FormattedValue)).ToList()
+        Assert.Contains("990015", vCodigos)
+        Assert.DoesNotContain("990016", vCodigos)
+        f.btnImpParados.PerformClick()
+        Assert.True(IO.File.Exists(vPDF))
+        f.Close()
+    End Sub
+
+    ' Monthly snapshots from the movements: each month end up to last month gets the balance.
+    <Fact>
+    Public Sub EstoqueInv_FotosMensaisAteOMesPassado()
+        TestDb.Inicia()
+        NovoProduto("990017", 0, 0)
+        Dim vMes As Date = Date.Today.AddMonths(-2)
+        Le("Delete from produtos_inventario Where CodigoProduto = '990017'")
+        cBDEstoque.Produtos_MovEstoque(vgADOComLoc, "T-PI2", New Date(vMes.Year, vMes.Month, 10), vgEmpresaCodigo, "990017", 5, "E", "Compra", "", 20)
+
+        Dim f = SolviVo.My.MyProject.Forms.fEstoqueInv
+        Abre(f)
+        f.btnAGerar.PerformClick()
+        f.PN_BtnFA3.PerformClick()
+        Assert.Equal(5.0, CDbl(Le("Select EstoqueContado from produtos_inventario Where CodigoProduto = '990017' and DataInventario = @p0", cFuncoes.Data_MesFim(vMes))))
+        Assert.Equal(5.0, CDbl(Le("Select EstoqueContado from produtos_inventario Where CodigoProduto = '990017' and DataInventario = @p0", cFuncoes.Data_MesFim(Date.Today.AddMonths(-1)))))
+        Assert.Equal(2L, CLng(Le("Select count(*) from produtos_inventario Where CodigoProduto = '990017'")))
+        f.Close()
     End Sub
 
 End Class
