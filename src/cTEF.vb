@@ -259,15 +259,17 @@ Public Class cTEF
             vcPathTEFexe = cConfig_Ini.ConfigGet(Funcoes.App_Path() + "\TEF.ini", "TEF", "Path-EXE", Funcoes.App_Path() + "\TEF-App")
         End If
 
+        Dim varIniciado As Boolean = False
         Try
-            cProcessos.Executa(vcPathTEFexe + "\Veltatia-TEF.exe", vcPathTEFexe)
+            varIniciado = cProcessos.Executa(vcPathTEFexe + "\Veltatia-TEF.exe", vcPathTEFexe)
         Catch ex As Exception
         End Try
 
         cFuncoes.TempoMilisec(1000, True)
 
-        ' A second look checks whether the process is now running, without starting it again.
-        Return cProcessos.ProcuraID("Veltatia-TEF") > 0
+        ' A second look checks whether the process is now running, without starting it again. Under
+        ' Mono a started .exe is listed under the runtime's name, so a good start also counts.
+        Return cProcessos.ProcuraID("Veltatia-TEF") > 0 Or varIniciado
 
     End Function
     ''' <summary>
