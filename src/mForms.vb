@@ -77,11 +77,15 @@ Namespace mForms
         ''' os veria apagados pela carga atrasada.
         ''' </summary>
         Private Sub frmEsperaAtivar(ByVal varForm As Form)
+            Dim vAtivou As Boolean = False
+            Dim vAtiva As EventHandler = Sub(s, e) vAtivou = True
+            AddHandler varForm.Activated, vAtiva
             Dim vLimite As Date = Now.AddSeconds(3)
-            Do While Not Form.ActiveForm Is varForm AndAlso Now < vLimite AndAlso Not varForm.IsDisposed
+            Do While Not vAtivou AndAlso Now < vLimite AndAlso Not varForm.IsDisposed
                 Application.DoEvents()
                 Threading.Thread.Sleep(10)
             Loop
+            RemoveHandler varForm.Activated, vAtiva
         End Sub
 
         Private Function frmE_PN_Text(ByVal varControle As Control) As Boolean
