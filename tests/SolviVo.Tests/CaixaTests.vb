@@ -40,6 +40,8 @@ Public Class CaixaTests
     End Sub
 
     Private Shared Function AbrePagamentos(vValor As String) As fPagamentos
+        ' A fresh default instance: one left open by another screen's test keeps its first load.
+        SolviVo.My.MyProject.Forms.fPagamentos = Nothing
         Dim f = SolviVo.My.MyProject.Forms.fPagamentos
         f.vCaixa = "001"
         f.lblValorBruto.Text = vValor
@@ -178,6 +180,7 @@ Public Class CaixaTests
         TestDb.Inicia()
         Dim vSaldo001 As Decimal = SaldoCaixa("001")
         Dim vSaldo010 As Decimal = SaldoCaixa("010")
+        SolviVo.My.MyProject.Forms.fCaixaPagamentos = Nothing
         Dim f = SolviVo.My.MyProject.Forms.fCaixaPagamentos
         Abre(f)
         Dim vSeq As Integer = CInt(f.lblSequencia.Text)
@@ -209,6 +212,7 @@ Public Class CaixaTests
     <Fact>
     Public Sub Caixa_Encerramento_AbreAProximaSequencia()
         TestDb.Inicia()
+        SolviVo.My.MyProject.Forms.fCaixaPagamentos = Nothing
         Dim f = SolviVo.My.MyProject.Forms.fCaixaPagamentos
         Abre(f)
         f.btnASuprimento.PerformClick()
@@ -242,6 +246,7 @@ Public Class CaixaTests
         TestDb.Inicia()
         Dim vSaldo001 As Decimal = SaldoCaixa("001")
         Dim vSaldo010 As Decimal = SaldoCaixa("010")
+        SolviVo.My.MyProject.Forms.fDemonstrativoCaixa = Nothing
         Dim f = SolviVo.My.MyProject.Forms.fDemonstrativoCaixa
         Abre(f)
         f.btnAOutros.PerformClick()
@@ -274,6 +279,7 @@ Public Class CaixaTests
         TestDb.Inicia()
         Cliente("000901", "Cliente Caixa")
         Dim vSaldo010 As Decimal = SaldoCaixa("010")
+        SolviVo.My.MyProject.Forms.fDemonstrativoCaixa = Nothing
         Dim f = SolviVo.My.MyProject.Forms.fDemonstrativoCaixa
         Abre(f)
         f.btnIncluir.PerformClick()
@@ -308,6 +314,7 @@ Public Class CaixaTests
     <Fact>
     Public Sub PagamentosCons_ResumoSomaOPeriodo()
         TestDb.Inicia()
+        SolviVo.My.MyProject.Forms.fPagamentosCons = Nothing
         Dim f = SolviVo.My.MyProject.Forms.fPagamentosCons
         Abre(f)
         f.cboFOrigemPag.SelectedIndex = 0
@@ -327,6 +334,7 @@ Public Class CaixaTests
         vgADOComLoc.Comando_SQL("Insert into opinternac (CodigoTipoOp, DataOperacao, CodigoCliente, NomeCliente, TotalLiquido, Situacao) Values ('PRE', Now(), '000901', 'Cliente Caixa', 33.5, '1')")
         Dim vId As String = Le("Select Max(Id) from opinternac").Rows(0)(0).ToString
         vgADOComLoc.Comando_SQL("Insert into opinternai (Id_Referencia, CodigoProduto, Subtotal) Values ('OPC-" & vId & "', '000001', 33.5)")
+        SolviVo.My.MyProject.Forms.fBodyCaixa = Nothing
         Dim f = SolviVo.My.MyProject.Forms.fBodyCaixa
         Abre(f)
         f.btnAtualizar.PerformClick()
