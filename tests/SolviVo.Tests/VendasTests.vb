@@ -41,6 +41,53 @@ Public Class VendasTests
         vGrade.EndEdit()
     End Sub
 
+    ' What the user does on leaving a PN_Text (LostFocus2).
+    Private Shared Sub Sai(vCampo As PN_Text)
+        Dim vCaixa As TextBox = vCampo.Controls.OfType(Of TextBox).First
+        GetType(Control).GetMethod("OnLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(vCaixa, {EventArgs.Empty})
+    End Sub
+
+    ' Runs vAcao answering every message box with its first button; returns their texts.
+    Private Shared Function Respondendo(vAcao As Action) As List(Of String)
+        Dim vTextos As New List(Of String)
+        Dim vTimer As New Timer With {.Interval = 100}
+        AddHandler vTimer.Tick,
+            Sub()
+                For Each vForm As Form In Application.OpenForms.Cast(Of Form).ToList
+                    If Not vForm.GetType.Name.Contains("MessageBox") Then Continue For
+                    Dim vCampo As FieldInfo = vForm.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                    vTextos.Add(If(IsNothing(vCampo), vForm.Text, CStr(vCampo.GetValue(vForm))))
+                    vForm.Controls.OfType(Of Button).First.PerformClick()
+                Next
+            End Sub
+        vTimer.Start()
+        Try
+            vAcao()
+        Finally
+            vTimer.Stop()
+        End Try
+        Return vTextos
+    End Function
+
+    ' Starts the CEP stand-in placed beside the program (WSPN.ini points the look-up at it).
+    Private Shared Sub CepLocal()
+        If Responde(8095) Then Return
+        Process.Start(New ProcessStartInfo("mono", """" & Funcoes.App_Path() & "/CepLocal/CepLocal.exe"" 8095") With {.UseShellExecute = False})
+        For i = 1 To 50
+            If Responde(8095) Then Return
+            Threading.Thread.Sleep(100)
+        Next
+    End Sub
+    Private Shared Function Responde(vPorta As Integer) As Boolean
+        Try
+            Using vTcp As New Net.Sockets.TcpClient("127.0.0.1", vPorta)
+                Return True
+            End Using
+        Catch ex As Exception
+            Return False
+        End Try
+    End Function
+
     Private Shared Function Abre(Of T As Form)(f As T) As T
         SolviVo.mForms.cForms.openChildForm(f)
         For i = 1 To 20
@@ -108,6 +155,147 @@ Public Class VendasTests
         Dim vPag = Le("Select CodigoPagamento, Valor from pagamentos Where Id_Referencia = @p0", "OPC-" & vId)
         Assert.Equal(1, vPag.Rows.Count)
         Assert.Equal(54.9D, CDec(vPag.Rows(0)("Valor")))
+        f.Close()
+    End Sub
+
+    ' A client with a CPF, an address from the CEP look-up and a contact is saved, then found again
+    ' by code and by CPF. An invalid CPF is refused.
+    <Fact>
+    Public Sub Cliente_GravaEAchaDeNovo_RecusaCPFInvalido()
+        TestDb.Inicia()
+        CepLocal()
+        vgADOComLoc.Comando_SQL("Delete from clientes Where CPF = '390.533.447-05' or Nome = 'Cliente CPF Errado'")
+
+        Dim f = Abre(SolviVo.My.MyProject.Forms.fClientesCad)
+        Digita(f.txtCPF, "123.456.789-00")
+        Sai(f.txtCPF)
+        f.txtNome.Text = "Cliente CPF Errado"
+        Dim vAvisos = Respondendo(Sub() f.btnGravar.PerformClick())
+        Assert.Contains("Erro no CPF ou CNPJ do cliente.", vAvisos)
+        Assert.Equal(0, CInt(Le("Select count(*) from clientes Where Nome = 'Cliente CPF Errado'").Rows(0)(0)))
+
+        f.btnDesfazer.PerformClick()
+        Digita(f.txtCPF, "39053344705")
+        Sai(f.txtCPF)
+        Assert.Equal("390.533.447-05", f.txtCPF.Text)
+        f.txtNome.Text = "Cliente Teste Vendas"
+        Digita(f.txtCEP, "60110001")
+        Sai(f.txtCEP)
+        Assert.Equal("Avenida Santos Dumont", f.txtEndereco.Text)
+        Assert.Equal("Aldeota", f.txtBairro.Text)
+        f.txtNumero.Text = "500"
+        f.grdContatos.Rows.Add("Maria Teste", "Esposa", "01/02/1980", "(85) 99999-0000", "maria@exemplo.example")
+        Respondendo(Sub() f.btnGravar.PerformClick())
+
+        Dim vCli = Le("Select * from clientes Where CPF = '390.533.447-05'")
+        Assert.Equal(1, vCli.Rows.Count)
+        Dim vCodigo As String = Format(CInt(vCli.Rows(0)("Id")), "000000")
+        Assert.Equal(vCodigo, vCli.Rows(0)("Codigo"))
+        Assert.Equal("Avenida Santos Dumont", vCli.Rows(0)("Endereco"))
+        Assert.Equal("Fortaleza", vCli.Rows(0)("Municipio"))
+        Assert.Equal("Maria Teste", Le("Select Nome from clientes_contatos Where CodigoCliente = @p0", vCli.Rows(0)("Id").ToString).Rows(0)(0))
+
+        Digita(f.txtCodigoCliente, CInt(vCodigo).ToString)
+        Sai(f.txtCodigoCliente)
+        Assert.Equal("Cliente Teste Vendas", f.txtNome.Text)
+        Assert.Equal("Maria Teste", f.grdContatos.Rows(0).Cells("cNome").Value)
+        f.btnDesfazer.PerformClick()
+        Digita(f.txtCPF, "390.533.447-05")
+        Sai(f.txtCPF)
+        Assert.Equal(vCodigo, f.txtCodigoCliente.Text)
+        f.Close()
+    End Sub
+
+    ' A supplier order with two lines is saved, listed in the order query and marked as placed.
+    <Fact>
+    Public Sub PedidoFornecedor_GravaListaEMudaSituacao()
+        TestDb.Inicia()
+        Produto("990001", "Produto Teste A", "10.00")
+        Produto("990002", "Produto Teste B", "25.50")
+        vgADOComLoc.Comando_SQL("Delete from clientes Where Codigo = '000961'")
+        vgADOComLoc.Comando_SQL("Insert into clientes (Codigo, Nome, CPF, Ativo) Values ('000961', 'Fornecedor Teste', '', '1')")
+
+        Dim f = Abre(SolviVo.My.MyProject.Forms.fPedidosForn)
+        Digita(f.txtCodigoForn, "961")
+        Assert.Equal("Fornecedor Teste", f.lblFornecedor.Text)
+        DigitaCelula(f.grdProdutos, 0, "colbCodigoProduto", "990001")
+        DigitaCelula(f.grdProdutos, 0, "colbQuantidade", "5")
+        DigitaCelula(f.grdProdutos, 1, "colbCodigoProduto", "990002")
+        f.btnGravar.PerformClick()
+
+        Dim vPed = Le("Select * from pedfornc Order by Id Desc Limit 1")
+        Dim vId As Integer = vPed.Rows(0)("Id")
+        Assert.Equal("000961", vPed.Rows(0)("CodigoFornecedor"))
+        Assert.Equal("E", vPed.Rows(0)("Situacao"))
+        Assert.Equal(75.5D, CDec(vPed.Rows(0)("TotalPedido")))
+        Dim vItens = Le("Select * from pedforni Where Id_Referencia = @p0 Order by Item", "PDC-" & vId)
+        Assert.Equal(2, vItens.Rows.Count)
+        Assert.Equal(5D, CDec(vItens.Rows(0)("Quantidade")))
+
+        Dim c = Abre(SolviVo.My.MyProject.Forms.fConsultaPedidos)
+        c.btnAtualizar.PerformClick()
+        Dim vLinha = c.grdPedidosC.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("colcId").Value) = vId.ToString)
+        c.grdPedidosC.CurrentCell = vLinha.Cells("colcId")
+        Assert.Equal("Edição", vLinha.Cells("colcSituacao").FormattedValue)
+        Assert.Equal(2, c.grdPedidosI.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+        c.btnEfetuado.PerformClick()
+        Assert.Equal("A", Le("Select Situacao from pedfornc Where Id = @p0", vId).Rows(0)(0))
+        c.Close()
+        f.Close()
+    End Sub
+
+    ' An operation of seller 001 with one item paid in cash, written as fOperacoesInt writes it.
+    Private Shared Function Operacao(vTipo As String, vTotal As String) As Integer
+        Produto("990003", "Produto Teste C", vTotal)
+        vgADOComLoc.Comando_SQL("Insert into opinternac (CodigoTipoOp, CodigoLoja, CodigoVendedor, CodigoCliente, NomeCliente, DataOperacao, TotalBruto, TotalLiquido, Situacao, PossuiProdutos) Values ('" & vTipo & "', '000001', '001', '', '', Now(), " & vTotal & ", " & vTotal & ", '1', 1)")
+        Dim vId As Integer = CInt(Le("Select Max(Id) from opinternac").Rows(0)(0))
+        vgADOComLoc.Comando_SQL("Insert into opinternai (Id_Referencia, ProdutoServico, Item, CodigoProduto, DescricaoProduto, Quantidade, ValorUnitario, Subtotal, CodigoVendedor, ItemAdicional) Values ('OPC-" & vId & "', 'P', 1, '990003', 'Produto Teste C', 1, " & vTotal & ", " & vTotal & ", '001', 0)")
+        vgADOComLoc.Comando_SQL("Insert into pagamentos (Id_Referencia, TipoES, Caixa, OrigemPagamento, CodigoPagamento, DescricaoPagamento, Valor, DataMovimento) Values ('OPC-" & vId & "', 'E', '001', 'Venda', 'Din', 'Dinheiro', " & vTotal & ", Now())")
+        Return vId
+    End Function
+
+    ' The operations query lists a Pedido; cancelling it puts the stock back and reverses the payment.
+    <Fact>
+    Public Sub ConsultaOperacoes_ListaECancelaPedido()
+        TestDb.Inicia()
+        Dim vId As Integer = Operacao("VND", "30.00")
+
+        Dim f = Abre(SolviVo.My.MyProject.Forms.fConsultaOperacoes)
+        SolviVo.mForms.cCombobox.SetIndex(f.cboTipo, "VND", -1)
+        f.btnAtualizar.PerformClick()
+        Dim vLinha = f.grdOperacoes.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("cId").Value) = vId.ToString)
+        f.grdOperacoes.CurrentCell = vLinha.Cells("cTotalLiquido")
+        Assert.Equal("30,00", vLinha.Cells("cTotalLiquido").FormattedValue)
+        Assert.True(f.btnCancelar.Enabled)
+
+        Respondendo(Sub() f.btnCancelar.PerformClick())
+        Assert.Equal("2", Le("Select Situacao from opinternac Where Id = @p0", vId).Rows(0)(0))
+        Assert.Equal(11D, CDec(Le("Select EstQuantidade_000001 from produtos Where CodigoProduto = '990003'").Rows(0)(0)))
+        Assert.Equal(-30D, CDec(Le("Select Sum(Valor) from pagamentos Where Id_Referencia = @p0 and TipoES = 'S'", "OPC-" & vId).Rows(0)(0)))
+        Assert.False(f.grdOperacoes.Rows.Cast(Of DataGridViewRow).Any(Function(r) CStr(r.Cells("cId").Value) = vId.ToString))
+        f.Close()
+    End Sub
+
+    ' The sales dashboard shows this user's reserve sales and the day's goal of each seller.
+    <Fact>
+    Public Sub PainelVendas_MostraReservasEMetas()
+        TestDb.Inicia()
+        Operacao("VDR", "40.00")
+        Dim vQtd As Integer = CInt(Le("Select count(*) from opinternac Where CodigoTipoOp = 'VDR' and CodigoVendedor = '001' and Situacao = '1'").Rows(0)(0))
+        Dim vInicio As New Date(Date.Now.Year, Date.Now.Month, 1)
+        vgADOComLoc.Comando_SQL("Delete from vendametavendedor Where Id_Referencia in (Select Id from vendametageral Where Data = '" & cFormat.DataMySQL(vInicio) & "')")
+        vgADOComLoc.Comando_SQL("Delete from vendametageral Where Data = '" & cFormat.DataMySQL(vInicio) & "'")
+        vgADOComLoc.Comando_SQL("Insert into vendametageral (Data, Valor) Values ('" & cFormat.DataMySQL(vInicio) & "', 3000)")
+        vgADOComLoc.Comando_SQL("Insert into vendametavendedor (Id_Referencia, IdVendedor, MetaDiaria, Participacao) Values ((Select Max(Id) from vendametageral), '1', 100, 100)")
+
+        Dim p = Abre(SolviVo.My.MyProject.Forms.fPrincipal)
+        p.btnMVendas.PerformClick()
+        For i = 1 To 20
+            Application.DoEvents()
+        Next
+        Dim f = SolviVo.My.MyProject.Forms.fBodyVendas
+        Assert.Equal(vQtd.ToString, f.lblQtdCondicional.Text)
+        Assert.True(f.grdVendaDiario.Rows.Cast(Of DataGridViewRow).Any(Function(r) CStr(r.Cells("colmMetaDiaria").FormattedValue) = "100,00"))
         f.Close()
     End Sub
 
