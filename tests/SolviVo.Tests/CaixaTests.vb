@@ -40,6 +40,8 @@ Public Class CaixaTests
     End Sub
 
     Private Shared Function AbrePagamentos(vValor As String) As fPagamentos
+        ' A fresh default instance: one left open by another screen's test keeps its first load.
+        SolviVo.My.MyProject.Forms.fPagamentos = Nothing
         Dim f = SolviVo.My.MyProject.Forms.fPagamentos
         f.vCaixa = "001"
         f.lblValorBruto.Text = vValor
@@ -81,7 +83,6 @@ Public Class CaixaTests
         Assert.Equal("True", f.LblConfirmado.Text)
 
         f.Grava_PagamentosMFP(vRef)
-        f.Close()
 
         Dim vPag = Le("Select CodigoPagamento, Valor, TipoES from pagamentos Where Id_Referencia = @p0 Order by CodigoPagamento", vRef)
         Assert.Equal(2, vPag.Rows.Count)
@@ -96,6 +97,13 @@ Public Class CaixaTests
         Assert.Equal("R", CStr(vContas.Rows(1)("TipoRP")))
         Assert.Equal(50D, CDec(Le("Select Valor from caixa_demonstrativo Where ID_Referencia = @p0", vRef).Rows(0)(0)))
         Assert.Equal(vSaldo + 50D, SaldoCaixa("001"))
+
+        ' Recording the same receivable again replaces the first recording instead of adding to it.
+        f.Grava_PagamentosMFP(vRef)
+        Assert.Equal(2, CInt(Le("Select Count(*) from pagamentos Where Id_Referencia = @p0", vRef).Rows(0)(0)))
+        Assert.Equal(2, CInt(Le("Select Count(*) from contas_rp Where Id_Referencia = @p0 and Situacao = '00'", vRef).Rows(0)(0)))
+        Assert.Equal(vSaldo + 50D, SaldoCaixa("001"))
+        f.Close()
     End Sub
 
     ' No change is given on a card: a card payment above what is owed is refused, and three
@@ -172,6 +180,7 @@ Public Class CaixaTests
         TestDb.Inicia()
         Dim vSaldo001 As Decimal = SaldoCaixa("001")
         Dim vSaldo010 As Decimal = SaldoCaixa("010")
+        SolviVo.My.MyProject.Forms.fCaixaPagamentos = Nothing
         Dim f = SolviVo.My.MyProject.Forms.fCaixaPagamentos
         Abre(f)
         Dim vSeq As Integer = CInt(f.lblSequencia.Text)
@@ -203,6 +212,7 @@ Public Class CaixaTests
     <Fact>
     Public Sub Caixa_Encerramento_AbreAProximaSequencia()
         TestDb.Inicia()
+        SolviVo.My.MyProject.Forms.fCaixaPagamentos = Nothing
         Dim f = SolviVo.My.MyProject.Forms.fCaixaPagamentos
         Abre(f)
         f.btnASuprimento.PerformClick()
@@ -236,6 +246,7 @@ Public Class CaixaTests
         TestDb.Inicia()
         Dim vSaldo001 As Decimal = SaldoCaixa("001")
         Dim vSaldo010 As Decimal = SaldoCaixa("010")
+        SolviVo.My.MyProject.Forms.fDemonstrativoCaixa = Nothing
         Dim f = SolviVo.My.MyProject.Forms.fDemonstrativoCaixa
         Abre(f)
         f.btnAOutros.PerformClick()
@@ -268,6 +279,7 @@ Public Class CaixaTests
         TestDb.Inicia()
         Cliente("000901", "Cliente Caixa")
         Dim vSaldo010 As Decimal = SaldoCaixa("010")
+        SolviVo.My.MyProject.Forms.fDemonstrativoCaixa = Nothing
         Dim f = SolviVo.My.MyProject.Forms.fDemonstrativoCaixa
         Abre(f)
         f.btnIncluir.PerformClick()
@@ -302,6 +314,7 @@ Public Class CaixaTests
     <Fact>
     Public Sub PagamentosCons_ResumoSomaOPeriodo()
         TestDb.Inicia()
+        SolviVo.My.MyProject.Forms.fPagamentosCons = Nothing
         Dim f = SolviVo.My.MyProject.Forms.fPagamentosCons
         Abre(f)
         f.cboFOrigemPag.SelectedIndex = 0
@@ -321,6 +334,7 @@ Public Class CaixaTests
         vgADOComLoc.Comando_SQL("Insert into opinternac (CodigoTipoOp, DataOperacao, CodigoCliente, NomeCliente, TotalLiquido, Situacao) Values ('PRE', Now(), '000901', 'Cliente Caixa', 33.5, '1')")
         Dim vId As String = Le("Select Max(Id) from opinternac").Rows(0)(0).ToString
         vgADOComLoc.Comando_SQL("Insert into opinternai (Id_Referencia, CodigoProduto, Subtotal) Values ('OPC-" & vId & "', '000001', 33.5)")
+        SolviVo.My.MyProject.Forms.fBodyCaixa = Nothing
         Dim f = SolviVo.My.MyProject.Forms.fBodyCaixa
         Abre(f)
         f.btnAtualizar.PerformClick()
