@@ -137,7 +137,9 @@ Public Class PN_BtnFA
             ' comparing a Color with Nothing means comparing with Color.Empty.
             vChecked = value
             If value Then
-                If vChkColorChecked <> Nothing Then
+                ' A button already showing its checked colour (checked again by code after its
+                ' own click) keeps the colours saved the first time.
+                If vChkColorChecked <> Nothing AndAlso Me.BackColor <> vChkColorChecked Then
                     ' Saved before the swap so that unchecking can restore it. This field is
                     ' shared with the Enabled handling below.
                     vBackColorOrigem = Me.BackColor

@@ -77,4 +77,21 @@ Public Class SharedTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub PN_BtnFA_marcado_de_novo_pelo_codigo_volta_a_cor_ao_marcar_outro_do_grupo()
+        Using vPainel As New Panel
+            Dim vEstorno As New PN_BtnFA With {.Name = "btnOpEstorno", .BackColor = Color.Navy, .PN_ColorChecked = Color.SkyBlue}
+            Dim vOutros As New PN_BtnFA With {.Name = "btnOpOutros", .BackColor = Color.Navy, .PN_ColorChecked = Color.SkyBlue}
+            vPainel.Controls.AddRange(New Control() {vEstorno, vOutros})
+
+            ' O clique marca o botão e fEmissaoNFe.btnEstornoClick marca de novo.
+            vEstorno.PN_Checked = True
+            vEstorno.PN_Checked = True
+            vOutros.PN_Checked = True
+
+            Assert.Equal(Color.Navy.ToArgb, vEstorno.BackColor.ToArgb)
+            Assert.Equal(Color.SkyBlue.ToArgb, vOutros.BackColor.ToArgb)
+        End Using
+    End Sub
+
 End Class
