@@ -223,9 +223,10 @@ Partial Public Class fConsultaReceber
     End Sub
 
     Private Function ConfigWhere() As String
+        vValoresWhere.Clear()
         Dim vSQLWhere As String = "Where contas_rp.TipoRP = 'R' AND clientes.Ativo = '1' "
         If Config_VeltaTia2("CtasRec.porLoja", "0", False, False) Then
-            vSQLWhere += "And contas_rp.Empresa = '" & vgEmpresaCodigo & "' "
+            vSQLWhere += "And contas_rp.Empresa = " & Parametro(vgEmpresaCodigo) & " "
         End If
 
         'Situacao
@@ -239,25 +240,25 @@ Partial Public Class fConsultaReceber
             vSQLWhere += "AND contas_rp.Situacao = '' "
         End If
 
-        If txtNomeCliente.Text <> "" Then vSQLWhere += "AND clientes.Nome like '%" & MySqlHelper.EscapeString(txtNomeCliente.Text) & "%' "
-        If txtCodigoCliente.Text <> "" Then vSQLWhere += "AND CodigoParticipante = '" & MySqlHelper.EscapeString(txtCodigoCliente.Text) & "' "
-        If txtCodigoPC.Text <> "" Then vSQLWhere += "AND CPlanoContas like '" & MySqlHelper.EscapeString(txtCodigoPC.Text) & "%' "
-        If txtCentroCusto.Text <> "" Then vSQLWhere += "AND CCentroCusto like '" & MySqlHelper.EscapeString(txtCentroCusto.Text) & "%' "
-        If txtVendedor.Text <> "" Then vSQLWhere += "AND Responsavel = '" & MySqlHelper.EscapeString(txtVendedor.Text) & "' "
-        If cCombobox.GetTexto(cboFormaCobranca) <> "(Todas)" Then vSQLWhere += "AND TipoCobranca = '" & MySqlHelper.EscapeString(cCombobox.GetValue(cboFormaCobranca)) & "' "
-        If txtDocumentoOrigem.Text <> "" Then vSQLWhere += "AND NumeroDocumento like '%" & MySqlHelper.EscapeString(txtDocumentoOrigem.Text) & "%' "
-        If txtValorIni.Text <> "" Then vSQLWhere += "AND ValorParcela >= '" & cFormat.MoedaMySQL(txtValorIni.Text, "") & "' "
-        If txtValorFim.Text <> "" Then vSQLWhere += "AND ValorParcela <= '" & cFormat.MoedaMySQL(txtValorFim.Text, "") & "' "
-        If txtObservacao.Text <> "" Then vSQLWhere += "AND contas_rp.Observacao like '%" & MySqlHelper.EscapeString(txtObservacao.Text) & "%' "
+        If txtNomeCliente.Text <> "" Then vSQLWhere += "AND clientes.Nome like " & Parametro("%" & txtNomeCliente.Text & "%") & " "
+        If txtCodigoCliente.Text <> "" Then vSQLWhere += "AND CodigoParticipante = " & Parametro(txtCodigoCliente.Text) & " "
+        If txtCodigoPC.Text <> "" Then vSQLWhere += "AND CPlanoContas like " & Parametro(txtCodigoPC.Text & "%") & " "
+        If txtCentroCusto.Text <> "" Then vSQLWhere += "AND CCentroCusto like " & Parametro(txtCentroCusto.Text & "%") & " "
+        If txtVendedor.Text <> "" Then vSQLWhere += "AND Responsavel = " & Parametro(txtVendedor.Text) & " "
+        If cCombobox.GetTexto(cboFormaCobranca) <> "(Todas)" Then vSQLWhere += "AND TipoCobranca = " & Parametro(cCombobox.GetValue(cboFormaCobranca)) & " "
+        If txtDocumentoOrigem.Text <> "" Then vSQLWhere += "AND NumeroDocumento like " & Parametro("%" & txtDocumentoOrigem.Text & "%") & " "
+        If txtValorIni.Text <> "" Then vSQLWhere += "AND ValorParcela >= " & Parametro(cFormat.MoedaMySQL(txtValorIni.Text, "")) & " "
+        If txtValorFim.Text <> "" Then vSQLWhere += "AND ValorParcela <= " & Parametro(cFormat.MoedaMySQL(txtValorFim.Text, "")) & " "
+        If txtObservacao.Text <> "" Then vSQLWhere += "AND contas_rp.Observacao like " & Parametro("%" & txtObservacao.Text & "%") & " "
 
         'Vencimentos e pagamentos
         Dim vVencimentos As String = ""
         Dim vPagamentos As String = ""
-        If dtVDataInicio.Checked Then vVencimentos += "AND Vencimento >= '" & cFormat.DataMySQL(dtVDataInicio.Value) & " 00:00:00' "
-        If dtVDataFinal.Checked Then vVencimentos += "AND Vencimento <= '" & cFormat.DataMySQL(dtVDataFinal.Value) & " 23:59:59' "
+        If dtVDataInicio.Checked Then vVencimentos += "AND Vencimento >= " & Parametro(cFormat.DataMySQL(dtVDataInicio.Value) & " 00:00:00") & " "
+        If dtVDataFinal.Checked Then vVencimentos += "AND Vencimento <= " & Parametro(cFormat.DataMySQL(dtVDataFinal.Value) & " 23:59:59") & " "
         If chkCAbertas.Checked And vVencimentos = "" Then vVencimentos = "and Vencimento is not null "
-        If dtPDataInicio.Checked Then vPagamentos += "and DataPagamento >= '" & cFormat.DataMySQL(dtPDataInicio.Value) & " 00:00:00' "
-        If dtPDataFinal.Checked Then vPagamentos += "and DataPagamento <= '" & cFormat.DataMySQL(dtPDataFinal.Value) & " 23:59:59' "
+        If dtPDataInicio.Checked Then vPagamentos += "and DataPagamento >= " & Parametro(cFormat.DataMySQL(dtPDataInicio.Value) & " 00:00:00") & " "
+        If dtPDataFinal.Checked Then vPagamentos += "and DataPagamento <= " & Parametro(cFormat.DataMySQL(dtPDataFinal.Value) & " 23:59:59") & " "
         If chkCPagas.Checked And vPagamentos = "" Then vPagamentos = "and DataPagamento is not null "
 
         If chkCAbertas.Checked And chkCPagas.Checked Then
@@ -268,10 +269,19 @@ Partial Public Class fConsultaReceber
         End If
 
         'Faturamento
-        If dtIDataInicio.Checked Then vSQLWhere += "AND DataFaturamento >= '" & cFormat.DataMySQL(dtIDataInicio.Value) & " 00:00:00' "
-        If dtIDataFinal.Checked Then vSQLWhere += "AND DataFaturamento <= '" & cFormat.DataMySQL(dtIDataFinal.Value) & " 23:59:59' "
+        If dtIDataInicio.Checked Then vSQLWhere += "AND DataFaturamento >= " & Parametro(cFormat.DataMySQL(dtIDataInicio.Value) & " 00:00:00") & " "
+        If dtIDataFinal.Checked Then vSQLWhere += "AND DataFaturamento <= " & Parametro(cFormat.DataMySQL(dtIDataFinal.Value) & " 23:59:59") & " "
 
         Return vSQLWhere
+    End Function
+
+    Private vValoresWhere As New List(Of Object)
+    ''' <summary>
+    ''' Guarda um valor do filtro e devolve o nome do seu parâmetro (@p0, @p1...).
+    ''' </summary>
+    Private Function Parametro(varValor As Object) As String
+        vValoresWhere.Add(varValor)
+        Return "@p" & (vValoresWhere.Count - 1)
     End Function
 
     ''' <summary>
@@ -296,7 +306,15 @@ Partial Public Class fConsultaReceber
         vSQLSelect += "from contas_rp "
         vSQLSelect += vSQLTabelas & vSQLWhere
 
-        Dim vTabela As DataTable = vlADOCom.FillTable(vSQLSelect)
+        Dim vTabela As New DataTable
+        If Not vlADOCom.OpenBD("") Then Exit Sub
+        Dim vCmd As New MySqlCommand(vSQLSelect, vlADOCom.vADOComLoc)
+        For i As Integer = 0 To vValoresWhere.Count - 1
+            vCmd.Parameters.AddWithValue("@p" & i, vValoresWhere(i))
+        Next
+        Using vAdapter As New MySqlDataAdapter(vCmd)
+            vAdapter.Fill(vTabela)
+        End Using
 
         If vTabela.Rows.Count > 2000 Then
             MsgBox("A pesquisa resultou em muitos registros, " & "utilize um filtro menor.", MsgBoxStyle.Information, "Aviso")

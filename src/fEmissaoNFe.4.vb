@@ -120,7 +120,7 @@ Partial Public Class fEmissaoNFe
         lblReservaFaturouTudo.Text = ""
 
         Dim vLinha As DataRow
-        vLinha = vlADOCom.FindRow("opinternac", "Id = '" & vIdRegistro & "'")
+        vLinha = vlADOCom.FindRow("opinternac", vIdRegistro)
         If vlADOCom.vRowNew = vRowRet.Existe Then
             lblOpOrig.Text = vLinha.Item("CodigoTipoOp").ToString
             txtVendedor.Text = vLinha.Item("CodigoVendedor").ToString

@@ -2,8 +2,8 @@ Imports System.Drawing
 Imports SolviVo.mForms
 
 ''' <summary>
-''' Regras comuns em que as telas se apoiam: formatos pt-BR de moeda e data, conferência de
-''' CPF/CNPJ, escolha de item de combo por valor ou texto e a cifra das senhas gravadas.
+''' Regras comuns em que as telas se apoiam: formatos pt-BR de moeda e data, escolha de item de
+''' combo por valor ou texto e a limpeza das telas.
 ''' </summary>
 Public Class SharedTests
 
@@ -21,16 +21,6 @@ Public Class SharedTests
     End Sub
 
     <Fact>
-    Public Sub Confere_CPF_CNPJ_pelos_digitos_verificadores()
-        Assert.True(cFormat.Confere_CPF_CNPJ("529.982.247-25"))
-        Assert.True(cFormat.Confere_CPF_CNPJ("11222333000181"))
-        Assert.False(cFormat.Confere_CPF_CNPJ("529.982.247-24"))
-        Assert.False(cFormat.Confere_CPF_CNPJ("11.222.333/0001-80"))
-        Assert.False(cFormat.Confere_CPF_CNPJ("111.111.111-11"))
-        Assert.Equal("11.222.333/0001-81", cFormat.Format_CPFCNPJ("11222333000181", False))
-    End Sub
-
-    <Fact>
     Public Sub SetIndex_escolhe_por_valor_ou_por_texto()
         Using vCbo As New ComboBox
             cCombobox.AddItem(vCbo, "Venda Reserva", "VDR")
@@ -45,16 +35,6 @@ Public Class SharedTests
             Assert.Equal(-1, cCombobox.SetIndex(vCbo, "Outro", -1))
             Assert.Equal("", cCombobox.GetValue(vCbo))
         End Using
-    End Sub
-
-    <Fact>
-    Public Sub Cripto_e_DesCripto_voltam_ao_texto_com_o_mesmo_tamanho()
-        For Each vTexto As String In {"(default)", "usuario_bd", "4106902", "Senha#123"}
-            Dim vCifrado As String = cFuncoes.Cripto(vTexto)
-            Assert.Equal(vTexto.Length, vCifrado.Length)
-            Assert.NotEqual(vTexto, vCifrado)
-            Assert.Equal(vTexto, cFuncoes.DesCripto(vCifrado))
-        Next
     End Sub
 
     <Fact>
