@@ -130,8 +130,13 @@ Partial Public Class fEmissaoNFe
             Procura_DestinatarioCod()
             If vLinha.Item("Observacao").ToString <> "" Then txtObservacao.Text = vLinha.Item("Observacao").ToString
 
-            Dim vLinha2 As DataTable
-            vLinha2 = vlADOCom.FillTable("opinternai", "Id_Referencia = 'OPC-" & vIdRegistro & "'")
+            Dim vLinha2 As New DataTable
+            Using vCmd As New MySql.Data.MySqlClient.MySqlCommand("Select * from opinternai Where Id_Referencia = @Ref", vlADOCom.vADOComLoc)
+                vCmd.Parameters.AddWithValue("@Ref", "OPC-" & vIdRegistro)
+                Using vAdapter As New MySql.Data.MySqlClient.MySqlDataAdapter(vCmd)
+                    vAdapter.Fill(vLinha2)
+                End Using
+            End Using
 
             Dim varIndex As Integer = 0
             Dim vxLinha As DataRow
