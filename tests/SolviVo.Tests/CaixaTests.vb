@@ -35,8 +35,8 @@ Public Class CaixaTests
     End Function
 
     Private Shared Sub Cliente(vCodigo As String, vNome As String)
-        vgADOComLoc.Comando_SQL("Delete from clientes Where Codigo = '" & vCodigo & "'")
-        vgADOComLoc.Comando_SQL("Insert into clientes (Codigo, Nome, CPF) Values ('" & vCodigo & "', '" & vNome & "', '')")
+        Le("Delete from clientes Where Codigo = @p0", vCodigo)
+        Le("Insert into clientes (Codigo, Nome, CPF) Values (@p0, @p1, '')", vCodigo, vNome)
     End Sub
 
     Private Shared Function AbrePagamentos(vValor As String) As fPagamentos
