@@ -103,7 +103,8 @@ Public Class VendasTests
                                     Dim f = SolviVo.My.MyProject.Forms.fPagamentos
                                     If Not f.Visible Then Exit Sub
                                     f.btnConfirmaDin.PerformClick()
-                                    If f.LblConfirmado.Text = "True" Then f.btnAutoFechar.PerformClick()
+                                    ' Not paid after the click: the screen is closed so the test fails instead of waiting.
+                                    If f.LblConfirmado.Text = "True" Then f.btnAutoFechar.PerformClick() Else f.Close()
                                 End Sub
         vTimer.Start()
         Return vTimer
@@ -296,6 +297,28 @@ Public Class VendasTests
         Dim f = SolviVo.My.MyProject.Forms.fBodyVendas
         Assert.Equal(vQtd.ToString, f.lblQtdCondicional.Text)
         Assert.True(f.grdVendaDiario.Rows.Cast(Of DataGridViewRow).Any(Function(r) CStr(r.Cells("colmMetaDiaria").FormattedValue) = "100,00"))
+        f.Close()
+    End Sub
+
+    ' The client search finds a client by name; its list is printed to PDF and exported to Excel.
+    <Fact>
+    Public Sub ConsultaClientes_AchaImprimeEExporta()
+        TestDb.Inicia()
+        vgADOComLoc.Comando_SQL("Delete from clientes Where Codigo = '000971'")
+        vgADOComLoc.Comando_SQL("Insert into clientes (Codigo, Nome, CPF, Telefone, Ativo) Values ('000971', 'Cliente Pesquisa Vendas', '', '(85) 3333-1111', '1')")
+        Dim vInicio As Date = Date.Now.AddSeconds(-1)
+
+        Dim f = Abre(SolviVo.My.MyProject.Forms.fConsultaClientes)
+        f.txtNome.Text = "Pesquisa Vendas"
+        f.btnAtualizar.PerformClick()
+        Assert.Equal(1, f.grdClientes.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+        Assert.Equal("000971", f.grdClientes.Rows(0).Cells("cCodigo").FormattedValue)
+
+        f.btnImprimir.PerformClick()
+        Dim vPDF As String = IO.Path.Combine(Funcoes.App_Path(), "Relatorios", "Clientes", "PDF3-Clientes-SV.PDF")
+        Assert.True(IO.File.Exists(vPDF) AndAlso IO.File.GetLastWriteTime(vPDF) >= vInicio)
+        f.btnExcel.PerformClick()
+        Assert.True(IO.Directory.GetFiles(IO.Path.Combine(Funcoes.App_Path(), "XLSX"), "CF-*.xlsx").Any(Function(a) IO.File.GetLastWriteTime(a) >= vInicio))
         f.Close()
     End Sub
 
