@@ -876,6 +876,11 @@ CREATE TABLE IF NOT EXISTS osi (
   KEY (Id_Referencia)
 ) DEFAULT CHARSET=utf8mb4;
 
+-- The client flags fOSAdd shows (as sales defines them).
+ALTER TABLE clientes
+  ADD COLUMN IF NOT EXISTS BloquearCredito CHAR(1) DEFAULT '0',
+  ADD COLUMN IF NOT EXISTS SubstitutoTributario TINYINT DEFAULT 0;
+
 -- Maintenance (fManutencao): product and client columns only its imports write, the NCM list and the
 -- cash forecast its recoding touches.
 ALTER TABLE produtos
@@ -883,6 +888,9 @@ ALTER TABLE produtos
   ADD COLUMN IF NOT EXISTS Grupo_Z VARCHAR(10) NULL;
 ALTER TABLE clientes
   ADD COLUMN IF NOT EXISTS KeyDate DATETIME NULL;
+-- Pre-sales migrated from _pvendac keep 'Imp-' + ID_Chave here, so a rerun skips them.
+ALTER TABLE opinternac
+  ADD COLUMN IF NOT EXISTS ID_Referencia VARCHAR(60) NULL;
 CREATE TABLE IF NOT EXISTS ncm_lista (
   Id INT AUTO_INCREMENT PRIMARY KEY,
   Codigo VARCHAR(10),

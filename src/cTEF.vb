@@ -259,15 +259,17 @@ Public Class cTEF
             vcPathTEFexe = cConfig_Ini.ConfigGet(Funcoes.App_Path() + "\TEF.ini", "TEF", "Path-EXE", Funcoes.App_Path() + "\TEF-App")
         End If
 
+        Dim varIniciado As Boolean = False
         Try
-            cProcessos.Executa(vcPathTEFexe + "\Veltatia-TEF.exe", vcPathTEFexe)
+            varIniciado = cProcessos.Executa(vcPathTEFexe + "\Veltatia-TEF.exe", vcPathTEFexe)
         Catch ex As Exception
         End Try
 
         cFuncoes.TempoMilisec(1000, True)
 
-        ' A second look checks whether the process is now running, without starting it again.
-        Return cProcessos.ProcuraID("Veltatia-TEF") > 0
+        ' A second look checks whether the process is now running, without starting it again. Under
+        ' Mono a started .exe is listed under the runtime's name, so a good start also counts.
+        Return cProcessos.ProcuraID("Veltatia-TEF") > 0 Or varIniciado
 
     End Function
     ''' <summary>
@@ -396,9 +398,10 @@ Public Class cTEF
     End Function
     Public Function LeRetorno(vFullpath As String) As List(Of String)
 
-        ' A value without a drive colon is taken as a bare file name inside Comunica\Saida.
-        If Not vFullpath.Contains(":") Then
-            vFullpath = vcPathTEFexe & "\Comunica\Saida\" & vFullpath
+        ' A value without a drive colon or a leading "/" is taken as a bare file name inside
+        ' Comunica/Saida, written with "/" so the move to Processados below finds that part.
+        If Not vFullpath.Contains(":") And Not vFullpath.StartsWith("/") Then
+            vFullpath = vcPathTEFexe & "/Comunica/Saida/" & vFullpath
         End If
 
         If cFile.Exists(vFullpath) Then

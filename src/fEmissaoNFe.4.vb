@@ -54,6 +54,8 @@ Partial Public Class fEmissaoNFe
     Public Sub Procura_DFe()
         ' The label text is converted to Integer implicitly, so non-numeric text throws here.
         Dim vIdRegistro As Integer = Me.lblIdOp.Text
+        ' Opened and filled at once: under Mono, Activated (which loads the screen) comes later.
+        If Not vLoad Then Call Active_Load()
 
         grdProdutos.Rows.Clear()
 
@@ -110,13 +112,15 @@ Partial Public Class fEmissaoNFe
     ''' </summary>
     Public Sub Procura_Operacao()
         Dim vIdRegistro As Integer = Me.lblIdOp.Text
+        ' Opened and filled at once: under Mono, Activated (which loads the screen) comes later.
+        If Not vLoad Then Call Active_Load()
 
         grdProdutos.Rows.Clear()
         lblOpOrig.Text = ""
         lblReservaFaturouTudo.Text = ""
 
         Dim vLinha As DataRow
-        vLinha = vlADOCom.FindRow("opinternac", "Id = '" & vIdRegistro & "'")
+        vLinha = vlADOCom.FindRow("opinternac", vIdRegistro)
         If vlADOCom.vRowNew = vRowRet.Existe Then
             lblOpOrig.Text = vLinha.Item("CodigoTipoOp").ToString
             txtVendedor.Text = vLinha.Item("CodigoVendedor").ToString
@@ -126,8 +130,13 @@ Partial Public Class fEmissaoNFe
             Procura_DestinatarioCod()
             If vLinha.Item("Observacao").ToString <> "" Then txtObservacao.Text = vLinha.Item("Observacao").ToString
 
-            Dim vLinha2 As DataTable
-            vLinha2 = vlADOCom.FillTable("opinternai", "Id_Referencia = 'OPC-" & vIdRegistro & "'")
+            Dim vLinha2 As New DataTable
+            Using vCmd As New MySql.Data.MySqlClient.MySqlCommand("Select * from opinternai Where Id_Referencia = @Ref", vlADOCom.vADOComLoc)
+                vCmd.Parameters.AddWithValue("@Ref", "OPC-" & vIdRegistro)
+                Using vAdapter As New MySql.Data.MySqlClient.MySqlDataAdapter(vCmd)
+                    vAdapter.Fill(vLinha2)
+                End Using
+            End Using
 
             Dim varIndex As Integer = 0
             Dim vxLinha As DataRow

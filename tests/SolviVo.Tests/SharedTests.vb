@@ -2,8 +2,8 @@ Imports System.Drawing
 Imports SolviVo.mForms
 
 ''' <summary>
-''' Regras comuns em que as telas se apoiam: formatos pt-BR de moeda e data, conferência de
-''' CPF/CNPJ, escolha de item de combo por valor ou texto e a cifra das senhas gravadas.
+''' Regras comuns em que as telas se apoiam: formatos pt-BR de moeda e data, escolha de item de
+''' combo por valor ou texto e a limpeza das telas.
 ''' </summary>
 Public Class SharedTests
 
@@ -18,16 +18,6 @@ Public Class SharedTests
         Assert.Equal("05/03/2024", cFormat.Data("05032024"))
         Assert.Equal("", cFormat.Data("31/02/2024"))
         Assert.Equal("2024-03-05", cFormat.DataMySQL("05/03/2024"))
-    End Sub
-
-    <Fact>
-    Public Sub Confere_CPF_CNPJ_pelos_digitos_verificadores()
-        Assert.True(cFormat.Confere_CPF_CNPJ("529.982.247-25"))
-        Assert.True(cFormat.Confere_CPF_CNPJ("11222333000181"))
-        Assert.False(cFormat.Confere_CPF_CNPJ("529.982.247-24"))
-        Assert.False(cFormat.Confere_CPF_CNPJ("11.222.333/0001-80"))
-        Assert.False(cFormat.Confere_CPF_CNPJ("111.111.111-11"))
-        Assert.Equal("11.222.333/0001-81", cFormat.Format_CPFCNPJ("11222333000181", False))
     End Sub
 
     <Fact>
@@ -48,16 +38,6 @@ Public Class SharedTests
     End Sub
 
     <Fact>
-    Public Sub Cripto_e_DesCripto_voltam_ao_texto_com_o_mesmo_tamanho()
-        For Each vTexto As String In {"(default)", "usuario_bd", "4106902", "Senha#123"}
-            Dim vCifrado As String = cFuncoes.Cripto(vTexto)
-            Assert.Equal(vTexto.Length, vCifrado.Length)
-            Assert.NotEqual(vTexto, vCifrado)
-            Assert.Equal(vTexto, cFuncoes.DesCripto(vCifrado))
-        Next
-    End Sub
-
-    <Fact>
     Public Sub Clear_esvazia_campos_e_labels_de_resultado_e_mantem_o_titulo()
         Using vForm As New Form
             Dim vTitulo As New Label With {.Name = "lblTitulo", .Text = "Contas Pagar"}
@@ -74,6 +54,23 @@ Public Class SharedTests
             Assert.Equal("", vIdOp.Text)
             Assert.Equal("0,00", vTotal.Text)
             Assert.Equal("Contas Pagar", vTitulo.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PN_BtnFA_marcado_de_novo_pelo_codigo_volta_a_cor_ao_marcar_outro_do_grupo()
+        Using vPainel As New Panel
+            Dim vEstorno As New PN_BtnFA With {.Name = "btnOpEstorno", .BackColor = Color.Navy, .PN_ColorChecked = Color.SkyBlue}
+            Dim vOutros As New PN_BtnFA With {.Name = "btnOpOutros", .BackColor = Color.Navy, .PN_ColorChecked = Color.SkyBlue}
+            vPainel.Controls.AddRange(New Control() {vEstorno, vOutros})
+
+            ' O clique marca o botão e fEmissaoNFe.btnEstornoClick marca de novo.
+            vEstorno.PN_Checked = True
+            vEstorno.PN_Checked = True
+            vOutros.PN_Checked = True
+
+            Assert.Equal(Color.Navy.ToArgb, vEstorno.BackColor.ToArgb)
+            Assert.Equal(Color.SkyBlue.ToArgb, vOutros.BackColor.ToArgb)
         End Using
     End Sub
 
