@@ -122,7 +122,7 @@ Partial Public Class fOperacoesInt
             rwCtaRPTele.NumeroDocumento = "Ped." & idOp
             rwCtaRPTele.TipoRP = "R"
             rwCtaRPTele.Parcela = 1
-            If lblVendedor.Text <> "" Then rwCtaRPTele.CResponsavel = lblVendedor.Text
+            If lblVendedor.Text <> "" Then rwCtaRPTele.CResponsavel = txtVendedor.Text
             rwCtaRPTele.CPlanoContas = "088"
             rwCtaRPTele.Observacao = txtObservacao.Text
             rwCtaRPTele.Vencimento = Date.Now.AddDays(1)
