@@ -331,9 +331,9 @@ Public Class CaixaTests
     <Fact>
     Public Sub BodyCaixa_ListaAsPreVendasDoDia()
         TestDb.Inicia()
-        vgADOComLoc.Comando_SQL("Insert into opinternac (CodigoTipoOp, DataOperacao, CodigoCliente, NomeCliente, TotalLiquido, Situacao) Values ('PRE', Now(), '000901', 'Cliente Caixa', 33.5, '1')")
+        vgADOComLoc.Comando_SQL("Insert into opinternac (CodigoTipoOp, DataOperacao, CodigoVendedor, CodigoCliente, NomeCliente, TotalLiquido, Situacao) Values ('PRE', Now(), '001', '000901', 'Cliente Caixa', 33.5, '1')")
         Dim vId As String = Le("Select Max(Id) from opinternac").Rows(0)(0).ToString
-        vgADOComLoc.Comando_SQL("Insert into opinternai (Id_Referencia, CodigoProduto, Subtotal) Values ('OPC-" & vId & "', '000001', 33.5)")
+        vgADOComLoc.Comando_SQL("Insert into opinternai (Id_Referencia, CodigoProduto, CodigoVendedor, Subtotal) Values ('OPC-" & vId & "', '000001', '001', 33.5)")
         SolviVo.My.MyProject.Forms.fBodyCaixa = Nothing
         Dim f = SolviVo.My.MyProject.Forms.fBodyCaixa
         Abre(f)

@@ -511,8 +511,8 @@ Public Class EstoqueTests
         NovoProduto("990014", 3, 0)
         Le("Update produtos Set EstoqueMinimo = 0 Where CodigoProduto = '990014'")
         Le("Delete from opinternai Where CodigoProduto = '990014'")
-        Le("Insert into opinternac (CodigoTipoOp, DataOperacao, CodigoLoja, Situacao) Values ('VND', Now(), '000001', '1')")
-        Le("Insert into opinternai (Id_Referencia, CodigoProduto, Quantidade) Values (Concat('OPC-', (Select max(Id) from opinternac)), '990014', 10)")
+        Le("Insert into opinternac (CodigoTipoOp, DataOperacao, CodigoVendedor, CodigoLoja, Situacao) Values ('VND', Now(), '001', '000001', '1')")
+        Le("Insert into opinternai (Id_Referencia, CodigoProduto, CodigoVendedor, Quantidade) Values (Concat('OPC-', (Select max(Id) from opinternac)), '990014', '001', 10)")
         Dim vPDF As String = IO.Path.Combine(Funcoes.App_Path(), "Relatorios", "Produtos", "PDF2-EstoqueMinimo.PDF")
         If IO.File.Exists(vPDF) Then IO.File.Delete(vPDF)
 

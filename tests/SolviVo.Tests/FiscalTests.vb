@@ -131,6 +131,7 @@ Public Class FiscalTests
         vGrade.BeginEdit(True)
         vGrade.EditingControl.Text = vTexto
         vGrade.EndEdit()
+        Application.DoEvents()
     End Sub
 
     ''' <summary>
