@@ -180,7 +180,7 @@ Public Class VendasTests
         Digita(f.txtCPF, "39053344705")
         Sai(f.txtCPF)
         Assert.Equal("390.533.447-05", f.txtCPF.Text)
-        f.txtNome.Text = "Cliente Teste Vendas"
+        f.txtNome.Text = "Cliente Vendas Teste"
         Digita(f.txtCEP, "60110001")
         Sai(f.txtCEP)
         Assert.Equal("Avenida Santos Dumont", f.txtEndereco.Text)
@@ -199,7 +199,7 @@ Public Class VendasTests
 
         Digita(f.txtCodigoCliente, CInt(vCodigo).ToString)
         Sai(f.txtCodigoCliente)
-        Assert.Equal("Cliente Teste Vendas", f.txtNome.Text)
+        Assert.Equal("Cliente Vendas Teste", f.txtNome.Text)
         Assert.Equal("Maria Teste", f.grdContatos.Rows(0).Cells("cNome").Value)
         f.btnDesfazer.PerformClick()
         Digita(f.txtCPF, "390.533.447-05")
@@ -215,11 +215,11 @@ Public Class VendasTests
         Produto("996001", "Produto Teste A", "10.00")
         Produto("996002", "Produto Teste B", "25.50")
         vgADOComLoc.Comando_SQL("Delete from clientes Where Codigo = '000961'")
-        vgADOComLoc.Comando_SQL("Insert into clientes (Codigo, Nome, CPF, Ativo) Values ('000961', 'Fornecedor Teste', '', '1')")
+        vgADOComLoc.Comando_SQL("Insert into clientes (Codigo, Nome, CPF, Ativo) Values ('000961', 'Fornecedor Pedido', '', '1')")
 
         Dim f = Abre(SolviVo.My.MyProject.Forms.fPedidosForn)
         Digita(f.txtCodigoForn, "961")
-        Assert.Equal("Fornecedor Teste", f.lblFornecedor.Text)
+        Assert.Equal("Fornecedor Pedido", f.lblFornecedor.Text)
         DigitaCelula(f.grdProdutos, 0, "colbCodigoProduto", "996001")
         DigitaCelula(f.grdProdutos, 0, "colbQuantidade", "5")
         DigitaCelula(f.grdProdutos, 1, "colbCodigoProduto", "996002")
