@@ -54,8 +54,6 @@ Partial Public Class fEmissaoNFe
     Public Sub Procura_DFe()
         ' The label text is converted to Integer implicitly, so non-numeric text throws here.
         Dim vIdRegistro As Integer = Me.lblIdOp.Text
-        ' Opened and filled at once: under Mono, Activated (which loads the screen) comes later.
-        If Not vLoad Then Call Active_Load()
 
         grdProdutos.Rows.Clear()
 
@@ -112,8 +110,6 @@ Partial Public Class fEmissaoNFe
     ''' </summary>
     Public Sub Procura_Operacao()
         Dim vIdRegistro As Integer = Me.lblIdOp.Text
-        ' Opened and filled at once: under Mono, Activated (which loads the screen) comes later.
-        If Not vLoad Then Call Active_Load()
 
         grdProdutos.Rows.Clear()
         lblOpOrig.Text = ""
