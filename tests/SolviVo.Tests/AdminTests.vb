@@ -19,15 +19,6 @@ Public Class AdminTests
         Application.DoEvents()
     End Sub
 
-    Private Shared Function Le(vSQL As String, ParamArray vValores() As Object) As DataTable
-        Dim vCom As New MySqlCommand(vSQL, vgADOComLoc.vADOComLoc)
-        For i = 0 To vValores.Length - 1
-            vCom.Parameters.AddWithValue("@p" & i, vValores(i))
-        Next
-        Dim vTab As New DataTable
-        Call New MySqlDataAdapter(vCom).Fill(vTab)
-        Return vTab
-    End Function
 
     ' Answers (OK) the message boxes a job opens and keeps their texts.
     Private Class Mensagens

@@ -18,17 +18,6 @@ Public Class CaixaTests
         Application.DoEvents()
     End Sub
 
-    Private Shared Function Le(vSql As String, ParamArray vValores() As Object) As DataTable
-        Dim vCmd As New MySqlCommand(vSql, vgADOComLoc.vADOComLoc)
-        For i = 0 To vValores.Length - 1
-            vCmd.Parameters.AddWithValue("@p" & i, vValores(i))
-        Next
-        Dim vTabela As New DataTable
-        Using vAdapter As New MySqlDataAdapter(vCmd)
-            vAdapter.Fill(vTabela)
-        End Using
-        Return vTabela
-    End Function
 
     Private Shared Function SaldoCaixa(vCaixa As String) As Decimal
         Return CDec(Le("Select Valor from caixas Where CodigoCaixa = @p0", vCaixa).Rows(0)(0))

@@ -118,21 +118,7 @@ Public Class FiscalTests
         Executa(f, "Calcula_SubTotalItem", vLinha)
     End Sub
 
-    ' What the user does in a PN_Text: types the text and presses Enter.
-    Private Shared Sub Digita(vCampo As PN_Text, vTexto As String)
-        Dim vCaixa As TextBox = vCampo.Controls.OfType(Of TextBox).First
-        vCaixa.Text = vTexto
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(vCaixa, {New KeyEventArgs(Keys.Enter)})
-    End Sub
 
-    ' What the user does in a grid cell: types the value and leaves the cell.
-    Private Shared Sub DigitaCelula(vGrade As DataGridView, vLinha As Integer, vColuna As String, vTexto As String)
-        vGrade.CurrentCell = vGrade.Rows(vLinha).Cells(vColuna)
-        vGrade.BeginEdit(True)
-        vGrade.EditingControl.Text = vTexto
-        vGrade.EndEdit()
-        Application.DoEvents()
-    End Sub
 
     ''' <summary>
     ''' An NF-e of pens to client 000951, saved and authorised through NFe_VeltaTia as fEmissaoNFe

@@ -8,17 +8,6 @@ Imports MySql.Data.MySqlClient
 ''' </summary>
 Public Class OSTests
 
-    Private Shared Function Le(vSql As String, ParamArray vValores() As Object) As DataTable
-        Dim vCmd As New MySqlCommand(vSql, vgADOComLoc.vADOComLoc)
-        For i = 0 To vValores.Length - 1
-            vCmd.Parameters.AddWithValue("@p" & i, vValores(i))
-        Next
-        Dim vTabela As New DataTable
-        Using vAdapter As New MySqlDataAdapter(vCmd)
-            vAdapter.Fill(vTabela)
-        End Using
-        Return vTabela
-    End Function
 
     Private Shared Sub Executa(vSql As String, ParamArray vValores() As Object)
         Dim vCmd As New MySqlCommand(vSql, vgADOComLoc.vADOComLoc)
@@ -45,12 +34,6 @@ Public Class OSTests
         Return CStr(900000000 + (Date.Now.Ticks \ 10000) Mod 99999999)
     End Function
 
-    ' What the user does in a PN_Text: types the text and presses Enter.
-    Private Shared Sub Digita(vCampo As PN_Text, vTexto As String)
-        Dim vCaixa As TextBox = vCampo.Controls.OfType(Of TextBox).First
-        vCaixa.Text = vTexto
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(vCaixa, {New KeyEventArgs(Keys.Enter)})
-    End Sub
 
     ' What the user does in a grid cell: types the value and leaves the cell. Under Mono a value
     ' typed into the grid's new row reaches the row only after CellEndEdit, so the look-up finds

@@ -28,4 +28,33 @@ Public Module TestDb
         MUsuarios.vgUsuario = cUsuario.LoginCodigo(AdminCodigo, AdminSenha, vgADOComLoc)
         If IsNothing(MUsuarios.vgUsuario) Then Throw New InvalidOperationException("Logon do administrador falhou")
     End Sub
+
+    ''' <summary>Rows of a query whose values go as parameters @p0, @p1, ...</summary>
+    Public Function Le(vSql As String, ParamArray vValores() As Object) As DataTable
+        Dim vCmd As New MySqlCommand(vSql, vgADOComLoc.vADOComLoc)
+        For i = 0 To vValores.Length - 1
+            vCmd.Parameters.AddWithValue("@p" & i, vValores(i))
+        Next
+        Dim vTabela As New DataTable
+        Using vAdapter As New MySqlDataAdapter(vCmd)
+            vAdapter.Fill(vTabela)
+        End Using
+        Return vTabela
+    End Function
+
+    ' What the user does in a PN_Text: types the text and presses Enter.
+    Public Sub Digita(vCampo As PN_Text, vTexto As String)
+        Dim vCaixa As TextBox = vCampo.Controls.OfType(Of TextBox).First
+        vCaixa.Text = vTexto
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(vCaixa, {New KeyEventArgs(Keys.Enter)})
+    End Sub
+
+    ' What the user does in a grid cell: types the value and leaves the cell.
+    Public Sub DigitaCelula(vGrade As DataGridView, vLinha As Integer, vColuna As String, vTexto As String)
+        vGrade.CurrentCell = vGrade.Rows(vLinha).Cells(vColuna)
+        vGrade.BeginEdit(True)
+        vGrade.EditingControl.Text = vTexto
+        vGrade.EndEdit()
+        Application.DoEvents()
+    End Sub
 End Module

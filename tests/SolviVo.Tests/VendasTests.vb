@@ -9,38 +9,13 @@ Imports MySql.Data.MySqlClient
 ''' </summary>
 Public Class VendasTests
 
-    Private Shared Function Le(vSql As String, ParamArray vValores() As Object) As DataTable
-        Dim vCmd As New MySqlCommand(vSql, vgADOComLoc.vADOComLoc)
-        For i = 0 To vValores.Length - 1
-            vCmd.Parameters.AddWithValue("@p" & i, vValores(i))
-        Next
-        Dim vTabela As New DataTable
-        Using vAdapter As New MySqlDataAdapter(vCmd)
-            vAdapter.Fill(vTabela)
-        End Using
-        Return vTabela
-    End Function
 
     Private Shared Sub Produto(vCodigo As String, vDescricao As String, vPreco As String)
         vgADOComLoc.Comando_SQL("Delete from produtos Where CodigoProduto = '" & vCodigo & "'")
         vgADOComLoc.Comando_SQL("Insert into produtos (CodigoProduto, CodigoBarras, Descricao, Unidade, PrecoVenda, TipoItem, EstQuantidade_000001) Values ('" & vCodigo & "', '789" & vCodigo & "', '" & vDescricao & "', 'UN', " & vPreco & ", '00', 10)")
     End Sub
 
-    ' What the user does in a PN_Text: types the text and presses Enter.
-    Private Shared Sub Digita(vCampo As PN_Text, vTexto As String)
-        Dim vCaixa As TextBox = vCampo.Controls.OfType(Of TextBox).First
-        vCaixa.Text = vTexto
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(vCaixa, {New KeyEventArgs(Keys.Enter)})
-    End Sub
 
-    ' What the user does in a grid cell: types the value and leaves the cell.
-    Private Shared Sub DigitaCelula(vGrade As DataGridView, vLinha As Integer, vColuna As String, vTexto As String)
-        vGrade.CurrentCell = vGrade.Rows(vLinha).Cells(vColuna)
-        vGrade.BeginEdit(True)
-        vGrade.EditingControl.Text = vTexto
-        vGrade.EndEdit()
-        Application.DoEvents()
-    End Sub
 
     ' What the user does on leaving a PN_Text (LostFocus2).
     Private Shared Sub Sai(vCampo As PN_Text)
