@@ -37,6 +37,7 @@ Module app
         End If
         oDown = Nothing
 
+        AddHandler Application.ThreadException, Sub(sender, e) MsgBox(e.Exception.Message, MsgBoxStyle.Critical, "Erro")
         Application.Run(New fSplash())
 
         If Not IsNothing(mVariaveisG.vgADOComLoc) Then mVariaveisG.vgADOComLoc.Dispose()
