@@ -294,7 +294,7 @@ Namespace mForms
     End Class
 
     ''' <summary>
-    ''' Combos com texto e valor. Itens que são só texto (Items.Add, designer) valem o próprio texto.
+    ''' Combos com texto e valor. Itens que são só texto (Items.Add, designer) não têm valor.
     ''' </summary>
     Public Module cCombobox
 
@@ -309,14 +309,14 @@ Namespace mForms
         End Sub
 
         ''' <summary>
-        ''' Valor do item escolhido ("" sem escolha).
+        ''' Valor do item escolhido ("" sem escolha ou num item só de texto).
         ''' </summary>
         <Extension>
         Public Function GetValue(ByVal varCombo As ComboBox) As String
             Dim vItem As Object = varCombo.SelectedItem
             If IsNothing(vItem) Then Return ""
             If TypeOf vItem Is cComboboxItem Then Return CType(vItem, cComboboxItem).Valor
-            Return vItem.ToString.Trim
+            Return ""
         End Function
 
         ''' <summary>

@@ -231,13 +231,15 @@ Public Class VendasTests
         Return vId
     End Function
 
-    ' The operations query lists a Pedido; cancelling it puts the stock back and reverses the payment.
+    ' The operations query lists a Pedido, on opening (type "Todos") and by its type; cancelling it
+    ' puts the stock back and reverses the payment.
     <Fact>
     Public Sub ConsultaOperacoes_ListaECancelaPedido()
         TestDb.Inicia()
         Dim vId As Integer = Operacao("VND", "30.00")
 
         Dim f = Abre(SolviVo.My.MyProject.Forms.fConsultaOperacoes)
+        Assert.Contains(f.grdOperacoes.Rows.Cast(Of DataGridViewRow), Function(r) CStr(r.Cells("cId").Value) = vId.ToString)
         SolviVo.mForms.cCombobox.SetIndex(f.cboTipo, "VND", -1)
         f.btnAtualizar.PerformClick()
         Dim vLinha = f.grdOperacoes.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("cId").Value) = vId.ToString)
