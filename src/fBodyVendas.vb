@@ -258,6 +258,8 @@ Public Class fBodyVendas
         Else
             Exit Sub
         End If
+        ' Without OpInternas.Consultar the hidden query screen closes itself: only the goals show.
+        If vConsVendas.IsDisposed Then Exit Sub
 
         With vConsVendas
             'Preenche a lista de vendedores porém na tela em segundo plano

@@ -275,6 +275,18 @@ Public Class VendasTests
         Dim f = SolviVo.My.MyProject.Forms.fBodyVendas
         Assert.Equal(vQtd.ToString, f.lblQtdCondicional.Text)
         Assert.True(f.grdVendaDiario.Rows.Cast(Of DataGridViewRow).Any(Function(r) CStr(r.Cells("colmMetaDiaria").FormattedValue) = "100,00"))
+
+        ' A seller without OpInternas.Consultar opens the page too.
+        Le("Delete from usuarios Where Codigo = '902'")
+        Le("Insert into usuarios (Codigo, Nome, Senha, Administrador, Vendedor, Ativo) Values ('902', 'Vendedor Painel', @p0, '0', '1', '1')", cFuncoes.Cripto("902"))
+        Dim vAdmin = MUsuarios.vgUsuario
+        MUsuarios.vgUsuario = cUsuario.LoginCodigo("902", "902", vgADOComLoc)
+        Try
+            p.btnMVendas.PerformClick()
+        Finally
+            MUsuarios.vgUsuario = vAdmin
+        End Try
+        Assert.True(f.grdVendaDiario.Rows.Count > 0)
         f.Close()
     End Sub
 
