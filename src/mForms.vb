@@ -47,6 +47,8 @@ Namespace mForms
             varPainel.Tag = varForm
             varForm.BringToFront()
             varForm.Show()
+            ' O Mono não ativa uma tela dentro de painel: o Activated, onde ela carrega, é gerado aqui.
+            GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(varForm, New Object() {EventArgs.Empty})
         End Sub
 
         ''' <summary>

@@ -316,7 +316,7 @@ Public Class CaixaTests
         f.Close()
     End Sub
 
-    ' Today's pre-sales on the till's body page.
+    ' Today's pre-sales on the till's body page, listed on arriving at Caixa.
     <Fact>
     Public Sub BodyCaixa_ListaAsPreVendasDoDia()
         TestDb.Inicia()
@@ -324,9 +324,10 @@ Public Class CaixaTests
         Dim vId As String = Le("Select Max(Id) from opinternac").Rows(0)(0).ToString
         vgADOComLoc.Comando_SQL("Insert into opinternai (Id_Referencia, CodigoProduto, CodigoVendedor, Subtotal) Values ('OPC-" & vId & "', '000001', '001', 33.5)")
         SolviVo.My.MyProject.Forms.fBodyCaixa = Nothing
+        Dim p = SolviVo.My.MyProject.Forms.fPrincipal
+        Abre(p)
+        p.btnMCaixa.PerformClick()
         Dim f = SolviVo.My.MyProject.Forms.fBodyCaixa
-        Abre(f)
-        f.btnAtualizar.PerformClick()
         Assert.Contains(f.grdOperacoes.Rows.Cast(Of DataGridViewRow), Function(r) r.Cells("cId").FormattedValue.ToString = vId)
         f.Close()
     End Sub
