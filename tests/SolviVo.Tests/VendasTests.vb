@@ -231,13 +231,15 @@ Public Class VendasTests
         Return vId
     End Function
 
-    ' The operations query lists a Pedido; cancelling it puts the stock back and reverses the payment.
+    ' The operations query lists a Pedido, on opening (type "Todos") and by its type; cancelling it
+    ' puts the stock back and reverses the payment.
     <Fact>
     Public Sub ConsultaOperacoes_ListaECancelaPedido()
         TestDb.Inicia()
         Dim vId As Integer = Operacao("VND", "30.00")
 
         Dim f = Abre(SolviVo.My.MyProject.Forms.fConsultaOperacoes)
+        Assert.Contains(f.grdOperacoes.Rows.Cast(Of DataGridViewRow), Function(r) CStr(r.Cells("cId").Value) = vId.ToString)
         SolviVo.mForms.cCombobox.SetIndex(f.cboTipo, "VND", -1)
         f.btnAtualizar.PerformClick()
         Dim vLinha = f.grdOperacoes.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("cId").Value) = vId.ToString)
@@ -273,6 +275,18 @@ Public Class VendasTests
         Dim f = SolviVo.My.MyProject.Forms.fBodyVendas
         Assert.Equal(vQtd.ToString, f.lblQtdCondicional.Text)
         Assert.True(f.grdVendaDiario.Rows.Cast(Of DataGridViewRow).Any(Function(r) CStr(r.Cells("colmMetaDiaria").FormattedValue) = "100,00"))
+
+        ' A seller without OpInternas.Consultar opens the page too.
+        Le("Delete from usuarios Where Codigo = '902'")
+        Le("Insert into usuarios (Codigo, Nome, Senha, Administrador, Vendedor, Ativo) Values ('902', 'Vendedor Painel', @p0, '0', '1', '1')", cFuncoes.Cripto("902"))
+        Dim vAdmin = MUsuarios.vgUsuario
+        MUsuarios.vgUsuario = cUsuario.LoginCodigo("902", "902", vgADOComLoc)
+        Try
+            p.btnMVendas.PerformClick()
+        Finally
+            MUsuarios.vgUsuario = vAdmin
+        End Try
+        Assert.True(f.grdVendaDiario.Rows.Count > 0)
         f.Close()
     End Sub
 
