@@ -298,14 +298,15 @@ Partial Public Class fDemonstrativoCaixa
         Dim _dt As DataTable = vlADOCom.FillTable(_SQL)
         For i As Integer = 0 To _dt.Rows.Count - 1
             Dim _Saldo As Double = 0
-            ' A box shared by all stores ('*') holds the entries posted under this store's code.
+            ' A box shared by all stores ('*') holds the entries posted under this store's code, and its
+            ' transfers under '*'.
             Dim _Loja As String = _dt.Rows(i).Item("CodigoLoja").ToString
             If _Loja = "*" Then _Loja = vgEmpresaCodigo
             _SQL = "Select caixa_demonstrativo.*, caixa_planocontas.TipoContaFC from caixa_demonstrativo "
             _SQL &= " Left Join caixa_planocontas ON caixa_planocontas.Codigo = caixa_demonstrativo.CodigoHistorico "
             ' Entries are ordered by Data and then Id, so entries on the same day add up in the
             ' order they were inserted. The running balance depends on this order.
-            _SQL &= " Where caixa_demonstrativo.CodigoLoja = '" & _Loja & "' and CodigoCaixa = '" & _dt.Rows(i).Item("CodigoCaixa").ToString & "' Order by Data, caixa_demonstrativo.Id "
+            _SQL &= " Where (caixa_demonstrativo.CodigoLoja = '" & _Loja & "' or caixa_demonstrativo.CodigoLoja = '*') and CodigoCaixa = '" & _dt.Rows(i).Item("CodigoCaixa").ToString & "' Order by Data, caixa_demonstrativo.Id "
             Dim _dt2 As DataTable = vlADOCom.FillTable(_SQL)
             For x As Integer = 0 To _dt2.Rows.Count - 1
                 LblSaldoCx.Text = "-> " & cFormat.Moeda(_Saldo)

@@ -229,15 +229,17 @@ Public Class CaixaTests
     End Sub
 
     ' A transfer between two tills on the statement screen: the pair of statement entries and the
-    ' balances of both; a transfer onto the same till is refused.
+    ' balances of both, which Recalcular keeps; a transfer onto the same till is refused.
     <Fact>
     Public Sub Demonstrativo_TransferenciaEntreCaixas()
         TestDb.Inicia()
-        Dim vSaldo001 As Decimal = SaldoCaixa("001")
-        Dim vSaldo010 As Decimal = SaldoCaixa("010")
         SolviVo.My.MyProject.Forms.fDemonstrativoCaixa = Nothing
         Dim f = SolviVo.My.MyProject.Forms.fDemonstrativoCaixa
         Abre(f)
+        f.chkExclusoes.Checked = True
+        f.btnRecalcular.PerformClick()
+        Dim vSaldo001 As Decimal = SaldoCaixa("001")
+        Dim vSaldo010 As Decimal = SaldoCaixa("010")
         f.btnAOutros.PerformClick()
         f.txtCaixaOrig.Text = "010"
         f.txtCaixaDest.Text = "010"
@@ -258,6 +260,14 @@ Public Class CaixaTests
         Assert.StartsWith("TF-", vRef)
         Assert.Equal(2, CInt(Le("Select Count(*) from caixa_demonstrativo Where ID_Referencia = @p0", vRef).Rows(0)(0)))
         Assert.Equal("", f.txtTransfComp.Text)
+        f.Close()
+        SolviVo.My.MyProject.Forms.fDemonstrativoCaixa = Nothing
+        f = SolviVo.My.MyProject.Forms.fDemonstrativoCaixa
+        Abre(f)
+        f.chkExclusoes.Checked = True
+        f.btnRecalcular.PerformClick()
+        Assert.Equal(vSaldo010 - 15D, SaldoCaixa("010"))
+        Assert.Equal(vSaldo001 + 15D, SaldoCaixa("001"))
         f.Close()
     End Sub
 
