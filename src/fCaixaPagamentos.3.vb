@@ -337,7 +337,7 @@ Partial Public Class fCaixaPagamentos
         Dim pdfForm As New cPDF
         pdfForm.JSonObj = cForms.Form2JSon(Me)
         pdfForm.DatatableObj.Add(cForms.GridviewToDataTable(grdCaixaDet, -1))
-        pdfForm.Imprime_HTML(App_Path() & "\Relatorios\Caixa\PDF3-PagamentosDet.html")
+        pdfForm.Imprime_HTML(App_Path() & "\Relatorios\Caixa\PDF3-CaixaPagamentosDet.html")
         pdfForm.PDFOpen(pdfForm.HTMLMascara, True)
     End Sub
 #End Region

@@ -193,6 +193,14 @@ Public Class CaixaTests
         Assert.Equal(20D, CDec(Le("Select Valor from pagamentos Where Caixa = '001' and OrigemPagamento = 'Suprimento' Order by Id Desc").Rows(0)(0)))
         Assert.Equal(vSaldo001 - 10D, SaldoCaixa("001"))
         Assert.Equal(vSaldo010 + 10D, SaldoCaixa("010"))
+
+        ' The session's detail prints with its total.
+        f.btnADetalhado.PerformClick()
+        f.btnImprimir.PerformClick()
+        Using vDoc = PdfSharp.Pdf.IO.PdfReader.Open(IO.Path.Combine(App_Path(), "Relatorios", "Caixa", "PDF3-CaixaPagamentosDet.PDF"), PdfSharp.Pdf.IO.PdfDocumentOpenMode.Import)
+            Dim vTexto = vDoc.Pages.Cast(Of PdfSharp.Pdf.PdfPage).Select(Function(p) Text.Encoding.GetEncoding(1252).GetString(p.Contents.Elements.GetDictionary(0).Stream.UnfilteredValue))
+            Assert.Contains("(" & f.LblTotalSeq.Text & ")", String.Concat(vTexto))
+        End Using
         f.Close()
     End Sub
 
