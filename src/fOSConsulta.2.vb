@@ -321,8 +321,8 @@ Partial Public Class fOSConsulta
                     Cancela_Prazo(wOS)
                 Case "Crt"
                     ' Card payments carry debit or credit in TipoCD, read from the first three
-                    ' characters of OrigemPagamento.
-                    Select Case Mid(wTablePagamentos.Rows(wInt).Item("OrigemPagamento"), 1, 3)
+                    ' characters of DescricaoPagamento.
+                    Select Case Mid(wTablePagamentos.Rows(wInt).Item("DescricaoPagamento"), 1, 3)
                         Case "Déb"
                             vPgto.TipoCD = "D"
                         Case "Cré"

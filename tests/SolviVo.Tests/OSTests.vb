@@ -146,9 +146,9 @@ Public Class OSTests
         f.Close()
     End Sub
 
-    ' A billed order (50,00 in cash, 50,00 on account) found by its billing date and cancelled: the
-    ' number and items carry the cancel mark, each payment gets its reversal, the cash leaves till
-    ' 001 and the receivable is cancelled.
+    ' A billed order (50,00 in cash, 30,00 on account, 20,00 by debit card) found by its billing date
+    ' and cancelled: the number and items carry the cancel mark, each payment gets its reversal (the
+    ' card's with its debit mark), the cash leaves till 001 and the receivable is cancelled.
     <Fact>
     Public Sub OS_Faturada_EncontradaECancelada()
         Cadastros()
@@ -156,8 +156,8 @@ Public Class OSTests
         Dim vRef As String = "OSC-" & vOS
         Executa("Insert into osc (OSNumero, DataInclusao, DataFaturamento, ParticipanteId, Situacao, ValorTotal) Values (@p0, Now(), Now(), '000910', '9', 100)", vOS)
         Executa("Insert into osi (Id_Referencia, Item, CodigoProduto, Descricao, CodigoTecnico, CodCentroCusto, Subtotal) Values (@p0, 1, '910001', 'Revisão Teste', '910', '003', 60), (@p0, 2, '910002', 'Limpeza Teste', '910', '003', 40)", vRef)
-        Executa("Insert into pagamentos (Id_Referencia, Caixa, TipoES, OrigemPagamento, DataMovimento, CodigoPagamento, DescricaoPagamento, Valor) Values (@p0, '001', 'E', 'OS', Now(), 'Din', 'Dinheiro', 50), (@p0, '001', 'E', 'OS', Now(), 'Prz', 'A prazo', 50)", vRef)
-        Executa("Insert into contas_rp (Id_Referencia, CodigoParticipante, TipoRP, Parcela, TotalParcelas, Vencimento, Situacao, ValorParcela) Values (@p0, '000910', 'R', 1, 1, CurDate() + Interval 30 Day, '00', 50)", vRef)
+        Executa("Insert into pagamentos (Id_Referencia, Caixa, TipoES, OrigemPagamento, DataMovimento, CodigoPagamento, DescricaoPagamento, Valor) Values (@p0, '001', 'E', 'OS', Now(), 'Din', 'Dinheiro', 50), (@p0, '001', 'E', 'OS', Now(), 'Prz', 'A prazo', 30), (@p0, '001', 'E', 'OS', Now(), 'Crt01', 'Débito - Visa', 20)", vRef)
+        Executa("Insert into contas_rp (Id_Referencia, CodigoParticipante, TipoRP, Parcela, TotalParcelas, Vencimento, Situacao, ValorParcela) Values (@p0, '000910', 'R', 1, 1, CurDate() + Interval 30 Day, '00', 30)", vRef)
         Dim vSaidas As Integer = Le("Select * from caixa_demonstrativo Where ID_Referencia = @p0", vRef).Rows.Count
 
         Dim f = Abre(SolviVo.My.MyProject.Forms.fOSConsulta)
@@ -174,9 +174,10 @@ Public Class OSTests
         Dim vOsc = Le("Select * from osc Where OSNumero like @p0", vOS & "-Can%")
         Assert.Equal("8", vOsc.Rows(0)("Situacao"))
         Assert.Equal(2, Le("Select * from osi Where Id_Referencia = @p0", "OSC-" & vOsc.Rows(0)("OSNumero")).Rows.Count)
-        Dim vEstornos = Le("Select CodigoPagamento, Valor from pagamentos Where Id_Referencia = @p0 And TipoES = 'S' Order by CodigoPagamento", vRef)
-        Assert.Equal(2, vEstornos.Rows.Count)
-        Assert.Equal(-50D, CDec(vEstornos.Rows(0)("Valor")))
+        Dim vEstornos = Le("Select CodigoPagamento, TipoCD, Valor from pagamentos Where Id_Referencia = @p0 And TipoES = 'S' Order by CodigoPagamento", vRef)
+        Assert.Equal(3, vEstornos.Rows.Count)
+        Assert.Equal("D", vEstornos.Rows(0)("TipoCD").ToString)
+        Assert.Equal(-50D, CDec(vEstornos.Rows(1)("Valor")))
         Dim vCaixa = Le("Select CodigoCaixa, TipoES from caixa_demonstrativo Where ID_Referencia = @p0", vRef)
         Assert.Equal(vSaidas + 1, vCaixa.Rows.Count)
         Assert.Equal("001", vCaixa.Rows(vCaixa.Rows.Count - 1)("CodigoCaixa"))
