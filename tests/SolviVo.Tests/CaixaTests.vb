@@ -193,6 +193,14 @@ Public Class CaixaTests
         Assert.Equal(20D, CDec(Le("Select Valor from pagamentos Where Caixa = '001' and OrigemPagamento = 'Suprimento' Order by Id Desc").Rows(0)(0)))
         Assert.Equal(vSaldo001 - 10D, SaldoCaixa("001"))
         Assert.Equal(vSaldo010 + 10D, SaldoCaixa("010"))
+
+        ' The session's detail prints with its total.
+        f.btnADetalhado.PerformClick()
+        f.btnImprimir.PerformClick()
+        Using vDoc = PdfSharp.Pdf.IO.PdfReader.Open(IO.Path.Combine(App_Path(), "Relatorios", "Caixa", "PDF3-CaixaPagamentosDet.PDF"), PdfSharp.Pdf.IO.PdfDocumentOpenMode.Import)
+            Dim vTexto = vDoc.Pages.Cast(Of PdfSharp.Pdf.PdfPage).Select(Function(p) Text.Encoding.GetEncoding(1252).GetString(p.Contents.Elements.GetDictionary(0).Stream.UnfilteredValue))
+            Assert.Contains("(" & f.LblTotalSeq.Text & ")", String.Concat(vTexto))
+        End Using
         f.Close()
     End Sub
 
@@ -229,15 +237,17 @@ Public Class CaixaTests
     End Sub
 
     ' A transfer between two tills on the statement screen: the pair of statement entries and the
-    ' balances of both; a transfer onto the same till is refused.
+    ' balances of both, which Recalcular keeps; a transfer onto the same till is refused.
     <Fact>
     Public Sub Demonstrativo_TransferenciaEntreCaixas()
         TestDb.Inicia()
-        Dim vSaldo001 As Decimal = SaldoCaixa("001")
-        Dim vSaldo010 As Decimal = SaldoCaixa("010")
         SolviVo.My.MyProject.Forms.fDemonstrativoCaixa = Nothing
         Dim f = SolviVo.My.MyProject.Forms.fDemonstrativoCaixa
         Abre(f)
+        f.chkExclusoes.Checked = True
+        f.btnRecalcular.PerformClick()
+        Dim vSaldo001 As Decimal = SaldoCaixa("001")
+        Dim vSaldo010 As Decimal = SaldoCaixa("010")
         f.btnAOutros.PerformClick()
         f.txtCaixaOrig.Text = "010"
         f.txtCaixaDest.Text = "010"
@@ -258,6 +268,14 @@ Public Class CaixaTests
         Assert.StartsWith("TF-", vRef)
         Assert.Equal(2, CInt(Le("Select Count(*) from caixa_demonstrativo Where ID_Referencia = @p0", vRef).Rows(0)(0)))
         Assert.Equal("", f.txtTransfComp.Text)
+        f.Close()
+        SolviVo.My.MyProject.Forms.fDemonstrativoCaixa = Nothing
+        f = SolviVo.My.MyProject.Forms.fDemonstrativoCaixa
+        Abre(f)
+        f.chkExclusoes.Checked = True
+        f.btnRecalcular.PerformClick()
+        Assert.Equal(vSaldo010 - 15D, SaldoCaixa("010"))
+        Assert.Equal(vSaldo001 + 15D, SaldoCaixa("001"))
         f.Close()
     End Sub
 
