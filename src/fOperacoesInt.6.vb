@@ -114,6 +114,16 @@ Partial Public Class fOperacoesInt
         Dim idOp As Integer
         idOp = vlADOCom.GetRowID()
 
+        ' Payments are saved for every kind except Venda Reserva, before the fee receivable: their
+        ' undo of an earlier recording cancels the reference's open receivables. For a Pedido the
+        ' document origin is set first.
+        If LblOperacao.Text <> "Venda Reserva" Then
+            If LblOperacao.Text = "Pedido" Then
+                fPagamentos.lblDocOrigem.Text = "Ped." & idOp
+            End If
+            fPagamentos.Grava_PagamentosMFP("OPC-" & idOp)
+        End If
+
         'Salva Telemacketing - CtasaReceber
         If (cFormat.Moeda(mForms.cCombobox.GetTexto(cboTele), "0,00", -1) * 1) > 0 And LblOperacao.Text = "Pedido" Then
             Dim rwCtaRPTele = New cContasRP.Conta
@@ -218,15 +228,6 @@ Partial Public Class fOperacoesInt
         ' Removes items numbered past the last saved row, so rows dropped from the grid disappear
         ' from the operation.
         vlADOCom.Comando_SQL("Delete from opinternai Where Item > '" & ultIdItem & "' And Id_Referencia = 'OPC-" & idOp & "'", False)
-
-        ' Payments are saved for every kind except Venda Reserva. For a Pedido the document origin
-        ' is set first.
-        If LblOperacao.Text <> "Venda Reserva" Then
-            If LblOperacao.Text = "Pedido" Then
-                fPagamentos.lblDocOrigem.Text = "Ped." & idOp
-            End If
-            fPagamentos.Grava_PagamentosMFP("OPC-" & idOp)
-        End If
 
         ' Keeps the saved id on screen so the NFC-e step can link its documents to "OPC-" plus
         ' this id.

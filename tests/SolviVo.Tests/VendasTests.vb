@@ -111,6 +111,7 @@ Public Class VendasTests
 
         Digita(f.txtDscntPrcnt, "10")
         Assert.Equal("54,90", f.lblTotalLiquido.Text)
+        f.cboTele.SelectedIndex = 2
         Dim vTimer = PagaEmDinheiro()
         Try
             f.btnGravar.PerformClick()
@@ -132,6 +133,8 @@ Public Class VendasTests
         Dim vPag = Le("Select CodigoPagamento, Valor from pagamentos Where Id_Referencia = @p0", "OPC-" & vId)
         Assert.Equal(1, vPag.Rows.Count)
         Assert.Equal(54.9D, CDec(vPag.Rows(0)("Valor")))
+        ' The delivery fee's receivable stays open.
+        Assert.Equal("00", Le("Select Situacao from contas_rp Where Id_Referencia = @p0 and ValorParcela = 5", "OPC-" & vId).Rows(0)(0))
         f.Close()
     End Sub
 
