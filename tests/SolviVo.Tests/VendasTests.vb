@@ -133,8 +133,9 @@ Public Class VendasTests
         Dim vPag = Le("Select CodigoPagamento, Valor from pagamentos Where Id_Referencia = @p0", "OPC-" & vId)
         Assert.Equal(1, vPag.Rows.Count)
         Assert.Equal(54.9D, CDec(vPag.Rows(0)("Valor")))
-        ' The delivery fee's receivable stays open.
+        ' The delivery fee's receivable stays open; products made outside fProdutosCad raise no task.
         Assert.Equal("00", Le("Select Situacao from contas_rp Where Id_Referencia = @p0 and ValorParcela = 5", "OPC-" & vId).Rows(0)(0))
+        Assert.Equal(0, CInt(Le("Select count(*) from tarefa_cartao Where Id_Referencia in (Select Concat('VDI-', Id) from opinternai Where Id_Referencia = @p0)", "OPC-" & vId).Rows(0)(0)))
         f.Close()
     End Sub
 
