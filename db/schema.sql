@@ -1060,6 +1060,14 @@ INSERT INTO configpn (N_Terminal, Codigo, Valor)
     UNION ALL SELECT '001', 'CaixaPDV.CxPadrao', '001') t
   WHERE NOT EXISTS (SELECT 1 FROM configpn k WHERE k.N_Terminal = t.a AND k.Codigo = t.b);
 
+-- The operation types fOperacoesInt writes: a stored sale or reversal is not edited; a reserve sale's
+-- products are only returned ('E' shows Estornar).
+INSERT INTO tipoopi (Codigo, Descricao, PermiteAlteracaoCliente, PermiteAlteracaoProdutos)
+  SELECT * FROM (SELECT 'PRE' a, 'Pré-Venda' b, 'S' c, 'S' d UNION ALL SELECT 'ORC', 'Orçamento', 'S', 'S'
+    UNION ALL SELECT 'VDR', 'Venda Reserva', 'S', 'E' UNION ALL SELECT 'VND', 'Pedido', 'N', 'N'
+    UNION ALL SELECT 'EST', 'Estorno', 'N', 'N') t
+  WHERE NOT EXISTS (SELECT 1 FROM tipoopi o WHERE o.Codigo = t.a);
+
 -- The administrator: code 001, password admin (Senha = cFuncoes.Cripto("admin")).
 INSERT IGNORE INTO usu_grupos (Id, Grupo) VALUES (1, 'Administração'), (2, 'Vendas'), (3, 'Técnicos');
 INSERT INTO usuarios (Codigo, Nome, Senha, Setor, Administrador, Grupo, Ativo, Vendedor, DataCadastro)

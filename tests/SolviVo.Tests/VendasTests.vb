@@ -321,6 +321,14 @@ Public Class VendasTests
         Assert.Equal(7D, CDec(Le("Select EstQuantidade_000001 from produtos Where CodigoProduto = '996004'").Rows(0)(0)))
         Dim vPDF As String = IO.Path.Combine(Funcoes.App_Path(), "Relatorios", "Operacoes", "PDF3-VendaReservaA4.PDF")
         Assert.True(IO.File.Exists(vPDF) AndAlso IO.File.GetLastWriteTime(vPDF) >= vInicio)
+
+        ' Loaded again, the reserve sale is reversed: its products go back into stock.
+        f.lblIdOp.Text = vOp.Rows(0)("Id").ToString
+        f.Procura_Operacao()
+        Assert.True(f.btnEstorno.Visible)
+        f.btnEstorno.PerformClick()
+        Assert.Equal("EST", Le("Select CodigoTipoOp from opinternac Where Id = @p0", vOp.Rows(0)("Id")).Rows(0)(0))
+        Assert.Equal(10D, CDec(Le("Select EstQuantidade_000001 from produtos Where CodigoProduto = '996004'").Rows(0)(0)))
         f.Close()
     End Sub
 
