@@ -465,7 +465,7 @@ Partial Class fPagamentos
         Me.lblDocOrigem.Name = "lblDocOrigem"
         Me.lblDocOrigem.Size = New System.Drawing.Size(81, 15)
         Me.lblDocOrigem.TabIndex = 4687
-        Me.lblDocOrigem.Text = "lblDocOrigem"
+        Me.lblDocOrigem.Text = ""
         Me.lblDocOrigem.TextAlign = System.Drawing.ContentAlignment.BottomRight
         '
         'LblPrePagamento

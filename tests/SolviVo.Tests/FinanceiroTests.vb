@@ -326,9 +326,10 @@ Public Class FinanceiroTests
             Dim vT = Contas(vBD, Cliente)
             Assert.Equal("90", vT.Rows(0)("Situacao"))
             Assert.Equal("001", vT.Rows(0)("Caixa"))
-            Dim vPg = vBD.FillTable("Select CodigoPagamento, Valor from pagamentos where Id_Referencia = 'CR-" & vT.Rows(0)("Id").ToString & "'")
+            Dim vPg = vBD.FillTable("Select CodigoPagamento, Valor, DocumentoOrigem from pagamentos where Id_Referencia = 'CR-" & vT.Rows(0)("Id").ToString & "'")
             Assert.Equal(1, vPg.Rows.Count)
             Assert.Equal(80D, CDec(vPg.Rows(0)("Valor")))
+            Assert.Equal("", vPg.Rows(0)("DocumentoOrigem").ToString)
         Finally
             f.Close()
         End Try
