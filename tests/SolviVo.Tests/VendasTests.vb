@@ -111,6 +111,7 @@ Public Class VendasTests
 
         Digita(f.txtDscntPrcnt, "10")
         Assert.Equal("54,90", f.lblTotalLiquido.Text)
+        f.cboTele.SelectedIndex = 2
         Dim vTimer = PagaEmDinheiro()
         Try
             f.btnGravar.PerformClick()
@@ -132,6 +133,9 @@ Public Class VendasTests
         Dim vPag = Le("Select CodigoPagamento, Valor from pagamentos Where Id_Referencia = @p0", "OPC-" & vId)
         Assert.Equal(1, vPag.Rows.Count)
         Assert.Equal(54.9D, CDec(vPag.Rows(0)("Valor")))
+        ' The delivery fee's receivable stays open; products made outside fProdutosCad raise no task.
+        Assert.Equal("00", Le("Select Situacao from contas_rp Where Id_Referencia = @p0 and ValorParcela = 5", "OPC-" & vId).Rows(0)(0))
+        Assert.Equal(0, CInt(Le("Select count(*) from tarefa_cartao Where Id_Referencia in (Select Concat('VDI-', Id) from opinternai Where Id_Referencia = @p0)", "OPC-" & vId).Rows(0)(0)))
         f.Close()
     End Sub
 
@@ -331,6 +335,14 @@ Public Class VendasTests
         Assert.Equal(7D, CDec(Le("Select EstQuantidade_000001 from produtos Where CodigoProduto = '996004'").Rows(0)(0)))
         Dim vPDF As String = IO.Path.Combine(Funcoes.App_Path(), "Relatorios", "Operacoes", "PDF3-VendaReservaA4.PDF")
         Assert.True(IO.File.Exists(vPDF) AndAlso IO.File.GetLastWriteTime(vPDF) >= vInicio)
+
+        ' Loaded again, the reserve sale is reversed: its products go back into stock.
+        f.lblIdOp.Text = vOp.Rows(0)("Id").ToString
+        f.Procura_Operacao()
+        Assert.True(f.btnEstorno.Visible)
+        f.btnEstorno.PerformClick()
+        Assert.Equal("EST", Le("Select CodigoTipoOp from opinternac Where Id = @p0", vOp.Rows(0)("Id")).Rows(0)(0))
+        Assert.Equal(10D, CDec(Le("Select EstQuantidade_000001 from produtos Where CodigoProduto = '996004'").Rows(0)(0)))
         f.Close()
     End Sub
 
