@@ -151,6 +151,23 @@ Public Class AdminTests
         Assert.Equal(New IO.FileInfo(vPDF).Length, New IO.FileInfo(IO.Directory.GetFiles(vSpool).Single).Length)
     End Sub
 
+    ' Maintenance recodes every client to its Id in six digits.
+    <Fact>
+    Public Sub Manutencao_CodificaClientesPeloId()
+        TestDb.Inicia()
+        Le("Insert into clientes (Codigo, Nome, Ativo) Values ('T4', 'Cliente Recodificado', '1')")
+        Dim vId As Integer = Le("Select Max(Id) From clientes").Rows(0)(0)
+        Dim f = SolviVo.My.MyProject.Forms.fManutencao
+        Abre(f)
+        f.tabAbas.SelectedTab = f.TabPage2
+        f.PN_Tab1.SelectedTab = f.TabPage3
+        f.chkTecnico.Checked = True
+        f.txtSenha.Text = f.LblSenha.Text
+        f.btnCodClientes.PerformClick()
+        f.Close()
+        Assert.Equal(Format(vId, "000000"), Le("Select Codigo From clientes Where Id = @p0", vId).Rows(0)(0))
+    End Sub
+
     <Fact>
     Public Sub Empresa_Grava_RecusaCNPJInvalido()
         TestDb.Inicia()
