@@ -177,6 +177,7 @@ Partial Public Class fConfig
         cCombobox.AddItem(cboTela, "Emissão NF-e", "NFe")
         cCombobox.AddItem(cboTela, "Check-Out", "C-Out")
         cCombobox.SetIndex(cboTela, Config_VeltaTia2("TelaVendas-Padrao", "OI", True, False), -1)
+        If Config_VeltaTia2("Venda-CheckOut", "0", True, False) = "1" Then cCombobox.SetIndex(cboTela, "C-Out", -1)
 
         cboNFCePrint.Items.Clear()
         cCombobox.AddItem(Me.cboNFCePrint, "Impressão direta", "ID")

@@ -112,6 +112,7 @@ Public Class AdminTests
         f.btnLAVendas.PerformClick()
         f.txtDesconto.Text = "7"
         f.chkPgtoPIX.Checked = True
+        f.cboTela.SelectedIndex = 2
         f.btnGravarVd.PerformClick()
         f.Close()
         Assert.Equal("7", mBDRaldevel.Config_VeltaTia2("DescontoMaximo", "10", False, False))
@@ -121,6 +122,7 @@ Public Class AdminTests
         f.btnLAVendas.PerformClick()
         Assert.Equal("7", f.txtDesconto.Text)
         Assert.True(f.chkPgtoPIX.Checked)
+        Assert.Equal("Check-Out", f.cboTela.Text)
 
         ' A series with no notes yet starts at 000001; a number lower than the next one shown is
         ' refused: no placeholder row is written.
