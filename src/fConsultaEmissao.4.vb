@@ -382,7 +382,7 @@ Partial Public Class fConsultaEmissao
         'Le DFe
         Dim xDFe As New NFe_VeltaTia
         xDFe.vcEmpresaDados = vgEmpresaDados
-        xDFe.DFe_LeBancoDados(vlADOCom, sID, "", "", "", False)
+        xDFe = xDFe.DFe_LeBancoDados(vlADOCom, sID, "", "", "", False)
 
         'Lança Mov.Estoque periodo--
         For i As Integer = 0 To xDFe.NFeProdutos.Count - 1

@@ -275,6 +275,33 @@ Public Class FiscalTests
         Assert.Equal("101", Le("Select CodigoRetornoSEFAZ from dfec Where Id = @p0", vId))
     End Sub
 
+    ' A sale's NF-e moved no stock: the technician (user 000, the only one who sees the button)
+    ' posts its exit with "Check Estoque", once however often it is pressed.
+    <Fact>
+    Public Sub ConsultaEmissao_CheckEstoque_LancaSaidaQueFalta()
+        TestDb.Inicia()
+        Relay()
+        Cadastros()
+        Dim vVenda As Integer = Autorizada("1", "2")
+        Le("Insert into usuarios (Codigo, Nome, Senha, Grupo, Ativo) Select '000', 'Tecnico', Senha, Grupo, '1' From usuarios Where Codigo = '001' and Not Exists (Select 1 From usuarios Where Codigo = '000')")
+        Dim vAdmin = MUsuarios.vgUsuario
+        MUsuarios.vgUsuario = cUsuario.LoginCodigo("000", TestDb.AdminSenha, vgADOComLoc)
+        SolviVo.My.MyProject.Forms.fConsultaEmissao = Nothing
+        Try
+            Dim f = SolviVo.My.MyProject.Forms.fConsultaEmissao
+            Abre(f)
+            f.txtNumDFe.Text = Le("Select NumeroDFe from dfec Where Id = @p0", vVenda)
+            f.btnAtualizar.PerformClick()
+            f.grdEmissao.CurrentCell = f.grdEmissao.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("coleId").FormattedValue.ToString = vVenda.ToString).Cells("coleNumeroDFe")
+            f.btnAMovEst.PerformClick()
+            f.btnAMovEst.PerformClick()
+            f.Close()
+        Finally
+            MUsuarios.vgUsuario = vAdmin
+        End Try
+        Assert.Equal(98D, CDec(Le("Select EstQuantidade_000001 from produtos Where CodigoProduto = '995001'")))
+    End Sub
+
     ' An NFC-e from the sale screen: the sale is saved and paid, the NFC-e authorised and its roll
     ' receipt drawn with the products and the QR code.
     <Fact>
