@@ -580,7 +580,6 @@ Partial Public Class fEstoque
 
             Dim vlCod As String = grdEDetalhado.Rows(vlLin).Cells("coldCodProd").FormattedValue
             Dim vlQuant As String = grdEDetalhado.Rows(vlLin).Cells("coldProdEstoque").FormattedValue
-            vlQuant = vlQuant * -1
 
             ' Posts one "C" movement with quantity "0" for each listed product at the location in
             ' txtECLocal.

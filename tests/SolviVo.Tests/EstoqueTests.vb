@@ -253,7 +253,9 @@ Public Class EstoqueTests
     Public Sub Estoque_PorGrupoDetalheEImpressao()
         TestDb.Inicia()
         NovoProduto("990007", 3, 2)
-        Le("Update produtos Set Grupo = '099' Where CodigoProduto = '990007'")
+        NovoProduto("990008", 0, 4)
+        Le("Update produtos Set Grupo = '099' Where CodigoProduto in ('990007', '990008')")
+        Le("Update produtos Set EstQuantidade_000001 = Null Where CodigoProduto = '990008'")
         Le("Delete from produtos_grupos Where Codigo = '099'")
         Le("Insert into produtos_grupos (Codigo, Descricao, GMargem) Values ('099', 'Grupo de teste', 30)")
         Dim vPDF As String = IO.Path.Combine(Funcoes.App_Path(), "Relatorios", "Produtos", "PDF3-EstDetalhado.PDF")
@@ -271,6 +273,18 @@ Public Class EstoqueTests
 
         f.btnImpEstDetalhado.PerformClick()
         Assert.True(IO.File.Exists(vPDF))
+
+        ' Zerar at the shop, where 990008 has no stock ("-"): both end at 0.
+        f.btnEVoltar.PerformClick()
+        f.txtECLocal.Text = "000001"
+        Executa(f, "Procura_LocalC")
+        f.btnDetEstoque.PerformClick()
+        Dim vSim As New Timer With {.Interval = 100}
+        AddHandler vSim.Tick, Sub() Application.OpenForms.Cast(Of Form).Where(Function(m) m.GetType.Name.Contains("MessageBox")).ToList.ForEach(Sub(m) m.DialogResult = DialogResult.Yes)
+        vSim.Start()
+        f.btnExcluir.PerformClick()
+        vSim.Dispose()
+        Assert.Equal(0.0, Estoque("990007", "000001") + Estoque("990008", "000001"))
         f.Close()
     End Sub
 
