@@ -497,4 +497,7 @@ Partial Public Class fEstoqueInv
 
 #End Region
 
+    Private Sub picIcon_Click(sender As Object, e As EventArgs) Handles picIcon.Click
+    End Sub
+
 End Class
