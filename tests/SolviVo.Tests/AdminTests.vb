@@ -112,6 +112,7 @@ Public Class AdminTests
         f.btnLAVendas.PerformClick()
         f.txtDesconto.Text = "7"
         f.chkPgtoPIX.Checked = True
+        f.cboTela.SelectedIndex = 2
         f.btnGravarVd.PerformClick()
         f.Close()
         Assert.Equal("7", mBDRaldevel.Config_VeltaTia2("DescontoMaximo", "10", False, False))
@@ -121,6 +122,7 @@ Public Class AdminTests
         f.btnLAVendas.PerformClick()
         Assert.Equal("7", f.txtDesconto.Text)
         Assert.True(f.chkPgtoPIX.Checked)
+        Assert.Equal("Check-Out", f.cboTela.Text)
 
         ' A series with no notes yet starts at 000001; a number lower than the next one shown is
         ' refused: no placeholder row is written.
@@ -149,6 +151,23 @@ Public Class AdminTests
         f.btnImpA4.PerformClick()
         f.Close()
         Assert.Equal(New IO.FileInfo(vPDF).Length, New IO.FileInfo(IO.Directory.GetFiles(vSpool).Single).Length)
+    End Sub
+
+    ' Maintenance recodes every client to its Id in six digits.
+    <Fact>
+    Public Sub Manutencao_CodificaClientesPeloId()
+        TestDb.Inicia()
+        Le("Insert into clientes (Codigo, Nome, Ativo) Values ('T4', 'Cliente Recodificado', '1')")
+        Dim vId As Integer = Le("Select Max(Id) From clientes").Rows(0)(0)
+        Dim f = SolviVo.My.MyProject.Forms.fManutencao
+        Abre(f)
+        f.tabAbas.SelectedTab = f.TabPage2
+        f.PN_Tab1.SelectedTab = f.TabPage3
+        f.chkTecnico.Checked = True
+        f.txtSenha.Text = f.LblSenha.Text
+        f.btnCodClientes.PerformClick()
+        f.Close()
+        Assert.Equal(Format(vId, "000000"), Le("Select Codigo From clientes Where Id = @p0", vId).Rows(0)(0))
     End Sub
 
     <Fact>
