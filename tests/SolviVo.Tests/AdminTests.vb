@@ -157,8 +157,10 @@ Public Class AdminTests
     <Fact>
     Public Sub Manutencao_CodificaClientesPeloId()
         TestDb.Inicia()
-        Le("Insert into clientes (Codigo, Nome, Ativo) Values ('T4', 'Cliente Recodificado', '1')")
+        Le("Insert into clientes (Codigo, Nome, Ativo) Values ('T400', 'Cliente Recodificado', '1')")
         Dim vId As Integer = Le("Select Max(Id) From clientes").Rows(0)(0)
+        Le("Insert into pagamentos (CodigoCliente, Valor) Values ('T400', 1)")
+        Dim vPgto As Integer = Le("Select Max(Id) From pagamentos").Rows(0)(0)
         Dim f = SolviVo.My.MyProject.Forms.fManutencao
         Abre(f)
         f.tabAbas.SelectedTab = f.TabPage2
@@ -168,6 +170,7 @@ Public Class AdminTests
         f.btnCodClientes.PerformClick()
         f.Close()
         Assert.Equal(Format(vId, "000000"), Le("Select Codigo From clientes Where Id = @p0", vId).Rows(0)(0))
+        Assert.Equal(Format(vId, "000000"), Le("Select CodigoCliente From pagamentos Where Id = @p0", vPgto).Rows(0)(0))
     End Sub
 
     <Fact>
