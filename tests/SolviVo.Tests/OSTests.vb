@@ -109,7 +109,7 @@ Public Class OSTests
         Dim vTimer As New Timer With {.Interval = 300}
         AddHandler vTimer.Tick, Sub()
                                     Dim p = SolviVo.My.MyProject.Forms.fPagamentos
-                                    If Not p.Visible Then Exit Sub
+                                    If Not p.Visible OrElse p.cboBandeiras.Items.Count = 0 Then Exit Sub
                                     vTimer.Stop()
                                     p.btnACartaoD.PerformClick()
                                     p.cboBandeiras.SelectedIndex = 0

@@ -77,7 +77,7 @@ Public Class VendasTests
         Dim vTimer As New Timer With {.Interval = 300}
         AddHandler vTimer.Tick, Sub()
                                     Dim f = SolviVo.My.MyProject.Forms.fPagamentos
-                                    If Not f.Visible Then Exit Sub
+                                    If Not f.Visible OrElse f.cboBandeiras.Items.Count = 0 Then Exit Sub
                                     f.btnConfirmaDin.PerformClick()
                                     ' Not paid after the click: the screen is closed so the test fails instead of waiting.
                                     If f.LblConfirmado.Text = "True" Then f.btnAutoFechar.PerformClick() Else f.Close()
