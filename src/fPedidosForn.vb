@@ -294,6 +294,8 @@ Public Class fPedidosForn
 
         Dim vRow As DataRow
         vRow = vlADOCom.FindRow(vQuery)
+        ' Under Mono a grid just opened or cleared has no current row: the new row is made current.
+        If IsNothing(grdProdutos.CurrentRow) Then grdProdutos.CurrentCell = grdProdutos.Rows(grdProdutos.Rows.Count - 1).Cells("colbCodigoProduto")
         Dim vidxrw As Integer = grdProdutos.CurrentRow.Index
         ' On the grid's new-row placeholder, an empty row is inserted before it. The product then
         ' fills a real row at the same index, and the placeholder stays last.

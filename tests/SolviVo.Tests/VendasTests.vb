@@ -183,7 +183,8 @@ Public Class VendasTests
         f.Close()
     End Sub
 
-    ' A supplier order with two lines is saved, listed in the order query and marked as placed.
+    ' A supplier order with two lines is saved, listed in the order query, loaded for editing and
+    ' marked as placed.
     <Fact>
     Public Sub PedidoFornecedor_GravaListaEMudaSituacao()
         TestDb.Inicia()
@@ -215,6 +216,9 @@ Public Class VendasTests
         c.grdPedidosC.CurrentCell = vLinha.Cells("colcId")
         Assert.Equal("Edição", vLinha.Cells("colcSituacao").FormattedValue)
         Assert.Equal(2, c.grdPedidosI.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+        c.btnEditar.PerformClick()
+        Assert.Equal(5.0, CDbl(f.grdProdutos.Rows(0).Cells("colbQuantidade").FormattedValue))
+        Assert.Equal("996002", f.grdProdutos.Rows(1).Cells("colbCodigoProduto").FormattedValue)
         c.btnEfetuado.PerformClick()
         Assert.Equal("A", Le("Select Situacao from pedfornc Where Id = @p0", vId).Rows(0)(0))
         c.Close()
