@@ -272,8 +272,8 @@ Partial Public Class fClientesCad
         If vCEP.ExecutaWSe(10000) = True Then
             txtEndereco.Text = cXML.XML_SelectNode(vCEP.SoapRetXML, "Logradouro", 1).InnerText
             txtBairro.Text = cXML.XML_SelectNode(vCEP.SoapRetXML, "Bairro", 1).InnerText
-            cboMunicipio.Text = cXML.XML_SelectNode(vCEP.SoapRetXML, "Municipio", 1).InnerText
             cboUF.Text = cXML.XML_SelectNode(vCEP.SoapRetXML, "UF", 1).InnerText
+            cboMunicipio.Text = cXML.XML_SelectNode(vCEP.SoapRetXML, "Municipio", 1).InnerText
         Else
             cWSPN.GetSetProximoWS("CEP")
         End If

@@ -282,8 +282,8 @@ Partial Public Class fEmpresaCad
         If lcWSAPI.ExecutaWSe(10000) = True Then
             txtEndereco.Text = cXML.XML_SelectNode(lcWSAPI.SoapRetXML, "Logradouro", 1).InnerText
             txtBairro.Text = cXML.XML_SelectNode(lcWSAPI.SoapRetXML, "Bairro", 1).InnerText
-            Me.cboMunicipio.Text = cXML.XML_SelectNode(lcWSAPI.SoapRetXML, "Municipio", 1).InnerText
             Me.cboUF.Text = cXML.XML_SelectNode(lcWSAPI.SoapRetXML, "UF", 1).InnerText
+            Me.cboMunicipio.Text = cXML.XML_SelectNode(lcWSAPI.SoapRetXML, "Municipio", 1).InnerText
         Else
             cWSPN.GetSetProximoWS("CEP")
         End If

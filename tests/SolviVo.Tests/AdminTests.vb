@@ -176,15 +176,18 @@ Public Class AdminTests
         f.txtNome.SetFocus()
         f.txtNome.Text = "Filial Teste"
         f.txtNomeFantasia.Text = "Filial"
-        mForms.cCombobox.SetIndex(f.cboUF, "CE", -1)
-        mForms.cCombobox.SetIndex(f.cboMunicipio, "Fortaleza", -1)
+        VendasTests.CepLocal()
+        f.txtCEP.SetFocus()
+        f.txtCEP.Text = "01001000"
+        f.txtNome.SetFocus()
+        Assert.Equal("São Paulo", f.cboMunicipio.Text)
         f.btnGravar.PerformClick()
         f.Close()
 
         Dim vEmp = Le("Select Codigo, Nome, UF, Municipio From empresas Where CPF = @p0", vCNPJ)
         Assert.Equal(1, vEmp.Rows.Count)
         Assert.Equal("Filial Teste", vEmp.Rows(0)("Nome"))
-        Assert.Equal("Fortaleza", vEmp.Rows(0)("Municipio"))
+        Assert.Equal("São Paulo", vEmp.Rows(0)("Municipio"))
         Assert.Equal(6, vEmp.Rows(0)("Codigo").ToString.Length)
     End Sub
 

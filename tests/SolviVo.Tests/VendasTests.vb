@@ -46,7 +46,7 @@ Public Class VendasTests
     End Function
 
     ' Starts the CEP stand-in placed beside the program (WSPN.ini points the look-up at it).
-    Private Shared Sub CepLocal()
+    Friend Shared Sub CepLocal()
         If Responde(8095) Then Return
         Process.Start(New ProcessStartInfo("mono", """" & Funcoes.App_Path() & "/CepLocal/CepLocal.exe"" 8095") With {.UseShellExecute = False})
         For i = 1 To 50
@@ -135,8 +135,8 @@ Public Class VendasTests
         f.Close()
     End Sub
 
-    ' A client with a CPF, an address from the CEP look-up and a contact is saved, then found again
-    ' by code and by CPF. An invalid CPF is refused.
+    ' A client with a CPF, an address in another state from the CEP look-up and a contact is saved,
+    ' then found again by code and by CPF. An invalid CPF is refused.
     <Fact>
     Public Sub Cliente_GravaEAchaDeNovo_RecusaCPFInvalido()
         TestDb.Inicia()
@@ -156,10 +156,10 @@ Public Class VendasTests
         Sai(f.txtCPF)
         Assert.Equal("390.533.447-05", f.txtCPF.Text)
         f.txtNome.Text = "Cliente Vendas Teste"
-        Digita(f.txtCEP, "60110001")
+        Digita(f.txtCEP, "01001000")
         Sai(f.txtCEP)
-        Assert.Equal("Avenida Santos Dumont", f.txtEndereco.Text)
-        Assert.Equal("Aldeota", f.txtBairro.Text)
+        Assert.Equal("Praça da Sé", f.txtEndereco.Text)
+        Assert.Equal("Sé", f.txtBairro.Text)
         f.txtNumero.Text = "500"
         f.grdContatos.Rows.Add("Maria Teste", "Esposa", "01/02/1980", "(85) 99999-0000", "maria@exemplo.example")
         Respondendo(Sub() f.btnGravar.PerformClick())
@@ -168,8 +168,8 @@ Public Class VendasTests
         Assert.Equal(1, vCli.Rows.Count)
         Dim vCodigo As String = Format(CInt(vCli.Rows(0)("Id")), "000000")
         Assert.Equal(vCodigo, vCli.Rows(0)("Codigo"))
-        Assert.Equal("Avenida Santos Dumont", vCli.Rows(0)("Endereco"))
-        Assert.Equal("Fortaleza", vCli.Rows(0)("Municipio"))
+        Assert.Equal("Praça da Sé", vCli.Rows(0)("Endereco"))
+        Assert.Equal("São Paulo", vCli.Rows(0)("Municipio"))
         Assert.Equal("Maria Teste", Le("Select Nome from clientes_contatos Where CodigoCliente = @p0", vCli.Rows(0)("Id").ToString).Rows(0)(0))
 
         Digita(f.txtCodigoCliente, CInt(vCodigo).ToString)
