@@ -23,12 +23,12 @@ Public Class cCertificado
     ''' caller because the read sits outside the Try.
     ''' </summary>
     Public Function SetCertificado(varPath As String, varSenha As String) As Boolean
-        Dim vlCert As New X509Certificate2
+        Dim vlCert As X509Certificate2
         Dim vlByteCert() As Byte = System.IO.File.ReadAllBytes(varPath)
         Try
             ' MachineKeySet puts the private key in the machine store, Exportable allows it to be
             ' exported again, and PersistKeySet keeps it after this object is released.
-            vlCert.Import(vlByteCert, varSenha, X509KeyStorageFlags.MachineKeySet Or X509KeyStorageFlags.Exportable Or X509KeyStorageFlags.PersistKeySet)
+            vlCert = New X509Certificate2(vlByteCert, varSenha, X509KeyStorageFlags.MachineKeySet Or X509KeyStorageFlags.Exportable Or X509KeyStorageFlags.PersistKeySet)
         Catch ex As Exception
             cMensagem = ex.Message.Replace("de rede", "")
             SetCertificado = False

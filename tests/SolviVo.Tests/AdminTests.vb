@@ -191,6 +191,23 @@ Public Class AdminTests
         Assert.Equal(6, vEmp.Rows(0)("Codigo").ToString.Length)
     End Sub
 
+    ' "Enviar" reads the company's .pfx (made here by openssl) and checks its expiry before any upload.
+    <Fact>
+    Public Sub Empresa_Certificado_LeVencimentoERecusaSenhaErrada()
+        TestDb.Inicia()
+        Process.Start("bash", "-c ""cd /tmp && openssl req -x509 -newkey rsa:2048 -nodes -keyout v.key -out v.crt -subj /C=BR/OU=Teste/CN=EMPRESA:45723174000110 && openssl x509 -in v.crt -signkey v.key -days -1 | openssl pkcs12 -export -legacy -inkey v.key -passout pass:1234 -out vencido.pfx""").WaitForExit()
+        Dim f = SolviVo.My.MyProject.Forms.fEmpresaCad
+        Abre(f)
+        f.tabAbas0.SelectedTab = f.TabPage6
+        f.lblCertificado.Text = "/tmp/vencido.pfx"
+        For Each vSenha In {"1234", "errada"}
+            f.txtSenhaCert.Text = vSenha
+            f.btnEnviar.PerformClick()
+            Assert.Equal(If(vSenha = "1234", "Certificado vencido", "Erro ao ler certificado"), Application.OpenForms.OfType(Of PN_Alert).Last.Controls.Find("lblMsg", True)(0).Text)
+        Next
+        f.Close()
+    End Sub
+
     <Fact>
     Public Sub VendaMeta_Distribui_GravaERecarregaOMesEscolhido()
         TestDb.Inicia()
