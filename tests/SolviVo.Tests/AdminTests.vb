@@ -198,16 +198,36 @@ Public Class AdminTests
         f.txtNome.SetFocus()
         f.txtNome.Text = "Filial Teste"
         f.txtNomeFantasia.Text = "Filial"
-        mForms.cCombobox.SetIndex(f.cboUF, "CE", -1)
-        mForms.cCombobox.SetIndex(f.cboMunicipio, "Fortaleza", -1)
+        VendasTests.CepLocal()
+        f.txtCEP.SetFocus()
+        f.txtCEP.Text = "01001000"
+        f.txtNome.SetFocus()
+        Assert.Equal("São Paulo", f.cboMunicipio.Text)
         f.btnGravar.PerformClick()
         f.Close()
 
         Dim vEmp = Le("Select Codigo, Nome, UF, Municipio From empresas Where CPF = @p0", vCNPJ)
         Assert.Equal(1, vEmp.Rows.Count)
         Assert.Equal("Filial Teste", vEmp.Rows(0)("Nome"))
-        Assert.Equal("Fortaleza", vEmp.Rows(0)("Municipio"))
+        Assert.Equal("São Paulo", vEmp.Rows(0)("Municipio"))
         Assert.Equal(6, vEmp.Rows(0)("Codigo").ToString.Length)
+    End Sub
+
+    ' "Enviar" reads the company's .pfx (made here by openssl) and checks its expiry before any upload.
+    <Fact>
+    Public Sub Empresa_Certificado_LeVencimentoERecusaSenhaErrada()
+        TestDb.Inicia()
+        Process.Start("bash", "-c ""cd /tmp && openssl req -x509 -newkey rsa:2048 -nodes -keyout v.key -out v.crt -subj /C=BR/OU=Teste/CN=EMPRESA:45723174000110 && openssl x509 -in v.crt -signkey v.key -days -1 | openssl pkcs12 -export -legacy -inkey v.key -passout pass:1234 -out vencido.pfx""").WaitForExit()
+        Dim f = SolviVo.My.MyProject.Forms.fEmpresaCad
+        Abre(f)
+        f.tabAbas0.SelectedTab = f.TabPage6
+        f.lblCertificado.Text = "/tmp/vencido.pfx"
+        For Each vSenha In {"1234", "errada"}
+            f.txtSenhaCert.Text = vSenha
+            f.btnEnviar.PerformClick()
+            Assert.Equal(If(vSenha = "1234", "Certificado vencido", "Erro ao ler certificado"), Application.OpenForms.OfType(Of PN_Alert).Last.Controls.Find("lblMsg", True)(0).Text)
+        Next
+        f.Close()
     End Sub
 
     <Fact>
