@@ -157,20 +157,27 @@ Public Class AdminTests
     <Fact>
     Public Sub Manutencao_CodificaClientesPeloId()
         TestDb.Inicia()
-        Le("Insert into clientes (Codigo, Nome, Ativo) Values ('T400', 'Cliente Recodificado', '1')")
-        Dim vId As Integer = Le("Select Max(Id) From clientes").Rows(0)(0)
-        Le("Insert into pagamentos (CodigoCliente, Valor) Values ('T400', 1)")
-        Dim vPgto As Integer = Le("Select Max(Id) From pagamentos").Rows(0)(0)
-        Dim f = SolviVo.My.MyProject.Forms.fManutencao
-        Abre(f)
-        f.tabAbas.SelectedTab = f.TabPage2
-        f.PN_Tab1.SelectedTab = f.TabPage3
-        f.chkTecnico.Checked = True
-        f.txtSenha.Text = f.LblSenha.Text
-        f.btnCodClientes.PerformClick()
-        f.Close()
-        Assert.Equal(Format(vId, "000000"), Le("Select Codigo From clientes Where Id = @p0", vId).Rows(0)(0))
-        Assert.Equal(Format(vId, "000000"), Le("Select CodigoCliente From pagamentos Where Id = @p0", vPgto).Rows(0)(0))
+        ' Every client is recoded: the test runs in a transaction rolled back at its end, so other tests
+        ' find their clients by code on the next run.
+        Le("Start Transaction")
+        Try
+            Le("Insert into clientes (Codigo, Nome, Ativo) Values ('T400', 'Cliente Recodificado', '1')")
+            Dim vId As Integer = Le("Select Max(Id) From clientes").Rows(0)(0)
+            Le("Insert into pagamentos (CodigoCliente, Valor) Values ('T400', 1)")
+            Dim vPgto As Integer = Le("Select Max(Id) From pagamentos").Rows(0)(0)
+            Dim f = SolviVo.My.MyProject.Forms.fManutencao
+            Abre(f)
+            f.tabAbas.SelectedTab = f.TabPage2
+            f.PN_Tab1.SelectedTab = f.TabPage3
+            f.chkTecnico.Checked = True
+            f.txtSenha.Text = f.LblSenha.Text
+            f.btnCodClientes.PerformClick()
+            f.Close()
+            Assert.Equal(Format(vId, "000000"), Le("Select Codigo From clientes Where Id = @p0", vId).Rows(0)(0))
+            Assert.Equal(Format(vId, "000000"), Le("Select CodigoCliente From pagamentos Where Id = @p0", vPgto).Rows(0)(0))
+        Finally
+            Le("Rollback")
+        End Try
     End Sub
 
     <Fact>
