@@ -205,7 +205,7 @@ Public Class AdminTests
         f.txtNome.SetFocus()
         f.txtNome.Text = "Filial Teste"
         f.txtNomeFantasia.Text = "Filial"
-        VendasTests.CepLocal()
+        CepLocal()
         f.txtCEP.SetFocus()
         f.txtCEP.Text = "01001000"
         f.txtNome.SetFocus()

@@ -279,11 +279,9 @@ Public Class EstoqueTests
         f.txtECLocal.Text = "000001"
         Executa(f, "Procura_LocalC")
         f.btnDetEstoque.PerformClick()
-        Dim vSim As New Timer With {.Interval = 100}
-        AddHandler vSim.Tick, Sub() Application.OpenForms.Cast(Of Form).Where(Function(m) m.GetType.Name.Contains("MessageBox")).ToList.ForEach(Sub(m) m.DialogResult = DialogResult.Yes)
-        vSim.Start()
-        f.btnExcluir.PerformClick()
-        vSim.Dispose()
+        Using New Resposta(DialogResult.Yes)
+            f.btnExcluir.PerformClick()
+        End Using
         Assert.Equal(0.0, Estoque("990007", "000001") + Estoque("990008", "000001"))
         f.Close()
     End Sub

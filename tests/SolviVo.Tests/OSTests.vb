@@ -8,7 +8,6 @@ Imports MySql.Data.MySqlClient
 ''' </summary>
 Public Class OSTests
 
-
     Private Shared Sub Executa(vSql As String, ParamArray vValores() As Object)
         Dim vCmd As New MySqlCommand(vSql, vgADOComLoc.vADOComLoc)
         For i = 0 To vValores.Length - 1
@@ -58,28 +57,6 @@ Public Class OSTests
         Application.DoEvents()
         Return f
     End Function
-
-    ''' <summary>
-    ''' Answers the message boxes that open while a job runs (the confirmations the code asks).
-    ''' </summary>
-    Private Class Resposta
-        Implements IDisposable
-        Private WithEvents vTimer As New Timer With {.Interval = 100}
-        Private ReadOnly vResp As DialogResult
-        Public Sub New(vResposta As DialogResult)
-            vResp = vResposta
-            vTimer.Start()
-        End Sub
-        Private Sub vTimer_Tick(sender As Object, e As EventArgs) Handles vTimer.Tick
-            For Each vF As Form In Application.OpenForms.Cast(Of Form).ToList
-                If vF.GetType.Name.Contains("MessageBox") Then vF.DialogResult = vResp
-            Next
-        End Sub
-        Public Sub Dispose() Implements IDisposable.Dispose
-            vTimer.Stop()
-            vTimer.Dispose()
-        End Sub
-    End Class
 
     ' An order of two services billed half by debit card and half in cash. Saving is refused without a
     ' client and with a technician code that is no technician.

@@ -57,4 +57,45 @@ Public Module TestDb
         vGrade.EndEdit()
         Application.DoEvents()
     End Sub
+
+    ' Starts the CEP stand-in placed beside the program (WSPN.ini points the look-up at it).
+    Public Sub CepLocal()
+        If Responde(8095) Then Return
+        Process.Start(New ProcessStartInfo("mono", """" & Funcoes.App_Path() & "/CepLocal/CepLocal.exe"" 8095") With {.UseShellExecute = False})
+        For i = 1 To 50
+            If Responde(8095) Then Return
+            Threading.Thread.Sleep(100)
+        Next
+    End Sub
+    Private Function Responde(vPorta As Integer) As Boolean
+        Try
+            Using vTcp As New Net.Sockets.TcpClient("127.0.0.1", vPorta)
+                Return True
+            End Using
+        Catch ex As Exception
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Answers the message boxes that open while a job runs (the confirmations the code asks).
+    ''' </summary>
+    Public Class Resposta
+        Implements IDisposable
+        Private WithEvents vTimer As New Timer With {.Interval = 100}
+        Private ReadOnly vResp As DialogResult
+        Public Sub New(vResposta As DialogResult)
+            vResp = vResposta
+            vTimer.Start()
+        End Sub
+        Private Sub vTimer_Tick(sender As Object, e As EventArgs) Handles vTimer.Tick
+            For Each vF As Form In Application.OpenForms.Cast(Of Form).ToList
+                If vF.GetType.Name.Contains("MessageBox") Then vF.DialogResult = vResp
+            Next
+        End Sub
+        Public Sub Dispose() Implements IDisposable.Dispose
+            vTimer.Stop()
+            vTimer.Dispose()
+        End Sub
+    End Class
 End Module

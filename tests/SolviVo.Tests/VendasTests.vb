@@ -45,25 +45,6 @@ Public Class VendasTests
         Return vTextos
     End Function
 
-    ' Starts the CEP stand-in placed beside the program (WSPN.ini points the look-up at it).
-    Friend Shared Sub CepLocal()
-        If Responde(8095) Then Return
-        Process.Start(New ProcessStartInfo("mono", """" & Funcoes.App_Path() & "/CepLocal/CepLocal.exe"" 8095") With {.UseShellExecute = False})
-        For i = 1 To 50
-            If Responde(8095) Then Return
-            Threading.Thread.Sleep(100)
-        Next
-    End Sub
-    Private Shared Function Responde(vPorta As Integer) As Boolean
-        Try
-            Using vTcp As New Net.Sockets.TcpClient("127.0.0.1", vPorta)
-                Return True
-            End Using
-        Catch ex As Exception
-            Return False
-        End Try
-    End Function
-
     Private Shared Function Abre(Of T As Form)(f As T) As T
         SolviVo.mForms.cForms.openChildForm(f)
         For i = 1 To 20
