@@ -57,6 +57,7 @@ Public Class fBodyFinanceiro
         vConsVendas.Left = 0
         Application.DoEvents()
         vConsVendas.Show()
+        Application.DoEvents()
         vConsVendas.Visible = False
         Application.DoEvents()
         ' Must run between Show and Close, since it reads lblQtdOp and lblValorTotalOp from the

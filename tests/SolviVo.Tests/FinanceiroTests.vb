@@ -212,20 +212,28 @@ Public Class FinanceiroTests
         End Try
     End Sub
 
-    ' Receivables query: the dashboard's "vencidas" card opens the query with its dates set, and the
-    ' query lists the rows the card counts; Procura_PlanoContas and Procura_Vendedor, called by the
-    ' other screens, fill their labels.
+    ' Receivables query: the dashboard's reserve card shows the open reserve sales alone; its
+    ' "vencidas" card opens the query with its dates set, and the query lists the rows the card
+    ' counts; Procura_PlanoContas and Procura_Vendedor, called by the other screens, fill their labels.
     <Fact>
     Public Sub ConsultaReceber_DoPainel_ListaAsContasDoCartao()
         Dim vBD = Banco()
         Dim vConta As New cContasRP.Conta With {.CodigoLoja = vgEmpresaCodigo, .CodigoParticipante = Cliente, .TipoRP = "R",
             .Parcela = 1, .TotalParcelas = 1, .Vencimento = Date.Today.AddDays(-3), .ValorParcela = 55.5, .CPlanoContas = "100"}
         cContasRP.Grava_Conta(vConta, vBD)
+        ' An open reserve sale and an open Pedido: the "Vendas Reserva" card counts the reserves alone.
+        For Each vTipo In {"VDR", "VND"}
+            Le("Insert into opinternac (CodigoTipoOp, CodigoLoja, CodigoVendedor, DataOperacao, TotalBruto, TotalLiquido, Situacao, PossuiProdutos) Values (@p0, '000001', '001', Now(), 17.5, 17.5, '1', 1)", vTipo)
+            Le("Insert into opinternai (Id_Referencia, ProdutoServico, Item, CodigoProduto, Quantidade, ValorUnitario, Subtotal, CodigoVendedor) Values (Concat('OPC-', (Select Max(Id) from opinternac)), 'P', 1, '1', 1, 17.5, 17.5, '001')")
+        Next
+        Dim vReservas = Le("Select Count(*), Sum(TotalLiquido) from opinternac Where CodigoTipoOp = 'VDR' and Situacao = '1' and Exists (Select Id from opinternai Where Id_Referencia = Concat('OPC-', opinternac.Id))").Rows(0)
 
         Dim fb = SolviVo.My.MyProject.Forms.fBodyFinanceiro
         ' fPrincipal's Financeiro button: the dashboard embedded in pnlBody, then refreshed.
         cForms.openChildForm(fb, SolviVo.My.MyProject.Forms.fPrincipal.pnlBody)
         fb.Atualiza_Geral()
+        Assert.Equal(vReservas(0).ToString, fb.lblQtdCondicional.Text)
+        Assert.Equal(cFormat.Moeda(vReservas(1), "", -1), fb.lblValorCondicional.Text)
         Dim vQtd As Integer = CInt(fb.lblQtdReceberVencidas.Text)
         Assert.True(vQtd >= 1)
         ' The user's click on the card.
