@@ -529,6 +529,7 @@ Public Class fPedidosForn
 
         vlADOCom.UpdateRow(Nothing)
 
+        Dim vUltItem As Integer = 0
         For vLn As Integer = 0 To grdProdutos.Rows.Count - 1
             If grdProdutos.Rows(vLn).Cells("colbCodigoProduto").FormattedValue = "" Then
                 Continue For
@@ -547,7 +548,16 @@ Public Class fPedidosForn
             vRow("DescontoPerc") = grdProdutos.Rows(vLn).Cells("colbDesconto").FormattedValue
             vRow("Subtotal") = grdProdutos.Rows(vLn).Cells("colbSubtotal").FormattedValue
             vlADOCom.UpdateRow(Nothing)
+            vUltItem = vLn + 1
         Next
+
+        ' Removes items numbered past the last saved row, so rows dropped from the grid disappear
+        ' from the order.
+        Using vComando As New MySql.Data.MySqlClient.MySqlCommand("Delete from pedforni Where Item > @Item And Id_Referencia = @Ref", vlADOCom.vADOComLoc)
+            vComando.Parameters.AddWithValue("@Item", vUltItem)
+            vComando.Parameters.AddWithValue("@Ref", "PDC-" & varID)
+            vComando.ExecuteNonQuery()
+        End Using
         Return True
     End Function
 

@@ -204,6 +204,12 @@ Public Class VendasTests
         c.btnEditar.PerformClick()
         Assert.Equal(5.0, CDbl(f.grdProdutos.Rows(0).Cells("colbQuantidade").FormattedValue))
         Assert.Equal("996002", f.grdProdutos.Rows(1).Cells("colbCodigoProduto").FormattedValue)
+        f.grdProdutos.CurrentCell = f.grdProdutos.Rows(0).Cells("colbCodigoProduto")
+        Using New Resposta(DialogResult.Yes)
+            f.btnExcluirProduto.PerformClick()
+        End Using
+        f.btnGravar.PerformClick()
+        Assert.Equal("996002", Le("Select group_concat(CodigoProduto) from pedforni Where Id_Referencia = @p0", "PDC-" & vId).Rows(0)(0))
         c.btnEfetuado.PerformClick()
         Assert.Equal("A", Le("Select Situacao from pedfornc Where Id = @p0", vId).Rows(0)(0))
         c.Close()
