@@ -151,11 +151,14 @@ Public Class PN_Text
             Finally
                 vTextoCodigo = False
             End Try
+            ' Esvaziado pelo código (Clear): nada fica lembrado, e o próximo código posto é procurado.
+            If value = "" Then vTextAnterior = ""
         End Set
     End Property
 
     ''' <summary>
-    ''' Text as it was when the user entered the field, or when the last change was completed.
+    ''' Text as it was when the user entered the field, or when the last change was completed;
+    ''' empty once the code empties the field.
     ''' </summary>
     <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
     Public ReadOnly Property TextAnterior() As String

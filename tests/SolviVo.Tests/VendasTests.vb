@@ -302,6 +302,7 @@ Public Class VendasTests
     End Sub
 
     ' A reserve sale is saved and printed by Imprimir: it takes the stock out and its slip is written.
+    ' Loaded again on the screen where its seller was typed, it shows the seller's name.
     <Fact>
     Public Sub VendaReserva_ImprimirGravaBaixaEstoqueEImprime()
         TestDb.Inicia()
@@ -310,6 +311,7 @@ Public Class VendasTests
 
         Dim f = Abre(SolviVo.My.MyProject.Forms.fOperacoesInt)
         f.btnAReserva.PerformClick()
+        Digita(f.txtVendedor, "1")
         DigitaCelula(f.grdProdutos, 0, "colbCodigoProduto", "996004")
         DigitaCelula(f.grdProdutos, 0, "colbQuantidade", "3")
         f.btnImprimir.PerformClick()
@@ -324,6 +326,7 @@ Public Class VendasTests
         ' Loaded again, the reserve sale is reversed: its products go back into stock.
         f.lblIdOp.Text = vOp.Rows(0)("Id").ToString
         f.Procura_Operacao()
+        Assert.Equal("Administrador", f.lblVendedor.Text)
         Assert.True(f.btnEstorno.Visible)
         f.btnEstorno.PerformClick()
         Assert.Equal("EST", Le("Select CodigoTipoOp from opinternac Where Id = @p0", vOp.Rows(0)("Id")).Rows(0)(0))
