@@ -582,6 +582,9 @@ Public Class fPedidosForn
         ' calling.
         Dim varId As Integer = CInt(lblId.Text)
 
+        Call Limpa_Tela()
+
+        lblId.Text = varId
         vRow = vlADOCom.FindRow("pedfornc", "Id = '" & varId & "'")
         If vlADOCom.vIDNew = False Then
             txtCodigoForn.Text = vRow("CodigoFornecedor").ToString

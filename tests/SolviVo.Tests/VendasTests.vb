@@ -202,6 +202,9 @@ Public Class VendasTests
         Assert.Equal("Edição", vLinha.Cells("colcSituacao").FormattedValue)
         Assert.Equal(2, c.grdPedidosI.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
         c.btnEditar.PerformClick()
+        ' Opened again over itself, the order shows its own two lines once.
+        c.btnEditar.PerformClick()
+        Assert.Equal(2, f.grdProdutos.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
         Assert.Equal(5.0, CDbl(f.grdProdutos.Rows(0).Cells("colbQuantidade").FormattedValue))
         Assert.Equal("996002", f.grdProdutos.Rows(1).Cells("colbCodigoProduto").FormattedValue)
         f.grdProdutos.CurrentCell = f.grdProdutos.Rows(0).Cells("colbCodigoProduto")
