@@ -64,26 +64,17 @@ Public Class FiscalTests
     ''' (the hosts file puts ws1..ws4.example on this machine).
     ''' </summary>
     Private Shared Sub Relay()
-        If Responde() Then Return
+        If Responde("ws1.example", 80) Then Return
         ' A relay of its own, with an empty record of what it authorised.
         Dim vInicio As New ProcessStartInfo("mono", """" & Funcoes.App_Path() & "/SefazRelay/SefazRelay.exe"" 80,81") With {.UseShellExecute = False}
         vInicio.EnvironmentVariables("SEFAZRELAY_DADOS") = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "SefazRelay-" & Date.Now.Ticks)
         Dim vRelay As Process = Process.Start(vInicio)
         AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() If Not vRelay.HasExited Then vRelay.Kill()
         For i = 1 To 50
-            If Responde() Then Return
+            If Responde("ws1.example", 80) Then Return
             Threading.Thread.Sleep(100)
         Next
     End Sub
-    Private Shared Function Responde() As Boolean
-        Try
-            Using vTcp As New Net.Sockets.TcpClient("ws1.example", 80)
-                Return True
-            End Using
-        Catch ex As Exception
-            Return False
-        End Try
-    End Function
 
     ' A relay left running keeps the documents of an earlier run, whose database started the
     ' numbers again: each run issues in a series of its own.

@@ -60,16 +60,17 @@ Public Module TestDb
 
     ' Starts the CEP stand-in placed beside the program (WSPN.ini points the look-up at it).
     Public Sub CepLocal()
-        If Responde(8095) Then Return
+        If Responde("127.0.0.1", 8095) Then Return
         Process.Start(New ProcessStartInfo("mono", """" & Funcoes.App_Path() & "/CepLocal/CepLocal.exe"" 8095") With {.UseShellExecute = False})
         For i = 1 To 50
-            If Responde(8095) Then Return
+            If Responde("127.0.0.1", 8095) Then Return
             Threading.Thread.Sleep(100)
         Next
     End Sub
-    Private Function Responde(vPorta As Integer) As Boolean
+    ' Whether a stand-in answers at vHost:vPorta.
+    Public Function Responde(vHost As String, vPorta As Integer) As Boolean
         Try
-            Using vTcp As New Net.Sockets.TcpClient("127.0.0.1", vPorta)
+            Using vTcp As New Net.Sockets.TcpClient(vHost, vPorta)
                 Return True
             End Using
         Catch ex As Exception
