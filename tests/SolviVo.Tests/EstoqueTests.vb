@@ -178,7 +178,7 @@ Public Class EstoqueTests
         Dim vXml As String = "<?xml version=""1.0"" encoding=""UTF-8""?><nfeProc xmlns=""http://www.portalfiscal.inf.br/nfe"" versao=""4.00"">" &
             "<NFe><infNFe Id=""NFe" & vChave & """ versao=""4.00"">" &
             "<ide><cUF>23</cUF><cNF>00004711</cNF><natOp>VENDA</natOp><mod>55</mod><serie>1</serie><nNF>4711</nNF>" &
-            "<dhEmi>" & Format(Date.Today, "yyyy-MM-dd") & "T10:00:00-03:00</dhEmi><tpNF>1</tpNF><idDest>1</idDest><cMunFG>2304400</cMunFG>" &
+            "<dhEmi>" & Format(Date.Now.AddHours(-1), "yyyy-MM-dd\THH:mm:sszzz") & "</dhEmi><tpNF>1</tpNF><idDest>1</idDest><cMunFG>2304400</cMunFG>" &
             "<tpImp>1</tpImp><tpEmis>1</tpEmis><cDV>0</cDV><tpAmb>2</tpAmb><finNFe>1</finNFe><indFinal>0</indFinal><indPres>0</indPres><procEmi>0</procEmi><verProc>1.0</verProc></ide>" &
             "<emit><CNPJ>99888777000166</CNPJ><xNome>FORNECEDOR DE TESTE LTDA</xNome><xFant>FORNECEDOR TESTE</xFant>" &
             "<enderEmit><xLgr>RUA A</xLgr><nro>10</nro><xBairro>CENTRO</xBairro><cMun>2304400</cMun><xMun>Fortaleza</xMun><UF>CE</UF><CEP>60000000</CEP></enderEmit>" &
