@@ -82,7 +82,7 @@ Public Class Conector
         ' Fixed 5-second timeout, independent of TimeOut in Conector.ini.
         If vConectorWs.ExecutaWSe(5000) = True Then
             Me.Retorno_WS = cXML.XmlDocument2XDocument(vConectorWs.SoapRetXML)
-            Dim retWS As String = Me.Retorno_WS.ToString()
+            Dim retWS As String = If(IsNothing(Me.Retorno_WS), Nothing, Me.Retorno_WS.ToString())
             If Not IsNothing(retWS) Then
                 ' The whole parsed reply must equal this element exactly; anything else counts as
                 ' offline.
@@ -260,6 +260,8 @@ Public Class Conector
                             Me.GeraLogWS("Mensagem Sit : " & Me.Retorno_Situacao_Codigo & " - " & Me.Retorno_Situacao_Mensagem)
                         End If
                     Else
+                        Me.Retorno_Situacao_Codigo = ""
+                        Me.Retorno_Situacao_Mensagem = ""
                         Me.SetProximoWS()
                     End If
                 Else
@@ -357,6 +359,10 @@ Public Class Conector
         ' Fixed 10-second timeout; TimeOut from Conector.ini is not used.
         If vConectorWs.ExecutaWSe(10000) = True Then
             Me.Retorno_WS = cXML.XmlDocument2XDocument(vConectorWs.SoapRetXML)
+            If IsNothing(Me.Retorno_WS) Then
+                Call Me.SetProximoWS()
+                Return False
+            End If
             Dim retWS As String = Me.Retorno_WS.ToString()
             Me.Retorno_WS_Codigo = "00"
             If InStr(retWS, "CDATA") Then
@@ -447,6 +453,11 @@ Public Class Conector
         If vConectorWs.ExecutaWSe(10000) Then
             Me.Retorno_WS_Codigo = "00"
             Me.Retorno_WS = cXML.XmlDocument2XDocument(vConectorWs.SoapRetXML)
+            If IsNothing(Me.Retorno_WS) Then
+                Me.Retorno_WS_Codigo = "99"
+                Call Me.SetProximoWS()
+                Return False
+            End If
             Dim sDocXML As String = Me.Retorno_WS.ToString()
             If sDocXML.Contains(varChave) Then
 
