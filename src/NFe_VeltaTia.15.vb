@@ -52,7 +52,7 @@ Partial Public Class NFe_VeltaTia
             NFeTotalizador.ValorTotalLiquido += ItemServicos.ValorServico
             NFeTotalizador.ValorTotalServicos += ItemServicos.ValorServico
             NFeTotalizador.ValorBaseCalculo += ItemServicos.ValorServico
-            NFeTotalizador.ValorTotalISSQN = ItemServicos.ISSQNValor
+            NFeTotalizador.ValorTotalISSQN += ItemServicos.ISSQNValor
 
             ' With withholding, the ISS leaves the net total. For example, 1000 at 5%
             ' withholds 50, leaving a net total of 950.
@@ -100,14 +100,14 @@ Partial Public Class NFe_VeltaTia
     ''' </summary>
     Public Sub LeiaXML_NFSe(Optional ByVal varPathClienteXML As String = "")
 
-        If varPathClienteXML <> "" Then
-            Conector.Path_DocumentoXML = varPathClienteXML
-        End If
-
         '------------------------------------------------------
         'Verifica se já está instanciada nova estrutura
         If IsNothing(Me.Conector) Then
             CrieNovaEstruturaClasses()
+        End If
+
+        If varPathClienteXML <> "" Then
+            Conector.Path_DocumentoXML = varPathClienteXML
         End If
 
         Dim doc As XmlDocument = New XmlDocument()
