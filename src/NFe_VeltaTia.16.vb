@@ -14,10 +14,10 @@ Partial Public Class NFe_VeltaTia
     ''' cannot be loaded or has no ide node; after that, fields are filled in as they are read.
     ''' </summary>
     Public Function LeiaXML(Optional varPathClienteXML As String = "") As Boolean
+        If IsNothing(Me.Conector) Then CrieNovaEstruturaClasses()
         If (Not varPathClienteXML = "") Then
             Me.Conector.Path_DocumentoXML = varPathClienteXML
         End If
-        If IsNothing(Me.Conector) Then CrieNovaEstruturaClasses()
         Dim xmlETNFe As XmlDocument = New XmlDocument()
         ' With no resolver, the load never fetches external DTDs or entities named in the file.
         xmlETNFe.XmlResolver = Nothing
@@ -405,10 +405,10 @@ Partial Public Class NFe_VeltaTia
     ''' the file cannot be loaded or has no evento node.
     ''' </summary>
     Public Function LeiaCartaC(Optional varPathClienteXML As String = "") As Boolean
+        If IsNothing(Me.Conector) Then CrieNovaEstruturaClasses()
         If Not varPathClienteXML = "" Then
             Me.Conector.Path_DocumentoXML = varPathClienteXML
         End If
-        If IsNothing(Me.Conector) Then CrieNovaEstruturaClasses()
         Dim xmlETNFe As XmlDocument = New XmlDocument()
         xmlETNFe.XmlResolver = Nothing
         Dim xmlNoNFE As XmlNode = Nothing
@@ -449,7 +449,7 @@ Partial Public Class NFe_VeltaTia
             .Protocolo = xmlNo.InnerText
 
             xmlNo = cXML.XML_SelectNode(xmlNoNFE, "CNPJDest", 1)
-            .CNPJDestinatario = xmlNo.InnerText
+            If Not IsNothing(xmlNo) Then .CNPJDestinatario = xmlNo.InnerText
 
         End With
         ' Appends, so reading several letters into the same instance collects all of their events.
