@@ -224,9 +224,13 @@ Partial Public Class NFe_VeltaTia
             End Try
 
 
-            ' xMun and UF share one Try, so a missing xMun also leaves UFTransportador unset.
+            ' xMun and UF each have their own Try, so a missing xMun does not leave UFTransportador unset.
             Try
                 transportador.Municipio = XML_SelectNode(nChild, "xMun", 1).InnerText
+            Catch ex As Exception
+
+            End Try
+            Try
                 transportador.UFTransportador = XML_SelectNode(nChild, "UF", 1).InnerText
             Catch ex As Exception
 
@@ -272,8 +276,12 @@ Partial Public Class NFe_VeltaTia
                     nVolumes.Especie = nTmp.InnerText
                 End If
                 Try
-                    ' Both weights share one Try, so a missing pesol also skips pesob.
+                    ' Each weight has its own Try, so a missing pesol does not skip pesob.
                     nVolumes.PesoL = XML_SelectNode(nVolume, "pesol", 1).InnerText
+                Catch ex As Exception
+
+                End Try
+                Try
                     nVolumes.PesoB = XML_SelectNode(nVolume, "pesob", 1).InnerText
                 Catch ex As Exception
 
@@ -326,9 +334,10 @@ Partial Public Class NFe_VeltaTia
             If Not IsNothing(nParcela) Then
                 Dim n As New NFeDuplicata
                 nTmp = XML_SelectNode(nParcela, "nDup", 1)
-                ' nDup is read outside any Try. An instalment without it ends the method with an
-                ' exception, leaving earlier instalments already added.
-                n.NumeroDupli = nTmp.InnerText
+                ' nDup is optional. An instalment without it keeps NumeroDupli at its default.
+                If Not IsNothing(nTmp) Then
+                    n.NumeroDupli = nTmp.InnerText
+                End If
 
                 Try
                     n.DataVenc = cFormat.Data(XML_SelectNode(nParcela, "dVenc", 1).InnerText)
@@ -508,9 +517,8 @@ Partial Public Class NFe_VeltaTia
         If chaveNFE <> "" Then
             'Código de Barras
             Dim vImagemCodBarras As Image = vBarcode.Encode(CType(30, BarcodeLib.TYPE), chaveNFE)
-            ' Replace is case-sensitive and replaces every occurrence. If the path has no
-            ' lowercase ".xml", the image is saved to the XML path itself.
-            PathImagemBarras = Me.Conector.Path_DocumentoXML.Replace(".xml", ".png")
+            ' The image is saved beside the XML, with the extension changed to ".png".
+            PathImagemBarras = Path.ChangeExtension(Me.Conector.Path_DocumentoXML, ".png")
             cFile.SalvaImagem(vImagemCodBarras, PathImagemBarras)
             ' Releases the in-memory bitmap only; the saved PNG stays on disk.
             vImagemCodBarras.Dispose()
