@@ -61,18 +61,15 @@ Partial Public Class NFe_VeltaTia
             End If
 
             varQTD_ItensTotal += varQTD_PorItem
+
+            ' The first page holds varQTDItemMaxPaginaNormal lines and each further page holds
+            ' varQTDItemMaxPaginaComplemento. As in the drawing loop, a page ends once its limit is
+            ' reached after a whole product, and no page is started after the last product.
+            If varQTD_ItensTotal >= If(varNumPag = 1, varQTDItemMaxPaginaNormal, varQTDItemMaxPaginaComplemento) And i <> NFeProdutos.Count - 1 Then
+                varNumPag += 1
+                varQTD_ItensTotal = 0
+            End If
         Next
-
-        ' The first page holds varQTDItemMaxPaginaNormal lines and each further page holds
-        ' varQTDItemMaxPaginaComplemento, so the first page's share is taken off before extra
-        ' pages are counted. For 70 lines: 70 - 23 = 47, then 47 - 43 = 4 and 4 - 43 = -39, giving
-        ' 3 pages. With 23 lines or fewer there is one page.
-        varQTD_ItensTotal -= varQTDItemMaxPaginaNormal
-
-        Do While varQTD_ItensTotal >= 1
-            varQTD_ItensTotal -= varQTDItemMaxPaginaComplemento
-            varNumPag += 1
-        Loop
 
         ' The template must hold the first-page layout at index 0 and the continuation layout at
         ' index 1. With two template pages, adding varNumPag - 2 copies of page 1 gives exactly
@@ -933,7 +930,9 @@ Label01:
             ' The decimal point is swapped for a comma before CDbl, which reads the number in the
             ' current culture, so this expects a comma decimal separator. "12.00" becomes 12 and
             ' prints as "12"; fractions are rounded by the "0" format.
-            MeuPDF.Imprime_Texto(Format(CDbl(NFeProdutos(i).AliqIPI.Replace(".", ",")) * 1, "0"))
+            If IsNumeric(NFeProdutos(i).AliqIPI.Replace(".", ",")) Then
+                MeuPDF.Imprime_Texto(Format(CDbl(NFeProdutos(i).AliqIPI.Replace(".", ",")) * 1, "0"))
+            End If
 
             ' The next row starts below all the lines this product used, description and
             ' complement together.
@@ -982,7 +981,7 @@ Label01:
 
         If Conector.Path_DocumentoPDF = "" Then
             If Conector.Path_DocumentoXML <> "" Then
-                Conector.Path_DocumentoPDF = Conector.Path_DocumentoXML.Replace(".xml", ".pdf").Replace(".XML", ".pdf")
+                Conector.Path_DocumentoPDF = System.IO.Path.ChangeExtension(Conector.Path_DocumentoXML, ".pdf")
             Else
                 Conector.Path_DocumentoPDF = Conector.Path_Conector + "\Conector\Arquivos\" + cFormat.Somente_Numero(NFeEmitente.CNPJ, "")
                 Conector.Path_DocumentoPDF += "\" + Format(Date.Now, "yyyy-MM") + "\XML\NFe\" & "NFe-" + NFeIDE.NumeroNFe + "-" + NFeIDE.SerieNFe + ".pdf"
