@@ -132,22 +132,22 @@ Partial Public Class NFe_VeltaTia
 
         If Me.Conector.Path_DocumentoPDF = "" Then
             If Me.Conector.Path_DocumentoXML <> "" Then
-                ' Only an all-lowercase .xml or an all-uppercase .XML is swapped, and every
-                ' occurrence in the path is replaced, folder names included. The result is stored
+                ' The extension is replaced by .pdf whatever its letter case. The result is stored
                 ' on the connector, so later calls reuse this path instead of deriving a new one.
-                Me.Conector.Path_DocumentoPDF = Me.Conector.Path_DocumentoXML.Replace(".xml", ".pdf").Replace(".XML", ".pdf")
+                Me.Conector.Path_DocumentoPDF = System.IO.Path.ChangeExtension(Me.Conector.Path_DocumentoXML, ".pdf")
             Else
                 ' Fallback layout is Path_Conector\Conector\Arquivos\<emitter CNPJ via
-                ' Somente_Numero>\<yyyy-MM>\XML\NFe\NFe-<number>-<series>.pdf. For example, number
-                ' 123 and series 1 give NFe-123-1.pdf. The month comes from the clock, not from
+                ' Somente_Numero>\<yyyy-MM>\XML\NFe\NFe-<number>-<series>-CCe.pdf. For example, number
+                ' 123 and series 1 give NFe-123-1-CCe.pdf. The month comes from the clock, not from
                 ' the event.
                 Me.Conector.Path_DocumentoPDF = Conector.Path_Conector & "\Conector\Arquivos\" & cFormat.Somente_Numero(Me.NFeEventos(0).CNPJEmitente, "")
-                Me.Conector.Path_DocumentoPDF &= "\" & Format(Date.Now, "yyyy-MM") & "\XML\NFe\NFe-" & Me.NFeEventos(0).NumeroNFe & "-" & Me.NFeEventos(0).Serie & ".pdf"
+                Me.Conector.Path_DocumentoPDF &= "\" & Format(Date.Now, "yyyy-MM") & "\XML\NFe\NFe-" & Me.NFeEventos(0).NumeroNFe & "-" & Me.NFeEventos(0).Serie & "-CCe.pdf"
             End If
         End If
         cFile.MKDirSub(Me.Conector.Path_DocumentoPDF, False)
 
         vPDFCCe.PDFSave(Me.Conector.Path_DocumentoPDF)
+        If varModPDF.ToLower.Contains(".pdf") Then My.Computer.FileSystem.DeleteFile(varModPDF.ToLower.Replace(".pdf", "-tmp.pdf"))
         ' Deletion runs only after the save. If the save throws, the barcode image file stays on
         ' disk.
         If PathImagemBarras <> "" Then cFile.Apaga_Arquivo(PathImagemBarras)
@@ -166,9 +166,9 @@ Partial Public Class NFe_VeltaTia
 
         If Me.Conector.Path_DocumentoPDF = "" Then
             If Me.Conector.Path_DocumentoXML <> "" Then
-                Me.Conector.Path_DocumentoPDF = Me.Conector.Path_DocumentoXML.Replace(".xml", ".pdf").Replace(".XML", ".pdf")
+                Me.Conector.Path_DocumentoPDF = System.IO.Path.ChangeExtension(Me.Conector.Path_DocumentoXML, ".pdf")
             Else
-                ' Same layout as the correction letter, keyed by the issuer CNPJ and the invoice
+                ' Same folders as the correction letter, keyed by the issuer CNPJ and the invoice
                 ' number and series.
                 Me.Conector.Path_DocumentoPDF = Conector.Path_Conector & "\Conector\Arquivos\" & cFormat.Somente_Numero(Me.NFeEmitente.CNPJ, "")
                 Me.Conector.Path_DocumentoPDF &= "\" & Format(Date.Now, "yyyy-MM") & "\XML\NFe\NFe-" & Me.NFeIDE.NumeroNFe & "-" & Me.NFeIDE.SerieNFe & ".pdf"
