@@ -64,7 +64,7 @@ Partial Public Class NFe_VeltaTia
                 posY = 349
             ElseIf duplicatas.Count > 4 And duplicatas.Count < 9 Then
                 posY = 374
-            ElseIf duplicatas.Count > 8 And numeroPagina = 1 Then
+            ElseIf duplicatas.Count > 8 Then
                 posY = 400
             End If
         End If
