@@ -334,10 +334,10 @@ Partial Public Class NFe_VeltaTia
 
                     End If
 
-                    ' A multi-line row can leave contador with either parity. Dropping it back to
+                    ' A multi-line row can leave contador with either parity. Raising it to
                     ' even here makes the next row fall in the white branch, so the stripes keep
                     ' alternating.
-                    If contador Mod 2 <> 0 Then contador -= 1
+                    If contador Mod 2 <> 0 Then contador += 1
                 End If
 
 
@@ -367,9 +367,9 @@ Partial Public Class NFe_VeltaTia
                         varDesenhouRetangulo = False
                     End If
 
-                    ' This is the mirror of the odd branch. An even result is dropped to odd so
+                    ' This is the mirror of the odd branch. An even result is raised to odd so
                     ' the next row gets the gray stripe.
-                    If contador Mod 2 = 0 Then contador -= 1
+                    If contador Mod 2 = 0 Then contador += 1
                 End If
 
             End If
@@ -549,8 +549,8 @@ Partial Public Class NFe_VeltaTia
         If Me.Conector.Path_DocumentoPDF = "" Then
 
             If Me.Conector.Path_DocumentoXML <> "" Then
-                ' Only the lowercase and all-uppercase extensions are replaced.
-                Me.Conector.Path_DocumentoPDF = Me.Conector.Path_DocumentoXML.Replace(".xml", ".pdf").Replace(".XML", ".pdf")
+                ' The extension is replaced by .pdf whatever its letter case.
+                Me.Conector.Path_DocumentoPDF = System.IO.Path.ChangeExtension(Me.Conector.Path_DocumentoXML, ".pdf")
             Else
                 Me.Conector.Path_DocumentoPDF = Me.Conector.Path_Conector + "\Conector\Arquivos\PDF\NFC-e-Teste.pdf"
             End If
