@@ -87,6 +87,6 @@ Public Class PN_AlertTimer
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         lblTempo.Text = CDbl(lblTempo.Text) * 1 - 1
         ' With a 1000 ms interval, "3" shows 2, then 1, and closes on the third tick at 0.
-        If CDbl(lblTempo.Text) = 0 Then Me.Close()
+        If CDbl(lblTempo.Text) <= 0 Then Me.Close()
     End Sub
 End Class
