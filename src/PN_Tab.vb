@@ -40,12 +40,13 @@ Public Class PN_Tab
             Dim r As RECT
 
             r = vRc
-            ' All four sides are replaced with this control's parent-relative bounds plus margins,
-            ' whatever was passed in.
-            r.Left = Me.Left - Me.Margin.Left - 1
-            r.Right = Me.Right + Me.Margin.Right + 1
-            r.Top = Me.Top - Me.Margin.Top - 5
-            r.Bottom = Me.Bottom + Me.Margin.Bottom + 2
+            ' Each side of the passed rectangle is widened by the margins when the display rectangle
+            ' is requested, and narrowed back when the window rectangle is requested.
+            Dim vSinal As Integer = If(m.WParam = IntPtr.Zero, 1, -1)
+            r.Left = vRc.Left - vSinal * (Me.Margin.Left + 1)
+            r.Right = vRc.Right + vSinal * (Me.Margin.Right + 1)
+            r.Top = vRc.Top - vSinal * (Me.Margin.Top + 5)
+            r.Bottom = vRc.Bottom + vSinal * (Me.Margin.Bottom + 2)
             Marshal.StructureToPtr(r, m.LParam, True)
         End If
         MyBase.WndProc(m)
