@@ -24,12 +24,12 @@ Public Class cASync
     End Sub
     Public Shared Function RunSync(Of RT)(ByVal fFunction As Func(Of Task(Of RT)),
                                           Optional ByVal vToken As CancellationToken = Nothing) As RT
-        Return _TaskFactory.StartNew(fFunction).Unwrap().GetAwaiter().GetResult()
+        Return _TaskFactory.StartNew(fFunction, vToken).Unwrap().GetAwaiter().GetResult()
     End Function
 
     Public Shared Sub RunSync(ByVal fFunction As Func(Of Task),
                               Optional ByVal vToken As CancellationToken = Nothing)
-        _TaskFactory.StartNew(fFunction).Unwrap().GetAwaiter().GetResult()
+        _TaskFactory.StartNew(fFunction, vToken).Unwrap().GetAwaiter().GetResult()
     End Sub
 
     <DebuggerStepThrough()>
