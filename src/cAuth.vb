@@ -158,14 +158,17 @@ Public Class cAuth
 
         If vgGeraLogTXT = True Then cFile.AddLogArqTXT($"Iniciando aguardo do FindRow ({vSQL}) com PUK ({vPUK})", "cBD")
         If Not Aguarde(vPUK, vReqKey) Then Return Nothing
-        If vgGeraLogTXT = True Then cFile.AddLogArqTXT($"Realizando FindRow ({vSQL}) com PUK ({vPUK})", "cBD")
-        vgADOComAuth.FindRow(vSQL)
-        Dim vRowBuilder As cBancoDados.cRowBuilder = vgADOComAuth.vRowBuilder
-        If vgGeraLogTXT = True Then cFile.AddLogArqTXT($"Retornando ({vRowBuilder.vrbRow.Table}) do FindRow ({vSQL}) com PUK ({vPUK})", "cBD")
-        vgRowNew = vgADOComAuth.vRowNew
-        If Not (vgADOComAuth.vRowNew = vRowRet.Erro) Then vgDataRow = vRowBuilder.vrbRow
-        vcListReq.Remove(vReqKey)
-        Return vRowBuilder
+        Try
+            If vgGeraLogTXT = True Then cFile.AddLogArqTXT($"Realizando FindRow ({vSQL}) com PUK ({vPUK})", "cBD")
+            vgADOComAuth.FindRow(vSQL)
+            Dim vRowBuilder As cBancoDados.cRowBuilder = vgADOComAuth.vRowBuilder
+            If vgGeraLogTXT = True Then cFile.AddLogArqTXT($"Retornando ({vRowBuilder.vrbRow.Table}) do FindRow ({vSQL}) com PUK ({vPUK})", "cBD")
+            vgRowNew = vgADOComAuth.vRowNew
+            If Not (vgADOComAuth.vRowNew = vRowRet.Erro) Then vgDataRow = vRowBuilder.vrbRow
+            Return vRowBuilder
+        Finally
+            vcListReq.Remove(vReqKey)
+        End Try
     End Function
 
     Public Function FindRow(vPUK As String, vTable As String, vWhere As String) As cBancoDados.cRowBuilder
@@ -174,14 +177,17 @@ Public Class cAuth
 
         If vgGeraLogTXT = True Then cFile.AddLogArqTXT($"Iniciando aguardo do FindRow ({vTable & vWhere}) com PUK ({vPUK})", "cBD")
         If Not Aguarde(vPUK, vReqKey) Then Return Nothing
-        If vgGeraLogTXT = True Then cFile.AddLogArqTXT($"Realizando FindRow ({vTable & vWhere}) com PUK ({vPUK})", "cBD")
-        vgADOComAuth.FindRow(vTable, vWhere)
-        Dim vRowBuilder As cBancoDados.cRowBuilder = vgADOComAuth.vRowBuilder
-        If vgGeraLogTXT = True Then cFile.AddLogArqTXT($"Retornando ({vRowBuilder.vrbRow.Table}) do FindRow ({vTable & vWhere}) com PUK ({vPUK})", "cBD")
-        vgRowNew = vgADOComAuth.vRowNew
-        If Not (vgADOComAuth.vRowNew = vRowRet.Erro) Then vgDataRow = vRowBuilder.vrbRow
-        vcListReq.Remove(vReqKey)
-        Return vRowBuilder
+        Try
+            If vgGeraLogTXT = True Then cFile.AddLogArqTXT($"Realizando FindRow ({vTable & vWhere}) com PUK ({vPUK})", "cBD")
+            vgADOComAuth.FindRow(vTable, vWhere)
+            Dim vRowBuilder As cBancoDados.cRowBuilder = vgADOComAuth.vRowBuilder
+            If vgGeraLogTXT = True Then cFile.AddLogArqTXT($"Retornando ({vRowBuilder.vrbRow.Table}) do FindRow ({vTable & vWhere}) com PUK ({vPUK})", "cBD")
+            vgRowNew = vgADOComAuth.vRowNew
+            If Not (vgADOComAuth.vRowNew = vRowRet.Erro) Then vgDataRow = vRowBuilder.vrbRow
+            Return vRowBuilder
+        Finally
+            vcListReq.Remove(vReqKey)
+        End Try
     End Function
     Public Function Comando_SQL(vPUK As String, vComandoSQL As String) As Long
         Dim vReqKey As String = cFuncoes.GeraBigKeyString(8, True)
@@ -207,16 +213,21 @@ Public Class cAuth
         If IsNothing(vRowBuilder.vrbRow) = False Then
             If vRowBuilder.vrRowNew = vRowRet.Novo Then
                 Dim vSQLMax As String = "Select max(id) as MaxID from " & vRowBuilder.vrbRow.Table.TableName
-                Dim da As New MySqlDataAdapter(vSQLMax, vgADOComAuth.vADOComLoc)
-                Dim dt = New DataTable()
-                da.Fill(dt)
-                If dt.Rows(0)("MaxID").ToString <> "" Then
+                Try
+                    Using da As New MySqlDataAdapter(vSQLMax, vgADOComAuth.vADOComLoc)
+                        Dim dt = New DataTable()
+                        da.Fill(dt)
+                        If dt.Rows(0)("MaxID").ToString <> "" Then
+                            vcListReq.Remove(vReqKey)
+                            Return CInt(dt.Rows(0)("MaxID"))
+                        Else
+                            vcListReq.Remove(vReqKey)
+                            Return 0
+                        End If
+                    End Using
+                Finally
                     vcListReq.Remove(vReqKey)
-                    Return CInt(dt.Rows(0)("MaxID"))
-                Else
-                    vcListReq.Remove(vReqKey)
-                    Return 0
-                End If
+                End Try
             Else
                 vcListReq.Remove(vReqKey)
                 Return CInt(vRowBuilder.vrbRow("Id"))
