@@ -223,7 +223,7 @@ Partial Public Class cBDEstoque
                     ' purchase, and vSaldoEstoque still holds the balance from before this row.
                     ' Example: balance 10 at 2.000, purchase of 5 valued 15, gives (20 + 15) / 15
                     ' = 2.333. The result is rounded to three decimals.
-                    vCustoUnitario = CDbl(Format$(((vSaldoEstoque * vCustoUnitario) + vValorNota) / (vQuantidade + vSaldoEstoque), "0.000"))
+                    If (vQuantidade + vSaldoEstoque) <> 0 Then vCustoUnitario = CDbl(Format$(((vSaldoEstoque * vCustoUnitario) + vValorNota) / (vQuantidade + vSaldoEstoque), "0.000"))
 
                 End If
 
