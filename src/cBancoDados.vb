@@ -385,7 +385,7 @@ Public Class cBancoDados
 
         Dim varSql As String = "Select * from " & varTabela
 
-        If InStr(varWhereOrderBy, "=") <> 0 Or InStr(varWhereOrderBy, "like") <> 0 Or InStr(varWhereOrderBy, "<>") <> 0 Then
+        If InStr(varWhereOrderBy, "=") <> 0 Or InStr(LCase(varWhereOrderBy), "like") <> 0 Or InStr(varWhereOrderBy, "<") <> 0 Or InStr(varWhereOrderBy, ">") <> 0 Then
             varSql &= " Where " & varWhereOrderBy
         Else
             varWhereOrderBy = varWhereOrderBy.ToLower.Trim.Replace("order by", "")
@@ -544,12 +544,13 @@ Public Class cBancoDados
         varComSql = "Show table status where name = '" & SqlTexto(varTabelaO) & "' "
         Dim vTOrig As DataTable = vCBancoO.FillTable(varComSql)
 
-        If vTOrig.Rows.Count = 0 Then Return False
+        If IsNothing(vTOrig) OrElse vTOrig.Rows.Count = 0 Then Return False
 
         Dim varComment As String = vTOrig.Rows(0).Item("comment").ToString
 
         varComSql = "Show table status where name = '" & SqlTexto(varTabelaD) & "' "
         Dim vTDest As DataTable = vCBancoD.FillTable(varComSql)
+        If IsNothing(vTDest) Then Return False
 
         Dim varDestComment As String = "-99-"
         If vTDest.Rows.Count = 0 Then
@@ -610,8 +611,12 @@ Public Class cBancoDados
                     varCampo = vDesc.Rows(i).Item("Type").ToString
                     varComSql &= " " & varCampo & " "
 
-                    varCampo = vDesc.Rows((i - 1)).Item("Field").ToString
-                    varComSql &= " After " & varCampo
+                    If i = 0 Then
+                        varComSql &= " FIRST"
+                    Else
+                        varCampo = vDesc.Rows((i - 1)).Item("Field").ToString
+                        varComSql &= " After " & varCampo
+                    End If
 
 
                     vCBancoD.Comando_SQL(varComSql)
@@ -640,7 +645,13 @@ Public Class cBancoDados
                 vIndex_Dest = vCBancoD.FillTable(varComSql)
 
                 If vIndex_Dest.Rows.Count = 0 Then
-                    varCampo = vIndex.Rows(i).Item("Column_name").ToString
+                    varCampo = ""
+                    For j As Integer = 0 To (vIndex.Rows.Count - 1)
+                        If LCase(vIndex.Rows(j).Item("key_name").ToString) = keyName Then
+                            If varCampo <> "" Then varCampo &= ", "
+                            varCampo &= vIndex.Rows(j).Item("Column_name").ToString
+                        End If
+                    Next
 
                     varComSql = "Alter table " & varTabelaD & " ADD INDEX " & keyName & " (" & varCampo & ")"
                     vCBancoD.Comando_SQL(varComSql)
@@ -686,6 +697,8 @@ Public Class cBancoDados
         If InStr(varASCII, "AUTO_INCREMENT=") Then
             varASCII = Mid(varASCII, 1, InStr(varASCII, "AUTO_INCREMENT=") - 1)
         End If
+
+        If InStr(varASCII, " (") > 0 Then varASCII = "CREATE TABLE " & varTabelaD & Mid(varASCII, InStr(varASCII, " ("))
 
         vCBancoD.Comando_SQL(varASCII)
 
@@ -803,7 +816,7 @@ Public Class cBancoDados
             cFile.GravaTXT(Funcoes.App_Path() & "/cmdsql.bat", "C:\VeltaTia\P.Auxiliares\mysqldump.exe " & varComSql, False, False)
         End If
 
-        Dim proc As Process = Process.Start(cmd)
+        Using proc As Process = Process.Start(cmd)
         Try
             Using vSaida As New IO.FileStream(varArquivoDestino, IO.FileMode.Append, IO.FileAccess.Write)
                 proc.StandardOutput.BaseStream.CopyTo(vSaida)
@@ -827,6 +840,7 @@ Public Class cBancoDados
                 End Try
             End Try
         End While
+        End Using
 
         Return True
 
