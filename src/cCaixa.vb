@@ -148,9 +148,10 @@ Public Class cCaixa
         vMovimento.Id = vLinhaPagamento("Id").ToString()
         vMovimento.TipoES = vLinhaPagamento("TipoES").ToString()
         vMovimento.CodigoCaixa = vLinhaPagamento("CodigoCaixa").ToString()
+        vMovimento.CodigoLoja = vLinhaPagamento("CodigoLoja").ToString()
 
-        ' This till lookup filters only on CodigoCaixa, with no store condition.
-        Dim vLinhaCaixa As DataRow = vlADOCom.FindRow("Caixas", "CodigoCaixa = '" & SqlTexto(vMovimento.CodigoCaixa) & "'")
+        ' This till lookup filters on the movement's store and CodigoCaixa.
+        Dim vLinhaCaixa As DataRow = vlADOCom.FindRow("Caixas", "(CodigoLoja = '" & SqlTexto(vMovimento.CodigoLoja) & "' or CodigoLoja = '*') and CodigoCaixa = '" & SqlTexto(vMovimento.CodigoCaixa) & "'")
 
         Dim vUltimoSaldo As Double = 0
         If Not vlADOCom.vIDNew Then
@@ -182,7 +183,7 @@ Public Class cCaixa
 
         ' Only types 2 and 3 restore the till balance. Cash-flow plan movements never changed it.
         If vTipoTransf = 2 Or vTipoTransf = 3 Then
-            vLinhaCaixa = vlADOCom.FindRow("Caixas", "CodigoCaixa = '" & SqlTexto(vMovimento.CodigoCaixa) & "'")
+            vLinhaCaixa = vlADOCom.FindRow("Caixas", "(CodigoLoja = '" & SqlTexto(vMovimento.CodigoLoja) & "' or CodigoLoja = '*') and CodigoCaixa = '" & SqlTexto(vMovimento.CodigoCaixa) & "'")
 
 
             If Not vlADOCom.vIDNew Then
