@@ -55,12 +55,12 @@ Public Class cCertificado
         ' The length InStr(":") - 4 yields the name only when "CN=" opens the subject. For
         ' "CN=ABC:12345678000195, OU=..." the name starts at 4, ":" is at 7, and the length 3
         ' gives "ABC".
-        cNome = Mid(vlSubject, InStr(vlSubject.ToLower, "cn=", CompareMethod.Binary) + 3, InStr(vlSubject.ToLower, ":", CompareMethod.Binary) - 4)
+        cNome = If(InStr(vlSubject.ToLower, ":", CompareMethod.Binary) > 0, Mid(vlSubject, InStr(vlSubject.ToLower, "cn=", CompareMethod.Binary) + 3, InStr(vlSubject.ToLower, ":", CompareMethod.Binary) - 4), vlCert.GetNameInfo(X509NameType.SimpleName, False))
 
         Dim vlMid = Mid(vlSubject, InStr(vlSubject.ToLower, ":", CompareMethod.Binary) + 1, 9999)
 
-        ' The tax ID is the text between the ":" and the next comma.
-        Dim varCpfCnpj = Mid(vlMid, 1, InStr(vlMid, ",", CompareMethod.Binary) - 1)
+        ' The tax ID is the text between the ":" and the next comma, or the end of the subject.
+        Dim varCpfCnpj = If(InStr(vlMid, ",", CompareMethod.Binary) > 0, Mid(vlMid, 1, InStr(vlMid, ",", CompareMethod.Binary) - 1), vlMid)
 
         If Confere_CPF_CNPJ(varCpfCnpj) Then
             ' Fourteen digits is a CNPJ; any other valid length is taken as a CPF.
