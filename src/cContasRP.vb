@@ -127,17 +127,17 @@ Public Class cContasRP
 
             Dim vConta As New cContasRP.Conta
 
-            vConta.CodigoParticipante = vItmMensais("CodigoParticipante")
+            vConta.CodigoParticipante = If(IsDBNull(vItmMensais("CodigoParticipante")), Nothing, vItmMensais("CodigoParticipante").ToString)
             ' Monthly entries always go to cash register "001" as instalment 1 of an unset total.
             vConta.CodigoCaixa = "001"
             vConta.ContaOrigem = vContaOrigem
             vConta.TipoRP = vItmMensais("TipoRP")
             vConta.TipoCobranca = vItmMensais("TipoCobranca").ToString
-            vConta.CPlanoContas = vItmMensais("CPlanoContas")
+            vConta.CPlanoContas = If(IsDBNull(vItmMensais("CPlanoContas")), Nothing, vItmMensais("CPlanoContas").ToString)
             vConta.ValorParcela = vItmMensais("ValorParcela")
             vConta.Parcela = CInt("1")
             vConta.Situacao = "00"
-            vConta.Observacao = vItmMensais("Observacao")
+            vConta.Observacao = If(IsDBNull(vItmMensais("Observacao")), Nothing, vItmMensais("Observacao").ToString)
 
             ' Due days 29 to 31 count down to the last day the month has. For example, 31 becomes
             ' 30 in a 30-day month, and 28 in a 28-day February. The loop ends at 28, which every
@@ -159,6 +159,7 @@ Public Class cContasRP
             ' An entry already created is saved again only while its Situacao is still "00";
             ' entries in any other state are left alone.
             If vGridMensaisJaCriados.Rows.Count > 0 Then
+                vConta.Id = vGridMensaisJaCriados.Rows(0)("Id").ToString
                 If vGridMensaisJaCriados.Rows(0)("Situacao").ToString = "00" Then Call Grava_Conta(vConta, vlADOCom)
             Else
                 Call Grava_Conta(vConta, vlADOCom)
