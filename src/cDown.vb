@@ -18,7 +18,7 @@ Public Class cDown
         ' Strips everything up to the last "\" to keep the file name, e.g. "C:\a\b\x.zip" gives
         ' "x.zip". Its length is used to cut the folder from varArquivoDestino.
         Do While InStr(varArquivo, "\") <> 0
-            varArquivo = Mid(varArquivo, InStr(varArquivo, "\") + 1, 100)
+            varArquivo = Mid(varArquivo, InStr(varArquivo, "\") + 1)
         Loop
         httpClient = New WebClient
         ' DownloadFileCompleted also fires on error or cancel, so the size check below is still
@@ -92,7 +92,7 @@ Public Class cDown
     Public Function Web_DownSync(varArquivoDown As String, varArquivoDestino As String, Optional ByRef vlblStatus As Label = Nothing) As Boolean
         varArquivo = varArquivoDestino
         Do While InStr(varArquivo, "\") <> 0
-            varArquivo = Mid(varArquivo, InStr(varArquivo, "\") + 1, 100)
+            varArquivo = Mid(varArquivo, InStr(varArquivo, "\") + 1)
         Loop
         httpClient = New WebClient
         MKDirSub(Left(varArquivoDestino, varArquivoDestino.Length - varArquivo.Length), False)
@@ -105,8 +105,6 @@ Public Class cDown
         If IsNothing(lblStatus) = False Then lblStatus.Text = "Baixando arquivo " & varArquivo & " ... " & e.ProgressPercentage & "%"
         varBaixando = True
         varStatusDown = "Baixando arquivo " & varArquivo & " ... " & e.ProgressPercentage & "%"
-        ' Reaching 100% marks the download complete even before DownloadFileCompleted arrives.
-        If e.ProgressPercentage = 100 Then varDownCompleto = True
         Application.DoEvents()
     End Sub
     Private Sub Downloaded()
@@ -152,11 +150,11 @@ Public Class cDown
 
         ' Opens a file stream (System.IO.FileStream) to read the file to be uploaded 
         Dim fs As System.IO.FileStream = _FileInfo.OpenRead()
-
+        Dim _Stream As System.IO.Stream = Nothing
 
         Try
             ' Stream to which the file to be upload is written 
-            Dim _Stream As System.IO.Stream = _FtpWebRequest.GetRequestStream()
+            _Stream = _FtpWebRequest.GetRequestStream()
 
             ' Read from the file stream 2kb at a time 
             contentLen = fs.Read(buff, 0, buffLength)
@@ -177,6 +175,9 @@ Public Class cDown
             fs.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Upload Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            fs.Dispose()
+            If _Stream IsNot Nothing Then _Stream.Dispose()
         End Try
     End Sub
 
