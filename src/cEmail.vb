@@ -53,10 +53,12 @@ Public Class cEmail
     End Function
 
     Public Shared Function Email_EnviarVeltatia(varDestinatario As String, varAssunto As String, varTexto As String, Optional ByVal varAnexos As String = "") As Boolean
+        Dim SmtpClient As System.Net.Mail.SmtpClient = Nothing
+        Dim mailMessage As System.Net.Mail.MailMessage = Nothing
         Try
-            Dim SmtpClient As New System.Net.Mail.SmtpClient
-            Dim mailMessage As New System.Net.Mail.MailMessage
+            SmtpClient = New System.Net.Mail.SmtpClient
             SmtpClient.Credentials = New System.Net.NetworkCredential("registro@mailhost.example", "<SMTP_PASSWORD>")
+            SmtpClient.EnableSsl = True
             SmtpClient.Port = 587
             SmtpClient.Host = "smtp.mailhost.example"
             SmtpClient.Timeout = 120000
@@ -66,6 +68,7 @@ Public Class cEmail
                 varDestinatario = Mid(varDestinatario, InStr(varDestinatario, ";") + 1, 999)
             Else
                 vDestinatario = varDestinatario
+                varDestinatario = ""
             End If
 
             mailMessage = New System.Net.Mail.MailMessage
@@ -102,20 +105,25 @@ Public Class cEmail
             Return True
         Catch ex As Exception
             Return False
+        Finally
+            If mailMessage IsNot Nothing Then mailMessage.Dispose()
+            If SmtpClient IsNot Nothing Then SmtpClient.Dispose()
         End Try
     End Function
 
     Public Shared Function Email_EnviarVeltatia2(varEmitenteNome As String, varDestinatario As String, varAssunto As String, varTexto As String, Optional ByVal varAnexos As String = "", Optional ByVal varTimeOut As Integer = 2 * 60 * 1000) As Boolean
 
-        If Confere_Email(varDestinatario) = False Then
+        If Confere_Email(Split(varDestinatario, ";")(0)) = False Then
             cFile.AddLogArqTXT("Erro confere Email : " & varDestinatario, "")
             Return False
         End If
 
+        Dim SmtpClient As System.Net.Mail.SmtpClient = Nothing
+        Dim mailMessage As System.Net.Mail.MailMessage = Nothing
         Try
-            Dim SmtpClient As New System.Net.Mail.SmtpClient
-            Dim mailMessage As New System.Net.Mail.MailMessage
+            SmtpClient = New System.Net.Mail.SmtpClient
             SmtpClient.Credentials = New System.Net.NetworkCredential("mail@notas.example", "<SMTP_PASSWORD>")
+            SmtpClient.EnableSsl = True
             SmtpClient.Port = 587
             SmtpClient.Host = "smtp.notas.example"
             SmtpClient.Timeout = varTimeOut
@@ -152,17 +160,22 @@ Public Class cEmail
             cFile.AddLogArqTXT("Erro Email (mail@notas.example) : " & varDestinatario, "")
             cFile.AddLogArqTXT(ex.Message, "")
             Return False
+        Finally
+            If mailMessage IsNot Nothing Then mailMessage.Dispose()
+            If SmtpClient IsNot Nothing Then SmtpClient.Dispose()
         End Try
     End Function
     Public Shared Function Email_EnviarVeltatiaGD(varEmitenteNome As String, varDestinatario As String, varAssunto As String, varTexto As String, Optional ByVal varAnexos As String = "", Optional ByVal varTimeOut As Integer = 2 * 60 * 1000) As Boolean
-        If Confere_Email(varDestinatario) = False Then
+        If Confere_Email(Split(varDestinatario, ";")(0)) = False Then
             cFile.AddLogArqTXT("Erro confere Email : " & varDestinatario, "")
             Return False
         End If
+        Dim SmtpClient As System.Net.Mail.SmtpClient = Nothing
+        Dim mailMessage As System.Net.Mail.MailMessage = Nothing
         Try
-            Dim SmtpClient As New System.Net.Mail.SmtpClient
-            Dim mailMessage As New System.Net.Mail.MailMessage
+            SmtpClient = New System.Net.Mail.SmtpClient
             SmtpClient.Credentials = New System.Net.NetworkCredential("mail@mailhost.example", "<SMTP_PASSWORD>")
+            SmtpClient.EnableSsl = True
             SmtpClient.Port = 587
             SmtpClient.Host = "smtpout.secureserver.net"
             SmtpClient.Timeout = varTimeOut
@@ -198,6 +211,9 @@ Public Class cEmail
             cFile.AddLogArqTXT("Erro Email GD : " & varDestinatario, "")
             cFile.AddLogArqTXT(ex.Message, "")
             Return False
+        Finally
+            If mailMessage IsNot Nothing Then mailMessage.Dispose()
+            If SmtpClient IsNot Nothing Then SmtpClient.Dispose()
         End Try
     End Function
 
