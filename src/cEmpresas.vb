@@ -74,6 +74,8 @@ Public Class cEmpresas
         If CInt(vJson("responseCode").ToString) = 400 Then Return False
 
         vcEmpresa = New Empresa
+        vcAtividades = New List(Of cAtividade)
+        vcInscricoes = New List(Of cInscricaoEstadual)
 
         Dim vJsonCat As JToken = vJson("fields")
         vcEmpresa.CNPJ = vJsonCat("CNPJ")("value")
@@ -116,6 +118,7 @@ Public Class cEmpresas
         If cFormat.Somente_Numero(varCNPJ, "").Length <> 14 Then Return False
         vcEmpresa = New Empresa
         vcAtividades = New List(Of cAtividade)
+        vcInscricoes = New List(Of cInscricaoEstadual)
         Dim vApi As New cConsomeWSAPI
         vApi.URLWSDL = "https://www.receitaws.com.br/v1/cnpj/" & cFormat.Somente_Numero(varCNPJ, "")
         Dim vRet As String = vApi.SendRequestGET(10000)
