@@ -58,6 +58,7 @@ Public Class cExcel
     ''' Starts a new workbook without changing the stored path.
     ''' </summary>
     Sub Novo()
+        FechaExcel(vgExcelApp, vgExcelBook)
         vgExcelApp = New Microsoft.Office.Interop.Excel.Application()
         vgExcelApp.Visible = False
         vgMisValue = System.Reflection.Missing.Value
@@ -66,6 +67,7 @@ Public Class cExcel
     End Sub
 
     Sub Open(ByVal varArquivo As String)
+        FechaExcel(vgExcelApp, vgExcelBook)
         vgArquivo = varArquivo
         vgExcelApp = New Microsoft.Office.Interop.Excel.Application
         vgExcelApp.Visible = False
@@ -180,7 +182,7 @@ Public Class cExcel
     Public Function CellGetFormula(ByVal varRow As Integer, ByVal varCol As Integer)
         Dim varResult As String = ""
         Try
-            vgExcelSheet.Cells(varRow, varCol).Formula()
+            varResult = vgExcelSheet.Cells(varRow, varCol).Formula()
         Catch ex As Exception
 
         End Try
@@ -298,8 +300,8 @@ Public Class cExcel
         If IsNothing(varProperties.Width) = False Then vgExcelSheet.Cells(varRow, varCol).ColumnWidth = varProperties.Width
         If IsNothing(varProperties.FontBold) = False Then vgExcelSheet.Cells(varRow, varCol).Font().Bold = varProperties.FontBold
         If IsNothing(varProperties.FontSize) = False Then vgExcelSheet.Cells(varRow, varCol).Font().Size = varProperties.FontSize
-        If IsNothing(varProperties.ForeColor) = False Then vgExcelSheet.Cells(varRow, varCol).Font().Color = varProperties.ForeColor
-        If IsNothing(varProperties.BackColor) = False Then vgExcelSheet.Cells(varRow, varCol).Interior.Color = varProperties.BackColor
+        If IsNothing(varProperties.ForeColor) = False Then vgExcelSheet.Cells(varRow, varCol).Font().Color = ColorTranslator.ToOle(varProperties.ForeColor.Value)
+        If IsNothing(varProperties.BackColor) = False Then vgExcelSheet.Cells(varRow, varCol).Interior.Color = ColorTranslator.ToOle(varProperties.BackColor.Value)
     End Sub
 
     Public Sub CellSetProperty(ByVal varRange As String, ByVal varProperties As CellProperties)
@@ -444,9 +446,10 @@ Public Class cExcel
     End Sub
 
     ''' <summary>
-    ''' A non-empty path replaces the stored one. An existing file is saved in place, otherwise it
-    ''' is saved as .xlsx. The workbook is then closed and Excel quit, so this object cannot be used
-    ''' afterwards. Errors are swallowed.
+    ''' A non-empty path replaces the stored one. The workbook's own existing file is saved in
+    ''' place; any other path is saved as .xlsx, over a file already there. The workbook is then
+    ''' closed and Excel quit, so this object cannot be used afterwards. An error still closes the
+    ''' workbook and quits Excel, and then reaches the caller.
     ''' </summary>
     Public Sub Save(Optional ByVal varArquivo As String = "")
         If varArquivo <> "" Then
@@ -454,9 +457,10 @@ Public Class cExcel
         End If
 
         Try
-            If File.Exists(vgArquivo) = True Then
+            If File.Exists(vgArquivo) = True AndAlso String.Equals(vgExcelBook.FullName, Path.GetFullPath(vgArquivo), StringComparison.OrdinalIgnoreCase) Then
                 vgExcelBook.Save()
             Else
+                vgExcelApp.DisplayAlerts = False
                 vgExcelBook.SaveAs(vgArquivo, Excel.XlFileFormat.xlOpenXMLWorkbook, vgMisValue, vgMisValue,
                                    vgMisValue, vgMisValue, Excel.XlSaveAsAccessMode.xlExclusive, vgMisValue,
                                    vgMisValue, vgMisValue, vgMisValue, vgMisValue)
@@ -464,9 +468,11 @@ Public Class cExcel
             vgExcelBook.Close(True, vgMisValue, vgMisValue)
             vgExcelApp.Quit()
         Catch ex As Exception
-
+            FechaExcel(vgExcelApp, vgExcelBook)
+            Throw
+        Finally
+            Me.Close()
         End Try
-        Me.Close()
     End Sub
 
     ''' <summary>
@@ -523,7 +529,7 @@ Public Class cExcel
 
 
         Catch ex As Exception
-
+            FechaExcel(varExcelApp, varExcelBook)
         End Try
 
     End Sub
@@ -554,7 +560,7 @@ Public Class cExcel
         Dim varColunas As New List(Of String)
 
         Try
-            Kill(varArquivo.Replace(".xlsx", ".sql"))
+            Kill(Path.ChangeExtension(varArquivo, ".sql"))
         Catch ex As Exception
 
         End Try
@@ -602,9 +608,9 @@ Public Class cExcel
                     If varFormato = "m/d/yyyy" Then
                         If IsDate(varCel) = True Then
                             varCel = cFormat.DataMySQL(CDate(varCel))
-                            If varCel = "0000-00-00" Then varCel = "Null"
+                            If varCel = "0000-00-00" Then varCel = Nothing
                         Else
-                            varCel = "Null"
+                            varCel = Nothing
                         End If
                     End If
 
@@ -612,18 +618,20 @@ Public Class cExcel
                         If IsNumeric(varCel) = True Then
                             varCel = cFormat.MoedaMySQL(varCel, "")
                         Else
-                            varCel = "Null"
+                            varCel = Nothing
                         End If
                     End If
 
-                    varInsert = varInsert & " '" & varCel & "', "
+                    varInsert = varInsert & If(IsNothing(varCel), " Null, ", " '" & varCel & "', ")
                 Next
                 varInsert = cFormat.Left(varInsert, varInsert.Length - 2)
                 varInsert = varInsert & ");"
-                GravaLinha(varArquivo.Replace(".xlsx", ".sql"), varInsert)
+                GravaLinha(Path.ChangeExtension(varArquivo, ".sql"), varInsert)
             End If
 
         Next
+
+        FechaExcel(varExcelApp, varExcelBook)
 
         Dim varCreate As String = "CREATE TABLE `" & varTabela & "` ( "
 
@@ -633,7 +641,7 @@ Public Class cExcel
         Next
         varCreate = cFormat.Left(varCreate, varCreate.Length - 1) & ")"
 
-        cFile.GravaTXT(varArquivo.Replace(".xlsx", "-c.sql"), varCreate, False, False)
+        cFile.GravaTXT(Path.ChangeExtension(varArquivo, Nothing) & "-c.sql", varCreate, False, False)
     End Sub
 
     ''' <summary>
@@ -675,6 +683,9 @@ Public Class cExcel
     End Property
 
     Public Sub Close()
+        releaseObject(vgExcelSheet)
+        releaseObject(vgExcelBook)
+        releaseObject(vgExcelApp)
         Finalize()
     End Sub
 
@@ -696,6 +707,19 @@ Public Class cExcel
         Return vgExcelSheet.Index
     End Function
 
+
+    Private Shared Sub FechaExcel(ByVal varApp As Microsoft.Office.Interop.Excel.Application, ByVal varBook As Microsoft.Office.Interop.Excel.Workbook)
+        Try
+            If IsNothing(varBook) = False Then varBook.Close(False)
+        Catch ex As Exception
+
+        End Try
+        Try
+            If IsNothing(varApp) = False Then varApp.Quit()
+        Catch ex As Exception
+
+        End Try
+    End Sub
 
     Private Sub releaseObject(ByVal obj As Object)
         Try

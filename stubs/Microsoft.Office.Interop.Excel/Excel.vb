@@ -38,12 +38,13 @@ Namespace Microsoft.Office.Interop.Excel
     End Enum
 
     ''' <summary>
-    ''' The Excel application. It has no window; Visible is kept only as a value.
+    ''' The Excel application. It has no window; Visible and DisplayAlerts are kept only as values.
     ''' </summary>
     <ProgId("Excel.Application")>
     <ComVisible(True)>
     Public Class Application
         Public Property Visible As Boolean
+        Public Property DisplayAlerts As Boolean
         Public ReadOnly Property Workbooks As Workbooks
         Public ReadOnly Property ErrorCheckingOptions As New ErrorCheckingOptions
 
