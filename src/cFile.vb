@@ -5,7 +5,7 @@ Public Class cFile
                                     Optional ByVal varOutput As Boolean = False,
                                     Optional ByVal varCriarPasta As Boolean = False) As Boolean
         Dim vArquivoTXT As String
-        Dim vReader As IO.StreamWriter
+        Dim vReader As IO.StreamWriter = Nothing
 
         ' "\\" here is two literal backslashes, a UNC prefix. A path with neither that, a drive
         ' colon nor a leading "/" (a full path here) is taken as relative to App_Path, including one
@@ -31,6 +31,10 @@ Public Class cFile
             vReader.Close()
             Return True
         Catch ex As Exception
+            Try
+                If vReader IsNot Nothing Then vReader.Close()
+            Catch
+            End Try
             Return False
         End Try
 
@@ -162,7 +166,7 @@ Public Class cFile
     Public Shared Function ReadLines(ByVal varArquivoTXT As String, Optional ByVal varEncoding As System.Text.Encoding = Nothing) As List(Of String)
         Dim varLinhas As New List(Of String)
 
-        For Each line In IO.File.ReadLines(varArquivoTXT)
+        For Each line In If(varEncoding Is Nothing, IO.File.ReadLines(varArquivoTXT), IO.File.ReadLines(varArquivoTXT, varEncoding))
             varLinhas.Add(line)
         Next
 
@@ -209,7 +213,7 @@ Public Class cFile
     Public Shared Function NomeArquivo(ByVal varPath As String) As String
         ' The trailing separator is removed first, so a folder path returns its last folder:
         ' "C:\a\b\" gives "b", and "C:/a/f.txt" gives "f.txt".
-        If Right(varPath, 1) = "\" Then varPath = cFormat.Left(varPath, varPath.Length - 1)
+        If Right(varPath, 1) = "\" Or Right(varPath, 1) = "/" Then varPath = cFormat.Left(varPath, varPath.Length - 1)
 
         varPath = varPath.Replace("/", "\")
         varPath = varPath.Replace("\\", "\")
