@@ -13,12 +13,17 @@ Public Class cHTML
         Try
 
             ' GetResponse throws on HTTP error statuses, so those also return Nothing.
-            Using responseStream = request.GetResponse().GetResponseStream()
-                Using reader = New IO.StreamReader(responseStream)
-                    jsonString = reader.ReadToEnd()
+            Using response = request.GetResponse()
+                Using responseStream = response.GetResponseStream()
+                    Using reader = New IO.StreamReader(responseStream)
+                        jsonString = reader.ReadToEnd()
+                    End Using
                 End Using
             End Using
 
+        Catch ex As WebException
+            If ex.Response IsNot Nothing Then ex.Response.Close()
+            Return Nothing
         Catch ex As Exception
             Return Nothing
         End Try
@@ -56,8 +61,9 @@ Public Class cHTML
         ' The added semicolon ends the last declaration, so the search for ";" below always finds
         ' one.
         tagStyle &= ";"
-        If tagStyle.Contains(propName) Then
-            Dim vNode As String = tagStyle.Substring(tagStyle.IndexOf(propName), tagStyle.Length - tagStyle.IndexOf(propName))
+        Dim vIdx As Integer = IndexOfStyleName(tagStyle, propName)
+        If vIdx >= 0 Then
+            Dim vNode As String = tagStyle.Substring(vIdx, tagStyle.Length - vIdx)
             vRetorno = Left(vNode, InStr(vNode, ";") - 1)
             ' vRetorno is a prefix of vNode, so the colon position found in vNode also holds in
             ' vRetorno. For "color: red; width: 10px" and "width", vNode is "width: 10px;", the
@@ -67,6 +73,14 @@ Public Class cHTML
         ' An empty value such as "width:;" also falls back to the default.
         If vRetorno = "" Then vRetorno = varValorDefault
         Return vRetorno
+    End Function
+
+    Private Shared Function IndexOfStyleName(ByVal tagStyle As String, ByVal propName As String) As Integer
+        Dim vIdx As Integer = tagStyle.IndexOf(propName)
+        Do While vIdx > 0 AndAlso Not (tagStyle(vIdx - 1) = ";"c OrElse Char.IsWhiteSpace(tagStyle(vIdx - 1)))
+            vIdx = tagStyle.IndexOf(propName, vIdx + 1)
+        Loop
+        Return vIdx
     End Function
 
     Public Shared Function Get_HtmlNodebyId(ByVal vHtmlDoc As String, ByVal vNodeID As String) As String
@@ -112,7 +126,7 @@ Public Class cHTML
 
             Do
                 varChar = Mid(varStringBusca, varPos, 1)
-                If varChar = " " Then
+                If varChar = " " AndAlso varStringFechamento = "" Then
                     varStringFechamento = varString.Replace("<", "</") & ">"
                 End If
                 If varChar = ">" Then
@@ -156,7 +170,7 @@ Public Class cHTML
 
             ' Each pass drops everything up to and past one closing tag, so vPosicao counts
             ' closing tags, not opening ones.
-            vNode = Mid(vNode, varPos + varStringTagClose.Length + 1, vNode.Length) 'Caso exista a tag fechada, busca recursivamente até chegar na posição inserida
+            vNode = Mid(vNode, varPos + varStringTagClose.Length, vNode.Length) 'Caso exista a tag fechada, busca recursivamente até chegar na posição inserida
             varString = vNode
             vNode = varString.ToString
         Next
