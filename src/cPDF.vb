@@ -14,8 +14,8 @@ Public Class cPDF
     Public Mensagem As String = ""
     Public PathPDF As String = ""
     ''' <summary>
-    ''' Every page-creating method sets this to 0, and vgTotalPaginas to the document's page count
-    ''' at that moment.
+    ''' Every page-creating method sets this to the current page's number, and vgTotalPaginas to the
+    ''' document's page count at that moment.
     ''' </summary>
     Dim vgPaginaAtual As Integer = 0
     Dim vgNovaPagina As Boolean = False
@@ -118,7 +118,7 @@ Public Class cPDF
             varPage = varDocument.Pages(varDocument.Pages.Count - 1)
             gfx = XGraphics.FromPdfPage(varPage)
             tf = New XTextFormatter(gfx)
-            vgPaginaAtual = 0
+            vgPaginaAtual = varDocument.PageCount
             vgTotalPaginas = varDocument.PageCount
         Else
             'Não existe Arquivo PDF no Caminho, cria um novo
@@ -140,7 +140,7 @@ Public Class cPDF
 
             gfx = XGraphics.FromPdfPage(varPage)
             tf = New XTextFormatter(gfx)
-            vgPaginaAtual = 0
+            vgPaginaAtual = varDocument.PageCount
             vgTotalPaginas = varDocument.PageCount
         End If
 
@@ -158,6 +158,7 @@ Public Class cPDF
         varPage = varDocument.AddPage
         gfx = XGraphics.FromPdfPage(varPage)
         tf = New XTextFormatter(gfx)
+        Dim vAlturaGfx As Double = varPage.Height.Point
 
         Imprime_Div("config") 'Impressão preventiva do definição de parametros
 
@@ -180,6 +181,15 @@ Public Class cPDF
             varPage.Width = _varWidth
         End If
 
+        ' The graphics keep the height they were made with: a page resized above gets new ones.
+        If varPage.Height.Point <> vAlturaGfx Then
+            gfx.Dispose()
+            gfx = XGraphics.FromPdfPage(varPage)
+            tf = New XTextFormatter(gfx)
+        End If
+
+        vgPaginaAtual = varDocument.PageCount
+        vgTotalPaginas = varDocument.PageCount
 
         If _TipoPapel <> TipoPapel.Bobina Then
             'No caso de Papel tipo Bobinas, só imprime o Cabeçalho uma unica vez
@@ -189,9 +199,6 @@ Public Class cPDF
             If varDocument.PageCount = 1 Then Imprime_Div("cabecalho") 'Impressão preventiva do cabeçalho
         End If
 
-
-        vgPaginaAtual = 0
-        vgTotalPaginas = varDocument.PageCount
     End Sub
 
 
@@ -207,10 +214,10 @@ Public Class cPDF
             Exit Function
         End If
 
-        cFile.MKDirSub(varPatch, False)
+        cFile.MKDirSub(vPDFPatch, False)
         gfx.Save()
         Try
-            varDocument.Save(varPatch)
+            varDocument.Save(vPDFPatch)
         Catch ex As Exception
             ' Save errors are swallowed; the caller only sees False, and Mensagem is not set.
             Return False
@@ -299,9 +306,10 @@ Public Class cPDF
             ' name is still passed as "".
             vbi.Arguments = " " & """" & vPDFPatch & """" & " " & """" & varImpressora & """"
             vbi.WindowStyle = ProcessWindowStyle.Hidden
-            Dim vProcesso = System.Diagnostics.Process.Start(vbi)
-            ' Waits 2000 ms after starting the process before returning.
-            cFuncoes.TempoMilisec(2000, False)
+            Using vProcesso As System.Diagnostics.Process = System.Diagnostics.Process.Start(vbi)
+                ' Waits 2000 ms after starting the process before returning.
+                cFuncoes.TempoMilisec(2000, False)
+            End Using
 
         Catch ex As Exception
             Return "Problemas ao imprimir PDF." & vbCrLf & ex.Message & vbCrLf & vPDFPatch
@@ -506,7 +514,7 @@ Public Class cPDF
     End Function
     ''' <summary>
     ''' Truncates rather than wraps. Line breaks become spaces. Widths are measured with the
-    ''' objTextSpan font. Nothing or empty input returns "", and a width of 0 returns the text
+    ''' objTextImp font. Nothing or empty input returns "", and a width of 0 returns the text
     ''' unchanged. One character is removed per pass until the text is narrower than width, so the
     ''' result can be empty.
     ''' </summary>
@@ -518,7 +526,7 @@ Public Class cPDF
         varTexto = varTexto.Replace(Chr(13), " ")
         varTexto = varTexto.Replace(Chr(10), " ")
 
-        Dim varFonte As New XFont(objTextSpan.FontName, objTextSpan.FontSize, objTextSpan.FontStyle)
+        Dim varFonte As New XFont(objTextImp.FontName, objTextImp.FontSize, objTextImp.FontStyle)
         Dim vTextoOrigem As String = varTexto
 
         '----------------------------------------------------------------------
@@ -543,7 +551,7 @@ Public Class cPDF
     ''' height is 0. Requires a page, since gfx is used.
     ''' </summary>
     Public Function PDFCalc_Height(ByVal varTextoOrigem As String, varHeight As Integer, width As Integer) As Double
-        Dim varFonte As New XFont(objTextSpan.FontName, objTextSpan.FontSize, objTextSpan.FontStyle)
+        Dim varFonte As New XFont(objTextImp.FontName, objTextImp.FontSize, objTextImp.FontStyle)
 
         Dim vSpace() As String = varTextoOrigem.Split(" "c)
         Dim vResultado As Double = 0
