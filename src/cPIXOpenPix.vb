@@ -96,9 +96,8 @@ Public Class cPIXOpenPix
     End If
 
     vPix.Value = CInt(vPix.Value * 100)
-    ' Split values also become cents, but they are not rounded to whole numbers the way the total
-    ' is.
-    vPix.Splits.ForEach(Sub(vSplit) vSplit.Value *= 100)
+    ' Split values also become cents, rounded to whole numbers the same way as the total.
+    vPix.Splits.ForEach(Sub(vSplit) vSplit.Value = CInt(vSplit.Value * 100))
     Dim sJson = Json.JsonConvert.SerializeObject(vPix, _DefaultOptions)
     Dim vContent As HttpContent = New StringContent(sJson, Encoding.UTF8, "application/json")
     Dim vRetorno = cASync.RunSync(Function() Me.POST_OpenPix("charge", vContent))
@@ -191,10 +190,9 @@ Public Class cPIXOpenPix
 
   <DebuggerStepThrough>
   Private Async Function GET_OpenPix(vURL As String) As Task(Of JObject)
-    ' A new client per call keeps the Authorization header from being added twice. It also
-    ' replaces the shared field that QrCodeToBase64 uses.
-    vClient = New HttpClient
-    vClient.DefaultRequestHeaders.Add("Authorization", _AppID)
+    ' The shared client, also used by QrCodeToBase64, is reused; the Authorization header is
+    ' added only once.
+    If Not vClient.DefaultRequestHeaders.Contains("Authorization") Then vClient.DefaultRequestHeaders.Add("Authorization", _AppID)
     Dim sURL = $"{_ApiURL}{vURL}"
     Dim vResponse As HttpResponseMessage = Await vClient.GetAsync(sURL)
     Dim vResult As String = Await vResponse.Content.ReadAsStringAsync()
@@ -206,8 +204,7 @@ Public Class cPIXOpenPix
 
   <DebuggerStepThrough>
   Private Async Function POST_OpenPix(vURL As String, vContent As HttpContent) As Task(Of JObject)
-    vClient = New HttpClient
-    vClient.DefaultRequestHeaders.Add("Authorization", _AppID)
+    If Not vClient.DefaultRequestHeaders.Contains("Authorization") Then vClient.DefaultRequestHeaders.Add("Authorization", _AppID)
     Dim sURL = $"{_ApiURL}{vURL}"
     Dim vResponse As HttpResponseMessage = Await vClient.PostAsync(sURL, vContent)
     Dim vResult As String = Await vResponse.Content.ReadAsStringAsync()
