@@ -240,6 +240,7 @@ Public Class cPIXSicredi
 
         ' Each request builds a new client with the certificate and the current token, replacing
         ' vClient.
+        vClient?.Dispose()
         vClient = New HttpClient(vHandler)
         vClient.DefaultRequestHeaders.Add("Authorization", $"Bearer {_ApiToken}")
 
@@ -259,6 +260,7 @@ Public Class cPIXSicredi
             .ClientCertificates.Add(New Security.Cryptography.X509Certificates.X509Certificate2(_PFXPath))
         End With
 
+        vClient?.Dispose()
         vClient = New HttpClient(vHandler)
         vClient.DefaultRequestHeaders.Accept.Add(New Net.Http.Headers.MediaTypeWithQualityHeaderValue("application/json"))
         vClient.DefaultRequestHeaders.Add("Authorization", $"Bearer {_ApiToken}")
