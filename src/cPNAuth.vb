@@ -364,9 +364,9 @@ Public Class cPNAuth
         vListCob.Clear()
 
         Do Until vListTemp.Count = 0
-            Dim yMax As Integer = 999
+            Dim yMax As Integer = 0
             Dim vMaxData As Date = Date.Now
-            vMaxData = vMaxData.AddYears(5)
+            vMaxData = Date.MaxValue
 
             For y = 0 To vListTemp.Count - 1
                 If vMaxData > vListTemp.Item(y).DataVencimento Then
@@ -393,7 +393,7 @@ Public Class cPNAuth
         xWS.ConteudoBody = xWS.GetJSonStr
 
         Dim xRetWSNFSe As String = xWS.SendRequestPOST("application/json", 10000)
-        If xRetWSNFSe.ToString.Contains("200") Then
+        If Not IsNothing(xRetWSNFSe) AndAlso xRetWSNFSe.Contains("200") Then
             Dim xJsonV As String = cJSon.GetJSonValue(xRetWSNFSe, "fields")
             Dim xPIX As String = cJSon.GetJSonValue(xJsonV, "PIX")
             Return xPIX
