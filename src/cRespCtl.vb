@@ -57,7 +57,7 @@ Public Class cRespCtl
         Try
             vJObject(vKey)!isValid = vIsValid
             vJObject(vKey)!Message = vMessage
-            vJObject(vKey)!isValid = vIsValid
+            If vValueReturn <> "" Then vJObject(vKey)!value = vValueReturn
         Catch ex As Exception
 
         End Try
