@@ -6,7 +6,9 @@ Public Class cSkinForm
             varSkin = App_Path() + "\Skin\tela-" + varModelo + ".png"
         End If
         If Not cFile.Exists(varSkin) Then Exit Sub
-        Dim varBmpSkin As Bitmap = New Bitmap(Image.FromFile(varSkin))
+        Dim varImgSkin As Image = Image.FromFile(varSkin)
+        Dim varBmpSkin As Bitmap = New Bitmap(varImgSkin)
+        varImgSkin.Dispose()
 
         On Error Resume Next
         SubControls(varBmpSkin, varForm)
@@ -90,6 +92,7 @@ Public Class cSkinForm
             varForm.Controls("pnlMenuL").BackColor = Get_Color(varBmpSkin, 20, 45)
             varForm.BackColor = Get_Color(varBmpSkin, 20, 45)
         End If
+        varBmpSkin.Dispose()
 
 
     End Sub
@@ -168,7 +171,9 @@ Public Class cSkinForm
                         vBTNFA.Cursor = Cursors.Hand
                         Dim varSkin As String = App_Path() + "\Skin\btn-" + vBTNFA.PN_Style + ".png"
                         If cFile.Exists(varSkin) Then
-                            Dim varBmp As Bitmap = New Bitmap(Image.FromFile(varSkin))
+                            Dim varImgBtn As Image = Image.FromFile(varSkin)
+                            Dim varBmp As Bitmap = New Bitmap(varImgBtn)
+                            varImgBtn.Dispose()
 
                             vBTNFA.PN_BorderBackColor = vBTNFA.Parent.BackColor
 
@@ -180,6 +185,7 @@ Public Class cSkinForm
                             vBTNFA.BackColor = Get_Color(varBmp, 40, 12)
                             vBTNFA.FlatAppearance.MouseOverBackColor = Get_Color(varBmp, 40, 16)
                             vBTNFA.FlatAppearance.MouseDownBackColor = Get_Color(varBmp, 40, 22)
+                            varBmp.Dispose()
                         End If
                     End If
 
