@@ -15,7 +15,7 @@ Public Class cTarefas
             vTarefa.Id = "Add"
         End If
         Dim vRowTarefa As DataRow = vlADOCom.FindRow("tarefa_cartao", "Id = '" & vTarefa.Id.Replace("'", "''") & "'")
-        If Not IsNothing(vTarefa.Id_Referencia) Then
+        If Not IsNothing(vTarefa.Id_Referencia) AndAlso vTarefa.Id_Referencia <> "" Then
             vRowTarefa = vlADOCom.FindRow("tarefa_cartao", "Id_Referencia = '" & vTarefa.Id_Referencia.Replace("'", "''") & "'")
         End If
         Try
