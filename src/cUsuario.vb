@@ -184,7 +184,12 @@ Public Class cUsuario
         If Not vlADOCom.vIDNew And Not IsNothing(vlRowUsu) Then
             Dim vlNewKey As String
             ' Rotating KeyString with the new password stops the old stored key from signing in.
-            ' SenhaPUK is left as it was.
+            ' A SenhaPUK used here must be unexpired and is replaced; otherwise it is left as it was.
+            If vlRowUsu("SenhaPUK").ToString = varKey And vlRowUsu("keystring").ToString <> varKey Then
+                If Not IsDate(vlRowUsu("ExpiracaoPUK")) OrElse CDate(vlRowUsu("ExpiracaoPUK")) <= Date.Now Then Return False
+                vlRowUsu("SenhaPUK") = GeraBigKeyString(100, False)
+                vlRowUsu("ExpiracaoPUK") = Date.Now
+            End If
             vlNewKey = GeraBigKeyString(100, False)
             vlRowUsu("KeyString") = vlNewKey
             vlRowUsu("Senha") = Cripto(varSenha)
@@ -220,6 +225,7 @@ Public Class cUsuario
         Dim vlRowUsu As DataRow
         vlRowUsu = vlADOCom.FindRow("usuarios", "SenhaPUK = '" & TextoSQL(varPUK) & "'")
         If Not vlADOCom.vIDNew Then
+            If IsNothing(vlRowUsu) OrElse Not IsDate(vlRowUsu("ExpiracaoPUK")) OrElse CDate(vlRowUsu("ExpiracaoPUK")) <= Date.Now Then Return Nothing
             Return Preenche_Usuario(vlRowUsu)
         End If
         If vlADOCom.vGeraLogTXT Then cFile.AddLogArqTXT("cUsuario - nao encontrado " & vlADOCom.vMessage, "cBD")
@@ -304,9 +310,9 @@ Public Class cUsuario
             End If
 
             If varUsuario.Id <> "" Then
-                ' The lookup omits EmpresaDestino, so a row for the same user and function is
-                ' reused if one exists.
-                vlRowUsuAce = vlADOCom.FindRow("usuarios_acessos", "UsuarioId = '" & TextoSQL(varUsuario.Id) & "' and Funcao = '" & TextoSQL(varCodigoFuncao) & "'")
+                ' The lookup includes EmpresaDestino, so only a row for the same company, user and
+                ' function is reused if one exists.
+                vlRowUsuAce = vlADOCom.FindRow("usuarios_acessos", "EmpresaDestino = '" & TextoSQL(varEmpresaDestino) & "' and UsuarioId = '" & TextoSQL(varUsuario.Id) & "' and Funcao = '" & TextoSQL(varCodigoFuncao) & "'")
                 vlRowUsuAce("EmpresaDestino") = varEmpresaDestino
                 vlRowUsuAce("UsuarioId") = varUsuario.Id
                 vlRowUsuAce("Funcao") = varCodigoFuncao
