@@ -344,12 +344,13 @@ Public Class cWinInfo
         If computerInfo.Status = NetworkInformation.JoinStatus.Workgroup Then
             Console.WriteLine("You are part of a workgroup")
             Console.WriteLine(computerInfo.DomainName)
-            ' Only the workgroup branch sets vR, so a domain member or a standalone machine gets
+            ' The workgroup and domain branches set vR, so a standalone machine gets
             ' "".
             vR = computerInfo.DomainName
         ElseIf computerInfo.Status = NetworkInformation.JoinStatus.Domain Then
             Console.WriteLine("You are part of a domain")
             Console.WriteLine(computerInfo.DomainName)
+            vR = computerInfo.DomainName
         Else
             Console.WriteLine("You are not in a domain or workgroup")
         End If
@@ -426,7 +427,7 @@ Public Class cWinInfo
     ''' <param name="varProcesso"></param>
     ''' <returns></returns>
     Public Shared Function Processo_Kill(varProcesso As String) As Boolean
-        ' The target is lowercased but ProcessName below is compared as-is (no ".exe"), while
+        ' The target is lowercased and compared with ProcessName lowercased (no ".exe"), and
         ' window titles are lowercased first.
         varProcesso = varProcesso.ToLower
 
@@ -434,7 +435,7 @@ Public Class cWinInfo
             Dim P1 As String
             ' Evitando erros de acentuação. Alguns processos devem possuir nome com acentos.
             ' Não obtive sucesso com o kernel32.dll. ele atribui caracteres estranhos no lugar de acentos.
-            P1 = prog.ProcessName
+            P1 = prog.ProcessName.ToLower
             If P1 = varProcesso Then
                 Dim processAGerenciar As Process = Process.GetProcessById(prog.Id)
                 processAGerenciar.Kill()
