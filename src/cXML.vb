@@ -8,11 +8,11 @@ Public Class cXML
     Public vDocXML As XmlDocument
 
     ''' <summary>
-    ''' Shared by all instances. Every New replaces them, so builder calls on any instance go to the
-    ''' writer of the most recently created one.
+    ''' Held per instance. Every New creates them, so builder calls on an instance go to that
+    ''' instance's own writer.
     ''' </summary>
-    Private Shared vXMLStringBuilder As StringBuilder
-    Private Shared vXMLWriter As XmlWriter
+    Private vXMLStringBuilder As StringBuilder
+    Private vXMLWriter As XmlWriter
 
     Public Sub New()
         XML_New()
@@ -106,7 +106,7 @@ Public Class cXML
         For i = 1 To vPosicao
             vPos = InStr(varViewNext, vTagClose)
             If vPos = 0 Then Return Nothing
-            varViewNext = Mid(varViewNext, vPos + vTagClose.Length + 1, varViewNext.Length)
+            varViewNext = Mid(varViewNext, vPos + vTagClose.Length, varViewNext.Length)
             varRet = varViewNext
             varViewNext = varRet.ToString
         Next
@@ -321,10 +321,10 @@ Public Class cXML
 
     Public Shared Function XmlDocument2XElement(ByVal varXml As XmlDocument) As XElement
 
-        Dim varNodeDFe As XmlNode = varXml.FirstChild
+        Dim varNodeDFe As XmlNode = varXml.DocumentElement
 
         Dim varElem As XElement
-        varElem = XElement.Load(varNodeDFe.InnerXml)
+        varElem = XElement.Parse(varNodeDFe.OuterXml)
 
         Return varElem
 
@@ -332,7 +332,7 @@ Public Class cXML
     Public Shared Function XmlNode2XElement(ByVal varNodeIDE As XmlNode) As XElement
 
         Dim varElem As XElement
-        varElem = XElement.Load(varNodeIDE.InnerXml)
+        varElem = XElement.Parse(varNodeIDE.OuterXml)
         Return varElem
 
     End Function
