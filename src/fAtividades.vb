@@ -12,6 +12,8 @@ Public Class fAtividades
 
     Dim vlADOCom As cBancoDados
 
+    Dim vlFonteExcluida As New Font("Segoe UI", 10, FontStyle.Italic Or FontStyle.Strikeout)
+
     Private Sub lblTitulo_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles lblTitulo.MouseMove
         Static varXOffset As Single
         Static varYOffset As Single
@@ -73,6 +75,7 @@ Public Class fAtividades
         If Not vlADOCom.OpenBD("") Then
             MsgBox("Problemas ao conectar servidor de dados.", MsgBoxStyle.Information, "Aviso")
             Me.Close()
+            Exit Sub
         End If
 
         If Not vLoad Then
@@ -237,7 +240,7 @@ Public Class fAtividades
                     Case "Excluída"
                         For varJ As Integer = 0 To grdTarefas.Columns.Count - 1
                             grdTarefas.Rows(varI).Cells(varJ).Style.ForeColor = Color.Firebrick
-                            grdTarefas.Rows(varI).Cells(varJ).Style.Font = New Font("Segoe UI", 10, FontStyle.Italic Or FontStyle.Strikeout)
+                            grdTarefas.Rows(varI).Cells(varJ).Style.Font = vlFonteExcluida
                         Next
                 End Select
 
@@ -374,6 +377,9 @@ Public Class fAtividades
             ' The cell is updated in place without a reload, so the row stays visible even if it
             ' no longer matches the filter.
             grdTarefas.CurrentRow.Cells("colcSituacao").Value = varSituacao
+            For Each vlCelula As DataGridViewCell In grdTarefas.CurrentRow.Cells
+                vlCelula.Style = Nothing
+            Next
 
             Pinta_grdTarefas()
             ShowAlert("Atualizado com sucesso.", PNAlertType.Success, "")
