@@ -9,6 +9,8 @@ Public Class fBodyFinanceiro
 
     Dim vConsVendas As New fConsultaOperacoes
 
+    Dim vCoresCondicional() As Color = Nothing
+
     ''' <summary>
     ''' Runs on every activation, and the connection is picked and opened each time. Only the first
     ''' activation positions the form and loads the figures, so later activations do not refresh
@@ -132,6 +134,12 @@ Public Class fBodyFinanceiro
 
         ' IsNumeric guards the "* 1" conversion, because Somente_Numero may return an empty
         ' string. A count of 0 greys out the whole card.
+        If vCoresCondicional Is Nothing Then
+            vCoresCondicional = {lblQtdCondicional.ForeColor, lblValorCondicional.ForeColor, pnlCond.BackColor}
+        End If
+        lblQtdCondicional.ForeColor = vCoresCondicional(0)
+        lblValorCondicional.ForeColor = vCoresCondicional(1)
+        pnlCond.BackColor = vCoresCondicional(2)
         If IsNumeric(lblQtdCondicional.Text) Then
             If lblQtdCondicional.Text * 1 = 0 Then
                 lblQtdCondicional.ForeColor = Color.LightGray
@@ -792,7 +800,7 @@ Public Class fBodyFinanceiro
         End If
     End Sub
     Private Sub fBodyFinanceiro_MouseHover(sender As Object, e As EventArgs) Handles MyBase.MouseHover
-        MouseOver(sender.Parent.Name)
+        MouseOver(Name)
     End Sub
     Private Sub lblValorPendenteEstaSemana_MouseHover(sender As Object, e As EventArgs) Handles lblValorPagoEstaSemana.MouseHover, lblValorPendenteEstaSemana.MouseHover, LblTSemana.MouseHover
         ' The three labels sit in pnlEstaSemana, so their Parent.Name takes the highlight branch
