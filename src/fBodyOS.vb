@@ -51,6 +51,7 @@ Public Class fBodyOS
         ' The services grid is reloaded without the technician filter (-1).
         Preenche_grdCentroCusto()
         Preenche_grdTecnicos()
+        btnFiltroTecnico.Text = "Técnico"
         Preenche_grdServicos(-1)
 
     End Sub
