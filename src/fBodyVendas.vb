@@ -5,6 +5,8 @@ Public Class fBodyVendas
     ''' </summary>
     Dim vLoad As Boolean = False
     Dim vlADOCom As cBancoDados
+    Dim vCarregando As Boolean = False
+    Dim vCorTRVencidas, vCorQtdReceber, vCorValorReceber, vCorPnlCRec, vCorQtdCond, vCorValorCond, vCorPnlCond As Color
 
     Private Sub fMe_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         'Esta tela é apresentada como IMDI e sem borda
@@ -16,6 +18,14 @@ Public Class fBodyVendas
         Else
             vlADOCom = vgADOComLoc
         End If
+
+        vCorTRVencidas = LblTRVencidas.ForeColor
+        vCorQtdReceber = lblQtdReceberVencidas.ForeColor
+        vCorValorReceber = lblValorReceberVencidas.ForeColor
+        vCorPnlCRec = pnlCRec.BackColor
+        vCorQtdCond = lblQtdCondicional.ForeColor
+        vCorValorCond = lblValorCondicional.ForeColor
+        vCorPnlCond = pnlCond.BackColor
     End Sub
 
     Private Sub fMe_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
@@ -23,6 +33,7 @@ Public Class fBodyVendas
         If Not vlADOCom.OpenBD("") Then
             MsgBox("Problemas ao conectar servidor de dados.", MsgBoxStyle.Information, "Aviso")
             Me.Close()
+            Exit Sub
         End If
 
         If vLoad = False Then
@@ -63,12 +74,18 @@ Public Class fBodyVendas
 
     'ROTINAS INTERNAS
     Private Sub Active_Load()
-        Atualiza_Geral()
+        If vCarregando Then Exit Sub
+        vCarregando = True
+        Try
+            Atualiza_Geral()
 
-        Limpa_Tela()
+            Limpa_Tela()
 
-        ' Set after loading, so a failure during loading lets the next activation try again.
-        vLoad = True
+            ' Set after loading, so a failure during loading lets the next activation try again.
+            vLoad = True
+        Finally
+            vCarregando = False
+        End Try
     End Sub
     Private Sub Limpa_Tela()
         Call mForms.cForms.Clear(Me)
@@ -98,29 +115,33 @@ Public Class fBodyVendas
         ' Preenche_grdVendaMetas sets cboTipo to "VND", and Atualiza_Condicional later switches it
         ' to "Venda Reserva". Each step sets its own filter, so they must not share state in
         ' between.
-        Call Preenche_grdVendaMetas()
-        Call Atualiza_ReceberVencidas()
-        Call Atualiza_Tarefas()
-        ' A failure in the reserved-sales card is ignored, and that card keeps its previous
-        ' values.
         Try
-            Call Atualiza_Condicional()
-        Catch ex As Exception
+            Call Preenche_grdVendaMetas()
+            Call Atualiza_ReceberVencidas()
+            Call Atualiza_Tarefas()
+            ' A failure in the reserved-sales card is ignored, and that card keeps its previous
+            ' values.
+            Try
+                Call Atualiza_Condicional()
+            Catch ex As Exception
 
+            End Try
+
+        Finally
+            ' The hidden form is closed only after every step has read from it.
+            vConsVendas.Close()
         End Try
-
-        ' The hidden form is closed only after every step has read from it.
-        vConsVendas.Close()
     End Sub
     Private Sub btnAtualizar_Click(sender As Object, e As EventArgs) Handles btnAtualizar.Click
         btnAtualizar.Visible = False
-
-        ' Fills items with an empty seller code from their header. The header Id is Id_Referencia
-        ' from the 5th character on; for example "ABCD123" matches header 123.
-        vlADOCom.Comando_SQL("Update opinternai Left Join opinternac On opinternac.Id = SUBSTR(opinternai.Id_Referencia, 5) SET opinternai.codigovendedor = opinternac.CodigoVendedor WHERE opinternai.CodigoVendedor = '' ", False)
-        Atualiza_Geral()
-
-        btnAtualizar.Visible = True
+        Try
+            ' Fills items with an empty seller code from their header. The header Id is
+            ' Id_Referencia from the 5th character on; for example "ABCD123" matches header 123.
+            vlADOCom.Comando_SQL("Update opinternai Left Join opinternac On opinternac.Id = SUBSTR(opinternai.Id_Referencia, 5) SET opinternai.codigovendedor = opinternac.CodigoVendedor WHERE opinternai.CodigoVendedor = '' ", False)
+            Atualiza_Geral()
+        Finally
+            btnAtualizar.Visible = True
+        End Try
     End Sub
     ''' <summary>
     ''' Reserved sales of the current user with both date filters unchecked, so all dates are
@@ -145,6 +166,11 @@ Public Class fBodyVendas
                 lblValorCondicional.ForeColor = Color.LightGray
 
                 pnlCond.BackColor = Color.LightGray
+            Else
+                lblQtdCondicional.ForeColor = vCorQtdCond
+                lblValorCondicional.ForeColor = vCorValorCond
+
+                pnlCond.BackColor = vCorPnlCond
             End If
         End If
     End Sub
@@ -216,6 +242,12 @@ Public Class fBodyVendas
             Me.lblValorReceberVencidas.ForeColor = Color.LightGray
 
             pnlCRec.BackColor = Color.LightGray
+        Else
+            Me.LblTRVencidas.ForeColor = vCorTRVencidas
+            Me.lblQtdReceberVencidas.ForeColor = vCorQtdReceber
+            Me.lblValorReceberVencidas.ForeColor = vCorValorReceber
+
+            pnlCRec.BackColor = vCorPnlCRec
         End If
 
     End Sub
@@ -405,7 +437,7 @@ Public Class fBodyVendas
 
             ' Holidays in this month up to today are subtracted from the count. With one holiday,
             ' 9 days becomes 8.
-            Dim vSQLWhere = "Where Data <= '" & cFormat.DataMySQL(Date.Now) & "' and Data like '%" & Format(Date.Now.Year, "0000") & "-" & Format(Date.Now.Month, "00") & "-%'  "
+            Dim vSQLWhere = "Where Data <= '" & cFormat.DataMySQL(Date.Now) & "' and Data like '%" & Format(Date.Now.Year, "0000") & "-" & Format(Date.Now.Month, "00") & "-%' and DAYOFWEEK(Data) <> 1 "
 
             Dim vSQLInner = ""
 
