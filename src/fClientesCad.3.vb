@@ -33,8 +33,8 @@ Partial Public Class fClientesCad
             Me.Top = My.Forms.fPrincipal.Top + fPrincipal.pnlTitulo.Height + (fPrincipal.pnlBody.Height - Me.Height) / 3
             Me.Left = My.Forms.fPrincipal.Left + My.Forms.fPrincipal.pnlMenuLFixo.Width + 20
             ' Keeps the form's right edge 4 pixels inside the main window.
-            If Me.Left + Me.Width > My.Forms.fPrincipal.Width Then
-                Me.Left = My.Forms.fPrincipal.Width - Me.Width - 4
+            If Me.Left + Me.Width > My.Forms.fPrincipal.Left + My.Forms.fPrincipal.Width Then
+                Me.Left = My.Forms.fPrincipal.Left + My.Forms.fPrincipal.Width - Me.Width - 4
             End If
             mForms.cForms.DrawBoderAddPnl(pnlBody, Color.Silver)
             Application.DoEvents()
@@ -395,7 +395,7 @@ Partial Public Class fClientesCad
         End If
         ' The red colour set by Pinta_txtCPF and txtCPF_LostFocus2 is the invalid-ID flag here.
         ' Changing those colours breaks this check.
-        If txtCPF.ForeColor = Color.Firebrick Then
+        If txtCPF.Text <> "" AndAlso txtCPF.ForeColor = Color.Firebrick Then
             MsgBox("Erro no CPF ou CNPJ do cliente.", MsgBoxStyle.Information, "Aviso")
             txtCPF.SetFocus()
             Return False
@@ -541,7 +541,7 @@ Partial Public Class fClientesCad
             txtCPF.SetFocus()
         End If
         ' This consistency check runs after every save attempt, successful or not.
-        If Not mBDRaldevel.Confere_ClientesCodigoxIDs(True) Then mPNAlert.ShowAlert(5, "Tabela Clientes", "Solicite manutenção ao suporte em cadastro de clientes ID Codificação", mPNAlert.PNAlertType.Success)
+        If Not mBDRaldevel.Confere_ClientesCodigoxIDs(True) Then mPNAlert.ShowAlert(5, "Tabela Clientes", "Solicite manutenção ao suporte em cadastro de clientes ID Codificação", mPNAlert.PNAlertType.Warning)
     End Sub
 
     Private Sub btnFindCliente_Click(sender As Object, e As EventArgs) Handles btnFindCliente.Click
