@@ -61,6 +61,7 @@ Partial Public Class fComprasAdd
         If vlADOCom.OpenBD() = False Then
             MsgBox("Problemas ao conectar servidor de dados.", MsgBoxStyle.Information, "Aviso")
             Me.Close()
+            Exit Sub
         End If
 
 
