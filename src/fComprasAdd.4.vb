@@ -108,10 +108,12 @@ Partial Public Class fComprasAdd
             If Not IsNumeric(grdPrecoVenda.Rows(vRow).Cells("colfCustoMedio").FormattedValue) Then Exit Sub
         End If
         If Not IsNumeric(grdPrecoVenda.Rows(vRow).Cells("colfMargem").FormattedValue) Then Exit Sub
-        ' Starts from total cost and is replaced by average cost only when index 1 is selected.
-        Dim vCusto As Double = grdPrecoVenda.Rows(vRow).Cells("colfCustoTotal").FormattedValue
+        ' Uses average cost when index 1 is selected and total cost otherwise.
+        Dim vCusto As Double
         If cboCusto.SelectedIndex = 1 Then
             vCusto = grdPrecoVenda.Rows(vRow).Cells("colfCustoMedio").FormattedValue
+        Else
+            vCusto = grdPrecoVenda.Rows(vRow).Cells("colfCustoTotal").FormattedValue
         End If
         Dim vMargem As Double = grdPrecoVenda.Rows(vRow).Cells("colfMargem").FormattedValue
 
