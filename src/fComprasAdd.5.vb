@@ -20,7 +20,7 @@ Partial Public Class fComprasAdd
 
         ' Empty or non-numeric input stops here, before any query.
         If varCodigo = "" Or IsNumeric(varCodigo) = False Then
-            grdProdutos.Rows(grdProdutos.Rows.Count - 1).Cells("colbCodigoProduto").Value = ""
+            grdProdutos.Rows(varRowProd).Cells("colbCodigoProduto").Value = ""
             Exit Sub
         End If
 
