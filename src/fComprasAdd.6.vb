@@ -32,15 +32,16 @@ Partial Public Class fComprasAdd
                 grdProdutos.Rows(i).Cells("colbSubtotal").Value = cFormat.Moeda(grdProdutos.Rows(i).Cells("colbSubtotal").FormattedValue.ToString, "", -1)
                 If IsNumeric(grdProdutos.Rows(i).Cells("colbDespesa").FormattedValue.ToString) Then
                     ' This is a plain assignment, so expense is the first per-unit addend of the
-                    ' cost. Every addend is divided by colbQuantidade, not colbQtdTotal.
+                    ' cost. Every addend but the state difference is divided by colbQuantidade.
                     vvCusto = cFormat.Moeda(CDbl(grdProdutos.Rows(i).Cells("colbDespesa").FormattedValue.ToString) / grdProdutos.Rows(i).Cells("colbQuantidade").FormattedValue.ToString, "", -1)
                     lblDespesas.Text += CDbl(grdProdutos.Rows(i).Cells("colbDespesa").FormattedValue.ToString) * 1
                 End If
                 If IsNumeric(grdProdutos.Rows(i).Cells("colbDespesaCC").FormattedValue.ToString) Then
                     vvCusto += cFormat.Moeda(CDbl(grdProdutos.Rows(i).Cells("colbDespesaCC").FormattedValue.ToString) / grdProdutos.Rows(i).Cells("colbQuantidade").FormattedValue.ToString, "", -1)
                 End If
+                ' The state difference is already per unit (Calcula_DifICMS divides it by colbQtdTotal).
                 If IsNumeric(grdProdutos.Rows(i).Cells("colbDiferencaICMS").FormattedValue.ToString) Then
-                    vvCusto += cFormat.Moeda(CDbl(grdProdutos.Rows(i).Cells("colbDiferencaICMS").FormattedValue.ToString) / grdProdutos.Rows(i).Cells("colbQuantidade").FormattedValue.ToString, "", -1)
+                    vvCusto += cFormat.Moeda(CDbl(grdProdutos.Rows(i).Cells("colbDiferencaICMS").FormattedValue.ToString), "", -1)
                 End If
                 If IsNumeric(grdProdutos.Rows(i).Cells("colbFrete").FormattedValue.ToString) Then
                     vvCusto += cFormat.Moeda(CDbl(grdProdutos.Rows(i).Cells("colbFrete").FormattedValue.ToString) / grdProdutos.Rows(i).Cells("colbQuantidade").FormattedValue.ToString, "", -1)
@@ -75,9 +76,9 @@ Partial Public Class fComprasAdd
                     ' Suggested price = cost × (1 + margin / 100). For example, cost 22.50 with
                     ' margin 40 gives 31.50.
                     grdProdutos.Rows(i).Cells("colbSugestao").Value = cFormat.Moeda(vvCusto2 + (vvCusto2 * CDbl(grdProdutos.Rows(i).Cells("colbMargem").FormattedValue.ToString)) / 100, "", -1)
-                    ' Red marks a suggestion above the current sale price. CDbl throws here if
-                    ' colbVenda is not numeric while colbMargem is.
-                    If CDbl(grdProdutos.Rows(i).Cells("colbSugestao").FormattedValue.ToString) * 1 > CDbl(grdProdutos.Rows(i).Cells("colbVenda").FormattedValue.ToString) * 1 Then
+                    ' Red marks a suggestion above the current sale price. A row with no numeric
+                    ' colbVenda is shown in black.
+                    If IsNumeric(grdProdutos.Rows(i).Cells("colbVenda").FormattedValue.ToString) AndAlso CDbl(grdProdutos.Rows(i).Cells("colbSugestao").FormattedValue.ToString) * 1 > CDbl(grdProdutos.Rows(i).Cells("colbVenda").FormattedValue.ToString) * 1 Then
                         grdProdutos.Rows(i).Cells("colbSugestao").Style.ForeColor = Color.Firebrick
                     Else
                         grdProdutos.Rows(i).Cells("colbSugestao").Style.ForeColor = Color.Black
@@ -98,8 +99,12 @@ Partial Public Class fComprasAdd
         lblTotalFinal.Text = lblTotalProdutos.Text * 1 + lblTotST.Text + lblFrete.Text + lblTotIPI.Text - lblDescontos.Text * 1
         lblTotalFinal.Text += lblDespesas.Text * 1
 
+        lblBaseICMS.Text = cFormat.Moeda(lblBaseICMS.Text * 1, "", -1)
         lblTotICMS.Text = cFormat.Moeda(lblTotICMS.Text * 1, "", -1)
+        lblBaseST.Text = cFormat.Moeda(lblBaseST.Text * 1, "", -1)
         lblTotST.Text = cFormat.Moeda(lblTotST.Text * 1, "", -1)
+        lblPIS.Text = cFormat.Moeda(lblPIS.Text * 1, "", -1)
+        lblCofins.Text = cFormat.Moeda(lblCofins.Text * 1, "", -1)
         lblTotIPI.Text = cFormat.Moeda(lblTotIPI.Text * 1, "", -1)
         lblDespesas.Text = cFormat.Moeda(lblDespesas.Text * 1, "", -1)
         lblFrete.Text = cFormat.Moeda(lblFrete.Text * 1, "", -1)
