@@ -15,6 +15,8 @@ Partial Public Class fComprasAdd
             ' One such row blocks moving on.
             If grdProdutos.Rows(i).Cells("colbDescricao").Style.ForeColor = Color.Firebrick Then
                 mPNAlert.ShowAlert("Falta relacionar produtos.", mPNAlert.PNAlertType.Warning, "")
+                btnProximoT.Enabled = True
+                btnProximoB.Enabled = True
                 Exit Sub
             End If
 
@@ -24,6 +26,8 @@ Partial Public Class fComprasAdd
 
             If Not IsNumeric(grdProdutos.Rows(i).Cells("colbSubtotal").FormattedValue) Then
                 mPNAlert.ShowAlert("Produto sem subtotal.", mPNAlert.PNAlertType.Warning, "")
+                btnProximoT.Enabled = True
+                btnProximoB.Enabled = True
                 Exit Sub
             End If
 
@@ -166,6 +170,7 @@ Partial Public Class fComprasAdd
 
         ' With no current row, the first row is used, which requires the grid to have at least one
         ' row.
+        If grdProdutos.Rows.Count = 0 Then Exit Sub
         If IsNothing(grdProdutos.CurrentRow) Then grdProdutos.CurrentCell = grdProdutos.Rows.Item(0).Cells("colbCodigoProduto")
 
         Procura_Produto(fConsultaProdutos.lblCodigo.Text, CInt(grdProdutos.CurrentRow.Index))
