@@ -60,6 +60,7 @@ Partial Public Class fConfig
         If Not vlADOCom.OpenBD("") Then
             MsgBox("Problemas ao conectar servidor de dados.", MsgBoxStyle.Information, "Aviso")
             Close()
+            Exit Sub
         End If
 
         If Not vLoad Then Active_Load()
