@@ -61,6 +61,7 @@ Public Class fConsultaClientes
         If vlADOCom.OpenBD("") = False Then
             MsgBox("Problemas ao conectar servidor de dados.", vbOKOnly + vbInformation, "Aviso")
             Me.Close()
+            Exit Sub
         End If
 
         ' Activated fires on every show. vLoad limits clearing to the first time, so filters
@@ -334,6 +335,8 @@ Public Class fConsultaClientes
             lblCodigo.Text = grdClientes.Rows(r).Cells("cCodigo").FormattedValue
             lblDescricao.Text = grdClientes.Rows(r).Cells("cNome").FormattedValue
         Catch ex As Exception
+            lblCodigo.Text = ""
+            lblDescricao.Text = ""
         End Try
 
         Me.Hide()
@@ -352,13 +355,14 @@ Public Class fConsultaClientes
     End Sub
     Private Sub btnExcel_Click(sender As Object, e As EventArgs) Handles btnExcel.Click
         ' The button stays disabled during the export to block repeat clicks. Errors are
-        ' swallowed, so it is always re-enabled.
+        ' caught, so it is always re-enabled.
         btnExcel.Enabled = False
         pnlMenuL.Visible = False
         Try
             Gera_Excel(grdClientes)
         Catch ex As Exception
-
+            lblCarregando.Visible = False
+            MsgBox("Problemas ao gerar a planilha: " & ex.Message, vbOKOnly + vbInformation, "Aviso")
         End Try
         btnExcel.Enabled = True
     End Sub
