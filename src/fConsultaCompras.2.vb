@@ -58,6 +58,7 @@ Partial Public Class fConsultaCompras
         If vlADOCom.OpenBD("") = False Then
             ShowAlert("Problema na conexão com o servidor.", PNAlertType.Warning, "")
             Me.Close()
+            Exit Sub
         End If
         'Troca de formulário.
         If vLoad = False Then
@@ -429,6 +430,7 @@ Partial Public Class fConsultaCompras
 
     Private Sub grdNotasForn_SelectionChanged(sender As Object, e As EventArgs) Handles grdCompras.SelectionChanged
         Call Atualiza_GrdProduto()
+        Call Atualiza_GrdConta()
     End Sub
 
     Private Sub btnExcluirNF_Click(sender As Object, e As EventArgs) Handles btnExcluirNF.Click
