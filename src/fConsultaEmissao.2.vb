@@ -51,7 +51,7 @@ Partial Public Class fConsultaEmissao
         Me.Top = fPrincipal.Top + fPrincipal.pnlTitulo.Height + ((fPrincipal.pnlBody.Height - Me.Height) / 3)
         Me.Left = fPrincipal.Left + fPrincipal.pnlMenuLFixo.Width + 20
         ' Pulls the form back so its right edge stays 4 pixels inside the main window.
-        If Me.Left + Me.Width > fPrincipal.Width Then Me.Left = fPrincipal.Width - Me.Width - 4
+        If Me.Left + Me.Width > fPrincipal.Left + fPrincipal.Width Then Me.Left = fPrincipal.Left + fPrincipal.Width - Me.Width - 4
 
         ' The connection is chosen once here; Activated relies on it being set.
         If varServidorWebBool Then
@@ -65,6 +65,7 @@ Partial Public Class fConsultaEmissao
         If Not vlADOCom.OpenBD("") Then
             MsgBox("Problemas ao conectar servidor de dados.", MsgBoxStyle.Information, "Aviso")
             Me.Close()
+            Exit Sub
         End If
 
         If Not vLoad Then Active_Load()
