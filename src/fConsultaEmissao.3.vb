@@ -138,7 +138,7 @@ Partial Public Class fConsultaEmissao
         txtCodProduto.Text = fConsultaProdutos.lblCodigo.Text
         lblProduto.Text = fConsultaProdutos.lblDescricao.Text
 
-        pGeral.Dispose()
+        fConsultaProdutos.Dispose()
 
         fPrincipal.Select()
         Me.Select()
@@ -659,10 +659,10 @@ Partial Public Class fConsultaEmissao
 
                 vlADOCom.UpdateRow(Nothing)
 
-                ' Stock is reversed only when the invoice itself moved stock. This runs after
-                ' UpdateRow, so the invoice is already saved as cancelled before any stock entry
-                ' is written.
-                If newRow("GeraMovEstoque") = "1" Then
+                ' Stock is reversed only when the invoice was cancelled and itself moved stock.
+                ' This runs after UpdateRow, so the invoice is already saved as cancelled before
+                ' any stock entry is written.
+                If vRetorno_Codigo = "101" AndAlso newRow("GeraMovEstoque") = "1" Then
 
                     Dim vConfPNFe As New NFe_VeltaTia
 
