@@ -44,8 +44,8 @@ Partial Public Class fConsultaOperacoes
         Me.Top = (fPrincipal.Top + fPrincipal.pnlTitulo.Height) + (((fPrincipal.pnlBody.Height) - Me.Height) / 3)
         Me.Left = (fPrincipal.Left + fPrincipal.pnlMenuLFixo.Width) + 20
         ' Keeps the right edge inside the main form, with a 4-pixel margin.
-        If (Me.Left + Me.Width) > fPrincipal.Width Then
-            Me.Left = (fPrincipal.Width - Me.Width) - 4
+        If (Me.Left + Me.Width) > (fPrincipal.Left + fPrincipal.Width) Then
+            Me.Left = (fPrincipal.Left + fPrincipal.Width - Me.Width) - 4
         End If
 
         If varServidorWebBool = True Then
@@ -61,6 +61,7 @@ Partial Public Class fConsultaOperacoes
         If vlADOCom.OpenBD("") = False Then
             MsgBox("Problemas ao conectar servidor de dados.", vbInformation, "Aviso")
             Me.Close()
+            Exit Sub
         End If
 
         If vLoad = False Then
