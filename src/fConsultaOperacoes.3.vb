@@ -17,8 +17,10 @@ Partial Public Class fConsultaOperacoes
         vSql += AWhere
         Dim vRow As DataRow = vlADOCom.FindRow(vSql)
 
-        txtVendedor.Text = vRow("Codigo").ToString
-        lblVendedor.Text = vRow("Nome").ToString
+        If Not vlADOCom.vIDNew And Not IsNothing(vRow) Then
+            txtVendedor.Text = vRow("Codigo").ToString
+            lblVendedor.Text = vRow("Nome").ToString
+        End If
 
     End Sub
 
@@ -150,7 +152,7 @@ Partial Public Class fConsultaOperacoes
         txtCodProduto.Text = My.Forms.fConsultaProdutos.lblCodigo.Text
         lblProduto.Text = My.Forms.fConsultaProdutos.lblDescricao.Text
 
-        My.Forms.pGeral.Dispose()
+        My.Forms.fConsultaProdutos.Dispose()
 
         My.Forms.fPrincipal.Select()
         Me.Select()
