@@ -294,6 +294,13 @@ Partial Public Class fConsultaOperacoes
     End Sub
 
     Private Sub grdOperacoes_SelectionChanged(sender As Object, e As EventArgs) Handles grdOperacoes.SelectionChanged
+        If IsNothing(grdOperacoes.CurrentRow) Then
+            btnACliente.Enabled = False
+            btnAReceber.Enabled = False
+            btnCancelar.Enabled = False
+            Exit Sub
+        End If
+
         If grdOperacoes.CurrentRow.Cells("cCodigoCliente").FormattedValue <> "" Then
             btnACliente.Enabled = True
             btnAReceber.Enabled = True
@@ -396,7 +403,7 @@ Partial Public Class fConsultaOperacoes
         lblProduto.Text = fConsultaProdutos.lblDescricao.Text
         lblMProduto.Text = fConsultaProdutos.lblDescricao.Text
 
-        pGeral.Dispose()
+        fConsultaProdutos.Dispose()
 
         'selecionando o formulario principal e depois este!
         fPrincipal.Select()
