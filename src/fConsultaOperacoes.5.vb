@@ -157,12 +157,12 @@ Partial Public Class fConsultaOperacoes
         QueryFrom += "LEFT JOIN pagamentos_formas ON pagamentos_formas.codigopagamento = pagamentos.codigopagamento "
 
         ' Each extra join is added only when its filter label holds a value.
-        If lblGrupo.Text <> "" Then
-            QueryFrom += "LEFT JOIN usuarios ON usuarios.codigo = opinternai.CodigoTecnico "
+        If lblVendedor.Text <> "" Or lblProduto.Text <> "" Or lblGrupo.Text <> "" Or lblGrupoInternoFt.Text <> "" Then
+            QueryFrom += "LEFT JOIN opinternai ON opinternai.Id_Referencia = CONCAT('OPC-', opinternac.Id)  "
         End If
 
-        If lblVendedor.Text <> "" Then
-            QueryFrom += "LEFT JOIN opinternai ON opinternai.Id_Referencia = CONCAT('OPC-', opinternac.Id)  "
+        If lblGrupo.Text <> "" Then
+            QueryFrom += "LEFT JOIN usuarios ON usuarios.codigo = opinternai.CodigoTecnico "
         End If
 
         If lblGrupoInternoFt.Text <> "" Then
