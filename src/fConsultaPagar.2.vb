@@ -63,6 +63,7 @@ Partial Public Class fConsultaPagar
         If Not vlADOCom.OpenBD("") Then
             MsgBox("Problemas ao conectar servidor de dados.", vbInformation, "Aviso")
             Me.Close()
+            Exit Sub
         End If
 
         ' The guard keeps the one-time setup from rerunning on later activations.
@@ -98,6 +99,7 @@ Partial Public Class fConsultaPagar
         If Not Usuario_Acesso(vgEmpresaDados.CNPJ, lblTitulo.Text, "CtasPag.Acessar", vgUsuario, vlADOCom) Then
             mPNAlert.ShowAlert("Usuário sem acesso.", mPNAlert.PNAlertType.Warning, "")
             Me.Close()
+            Exit Sub
         End If
 
         chkCAbertas.Checked = True
