@@ -390,8 +390,10 @@ Partial Public Class fConsultaPagar
 
         vSQLSelect += "SELECT SUM(valorparcela) AS valorparcela, contas_rp.*, "
         ' The label goes to NomeClienteX so NomeCliente can still carry the supplier name.
-        ' Pinta_grdContas copies the label into cNomeCliente on summary rows.
-        vSQLSelect += "IF(contas_rp.Vencimento IS NULL,'Total Geral',IF (contas_rp.id IS not NULL, clientes.Nome, '  -> Subtotal')) AS NomeClienteX, "
+        ' Pinta_grdContas copies the label into cNomeCliente on summary rows. Bill rows carry an
+        ' id, so a bill without a plan keeps its supplier name. A rollup row without a plan is
+        ' the grand total, or the subtotal of the bills that have no plan.
+        vSQLSelect += "IF(contas_rp.id IS not NULL, clientes.Nome, IF(contas_rp.CPlanoContas IS NULL, 'Total Geral', '  -> Subtotal')) AS NomeClienteX, "
         vSQLSelect += "contas_rp.id,centrocusto.Descricao as DescCentroCusto, caixa_planocontas.Descricao as DescPlanoContas, "
         vSQLSelect += "tipocobranca.Descricao as DescTipoCobranca, clientes.Nome as NomeCliente from contas_rp "
         vSQLSelect += vSQLTabelas & vSQLWhere
@@ -414,6 +416,10 @@ Partial Public Class fConsultaPagar
         lblCarregando.Visible = False
     End Sub
 
+    ' Grid fonts are shared by every cell and created only once.
+    Private ReadOnly vFonteGrade As New Font("Segoe UI", 12)
+    Private ReadOnly vFonteGradeNegrito As New Font("Segoe UI", 12, FontStyle.Bold)
+
     Private Sub Pinta_grdContas()
         ' On any other tab the grid is neither styled nor totalled.
         If tabAbas.SelectedTab.Name <> "TabPage1" Then Exit Sub
@@ -426,7 +432,7 @@ Partial Public Class fConsultaPagar
 
         For X As Integer = 0 To grdContas.Rows.Count - 1
 
-            Dim oFonte As New Font("Segoe UI", 12)
+            Dim oFonte As Font = vFonteGrade
 
             'Pinta Conta Tela
             If grdContas.Rows(X).Cells("cNomeCliente").FormattedValue = "  -> Subtotal" Or grdContas.Rows(X).Cells("cNomeClienteX").FormattedValue = "  -> Subtotal" Or grdContas.Rows(X).Cells("cNomeCliente").FormattedValue = "Total Geral" Or grdContas.Rows(X).Cells("cNomeClienteX").FormattedValue = "Total Geral" Then
@@ -436,7 +442,7 @@ Partial Public Class fConsultaPagar
                 If grdContas.Rows(X).Cells("cNomeClienteX").FormattedValue = "Total Geral" Then
                     grdContas.Rows(X).Cells("cNomeCliente").Value = "Total Geral"
                 End If
-                oFonte = New Font("Segoe UI", 12, FontStyle.Bold)
+                oFonte = vFonteGradeNegrito
                 For Each vColuna In grdContas.Columns
                     If vColuna.Name <> "cNomeCliente" And vColuna.Name <> "cValor" Then
                         ' Blanking the other columns hides the contas_rp.* values MySQL returns on
