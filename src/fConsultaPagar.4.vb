@@ -140,6 +140,8 @@ Partial Public Class fConsultaPagar
             vIsEOD = True
         End If
 
+        btnLiquidar.Enabled = False
+        Try
         For vRow = 0 To grdContas.Rows.Count - 1
             lblCarregando.Visible = True
             ' The counter shows the rows still left to scan. DoEvents repaints the label but also
@@ -198,6 +200,9 @@ Partial Public Class fConsultaPagar
 
         ' Reloads the list so the bills just paid show their new state.
         Procura_Contas()
+        Finally
+            btnLiquidar.Enabled = True
+        End Try
 
     End Sub
 
