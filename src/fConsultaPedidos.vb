@@ -57,6 +57,7 @@ Public Class fConsultaPedidos
         If Not vlADOCom.OpenBD("") Then
             MsgBox("Problemas ao conectar servidor de dados.", MsgBoxStyle.Information, "Aviso")
             Me.Close()
+            Exit Sub
         End If
 
         If Not vLoad Then
@@ -392,6 +393,7 @@ Public Class fConsultaPedidos
                 .Cells("colcDataPrev").Style.ForeColor = Color.DimGray
 
                 '--- Calculo Prazo
+                If Not IsDate(.Cells("colcDataPrev").FormattedValue) Then Continue For
                 Dim vDataPrev As Date = .Cells("colcDataPrev").FormattedValue
 
                 ' Dates are formatted and parsed back to drop today's time of day, so the result
@@ -507,9 +509,8 @@ Public Class fConsultaPedidos
         Dim vId As String = grdPedidosC.CurrentRow.Cells("colcId").FormattedValue
         vlADOCom.Comando_SQL("Delete from pedfornc Where Id = '" & SqlTexto(vId) & "'", False)
 
-        ' The row is hidden rather than removed, leaving the bound table intact until the next
-        ' refresh.
-        grdPedidosC.CurrentRow.Visible = False
+        ' The row is removed from the grid only; the database was already updated above.
+        grdPedidosC.Rows.Remove(grdPedidosC.CurrentRow)
 
         mPNAlert.ShowAlert("Excluído com sucesso.", mPNAlert.PNAlertType.Success, "")
 
