@@ -3,6 +3,8 @@ Public Class fConsultaProdutos
     Dim vlADOCom As cBancoDados
 
     Private varValorAnteriorCell As String
+    Private fntSemEstoque As New Font("Segoe UI", 10, FontStyle.Italic)
+    Private fntServico As New Font("Segoe UI", 10)
     Dim br, bs, bt, bu As Single                                                   '=== Usadas para deslocar o form pela barra de título
 
     Public vWhere As String = ""
@@ -78,7 +80,7 @@ Public Class fConsultaProdutos
     Private Sub fMe_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
         If e.KeyCode = Keys.Up Then
             If Me.ActiveControl.Name = "txtObservacao" Then Exit Sub
-            If Me.ActiveControl.Name = "grdContatos" Then Exit Sub
+            If Me.ActiveControl.Name = "grdProdutos" Then Exit Sub
             My.Computer.Keyboard.SendKeys("+{TAB}") : e.Handled = True  'Shift+TAB + Up
         End If
         If e.KeyCode = Keys.F1 Then
@@ -133,16 +135,17 @@ Public Class fConsultaProdutos
 
             If estLj + estDep <= 0 Then
                 grdProdutos.Rows(i).DefaultCellStyle.ForeColor = Color.Silver
-                grdProdutos.Rows(i).DefaultCellStyle.Font = New Font("Segoe UI", 10, FontStyle.Italic)
+                grdProdutos.Rows(i).DefaultCellStyle.Font = fntSemEstoque
             End If
 
             If grdProdutos.Rows(i).Cells("colTipoItem").FormattedValue = "09" Then                                                          'Serviço
                 grdProdutos.Rows(i).DefaultCellStyle.ForeColor = Color.FromArgb(21, 113, 190)
-                grdProdutos.Rows(i).DefaultCellStyle.Font = New Font("Segoe UI", 10)
+                grdProdutos.Rows(i).DefaultCellStyle.Font = fntServico
             End If
         Next
     End Sub
     Private Sub grdProdutos_CellContentDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles grdProdutos.CellContentDoubleClick
+        If grdProdutos.CurrentRow Is Nothing Then Exit Sub
         Dim nRow As Integer = grdProdutos.CurrentRow.Index
         lblCodigo.Text = grdProdutos.Rows(nRow).Cells("cCodigo").FormattedValue
         lblDescricao.Text = grdProdutos.Rows(nRow).Cells("cDescricao").FormattedValue
@@ -177,6 +180,7 @@ Public Class fConsultaProdutos
             lblCodigo.Text = grdProdutos.Rows(nRow).Cells("cCodigo").FormattedValue
             lblDescricao.Text = grdProdutos.Rows(nRow).Cells("cDescricao").FormattedValue
         Catch ex As Exception
+            lblCodigo.Text = "" : lblDescricao.Text = ""
         End Try
         Me.Hide()
     End Sub
