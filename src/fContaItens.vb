@@ -114,7 +114,12 @@ Public Class fContaItens
     End Sub
 
     Private Sub LeiaTodosXML(varPath As String)
-        Dim dirs() As String = System.IO.Directory.GetDirectories(varPath)
+        Dim dirs() As String
+        Try
+            dirs = System.IO.Directory.GetDirectories(varPath)
+        Catch ex As UnauthorizedAccessException
+            Exit Sub
+        End Try
 
         Dim DirName As String = ""
         Dim dInfo As IO.DirectoryInfo
@@ -175,8 +180,11 @@ Proximo:
         oFolder.Description = "Selecione a pasta que contém os xml."
 
         If oFolder.ShowDialog() = DialogResult.OK Then
-            ' The counters are form fields and are not zeroed here, so a second run adds to the
-            ' first run's totals.
+            ' The counters are form fields, so they are zeroed here before each run.
+            varQtdXml = 0
+            varQtdTotProdutos = 0
+            varQtdProdutosCB = 0
+            lblEmpresas.Text = "0"
             Call LeiaTodosXML(oFolder.SelectedPath)
 
             LblQtdXml.Text = varQtdXml
