@@ -59,6 +59,7 @@ Partial Public Class fContasPagar
         If vlADOCom.OpenBD("") = False Then
             MsgBox("Problemas ao conectar servidor de dados.", vbInformation, "Aviso")
             Me.Close()
+            Exit Sub
         End If
 
         If vLoad = False Then
