@@ -1,6 +1,9 @@
 Partial Public Class fContasPagar
     Inherits Form
 
+    Private ReadOnly mFonteGradeNormal As New Font("Segoe UI", 12)
+    Private ReadOnly mFonteGradeNegrito As New Font("Segoe UI", 12, FontStyle.Bold)
+
     ''' <summary>
     ''' Doubles single quotes and escapes backslashes so the text fits inside a quoted MySQL
     ''' literal. Null becomes an empty string. Example: O'Neil becomes O''Neil.
@@ -85,9 +88,9 @@ Partial Public Class fContasPagar
                     btnDesfazer.Visible = True
                 End If
             End If
-            Fonte = New Font("Segoe UI", 12)
+            Fonte = mFonteGradeNormal
             If grdContasEd.Rows(i).Cells("cSel").FormattedValue = True Then
-                Fonte = New Font("Segoe UI", 12, FontStyle.Bold)
+                Fonte = mFonteGradeNegrito
                 SelecionadoEXC = True
                 j += 1
                 ' The selected total is gross and includes paid bills as well as open ones.
@@ -110,7 +113,7 @@ Partial Public Class fContasPagar
             End If
 
             If grdContasEd.Rows(i).Cells("colSalvar").FormattedValue = True Then
-                Fonte = New Font("Segoe UI", 12, FontStyle.Bold)
+                Fonte = mFonteGradeNegrito
                 SelecionadoALT = True
             End If
             For l = 0 To grdContasEd.Columns.Count - 1
@@ -380,14 +383,14 @@ Partial Public Class fContasPagar
         If Not mSistema.cAuth_VerificaPendencias("B3") Then Exit Sub
 
         If lblCaixa.Text = "" Then
-            MsgBox("Selecione o caixa destino do pagamento.", vbInformation + vbOK, "Aviso")
+            MsgBox("Selecione o caixa destino do pagamento.", vbInformation + vbOKOnly, "Aviso")
             txtCaixa.SetFocus()
             Exit Sub
         End If
 
         ' A payment date later than now is refused outright.
         If dtpPagamento.Value > Date.Now Then
-            MsgBox("Data para pagamento inválida.", vbInformation + vbOK, "Aviso")
+            MsgBox("Data para pagamento inválida.", vbInformation + vbOKOnly, "Aviso")
             Exit Sub
         End If
 
@@ -401,7 +404,7 @@ Partial Public Class fContasPagar
         End If
 
         If dtpPagamento.Value < Date.Now.AddDays(-90) Then
-            MsgBox("Limite retroativo excedido (90 dias).", vbInformation + vbOK, "Aviso")
+            MsgBox("Limite retroativo excedido (90 dias).", vbInformation + vbOKOnly, "Aviso")
             Exit Sub
         End If
 
@@ -411,8 +414,8 @@ Partial Public Class fContasPagar
         For i = 0 To grdContasEd.Rows.Count - 1
 
 
-            ' Every selected row is counted and paid here; situation is not tested in this loop.
-            If grdContasEd.Rows(i).Cells("csel").FormattedValue = True Then
+            ' Only selected bills still open ("00") are counted and paid.
+            If grdContasEd.Rows(i).Cells("csel").FormattedValue = True And grdContasEd.Rows(i).Cells("colSituacao").FormattedValue = "00" Then
                 j += 1
                 fTotSel += grdContasEd.Rows(i).Cells("colEdValor").FormattedValue * 1
 
@@ -432,7 +435,7 @@ Partial Public Class fContasPagar
 
         For i = 0 To grdContasEd.Rows.Count - 1
 
-            If grdContasEd.Rows(i).Cells("csel").FormattedValue = True Then
+            If grdContasEd.Rows(i).Cells("csel").FormattedValue = True And grdContasEd.Rows(i).Cells("colSituacao").FormattedValue = "00" Then
 
                 Dim Conta As New cContasRP.Conta
 
