@@ -161,7 +161,7 @@ Partial Public Class fContasPagar
             Exit Sub
         End If
         For vlContador As Integer = 0 To grdContasEd.Rows.Count - 1
-            If grdContasEd.Rows(vlContador).Cells("csel").FormattedValue = True Then
+            If grdContasEd.Rows(vlContador).Cells("csel").FormattedValue = True AndAlso grdContasEd.Rows(vlContador).Cells("colSituacao").FormattedValue = "90" Then
                 Dim vlConta As New cContasRP.Conta
                 vlConta.Id = grdContasEd.Rows(vlContador).Cells("colIdEd").FormattedValue
                 ' With day and month both 01, this string parses to the same date under day-first
