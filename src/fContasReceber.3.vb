@@ -39,7 +39,7 @@ Partial Public Class fContasReceber
     '/////////////////////////////////////////////////////////////////////////////////////////////////////
     Private Sub fMe_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         If varServidorWebBool Then vlADOCom = vgADOComWeb Else vlADOCom = vgADOComLoc
-        If Not vlADOCom.OpenBD("") Then MsgBox("Problemas ao conectar servidor de dados.", MsgBoxStyle.Information, "Aviso") : Me.Close()
+        If Not vlADOCom.OpenBD("") Then MsgBox("Problemas ao conectar servidor de dados.", MsgBoxStyle.Information, "Aviso") : Me.Close() : Exit Sub
         ' Activated fires every time the form regains focus, so vLoad limits the layout,
         ' permission and combo setup to the first activation.
         If Not vLoad Then
