@@ -7,6 +7,11 @@ Imports Newtonsoft.Json
 Partial Public Class fContasReceber
     Inherits System.Windows.Forms.Form
 
+    ' Grid fonts are shared by every cell and created only once.
+    Private Shared ReadOnly vFonteNormal As Font = New Font("Segoe UI", 12)
+    Private Shared ReadOnly vFonteNegrito As Font = New Font("Segoe UI", 12, FontStyle.Bold)
+    Private Shared ReadOnly vFonteExcluida As Font = New Font("Segoe UI", 10, FontStyle.Strikeout Or FontStyle.Italic)
+
     ''' <summary>
     ''' Doubles backslashes and single quotes so the value stays inside a MySQL quoted literal.
     ''' Nothing becomes "".
@@ -123,10 +128,10 @@ Partial Public Class fContasReceber
         For Lin = 0 To grdContasEd.Rows.Count - 1
             ' Rows are bold when selected or marked to save. Deleted rows override this further
             ' down.
-            Dim vFont As Font = New Font("Segoe UI", 12)
+            Dim vFont As Font = vFonteNormal
 
             If grdContasEd.Rows(Lin).Cells("cSel").FormattedValue = True Then
-                vFont = New Font("Segoe UI", 12, FontStyle.Bold)
+                vFont = vFonteNegrito
                 If grdContasEd.Rows(Lin).Cells("colSituacao").FormattedValue = "00" Then
                     vCA = vCA + 1
                 Else
@@ -154,7 +159,7 @@ Partial Public Class fContasReceber
 
             ' Any row marked for saving enables btnAlterar.
             If grdContasEd.Rows(Lin).Cells("colSalvar").FormattedValue = True Then
-                vFont = New Font("Segoe UI", 12, FontStyle.Bold)
+                vFont = vFonteNegrito
                 vConfereCash = True
             End If
 
@@ -180,13 +185,13 @@ Partial Public Class fContasReceber
                 If grdContasEd.Rows(Lin).Cells("colSituacao").FormattedValue = "80" Then
                     For vLin2 = 0 To grdContasEd.Columns.Count - 1
                         grdContasEd.Rows(Lin).Cells(vLin2).Style.ForeColor = Color.Firebrick
-                        grdContasEd.Rows(Lin).Cells(vLin2).Style.Font = New Font("Segoe UI", 10, FontStyle.Strikeout Or FontStyle.Italic)
+                        grdContasEd.Rows(Lin).Cells(vLin2).Style.Font = vFonteExcluida
                     Next
                 Else
                     ' An overdue due date is highlighted from the first day after it, with no
                     ' grace period, unlike the fee calculation.
                     If DateDiff(DateInterval.Day, CDate(grdContasEd.Rows(Lin).Cells("colEdVencimento").FormattedValue), Date.Now) > 0 Then
-                        grdContasEd.Rows(Lin).Cells("colEdVencimento").Style.Font = New Font("Segoe UI", 12, FontStyle.Bold)
+                        grdContasEd.Rows(Lin).Cells("colEdVencimento").Style.Font = vFonteNegrito
                         grdContasEd.Rows(Lin).Cells("colEdVencimento").Style.ForeColor = Color.Firebrick
                     End If
                 End If
