@@ -37,14 +37,14 @@ Partial Public Class fContasReceber
             Exit Sub
         End If
 
-        ' The total uses only the original value column of the selected rows. Discounts and
+        ' The total uses only the original value column of the selected open rows. Discounts and
         ' increases are left out, so the confirmation shows the amount before adjustments.
         Dim varSel As Integer = 0, varValorLiquidar As Double = 0
 
         For i = 0 To grdContasEd.Rows.Count - 1
             ' FormattedValue is compared with True, and the "* 1" on the next line turns the cell
             ' text into a number.
-            If grdContasEd.Rows(i).Cells("csel").FormattedValue = True Then
+            If grdContasEd.Rows(i).Cells("csel").FormattedValue = True And grdContasEd.Rows(i).Cells("colSituacao").FormattedValue = "00" Then
                 varSel += 1
                 varValorLiquidar += grdContasEd.Rows(i).Cells("colEdValor").FormattedValue * 1
             End If
@@ -105,7 +105,7 @@ Partial Public Class fContasReceber
         Dim varIDMFP As String = ""
 
         For i = 0 To grdContasEd.Rows.Count - 1
-            If grdContasEd.Rows(i).Cells("csel").FormattedValue = True Then
+            If grdContasEd.Rows(i).Cells("csel").FormattedValue = True And grdContasEd.Rows(i).Cells("colSituacao").FormattedValue = "00" Then
 
                 Dim conConta As New cContasRP.Conta
                 conConta.Id = grdContasEd.Rows(i).Cells("colIdEd").FormattedValue
@@ -144,11 +144,15 @@ Partial Public Class fContasReceber
                     conMov.NumeroDocumento = grdContasEd.Rows(i).Cells("colEdDocumento").FormattedValue
                     conMov.Complemento = grdContasEd.Rows(i).Cells("colEdObservacao").FormattedValue
                     conMov.TipoES = "E"
-                    ' The cash entry is the original value minus any numeric discount. For
+                    ' The cash entry is the original value minus any numeric discount plus any
+                    ' numeric increase. For
                     ' example, 150.00 with a 10.00 discount posts 140.00.
                     conMov.Valor = grdContasEd.Rows(i).Cells("colEdValor").FormattedValue * 1
                     If IsNumeric(grdContasEd.Rows(i).Cells("colEdDesconto").FormattedValue) Then
                         conMov.Valor -= grdContasEd.Rows(i).Cells("colEdDesconto").FormattedValue * 1
+                    End If
+                    If IsNumeric(grdContasEd.Rows(i).Cells("colEdAcrescimo").FormattedValue) Then
+                        conMov.Valor += grdContasEd.Rows(i).Cells("colEdAcrescimo").FormattedValue * 1
                     End If
 
                     cCaixa.LancaCaixaDemontrativo(conMov, vlADOCom)
@@ -319,8 +323,8 @@ Partial Public Class fContasReceber
         grdContasEd.Rows(varRow).Cells("colEdCodVendedor").Value = varCNPJ
         grdContasEd.Rows(varRow).Cells("colEdVendedor").Value = ""
 
-        ' The lookup is skipped only when the value is non-empty but all blanks.
-        If Trim(varCNPJ) = "" And varCNPJ.Length > 0 Then
+        ' An empty or blank value clears the seller without a lookup.
+        If Trim(varCNPJ) = "" Then
             Exit Sub
         End If
 
@@ -352,7 +356,7 @@ Partial Public Class fContasReceber
         grdContasEd.Rows(varRow).Cells("colEdCodPC").Value = varCodigoPC
         grdContasEd.Rows(varRow).Cells("colEdPlanoContas").Value = ""
 
-        If Trim(varCodigoPC) = "" And varCodigoPC.Length > 0 Then
+        If Trim(varCodigoPC) = "" Then
             Exit Sub
         End If
 
@@ -381,7 +385,7 @@ Partial Public Class fContasReceber
         grdContasEd.Rows(varRow).Cells("colEdCodCC").Value = varCodigoPC
         grdContasEd.Rows(varRow).Cells("colEdCentroCusto").Value = ""
 
-        If Trim(varCodigoPC) = "" And varCodigoPC.Length > 0 Then
+        If Trim(varCodigoPC) = "" Then
             Exit Sub
         End If
 
