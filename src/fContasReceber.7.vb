@@ -92,7 +92,7 @@ Partial Public Class fContasReceber
         ' found they stay that way.
         Me.grdContasEd.Rows(vLinha).Cells("colFCodForma").Value = vFCobranca
         Me.grdContasEd.Rows(vLinha).Cells("colFCobranca").Value = ""
-        If Trim(vFCobranca) = "" And vFCobranca.Length > 0 Then Exit Sub
+        If Trim(vFCobranca) = "" Then Exit Sub
 
         'Procura codigo da forma de pagamento
         Dim vRow As DataRow = vlADOCom.FindRow("TipoCobranca", "Ativo = '1' and tipoRP like '%R%' and Codigo = '" & Replace(vFCobranca, "'", "''") & "'")
