@@ -27,6 +27,7 @@ Partial Public Class fContasReceber
     Private Sub grdContasEd_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles grdContasEd.CellDoubleClick
         ' The column index is coerced through a string to an Integer; only the column name decides
         ' which lookup opens.
+        If e.ColumnIndex < 0 Then Exit Sub
         Dim vlColIndex As Integer = e.ColumnIndex.ToString * 1
         Dim vlColuna = sender.Columns(vlColIndex)
         Dim vlName As String = vlColuna.Name
@@ -210,9 +211,9 @@ Partial Public Class fContasReceber
             Exit Sub
         End If
 
-        ' This loop acts on every checked row, reading the rows as they are shown in the grid.
+        ' This loop acts on every checked paid row, reading the rows as they are shown in the grid.
         For Ln As Integer = 0 To grdContasEd.Rows.Count - 1
-            If grdContasEd.Rows(Ln).Cells("csel").FormattedValue = True Then
+            If grdContasEd.Rows(Ln).Cells("csel").FormattedValue = True And grdContasEd.Rows(Ln).Cells("colSituacao").FormattedValue = "90" Then
                 Dim vlConta As New cContasRP.Conta
                 vlConta.Id = grdContasEd.Rows(Ln).Cells("colIdEd").FormattedValue
                 ' Situation "00" returns the account to open. The year-1500 date is the value
@@ -304,6 +305,7 @@ Partial Public Class fContasReceber
     End Sub
 
     Private Sub grdContasEd_SelectionChanged(sender As Object, e As EventArgs) Handles grdContasEd.SelectionChanged
+        If sender.CurrentRow Is Nothing Then Exit Sub
         Dim vlColName As String = "colReferencia"
         Dim vlRowIndex As Integer = sender.CurrentRow.Index
         Dim vlReferencia As String = sender.Rows(vlRowIndex).Cells(vlColName).FormattedValue
