@@ -242,6 +242,8 @@ Partial Public Class fDemonstrativoCaixa
     End Sub
 
     Private Sub btnDetalhar_Click(sender As Object, e As EventArgs) Handles btnDetalhar.Click
+        If IsNothing(grdPC.CurrentRow) Then Exit Sub
+
         txtCodigoPC.Text = grdPC.CurrentRow.Cells.Item("colPCCodigo").FormattedValue
         lblPlanoContas.Text = grdPC.CurrentRow.Cells.Item("colPCDescricao").FormattedValue
 
@@ -377,7 +379,6 @@ Partial Public Class fDemonstrativoCaixa
             Call fContasPagar.Procura_ClienteId()
             fContasPagar.chkCAbertas.Checked = False
             fContasPagar.chkCPagas.Checked = True
-            fContasPagar.lblCliente.Text = "123"
             Call fContasPagar.MostraContas(Nothing)
         End If
 
