@@ -94,6 +94,10 @@ Partial Public Class fEmissaoNFe
                 ' The stored subtotal is shown as saved and is not recomputed from price, quantity
                 ' and discount.
                 grdProdutos.Rows(varIndex).Cells("colbSubtotal").Value = cFormat.Moeda(vxLinha.Item("Subtotal").ToString, "", -1)
+                If IsNumeric(grdProdutos.Rows(varIndex).Cells("colbPercBaseICMS").FormattedValue) Then
+                    grdProdutos.Rows(varIndex).Cells("colbBaseICMS").Value = cFormat.Moeda(grdProdutos.Rows(varIndex).Cells("colbSubTotal").FormattedValue * (grdProdutos.Rows(varIndex).Cells("colbPercBaseICMS").FormattedValue / 100), "", -1)
+                End If
+                Call Calcula_ImpostoItem(varIndex, True)
 
                 varIndex += 1
             Next
@@ -148,6 +152,10 @@ Partial Public Class fEmissaoNFe
                 grdProdutos.Rows(varIndex).Cells("colbSubTotalOrig").Value = cFormat.Moeda(Vr100, "", -1)
                 grdProdutos.Rows(varIndex).Cells("colbDesconto").Value = cFormat.Moeda(vxLinha.Item("Desconto_Perc").ToString, "0,00", -1)
                 grdProdutos.Rows(varIndex).Cells("colbSubtotal").Value = cFormat.Moeda(vxLinha.Item("SubTotal").ToString, "", -1)
+                If IsNumeric(grdProdutos.Rows(varIndex).Cells("colbPercBaseICMS").FormattedValue) Then
+                    grdProdutos.Rows(varIndex).Cells("colbBaseICMS").Value = cFormat.Moeda(grdProdutos.Rows(varIndex).Cells("colbSubTotal").FormattedValue * (grdProdutos.Rows(varIndex).Cells("colbPercBaseICMS").FormattedValue / 100), "", -1)
+                End If
+                Call Calcula_ImpostoItem(varIndex, True)
 
                 varIndex += 1
             Next
@@ -199,7 +207,7 @@ Partial Public Class fEmissaoNFe
         ' Quantity is made editable regardless of its default flag.
         grdProdutos.Columns("colbQuantidade").ReadOnly = False
         btnFindProdutos.Enabled = True
-        btnExcluirProduto.Enabled = False
+        btnExcluirProduto.Enabled = True
     End Sub
     Private Sub Procura_TipoOPI(varCodigoOPI As String)
         ' Resets first so limits left by an earlier operation type do not carry over.
@@ -282,7 +290,7 @@ Partial Public Class fEmissaoNFe
         If grdProdutos.Rows(varRIndex).Cells("colbDescricao").FormattedValue <> "" Then
             Call mPNAlert.ShowAlert("Produto não encontrado", mPNAlert.PNAlertType.Warning, "Excluído : " & grdProdutos.Rows(varRIndex).Cells("colbDescricao").FormattedValue)
             grdProdutos.Rows.Remove(grdProdutos.Rows(varRIndex))
-            Call Calcula_SubTotalItem(varRIndex)
+            Call Calcula_Total()
         End If
     End Sub
     Private Sub Procura_Produto(varCodigo As String)
@@ -313,6 +321,11 @@ Partial Public Class fEmissaoNFe
 
         Dim vLinha As DataRow
         vLinha = vlADOCom.FindRow(vSQL)
+        ' A code that matches no product removes the product that was on the row.
+        If vlADOCom.vIDNew = True Then
+            RemoveProduto(vIndex)
+            Exit Sub
+        End If
 
         If IsNothing(grdProdutos.CurrentRow) And grdProdutos.Rows.Count = 1 Then
             grdProdutos.CurrentCell = grdProdutos.Rows(0).Cells("colbCodigoProduto")
