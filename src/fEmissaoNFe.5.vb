@@ -37,7 +37,7 @@ Partial Public Class fEmissaoNFe
         txtFrete.Text = cFormat.Moeda(varFrete)
         txtOutrasDespesas.Text = cFormat.Moeda(varOutrasDespesas)
         txtDescontoRS.Text = cFormat.Moeda(lblSubTotal.Text - lblTotalLiquido.Text)
-        txtDscntPrcnt.Text = cFormat.Moeda((txtDescontoRS.Text / lblSubTotal.Text) * 100)
+        txtDscntPrcnt.Text = cFormat.Moeda(If(lblSubTotal.Text * 1 = 0, 0.0, (txtDescontoRS.Text / lblSubTotal.Text) * 100))
         lblTotalLiquido.Text = cFormat.Moeda(varSubtotalL + varFrete + varOutrasDespesas)
         mForms.cGridview.PaintReadOnly(grdProdutos)
     End Sub
@@ -339,14 +339,14 @@ Partial Public Class fEmissaoNFe
                 End If
             End If
 
-            ' The screen is cleared only after printing succeeds, so a failed print keeps the data
-            ' for another try. Operation 003 also prints a credit voucher.
+            ' The DF-e is already saved, so the screen is cleared even when printing fails, as
+            ' issuing again would save it twice. Operation 003 also prints a credit voucher.
             If Imprime_NFe(vNFe) Then
                 If txtOpFiscal.Text = "003" Then
                     Imprime_ValeCredito(vNFe.NFeIDE.NumeroNFe)
                 End If
-                Limpa_Tela()
             End If
+            Limpa_Tela()
         Else
             MsgBox("Erro ao gravar DF-e." & vbCrLf & vNFe.vcMensagem, MsgBoxStyle.Information, "Aviso")
         End If
