@@ -47,8 +47,9 @@ Partial Public Class fEmissaoNFe
             vcDFe.PathLogoCliente = App_Path() & "\Relatorios\Logo-NFe.png"
         Else
             Try
-                Dim BitMap As New Bitmap(300, 174)
-                BitMap.Save(App_Path() & "\Relatorios\Logo-NFe.png")
+                Using BitMap As New Bitmap(300, 174)
+                    BitMap.Save(App_Path() & "\Relatorios\Logo-NFe.png")
+                End Using
             Catch ex As Exception
 
             End Try
@@ -170,7 +171,7 @@ Partial Public Class fEmissaoNFe
                     ' the key inside the message is requested and that note is printed instead.
                     Dim wkIn As Integer = InStr(varNFe.Conector.Retorno_Situacao_Mensagem, "[chNFe:") 'Duplicidade de .., Nota Fiscal No. , Serie .., com diferenca na Chave de Acesso [chNFe:NNNNNNNNNNNNNNNNNNNNNNNNNNNNNNNNNNNNNNNN] [nRec:NNNNNNNNNNNNNNN]
                     If wkIn > 0 Then
-                        Dim wkKey As String = Somente_Numero(Mid(varNFe.Conector.Retorno_Situacao_Mensagem, wkIn, 99))
+                        Dim wkKey As String = Somente_Numero(Mid(varNFe.Conector.Retorno_Situacao_Mensagem, wkIn + 7, 44))
                         varNFe.Conector.Solicita_DFe(wkKey)
                         ' The retrieved note is only printed and mailed when the request returns
                         ' 01.
