@@ -42,6 +42,11 @@ Partial Public Class fEmissaoNFe
                     RemoveHandler .KeyDown, AddressOf grdProdutos_KeyDown
                     AddHandler .KeyDown, AddressOf grdProdutos_KeyDown
                 End With
+            Case Else
+                With CType(e.Control, TextBox)
+                    RemoveHandler .KeyPress, AddressOf txtEventosKey_Keypress
+                    RemoveHandler .KeyDown, AddressOf grdProdutos_KeyDown
+                End With
         End Select
 
         Select Case sender.Columns(col).Name
@@ -267,13 +272,16 @@ Partial Public Class fEmissaoNFe
         End If
     End Sub
 
+    Private mFonteTeste As Font
+
     Private Sub txtObservacao_KeyUp2(sender As Object, e As EventArgs) Handles txtObservacao.KeyUp2
         ' The normal look is borrowed from txtCodigoCliente so the field goes back to the same
         ' font as the others once "TESTE" is removed.
         Dim objFont As Font = txtCodigoCliente.Font
         ' The check ignores case, so "teste" also triggers the large red warning.
         If txtObservacao.Text.ToUpper = "TESTE" Then
-            objFont = New Font("Segoe UI", 14, FontStyle.Bold)
+            If mFonteTeste Is Nothing Then mFonteTeste = New Font("Segoe UI", 14, FontStyle.Bold)
+            objFont = mFonteTeste
             txtObservacao.ForeColor = Color.Red
             txtObservacao.Font = objFont
         Else
