@@ -58,7 +58,7 @@ Partial Public Class fEmpresaCad
         Me.Top = My.Forms.fPrincipal.Top + My.Forms.fPrincipal.pnlTitulo.Height + ((My.Forms.fPrincipal.pnlBody.Height - Me.Height) / 3)
         Me.Left = My.Forms.fPrincipal.Left + My.Forms.fPrincipal.pnlMenuLFixo.Width + 20
         ' This keeps the right edge inside the main form with a 4-pixel margin.
-        If (Me.Left + Me.Width) > My.Forms.fPrincipal.Width Then Me.Left = My.Forms.fPrincipal.Width - Me.Width - 4
+        If (Me.Left + Me.Width) > (My.Forms.fPrincipal.Left + My.Forms.fPrincipal.Width) Then Me.Left = My.Forms.fPrincipal.Left + My.Forms.fPrincipal.Width - Me.Width - 4
         cForms.DrawBoderAddPnl(pnlBody, Color.Silver)
 
         Application.DoEvents()
