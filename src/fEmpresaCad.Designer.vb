@@ -992,7 +992,7 @@ Partial Class fEmpresaCad
         Me.txtSenhaCert.MaxLength = 32767
         Me.txtSenhaCert.MultiLineScroll = False
         Me.txtSenhaCert.Name = "txtSenhaCert"
-        Me.txtSenhaCert.Password = False
+        Me.txtSenhaCert.Password = True
         Me.txtSenhaCert.PN_BackColorText = System.Drawing.SystemColors.Window
         Me.txtSenhaCert.PN_BorderColorOn = System.Drawing.Color.MediumTurquoise
         Me.txtSenhaCert.PNFormato = SolviVo.PN_Text.TextFormato.PString
