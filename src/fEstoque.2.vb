@@ -48,6 +48,7 @@ Partial Public Class fEstoque
         If vlADOCom.OpenBD("") = False Then
             MsgBox("Problemas ao conectar servidor de dados.", MsgBoxStyle.Information, "Aviso")
             Me.Close()
+            Exit Sub
         End If
 
         ' The one-time setup runs only on the first activation, because vLoad becomes True at its
@@ -187,7 +188,7 @@ Partial Public Class fEstoque
         vlADOCom.Comando_SQL("Update produtos set Grupo = '' where Grupo is null", False)
         vlADOCom.Comando_SQL("Update produtos set UCusto_NotaFiscalGeral = '0' where UCusto_NotaFiscalGeral is null", False)
         vlADOCom.Comando_SQL("Update produtos set MCusto_NotaFiscalGeral = '0' where MCusto_NotaFiscalGeral is null", False)
-        vgADOComLoc.Comando_SQL("Update produtos set EstQuantidade_000001 = '0' Where EstQuantidade_000001 is null ", False)
+        vlADOCom.Comando_SQL("Update produtos set EstQuantidade_000001 = '0' Where EstQuantidade_000001 is null ", False)
 
         tabAbas.SelectedTab = TabPage1
         tabEstoque.SelectedTab = TabPage7
