@@ -135,6 +135,7 @@ RepetirAte2:
                 txtMySql.Text = CDbl(txtMySql.Text) * 1 + 1
                 If Not varCodigoBarras.Contains("||") Then
                     ProdutoIncluir(varRowImp, Digito6(txtMySql.Text), varCodigoBarras.replace("|", ""), varRowImp("CodigoProduto").ToString)
+                    txtMySql.Text = CDbl(txtMySql.Text) * 1 + 1
                     GoTo FimRepetiAte2
                 End If
                 GoTo RepetirAte2
@@ -456,7 +457,9 @@ FimRepetiAte2:
             rowNew("CCentroCusto") = tbl.Rows(i).Item("CentroCusto")
             rowNew("Observacao") = tbl.Rows(i).Item("Observacao")
 
-            vlADOCom.UpdateRow(Nothing)
+            If Not vlADOCom.UpdateRow(Nothing) Then
+                AddLogArqTXT(" **ERRO** Importando contas pagar... " & vlADOCom.vMessage, "")
+            End If
 
 
         Next
