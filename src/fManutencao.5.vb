@@ -152,8 +152,8 @@ Partial Public Class fManutencao
                         DataM = TRet.Rows(0).Item("DataEntrada").ToString
                     End If
                 End If
-                ' The result is never later than DataC.
-                If DataM > DataC Then DataM = DataC
+                ' Once DataC holds a date, the result is never later than it.
+                If DataC <> Date.MinValue AndAlso DataM > DataC Then DataM = DataC
                 ' An activity date was found, so the earlier of KeyDate and that date is written.
                 If DataM < Date.Now Then
                     If DT.Rows(n).Item("KeyDate").ToString < DataM Then
@@ -166,7 +166,7 @@ Partial Public Class fManutencao
                 Else
 
                     ' With no activity found, the earlier of KeyDate and DataC is written.
-                    If DT.Rows(n).Item("KeyDate").ToString < DataC Then
+                    If DataC = Date.MinValue OrElse DT.Rows(n).Item("KeyDate").ToString < DataC Then
                         vlADOCom.Comando_SQL("Update Clientes set DataCadastro = '" & DataHoraMySQL(DT.Rows(n).Item("KeyDate").ToString) & "' Where Codigo = '" & Cod & "'")
                         DataC = DT.Rows(n).Item("KeyDate").ToString
                     Else
