@@ -40,7 +40,7 @@ Partial Public Class fOperacoesInt
         Me.Top = fPrincipal.Top + fPrincipal.pnlTitulo.Height + (fPrincipal.pnlBody.Height - Me.Height) / 3
         Me.Left = fPrincipal.Left + fPrincipal.pnlMenuLFixo.Width + 20
         ' Keeps the right edge inside the main form, with a 4 pixel margin.
-        If Me.Left + Me.Width > fPrincipal.Width Then Me.Left = fPrincipal.Width - Me.Width - 4
+        If Me.Left + Me.Width > fPrincipal.Left + fPrincipal.Width Then Me.Left = fPrincipal.Left + fPrincipal.Width - Me.Width - 4
 
         ' The connection is chosen in Load because Activated uses vlADOCom right after.
         If varServidorWebBool Then
@@ -56,6 +56,7 @@ Partial Public Class fOperacoesInt
         If Not vlADOCom.OpenBD("") Then
             MsgBox("Problemas ao conectar servidor de dados.", MsgBoxStyle.Information, "Aviso")
             Me.Close()
+            Exit Sub
         End If
 
         ' vLoad makes the setup below run only once per form instance.
