@@ -14,7 +14,7 @@ Partial Public Class fOperacoesInt
                 Dim varCodigoNovaLinha As String = varValorNovaLinha
                 Me.BeginInvoke(Sub() Procura_Produto(varCodigoNovaLinha, vRIndex))
             Else
-                Call Procura_Produto(grdProdutos.Rows(vRIndex).Cells("colbCodigoProduto").FormattedValue, -1)
+                Call Procura_Produto(grdProdutos.Rows(vRIndex).Cells("colbCodigoProduto").FormattedValue, vRIndex)
             End If
         End If
 
@@ -57,6 +57,7 @@ Partial Public Class fOperacoesInt
         If pGeral.lblCodigo.Text <> "" Then
             Dim vLinha As Integer = grdProdutos.CurrentRow.Index
             grdProdutos.Rows(vLinha).Cells("colbVendedor").Value = pGeral.lblDescricao.Text
+            grdProdutos.Rows(vLinha).Cells("colbCodVendedor").Value = pGeral.lblCodigo.Text
         End If
 
         pGeral.Dispose()
@@ -340,7 +341,7 @@ stBusca:
                 If IsDate(DrProd("DataEntradaPromocao").ToString()) Then
                     If CDate(DrProd("DataEntradaPromocao").ToString()) <= Date.Now Then
                         If IsDate(DrProd("DataFimPromocao").ToString()) Then
-                            If CDate(DrProd("DataFimPromocao").ToString()) >= Date.Now.AddDays(1) Then
+                            If CDate(DrProd("DataFimPromocao").ToString()) >= Date.Today Then
                                 grdProdutos.Rows(vRow).Cells("colbValorUnitario").Value = cFormat.Moeda(DrProd("PrecoPromocao").ToString(), "", -1)
                                 grdProdutos.Rows(vRow).Cells("colbDescricao").Value = "(P) - " & DrProd("Descricao").ToString()
                                 grdProdutos.Rows(vRow).Cells("colbDescricao").Style.ForeColor = Color.Green
@@ -383,7 +384,7 @@ stBusca:
 
         Dim vCST_ST As String = "C010,C060,C0500,C0201,C0202,"
 
-        If InStr(vCST_ST, "C" & grdProdutos.Rows(vRow).Cells("colbCST").FormattedValue) Then
+        If InStr(vCST_ST, "C" & grdProdutos.Rows(vRow).Cells("colbCST").FormattedValue & ",") Then
             grdProdutos.Rows(vRow).Cells("colbCFOP").Value = "5405"
             grdProdutos.Rows(vRow).Cells("colbAliquotaICMSST").Value = DrProd("PercICMSST").ToString
             grdProdutos.Rows(vRow).Cells("colbMVA").Value = DrProd("MVA").ToString
