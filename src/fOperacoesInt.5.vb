@@ -5,8 +5,8 @@ Partial Public Class fOperacoesInt
         Dim vlCodigo As String
 
         Dim varIndex As Integer = grdProdutos.CurrentRow.Index
-        ' Only a positive index overrides the current row, so passing 0 also uses the current row.
-        If varRowPesq > 0 Then varIndex = varRowPesq
+        ' Any index of zero or more overrides the current row; the default -1 uses the current row.
+        If varRowPesq >= 0 Then varIndex = varRowPesq
         vlCodigo = cFormat.Digito3(grdProdutos.Rows(varIndex).Cells("colbTecnico").FormattedValue)
         grdProdutos.Rows(varIndex).Cells("colbCodTecnico").Value = vlCodigo
         ' The name is cleared first, so a failed lookup leaves it empty while the code cell keeps
@@ -79,7 +79,7 @@ Partial Public Class fOperacoesInt
 
     Private Sub Pinta_grdProdutos()
 
-        Dim vlFont As Font = New Font("Segoe UI", 12, FontStyle.Bold)
+        Static vlFont As Font = New Font("Segoe UI", 12, FontStyle.Bold)
 
         For i = 0 To grdProdutos.Rows.Count - 1
             If cFormat.Left(grdProdutos.Rows(i).Cells("colbDescricao").FormattedValue, 5) = "(P) -" Then
