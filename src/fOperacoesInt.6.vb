@@ -170,6 +170,7 @@ Partial Public Class fOperacoesInt
                 rwADOOp1.Item("ItemAdicional") = "0"
             End If
 
+            Dim varRetornoMov As Double = 0
             'Se foi passado um valor para o retorno (independentemente se Positivo ou Negativo), salva registro retorno
             If IsNumeric(grdProdutos.Rows(linha).Cells("colbRetorno").FormattedValue) = True Then
                 rwADOOp1.Item("Retorno") = (grdProdutos.Rows(linha).Cells("colbRetorno").FormattedValue * 1)
@@ -183,19 +184,21 @@ Partial Public Class fOperacoesInt
                 ' not count it twice. Example: Retorno 5 with RetornoGravado 3 enters 2 units. A
                 ' lower Retorno gives a negative amount, which takes stock back out.
                 Dim varRetorno As Double = ((grdProdutos.Rows(linha).Cells("colbRetorno").FormattedValue * 1) - (grdProdutos.Rows(linha).Cells("colbRetornoGravado").FormattedValue * 1))
-                If varRetorno <> 0 Then
-                    Dim idOpRet As Integer = vlADOCom.GetRowID()
-                    ' The return movement goes through a separate cBancoDados, keeping it off
-                    ' vlADOCom while that object's item row is still unsaved.
-                    Dim ADOCom2 = New cBancoDados(vlADOCom)
-                    cBDEstoque.Produtos_MovEstoque(ADOCom2, "VDI-" & idOpRet, Date.Now, "000001", rwADOOp1.Item("CodigoProduto"), varRetorno,
-                                                   "E", "Retorno", LblOperacao.Text & " " & txtObservacao.Text, 0)
-                End If
+                varRetornoMov = varRetorno
             End If
 
             vlADOCom.UpdateRow(Nothing)
             Dim idOpI As Integer
             idOpI = vlADOCom.GetRowID()
+
+            If varRetornoMov <> 0 Then
+                Dim idOpRet As Integer = idOpI
+                ' The return movement goes through a separate cBancoDados, keeping it apart
+                ' from vlADOCom.
+                Dim ADOCom2 = New cBancoDados(vlADOCom)
+                cBDEstoque.Produtos_MovEstoque(ADOCom2, "VDI-" & idOpRet, Date.Now, "000001", rwADOOp1.Item("CodigoProduto"), varRetornoMov,
+                                               "E", "Retorno", LblOperacao.Text & " " & txtObservacao.Text, 0)
+            End If
 
             ' A sale (VND) moves stock out on its single save, since saving again over a VND is
             ' refused above. A reservation (VDR) moves stock only on its first save, while
