@@ -16,7 +16,7 @@ Partial Public Class fPagamentos
     ''' </summary>
     Public Sub Grava_PagamentosMFP(varIdR As String)
 
-        If Not IsDate(lblDataPgto.Text) Then lblDataPgto.Text = Date.Now
+        If Not IsDate(lblDataPgto.Text) Then lblDataPgto.Text = Date.Now.ToShortDateString
 
         vlADOCom = vgADOComLoc
 
@@ -117,7 +117,7 @@ Partial Public Class fPagamentos
     ''' another till. Always returns True.
     ''' </summary>
     Private Function Grava_Dinheiro(varIdR As String, varValor As String) As Boolean
-        If Not IsDate(lblDataPgto.Text) Then lblDataPgto.Text = Date.Now
+        If Not IsDate(lblDataPgto.Text) Then lblDataPgto.Text = Date.Now.ToShortDateString
 
         Dim MoviCaixa As New cCaixa.Movimento
 
