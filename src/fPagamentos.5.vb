@@ -136,6 +136,8 @@ Partial Public Class fPagamentos
         grdPgtos.Rows(vRow).Cells("pDescricao").Value = "Depósito"
         If grdPgtos.Rows(vRow).Cells("pValor").FormattedValue = "" Then
             grdPgtos.Rows(vRow).Cells("pValor").Value = cFormat.Moeda(txtDepBcoRecebido.Text)
+        Else
+            grdPgtos.Rows(vRow).Cells("pValor").Value = cFormat.Moeda(CDbl(grdPgtos.Rows(vRow).Cells("pValor").FormattedValue) + CDbl(txtDepBcoRecebido.Text))
         End If
 
         txtDepBcoRecebido.Text = ""
