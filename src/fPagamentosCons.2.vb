@@ -51,7 +51,7 @@ Partial Public Class fPagamentosCons
         Top = fPrincipal.Top + fPrincipal.pnlTitulo.Height + (fPrincipal.pnlBody.Height - Height) / 3
         Left = fPrincipal.Left + fPrincipal.pnlMenuLFixo.Width + 20
         ' Keeps the right edge 4 pixels inside the main window.
-        If Left + Width > fPrincipal.Width Then Left = fPrincipal.Width - Width - 4
+        If Left + Width > fPrincipal.Left + fPrincipal.Width Then Left = fPrincipal.Left + fPrincipal.Width - Width - 4
 
         'BD
         If varServidorWebBool Then
@@ -68,6 +68,7 @@ Partial Public Class fPagamentosCons
         If vlADOCom.OpenBD("") = False Then
             MsgBox("Problemas ao conectar servidor de dados.", vbInformation, "Aviso")
             Close()
+            Exit Sub
         End If
 
         If Not vLoad Then
@@ -361,7 +362,7 @@ Partial Public Class fPagamentosCons
             wrWhere &= "And (Complemento like '%" & SqlTexto(txtFComplemento.Text) & "%' Or DocumentoOrigem like '%" & SqlTexto(txtFComplemento.Text) & "%') "
         End If
 
-        If lblCaixa.Text <> "" Then
+        If txtCaixa.Text <> "" Then
             wrWhere &= "And Caixa = '" & SqlTexto(txtCaixa.Text) & "' "
         End If
 
@@ -397,6 +398,7 @@ Partial Public Class fPagamentosCons
         Pinta_GrdCaixaDet()
 
     End Sub
+    Private Shared ReadOnly vlFonteDestaque As New Font("Segoe UI", 12, FontStyle.Bold)
     Private Sub Pinta_GrdCaixaDet()
 
         lblTotalDet.Text = "0"
@@ -409,11 +411,11 @@ Partial Public Class fPagamentosCons
             lblTotalDet.Text = lblTotalDet.Text * 1 + (row.Cells("dValor").FormattedValue * 1)
 
             If row.Cells("dOrigemPagamento").FormattedValue = "Abertura" Then
-                row.Cells("dOrigemPagamento").Style.Font = New Font("Segoe UI", 12, FontStyle.Bold)
+                row.Cells("dOrigemPagamento").Style.Font = vlFonteDestaque
                 row.Cells("dOrigemPagamento").Style.ForeColor = Color.FromArgb(155, 213, 166) 'Green
             End If
             If row.Cells("dOrigemPagamento").FormattedValue = "Encerramento" Then
-                row.Cells("dOrigemPagamento").Style.Font = New Font("Segoe UI", 12, FontStyle.Bold)
+                row.Cells("dOrigemPagamento").Style.Font = vlFonteDestaque
                 row.Cells("dOrigemPagamento").Style.ForeColor = Color.FromArgb(222, 169, 169) 'Red
             End If
             If row.Cells("dOrigemPagamento").FormattedValue = "Venda" Then
