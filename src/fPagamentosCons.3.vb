@@ -118,7 +118,7 @@ Partial Public Class fPagamentosCons
         ' Stop at the highest sequence already recorded, so the counter never goes past the newest
         ' session. When the field was not numeric, it was just set to that maximum, so the first
         ' click only fills it in.
-        If (txtSequencia.Text * 1) = varMaxSequencia Then Exit Sub
+        If (txtSequencia.Text * 1) >= varMaxSequencia Then Exit Sub
         ' The text is converted to a number and incremented, then written back as text.
         txtSequencia.Text = txtSequencia.Text + 1
     End Sub
