@@ -29,7 +29,7 @@ Public Class fPlanoContas
         Me.Top = fPrincipal.Top + fPrincipal.pnlTitulo.Height + ((fPrincipal.pnlBody.Height - Me.Height) / 3)
         Me.Left = fPrincipal.Left + fPrincipal.pnlMenuLFixo.Width + 20
         ' Keeps the right edge inside the main window, 4 px in.
-        If (Me.Left + Me.Width) > fPrincipal.Width Then Me.Left = fPrincipal.Width - Me.Width - 4
+        If (Me.Left + Me.Width) > fPrincipal.Left + fPrincipal.Width Then Me.Left = fPrincipal.Left + fPrincipal.Width - Me.Width - 4
 
         If varServidorWebBool Then vlADOCom = vgADOComWeb Else vlADOCom = vgADOComLoc
     End Sub
@@ -102,6 +102,7 @@ Public Class fPlanoContas
         Dim vlBusca As DataRow
 
         txtDescricao.Text = ""
+        lblFixo.Text = ""
         ' Re-enabled on every lookup so that a fixed account looked up earlier does not leave
         ' Salvar disabled.
         btnGravar.Enabled = True
@@ -179,6 +180,7 @@ Public Class fPlanoContas
 
     Private Sub btnExcluir_Click(sender As Object, e As EventArgs) Handles btnExcluir.Click
         Dim vlResp As MsgBoxResult
+        If txtCodigo.Text = "" Then Exit Sub
         vlResp = MsgBox("Confirma excluir esta contas e subcontas : " & vbCrLf & txtDescricao.Text & " ?", MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2, "Confirmação")
         If vlResp = MsgBoxResult.No Then Exit Sub
         ' The log always goes through the local connection (vgADOComLoc), even when vlADOCom is
