@@ -7,6 +7,11 @@ Public Class fPlanoContasCons
   Public vCampoLike As String
   Public vWhere As String
 
+  Private vFonteNormal As New Font("Segoe UI", 10)
+  Private vFonteNivel1 As New Font("Segoe UI", 12, FontStyle.Bold)
+  Private vFonteNivel2 As New Font("Segoe UI", 11)
+  Private vFonteNivel2Pai As New Font("Segoe UI", 10, FontStyle.Bold)
+
   Private Sub lblTitulo_MouseMove(sender As Object, e As MouseEventArgs) Handles lblTitulo.MouseMove
     Static x As Single
     Static y As Single
@@ -46,11 +51,11 @@ Public Class fPlanoContasCons
     vlADOCom.OpenBD("")
 
     If vLoad = False Then
-      Me.Left = (fPrincipal.Width - Me.Width) - 20
+      Me.Left = fPrincipal.Left + (fPrincipal.Width - Me.Width) - 20
       PLoad()
       vLoad = True
       Me.Top = fPrincipal.Top + fPrincipal.pnlTitulo.Height + ((fPrincipal.pnlBody.Height - Me.Height) / 4)
-      Me.Left = (fPrincipal.Width - Me.Width) - 20
+      Me.Left = fPrincipal.Left + (fPrincipal.Width - Me.Width) - 20
       Application.DoEvents()
       cForms.DrawBoderAddPnl(Me.pnlBody, Color.Silver)
 
@@ -64,7 +69,7 @@ Public Class fPlanoContasCons
 
   Private Sub PLoad()
 
-    grdAddColumn("Codigo", "Código", 120, HorizontalAlignment.Center, False)
+    grdAddColumn("Codigo", "Código", 120, HorizontalAlignment.Center, "", False)
     grdAddColumn("Descricao", "Descrição", 380, HorizontalAlignment.Left)
     grdAddColumn("TipoES", "E/S", 25, HorizontalAlignment.Center, "", False)
 
@@ -161,7 +166,7 @@ Public Class fPlanoContasCons
     For i As Integer = 0 To Me.grdPesquisa.Rows.Count - 1 Step 1
 
       Dim vCor As Color = Color.Black
-      Dim vFonte As New Font("Segoe UI", 10)
+      Dim vFonte As Font = vFonteNormal
 
       If Me.grdPesquisa.Rows(i).Cells("TipoES").FormattedValue = "E" Then
         vCor = Color.DarkGreen
@@ -174,20 +179,17 @@ Public Class fPlanoContasCons
       End If
 
       If Me.grdPesquisa.Rows(i).Cells("Codigo").FormattedValue.ToString.Length = 3 Then
-        vFonte = New Font("Segoe UI", 12, FontStyle.Bold)
+        vFonte = vFonteNivel1
       End If
       If Me.grdPesquisa.Rows(i).Cells("Codigo").FormattedValue.ToString.Length = 6 Then
-        vFonte = New Font("Segoe UI", 11)
+        vFonte = vFonteNivel2
         Try
           If Me.grdPesquisa.Rows(i + 1).Cells("Codigo").FormattedValue.ToString.Length > 6 Then
-            vFonte = New Font("Segoe UI", 10, FontStyle.Bold)
+            vFonte = vFonteNivel2Pai
           End If
         Catch ex As Exception
         End Try
       End If
-      Dim vNivelQtd As Integer = (Me.grdPesquisa.Rows(i).Cells("Codigo").FormattedValue.ToString.Length / 3) - 1
-      Dim result As String = String.Join("", Enumerable.Repeat("-> ", vNivelQtd))
-      Me.grdPesquisa.Rows(i).Cells("Descricao").Value = result & Me.grdPesquisa.Rows(i).Cells("Descricao").FormattedValue
 
 
       For i_0 As Integer = 0 To Me.grdPesquisa.Columns.Count - 1 Step 1
@@ -198,11 +200,21 @@ Public Class fPlanoContasCons
 
   End Sub
 
+  Private Sub grdPesquisa_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles grdPesquisa.CellFormatting
+    If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Exit Sub
+    If Me.grdPesquisa.Columns(e.ColumnIndex).Name <> "Descricao" Then Exit Sub
+    Dim vNivelQtd As Integer = (Me.grdPesquisa.Rows(e.RowIndex).Cells("Codigo").FormattedValue.ToString.Length / 3) - 1
+    If vNivelQtd < 0 Then vNivelQtd = 0
+    Dim result As String = String.Join("", Enumerable.Repeat("-> ", vNivelQtd))
+    e.Value = result & If(IsNothing(e.Value), "", e.Value.ToString)
+    e.FormattingApplied = True
+  End Sub
+
 
   Private Sub grdPesquisa_SelectionChanged(sender As Object, e As EventArgs) Handles grdPesquisa.SelectionChanged
     On Error Resume Next
     Me.lblCodigo.Text = Me.grdPesquisa.Rows(Me.grdPesquisa.CurrentRow.Index).Cells(0).FormattedValue.ToString
-    Me.lblDescricao.Text = Me.grdPesquisa.Rows(Me.grdPesquisa.CurrentRow.Index).Cells(vCampoLike).FormattedValue.ToString
+    Me.lblDescricao.Text = Me.grdPesquisa.Rows(Me.grdPesquisa.CurrentRow.Index).Cells(vCampoLike).Value.ToString
 
   End Sub
 
