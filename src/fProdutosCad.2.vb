@@ -53,6 +53,7 @@ Partial Public Class fProdutosCad
         If vlADOCom.OpenBD("") = False Then
             MsgBox("Problemas ao conectar servidor de dados.", MsgBoxStyle.Information, "Aviso")
             Me.Close()
+            Exit Sub
         End If
         ' vLoad limits positioning, permissions and list loading to the first activation.
         If vLoad = False Then
@@ -82,6 +83,7 @@ Partial Public Class fProdutosCad
             If Usuario_Acesso(vgEmpresaDados.CNPJ, lblTitulo.Text, "ProdCad.Acessar", vgUsuario, vlADOCom) = False Then
                 mPNAlert.ShowAlert("Usuário sem acesso.", mPNAlert.PNAlertType.Warning, "")
                 Me.Close()
+                Exit Sub
             End If
 
 
