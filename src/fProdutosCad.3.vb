@@ -86,6 +86,7 @@ Partial Public Class fProdutosCad
     End Sub
     Private Sub Limpa_Tela()
         cForms.Clear(Me)
+        varPrecoAnterior = 0
 
         Me.chkAtivo.Checked = True
         Me.chkCodBarras.Checked = False
@@ -261,7 +262,7 @@ Partial Public Class fProdutosCad
                 ' The column name is built from the store code, e.g. Codigo "3" gives
                 ' "EstQuantidade_000003". A missing column or a non-numeric value is ignored, and
                 ' that row keeps no quantity.
-                Me.grdEstoque.Rows(varIndex).Cells("colQuantidade").Value = varRowProd("EstQuantidade_00000" & CStr(varTable.Rows(varLoop)("Codigo").ToString * 1)).ToString
+                Me.grdEstoque.Rows(varIndex).Cells("colQuantidade").Value = varRowProd("EstQuantidade_" & Format(varTable.Rows(varLoop)("Codigo").ToString * 1, "000000")).ToString
                 ' Silver means zero, dark green means positive, red means negative.
                 Me.grdEstoque.Rows(varIndex).Cells("colQuantidade").Style.ForeColor = Color.Silver
                 If (Me.grdEstoque.Rows(varIndex).Cells("colQuantidade").FormattedValue * 1) > 0 Then
@@ -287,7 +288,7 @@ Partial Public Class fProdutosCad
         varRow = vlADOCom.FindRow("produtos", "CodigoBarras = '" & MySqlHelper.EscapeString(txtCodigoBarras.Text) & "'")
         If vlADOCom.vIDNew Then Exit Sub
         ' Skips reloading the product already on screen, which would throw away unsaved edits.
-        If lblID.Text = varRow("Id").ToString Then
+        If lblID.Text = varRow("CodigoProduto").ToString Then
             Exit Sub
         End If
         lblID.Text = varRow("Id")
@@ -310,7 +311,7 @@ Partial Public Class fProdutosCad
 
         varRow = vlADOCom.FindRow("produtos", "UReferencia = '" & MySqlHelper.EscapeString(txtReferencia.Text) & "'")
         If vlADOCom.vIDNew Then Exit Sub
-        If lblID.Text = varRow("Id").ToString Then
+        If lblID.Text = varRow("CodigoProduto").ToString Then
             Exit Sub
         End If
         lblID.Text = varRow("Id")
