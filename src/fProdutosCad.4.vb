@@ -63,7 +63,7 @@ Partial Public Class fProdutosCad
         pGeral.Dispose()
         fPrincipal.Select()
         Me.Select()
-        txtETLocalOrig.SetFocus()
+        txtETLocalDest.SetFocus()
     End Sub
     Private Sub Procura_PlanoContasB()
         txtEBPlanoContas.Text = cFormat.SubGrupo(txtEBPlanoContas.Text)
@@ -224,7 +224,7 @@ Partial Public Class fProdutosCad
         Dim vDT As DataTable = vlADOCom.FillTable("Select EstQuantidade_" + SqlCampo(txtETLocalOrig.Text) + " From produtos Where CodigoProduto = '" + SqlTexto(txtCodigoProduto.Text) + "'")
         If IsNothing(vDT) = False Then
             If vDT.Rows.Count > 0 Then
-                lblETEstoqOrig.Text = vDT.Rows(0)(0)
+                lblETEstoqOrig.Text = vDT.Rows(0)(0).ToString
             End If
         End If
     End Sub
@@ -232,7 +232,7 @@ Partial Public Class fProdutosCad
         Dim vDT As DataTable = vlADOCom.FillTable("Select EstQuantidade_" + SqlCampo(txtETLocalDest.Text) + " From produtos Where CodigoProduto = '" + SqlTexto(txtCodigoProduto.Text) + "'")
         If IsNothing(vDT) = False Then
             If vDT.Rows.Count > 0 Then
-                lblETEstoqDest.Text = vDT.Rows(0)(0)
+                lblETEstoqDest.Text = vDT.Rows(0)(0).ToString
             End If
         End If
     End Sub
@@ -242,8 +242,8 @@ Partial Public Class fProdutosCad
         Dim vDT As DataTable = vlADOCom.FillTable("Select EstQuantidade_" + SqlCampo(txtEBLocal.Text) + ", UCusto_NotaFiscalGeral From produtos Where CodigoProduto = '" + SqlTexto(txtCodigoProduto.Text) + "'")
         If IsNothing(vDT) = False Then
             If vDT.Rows.Count > 0 Then
-                lblEBEstoqueA.Text = vDT.Rows(0)(0)
-                lblEBCusto.Text = cFormat.Moeda(vDT.Rows(0)(1))
+                lblEBEstoqueA.Text = vDT.Rows(0)(0).ToString
+                lblEBCusto.Text = cFormat.Moeda(vDT.Rows(0)(1), "0,00")
             End If
         End If
     End Sub
@@ -355,12 +355,14 @@ Partial Public Class fProdutosCad
         txtCusto.Text = cFormat.Moeda(txtCusto.Text)
         If txtCusto.Text <> lblCustoUlt.Text Then
             'ATUALIZA CUSTO CADASTRAL
-            Dim vRow As DataRow = vlADOCom.FindRow("produtos", "CodigoProduto = '" + SqlTexto(lblID.Text) + "'")
+            Dim vRow As DataRow = vlADOCom.FindRow("produtos", "CodigoProduto = '" + SqlTexto(txtCodigoProduto.Text) + "'")
+            If vlADOCom.vIDNew = False And IsNothing(vRow) = False Then
             vRow("UCusto_NotaFiscalGeral") = txtCusto.Text
             vlADOCom.UpdateRow()
             ' The log records both old and new cost, so the change can be traced per product ID.
             cUsuario.Grava_Log_Acessos(vgUsuario, vgEmpresaDados.CNPJ, lblTitulo.Text, "Produtos.Custo.Alterar",
                                                lblID.Text, "Alterado de : " + lblCustoUlt.Text + " para : " + txtCusto.Text, vgADOComLoc2)
+            End If
         End If
         Call Limpa_Tela()
         ShowAlert("Correção feita com Sucesso.", PNAlertType.Success)
@@ -415,7 +417,7 @@ Partial Public Class fProdutosCad
             ShowAlert("Selecione um Local.", PNAlertType.Warning)
             Return False
         End If
-        If txtEBQuantidade.Text = "" Then
+        If Not IsNumeric(txtEBQuantidade.Text) Then
             ShowAlert("Digite uma quantidade.", PNAlertType.Warning)
             Return False
         End If
