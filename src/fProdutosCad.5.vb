@@ -68,6 +68,7 @@ Partial Public Class fProdutosCad
         ' Both files are rewritten from scratch on every run.
         vlStream = New StreamWriter(vlArquivo)
         vlStreamS = New StreamWriter(vlArquivoSetor)
+        Try
         For I As Integer = 0 To vlTable.Rows.Count - 1
             Dim vlCodProduto As String = vlTable.Rows(I)("CodigoProduto")
             Dim vlCodBarras As String = vlTable.Rows(I)("CodigoBarras")
@@ -126,8 +127,10 @@ Partial Public Class fProdutosCad
                 vlStreamS.Write(vlString & vbCrLf)
             End If
         Next
+        Finally
         vlStream.Close()
         vlStreamS.Close()
+        End Try
 
         lblStatusBalancas.Text = "Arquivos gerados em -> " & vlDestino
         mPNAlert.ShowAlert("Arquivos gerados", PNAlertType.Success, "")
