@@ -72,8 +72,8 @@ Public Class fProdutosEtiquetas
         Me.Top = fPrincipal.Top + fPrincipal.pnlTitulo.Height + ((fPrincipal.pnlBody.Height - Me.Height) / 3)
         Me.Left = fPrincipal.Left + fPrincipal.pnlMenuLFixo.Width + 20
         ' Keeps the right edge 4 px inside the main form.
-        If Me.Left + Me.Width > fPrincipal.Width Then
-            Me.Left = fPrincipal.Width - Me.Width - 4
+        If Me.Left + Me.Width > fPrincipal.Left + fPrincipal.Width Then
+            Me.Left = fPrincipal.Left + fPrincipal.Width - Me.Width - 4
         End If
 
         '-> Define qual servidor de banco de dados será usado
@@ -90,6 +90,7 @@ Public Class fProdutosEtiquetas
         If Not vlADOCom.OpenBD("") Then
             MsgBox("Problemas ao conectar servidor de dados.", MsgBoxStyle.Information, "Aviso")
             Me.Close()
+            Exit Sub
         End If
         ' Setup runs only on the first activation.
         If Not vLoad Then
@@ -362,7 +363,7 @@ Registra_Produto:
         Dim vContImpresso As Integer = 1
         Dim vQtd As Long = 0
         Dim varPDF1 As cPDF = New cPDF()
-        Dim varImprimiu3P As Boolean = True
+        Dim varImprimiu3P As Boolean = False
         For vCont As Integer = 0 To grdProdutos.Rows.Count - 1
             '-> Verifica se possui código na linha
             If grdProdutos.Rows(vCont).Cells("colbDescricao").FormattedValue <> "" Then
@@ -454,7 +455,7 @@ Registra_Produto:
             End If
 
             '-> Se estiver visualizar marcado, somente uma página
-            If chkVisualizar.Checked And vContImpresso = varColunas Then
+            If chkVisualizar.Checked And (vContImpresso = varColunas Or vContImpresso = 0) Then
                 Exit For
             End If
         Next
@@ -462,7 +463,7 @@ Registra_Produto:
         '-> Pede para visualizar a impressão ou saída de impressão
         varPDF1.HTMLMascara = Funcoes.App_Path() & "\Relatorios\Produtos\PDF3P-Etiquetas.html"
         If chkVisualizar.Checked Then
-            If vContImpresso = varColunas Then
+            If vContImpresso > 1 Then
                 varPDF1.Imprime_HTML("")
                 varPDF1.PDFOpen(varPDF1.HTMLMascara, True)
             End If
@@ -489,7 +490,7 @@ Registra_Produto:
 
     Private Sub grdProdutos_KeyDown(sender As Object, e As KeyEventArgs) Handles grdProdutos.KeyDown
         '-> Tecla DEL, remove item do Grid
-        If e.KeyCode = Keys.Delete Then
+        If e.KeyCode = Keys.Delete AndAlso Not grdProdutos.CurrentRow.IsNewRow Then
             grdProdutos.Rows.Remove(grdProdutos.CurrentRow)
         End If
 
