@@ -54,6 +54,7 @@ Partial Public Class fProdutosS21
         If Not vlADOCom.OpenBD("") Then
             MsgBox("Problemas ao conectar servidor de dados.", MsgBoxStyle.Information, "Aviso")
             Me.Close()
+            Exit Sub
         End If
 
         ' Activated runs on every activation, so one-time setup runs only on the first. The
@@ -133,6 +134,7 @@ Partial Public Class fProdutosS21
 
     Private Sub Limpa_Tela()
         mForms.cForms.Clear(Me)
+        varPrecoAnterior = 0
         chkAtivo.Checked = True
 
         chkCodBarras.Checked = False
@@ -274,7 +276,7 @@ Partial Public Class fProdutosS21
                 ' Each company's stock is read from a column named after its code, e.g. code 3
                 ' reads "EstQuantidade_000003". A missing column is skipped and its cell stays
                 ' empty.
-                grdEstoque.Rows(ID).Cells("colQuantidade").Value = varRowProd("EstQuantidade_00000" & CDbl(vData.Rows(i)("Codigo").ToString) * 1).ToString
+                grdEstoque.Rows(ID).Cells("colQuantidade").Value = varRowProd("EstQuantidade_" & Format(CDbl(vData.Rows(i)("Codigo").ToString) * 1, "000000")).ToString
             Catch ex As Exception
 
             End Try
@@ -289,7 +291,7 @@ Partial Public Class fProdutosS21
 
         If vlADOCom.vIDNew = True Then Exit Sub
         ' A barcode that points to the product already shown does not reload it.
-        If lblID.Text = varDataRow("Id").ToString Then Exit Sub
+        If lblID.Text = varDataRow("CodigoProduto").ToString Then Exit Sub
         lblID.Text = CStr(varDataRow("Id"))
         ' Procura_Registro searches by txtCodigoProduto, so it must be filled first.
         txtCodigoProduto.Text = CStr(varDataRow("CodigoProduto"))
