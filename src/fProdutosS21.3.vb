@@ -104,7 +104,7 @@ Partial Public Class fProdutosS21
         ' --- Atualização Codigo de Barras, se estiver marcado para utilizar o Codigo Interno.
         '
         If chkCodBarras.Checked = True Then
-            Call vlADOCom.Comando_SQL("Update produtos Set CodigoBarras = '|" & txtCodigoProduto.Text & "|' Where CodigoProduto = '" & txtCodigoProduto.Text & "'", False)
+            Call vlADOCom.Comando_SQL("Update produtos Set CodigoBarras = '|" & cFormat.Somente_Numero(txtCodigoProduto.Text, "") & "|' Where CodigoProduto = '" & cFormat.Somente_Numero(txtCodigoProduto.Text, "") & "'", False)
         End If
         '
         ' --- Grava os novos precos na tabela de precos
@@ -386,33 +386,33 @@ Partial Public Class fProdutosS21
     End Sub
 
     Private Sub Atualiza_EstoqueProd()
-        Dim vdt As DataTable = vlADOCom.FillTable("Select EstQuantidade_" & txtECLocal.Text & " from produtos Where CodigoProduto = '" & txtCodigoProduto.Text & "'")
+        Dim vdt As DataTable = vlADOCom.FillTable("Select EstQuantidade_" & cFormat.Somente_Numero(txtECLocal.Text, "") & " from produtos Where CodigoProduto = '" & cFormat.Somente_Numero(txtCodigoProduto.Text, "") & "'")
         If Not IsNothing(vdt) Then
             If vdt.Rows.Count > 0 Then
-                lblECEstoque.Text = CStr(vdt.Rows(0)(0))
+                lblECEstoque.Text = vdt.Rows(0)(0).ToString
             End If
         End If
     End Sub
     Private Sub Procura_ProdutoTransf()
     End Sub
     Private Sub Atualiza_EstoqueProdTransfOrig()
-        Dim vdt As DataTable = vlADOCom.FillTable("Select EstQuantidade_" & txtETLocalOrig.Text & " From produtos Where CodigoProduto = '" & txtCodigoProduto.Text & "'")
+        Dim vdt As DataTable = vlADOCom.FillTable("Select EstQuantidade_" & cFormat.Somente_Numero(txtETLocalOrig.Text, "") & " From produtos Where CodigoProduto = '" & cFormat.Somente_Numero(txtCodigoProduto.Text, "") & "'")
         If Not IsNothing(vdt) Then
             If vdt.Rows.Count > 0 Then
-                lblETEstoqOrig.Text = CStr(vdt.Rows(0)(0))
+                lblETEstoqOrig.Text = vdt.Rows(0)(0).ToString
             End If
         End If
     End Sub
     Private Sub Atualiza_EstoqueProdTransfDest()
-        Dim vdt As DataTable = vlADOCom.FillTable("Select EstQuantidade_" & txtETLocalDest.Text & " From produtos Where CodigoProduto = '" & txtCodigoProduto.Text & "'")
+        Dim vdt As DataTable = vlADOCom.FillTable("Select EstQuantidade_" & cFormat.Somente_Numero(txtETLocalDest.Text, "") & " From produtos Where CodigoProduto = '" & cFormat.Somente_Numero(txtCodigoProduto.Text, "") & "'")
         If Not IsNothing(vdt) Then
             If vdt.Rows.Count > 0 Then
-                lblETEstoqDest.Text = CStr(vdt.Rows(0)(0))
+                lblETEstoqDest.Text = vdt.Rows(0)(0).ToString
             End If
         End If
     End Sub
     Private Sub Atualiza_EstoqueProdBaix()
-        Dim vdt As DataTable = vlADOCom.FillTable("Select EstQuantidade_" & txtEBLocal.Text & ", UCusto_NotaFiscalGeral From produtos Where CodigoProduto = '" & txtCodigoProduto.Text & "'")
+        Dim vdt As DataTable = vlADOCom.FillTable("Select EstQuantidade_" & cFormat.Somente_Numero(txtEBLocal.Text, "") & ", UCusto_NotaFiscalGeral From produtos Where CodigoProduto = '" & cFormat.Somente_Numero(txtCodigoProduto.Text, "") & "'")
         If Not IsNothing(vdt) Then
             If vdt.Rows.Count > 0 Then
                 lblEBEstoqueA.Text = "0"
@@ -420,7 +420,7 @@ Partial Public Class fProdutosS21
                     'Quantidades
                     lblEBEstoqueA.Text = CStr(vdt.Rows(0)(0))
                 Else
-                    Call vlADOCom.Comando_SQL("Update produtos set EstQuantidade_" & txtEBLocal.Text & " = '0' where EstQuantidade_" & txtEBLocal.Text & " is null ", False)
+                    Call vlADOCom.Comando_SQL("Update produtos set EstQuantidade_" & cFormat.Somente_Numero(txtEBLocal.Text, "") & " = '0' where EstQuantidade_" & cFormat.Somente_Numero(txtEBLocal.Text, "") & " is null ", False)
                 End If
                 lblEBCusto.Text = Moeda(vdt.Rows(0)("UCusto_NotaFiscalGeral").ToString, "0,00", -1)
             End If
