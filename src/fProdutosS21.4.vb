@@ -145,6 +145,12 @@ Partial Public Class fProdutosS21
         ElseIf Me.txtEBQuantidade.Text = "" Then
             mPNAlert.ShowAlert("Digite uma quantidade.", mPNAlert.PNAlertType.Warning, "")
             Return False
+        ElseIf Not IsNumeric(Me.txtEBQuantidade.Text) Then
+            mPNAlert.ShowAlert("Digite uma quantidade válida.", mPNAlert.PNAlertType.Warning, "")
+            Return False
+        ElseIf Not IsNumeric(Me.lblEBCusto.Text) Then
+            mPNAlert.ShowAlert("Produto sem custo válido.", mPNAlert.PNAlertType.Warning, "")
+            Return False
         Else
             Return True
         End If
@@ -178,8 +184,8 @@ Partial Public Class fProdutosS21
         vlMovimento.CCentroCusto = Me.txtEBCentroCusto.Text
         vlMovimento.Complemento = Me.txtEBMotivo.Text
         vlMovimento.TipoES = "S"
-        ' Quantity and the cost label must both parse as numbers here, because validation only
-        ' checks that the quantity is not empty. For example, cost 2.50 and quantity 4 post a cash
+        ' Quantity and the cost label must both parse as numbers here, which validation checks
+        ' before anything is posted. For example, cost 2.50 and quantity 4 post a cash
         ' outflow of 10.00.
         vlMovimento.Valor = CDbl(Me.lblEBCusto.Text) * CDbl(Me.txtEBQuantidade.Text)
         cCaixa.LancaCaixaDemontrativo(vlMovimento, vgADOComLoc)
