@@ -81,6 +81,7 @@ Public Class fRecargas
         If vlADOCom.OpenBD("") = False Then
             MsgBox("Problemas ao conectar servidor de dados.", vbInformation, "Aviso")
             Me.Close()
+            Exit Sub
         End If
 
         'Carga da Tela
