@@ -48,6 +48,9 @@ Partial Public Class fTerminal
             Try
                 Process.Start(processInfo)
             Catch
+                lblStatus.Text = "**Erro : servidor NÃO instalado."
+                Application.DoEvents()
+                Exit Sub
             End Try
             cFuncoes.TempoMilisec(5000, True)
 
