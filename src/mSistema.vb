@@ -61,6 +61,7 @@ Module mSistema
                              " and Executado = '" & vExecutado & "' " & vWHERE_Sistema &
                              " Order by id;"
         Dim vResp As DataTable = ctaBanco.FillTable(vSql)
+        If IsNothing(vResp) Then Exit Sub
 
         For t As Integer = 0 To vResp.Rows.Count - 1
             Dim vNTN As String = Format(Now, "HH:mm:ss")
@@ -112,7 +113,7 @@ Module mSistema
         Dim vcDown As New cDown
 
         If Not cFile.Exists("C:\VeltaTia\P.Auxiliares\SumatraPDF\PDFView.exe") Then
-            vlblStatus.Text = "Baixando P.Auxiliares... PDFView"
+            If Not IsNothing(vlblStatus) Then vlblStatus.Text = "Baixando P.Auxiliares... PDFView"
             Application.DoEvents()
 
             vPathDownload = "https://www.updates.example/Downs/Programas/P.Auxiliares/PDFView.rar"
@@ -120,12 +121,12 @@ Module mSistema
             cFile.MKDirSub("C:\VeltaTia\P.Auxiliares\SumatraPDF\", True)
             vcDown.Web_Down(vPathDownload, "C:\VeltaTia\P.Auxiliares\SumatraPDF\PDFView.rar", vlblStatus)
 
-            vlblStatus.Text = "Baixando P.Auxiliares... PDFView - Pronto"
+            If Not IsNothing(vlblStatus) Then vlblStatus.Text = "Baixando P.Auxiliares... PDFView - Pronto"
             Application.DoEvents()
 
             RAR_Descompacta("C:\VeltaTia\P.Auxiliares\SumatraPDF\PDFView.rar", "C:\VeltaTia\P.Auxiliares\SumatraPDF\")
         ElseIf Not cFile.Exists("C:\VeltaTia\P.Auxiliares\mysqldump.exe") Then
-            vlblStatus.Text = "Baixando P.Auxiliares... mysql"
+            If Not IsNothing(vlblStatus) Then vlblStatus.Text = "Baixando P.Auxiliares... mysql"
             Application.DoEvents()
 
             vPathDownload = "https://www.updates.example/Downs/Programas/P.Auxiliares/mysqldump.rar"
@@ -133,7 +134,7 @@ Module mSistema
 
             vcDown.Web_Down(vPathDownload, "C:\VeltaTia\P.Auxiliares\mysqldump.rar", vlblStatus)
 
-            vlblStatus.Text = "Baixando P.Auxiliares... PDFView - Pronto"
+            If Not IsNothing(vlblStatus) Then vlblStatus.Text = "Baixando P.Auxiliares... PDFView - Pronto"
             Application.DoEvents()
 
             RAR_Descompacta("C:\VeltaTia\P.Auxiliares\mysqldump.rar", "C:\VeltaTia\P.Auxiliares\")
