@@ -119,6 +119,7 @@ Module mZipWinrar
 
         If arcHD.OpenResult <> 0 Then
             MessageBox.Show("Unable to open the Archieve -2 !!!" & vbCrLf & strFileName)
+            Exit Sub
         End If
 
         While RARReadHeader(hArc, hd) = 0
