@@ -121,7 +121,7 @@ Public Class wsMigrate
 
         Dim _Doc_PNParametros As String = "<ParametrosConsulta><Situacao>S</Situacao><XMLCompleto>S</XMLCompleto><XMLLink>N</XMLLink><PDFBase64>N</PDFBase64><PDFLink>N</PDFLink><Eventos>S</Eventos></ParametrosConsulta>"
         vConector.Doc_PNParametros = cXML.Str2XDocument(_Doc_PNParametros)
-        EnviaConectorMigrate(vConector)
+        Return EnviaConectorMigrate(vConector)
 
     End Function
 
@@ -200,7 +200,7 @@ Public Class wsMigrate
             Try
                 Dim response As WebResponse = CType(httpRequest.GetResponse(), WebResponse)
                 Dim reader As StreamReader = New StreamReader(response.GetResponseStream())
-                strResposta = reader.ReadToEnd().Trim().Replace("\n", "").Replace("\t", "")
+                strResposta = reader.ReadToEnd().Trim().Replace(vbLf, "").Replace(vbTab, "")
                 vConector.Retorno_WS_Codigo = "00"
                 reader.Close()
                 reader.Dispose()
