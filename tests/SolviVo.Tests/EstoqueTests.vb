@@ -67,8 +67,13 @@ Public Class EstoqueTests
     Public Sub ProdutosCad_GravaCorrigeETransfere()
         TestDb.Inicia()
         Le("Delete from produtos Where CodigoBarras = '7890000000017'")
+        NovoProduto("990017", 0, 0)
         Dim f = SolviVo.My.MyProject.Forms.fProdutosCad
         Abre(f)
+        ' A product with a price shown and undone first: the new one has no earlier price.
+        f.txtCodigoProduto.Text = "990017"
+        Executa(f, "Procura_Registro")
+        f.btnDesfazer.PerformClick()
 
         f.txtCodigoBarras.Text = "7890000000017"
         f.txtDescricao.Text = "Parafuso de teste"
@@ -76,6 +81,7 @@ Public Class EstoqueTests
         f.btnGravar.PerformClick()
         Dim vCodigo As String = Le("Select CodigoProduto from produtos Where CodigoBarras = '7890000000017'")
         Assert.Equal(6, vCodigo.Length)
+        Assert.Equal(0.0, CDbl(Le("Select PrecoVendaAnterior from produtos Where CodigoProduto = @p0", vCodigo)))
         Assert.Equal("Cadastro", Le("Select CodigoHistorico from produtos_movestoquef Where ID_Referencia = @p0", "Cad-" & vCodigo))
 
         f.txtCodigoProduto.Text = vCodigo
@@ -163,17 +169,17 @@ Public Class EstoqueTests
         f.Close()
     End Sub
 
-    Private Shared Function Item(n As Integer, vCodigo As String, vQtd As String, vUnit As String, vTotal As String) As String
+    Private Shared Function Item(n As Integer, vCodigo As String, vQtd As String, vUnit As String, vTotal As String, Optional vPICMS As String = "18.00") As String
         Return "<det nItem=""" & n & """><prod><cProd>F" & vCodigo & "</cProd><cEAN>789" & vCodigo & "</cEAN><xProd>ITEM " & vCodigo & "</xProd>" &
                "<NCM>73181500</NCM><CFOP>5102</CFOP><uCom>UN</uCom><qCom>" & vQtd & "</qCom><vUnCom>" & vUnit & "</vUnCom><vProd>" & vTotal & "</vProd>" &
                "<cEANTrib>789" & vCodigo & "</cEANTrib><uTrib>UN</uTrib><qTrib>" & vQtd & "</qTrib><vUnTrib>" & vUnit & "</vUnTrib><indTot>1</indTot></prod>" &
-               "<imposto><ICMS><ICMS00><orig>0</orig><CST>00</CST><modBC>3</modBC><vBC>" & vTotal & "</vBC><pICMS>18.00</pICMS><vICMS>0.00</vICMS></ICMS00></ICMS>" &
+               "<imposto><ICMS><ICMS00><orig>0</orig><CST>00</CST><modBC>3</modBC><vBC>" & vTotal & "</vBC><pICMS>" & vPICMS & "</pICMS><vICMS>0.00</vICMS></ICMS00></ICMS>" &
                "<PIS><PISAliq><CST>01</CST><vBC>" & vTotal & "</vBC><pPIS>0.65</pPIS><vPIS>0.00</vPIS></PISAliq></PIS>" &
                "<COFINS><COFINSAliq><CST>01</CST><vBC>" & vTotal & "</vBC><pCOFINS>3.00</pCOFINS><vCOFINS>0.00</vCOFINS></COFINSAliq></COFINS></imposto></det>"
     End Function
 
     ''' <summary>A supplier's NF-e of two products (10 x 990005 at 2,50 and 4 x 990006 at 5,00).</summary>
-    Private Shared Function NotaCompra() As String
+    Private Shared Function NotaCompra(Optional vUF As String = "CE", Optional vPICMS As String = "18.00") As String
         Dim vChave As String = "23261299888777000166550010000047111000047110"
         Dim vXml As String = "<?xml version=""1.0"" encoding=""UTF-8""?><nfeProc xmlns=""http://www.portalfiscal.inf.br/nfe"" versao=""4.00"">" &
             "<NFe><infNFe Id=""NFe" & vChave & """ versao=""4.00"">" &
@@ -181,11 +187,11 @@ Public Class EstoqueTests
             "<dhEmi>" & Format(Date.Now.AddHours(-1), "yyyy-MM-dd\THH:mm:sszzz") & "</dhEmi><tpNF>1</tpNF><idDest>1</idDest><cMunFG>2304400</cMunFG>" &
             "<tpImp>1</tpImp><tpEmis>1</tpEmis><cDV>0</cDV><tpAmb>2</tpAmb><finNFe>1</finNFe><indFinal>0</indFinal><indPres>0</indPres><procEmi>0</procEmi><verProc>1.0</verProc></ide>" &
             "<emit><CNPJ>99888777000166</CNPJ><xNome>FORNECEDOR DE TESTE LTDA</xNome><xFant>FORNECEDOR TESTE</xFant>" &
-            "<enderEmit><xLgr>RUA A</xLgr><nro>10</nro><xBairro>CENTRO</xBairro><cMun>2304400</cMun><xMun>Fortaleza</xMun><UF>CE</UF><CEP>60000000</CEP></enderEmit>" &
+            "<enderEmit><xLgr>RUA A</xLgr><nro>10</nro><xBairro>CENTRO</xBairro><cMun>2304400</cMun><xMun>Fortaleza</xMun><UF>" & vUF & "</UF><CEP>60000000</CEP></enderEmit>" &
             "<IE>123456789</IE><CRT>3</CRT></emit>" &
             "<dest><CNPJ>11222333000181</CNPJ><xNome>EMPRESA MODELO LTDA</xNome><enderDest><xLgr>RUA PRINCIPAL</xLgr><nro>100</nro><xBairro>CENTRO</xBairro>" &
             "<cMun>2304400</cMun><xMun>Fortaleza</xMun><UF>CE</UF><CEP>60000000</CEP></enderDest><indIEDest>9</indIEDest></dest>" &
-            Item(1, "990005", "10.0000", "2.5000", "25.00") & Item(2, "990006", "4.0000", "5.0000", "20.00") &
+            Item(1, "990005", "10.0000", "2.5000", "25.00", vPICMS) & Item(2, "990006", "4.0000", "5.0000", "20.00", vPICMS) &
             "<total><ICMSTot><vBC>45.00</vBC><vICMS>0.00</vICMS><vICMSDeson>0.00</vICMSDeson><vFCP>0.00</vFCP><vBCST>0.00</vBCST><vST>0.00</vST>" &
             "<vFCPST>0.00</vFCPST><vFCPSTRet>0.00</vFCPSTRet><vProd>45.00</vProd><vFrete>0.00</vFrete><vSeg>0.00</vSeg><vDesc>0.00</vDesc><vII>0.00</vII>" &
             "<vIPI>0.00</vIPI><vIPIDevol>0.00</vIPIDevol><vPIS>0.00</vPIS><vCOFINS>0.00</vCOFINS><vOutro>0.00</vOutro><vNF>45.00</vNF></ICMSTot></total>" &
@@ -248,6 +254,32 @@ Public Class EstoqueTests
         f.Close()
     End Sub
 
+    ' A supplier from another state at 4% ICMS, with the state difference on: 13% of the base, per
+    ' unit, enters the unit cost once, in the products step and in the price step alike.
+    <Fact>
+    Public Sub ComprasAdd_DiferencaEstadualEntraUmaVezNoCusto()
+        TestDb.Inicia()
+        NovoProduto("990005", 0, 1)
+        NovoProduto("990006", 0, 0)
+        Dim f = SolviVo.My.MyProject.Forms.fComprasAdd
+        f.vLoja = "000002"
+        Abre(f)
+        Executa(f, "Processa_Xml", NotaCompra("SP", "4.00"))
+        mForms.cCombobox.SetIndex(f.cboEntrada, "Compra")
+        f.btnProximoInicio.PerformClick()
+        f.btnVoltarT.PerformClick()
+        f.btnProximoB.PerformClick()
+        f.chkDifEstatual.Checked = True
+        f.btnProximoT.PerformClick()
+        f.btnProximoF.PerformClick()
+
+        ' 10 x 2,50 on a base of 25,00: 13% is 3,25, or 0,33 a unit.
+        Assert.Equal(2.83, CDbl(f.grdProdutos.Rows(0).Cells("colbCusto").FormattedValue))
+        Assert.Equal(2.83, CDbl(f.grdPrecoVenda.Rows(0).Cells("colfCustoTotal").FormattedValue))
+        f.chkDifEstatual.Checked = False
+        f.Close()
+    End Sub
+
     ' Stock by group, the group's products in detail and their printout.
     <Fact>
     Public Sub Estoque_PorGrupoDetalheEImpressao()
@@ -296,25 +328,34 @@ Public Class EstoqueTests
         Le("Delete from centrocusto Where Codigo = '099'")
         Le("Insert into centrocusto (Codigo, Descricao) Values ('099', 'Centro de teste')")
 
+        ' A product with no cost on record is written off as well, at cost 0.
+        NovoProduto("990016", 10, 0)
+        Le("Update produtos Set UCusto_NotaFiscalGeral = Null Where CodigoProduto = '990016'")
+        Le("Delete from caixa_demonstrativo Where NumeroDocumento = '990016'")
+
         Dim f = SolviVo.My.MyProject.Forms.fProdutosCad
         Abre(f)
-        f.txtCodigoProduto.Text = "990009"
-        Executa(f, "Procura_Registro")
-        f.btnAEstoque.PerformClick()
-        f.btnBaixar.PerformClick()
-        f.txtEBPlanoContas.Text = "200"
-        Executa(f, "txtEBPlanoContas_TextChangeComplete", f.txtEBPlanoContas, EventArgs.Empty)
-        f.txtEBCentroCusto.Text = "099"
-        Executa(f, "txtEBCentroCusto_TextChangeComplete", f.txtEBCentroCusto, EventArgs.Empty)
-        f.txtEBLocal.Text = "000001"
-        Executa(f, "txtEBLocal_TextChangeComplete", f.txtEBLocal, EventArgs.Empty)
-        f.txtEBQuantidade.Text = "4"
-        f.txtEBMotivo.Text = "Avaria"
-        f.btnEBBaixar.PerformClick()
+        For Each vCodigo In {"990009", "990016"}
+            f.txtCodigoProduto.Text = vCodigo
+            Executa(f, "Procura_Registro")
+            f.btnAEstoque.PerformClick()
+            f.btnBaixar.PerformClick()
+            f.txtEBPlanoContas.Text = "200"
+            Executa(f, "txtEBPlanoContas_TextChangeComplete", f.txtEBPlanoContas, EventArgs.Empty)
+            f.txtEBCentroCusto.Text = "099"
+            Executa(f, "txtEBCentroCusto_TextChangeComplete", f.txtEBCentroCusto, EventArgs.Empty)
+            f.txtEBLocal.Text = "000001"
+            Executa(f, "txtEBLocal_TextChangeComplete", f.txtEBLocal, EventArgs.Empty)
+            f.txtEBQuantidade.Text = "4"
+            f.txtEBMotivo.Text = "Avaria"
+            f.btnEBBaixar.PerformClick()
+        Next
         f.Close()
 
         Assert.Equal(6.0, Estoque("990009", "000001"))
         Assert.Equal(12.0, Math.Abs(CDbl(Le("Select Valor from caixa_demonstrativo Where CodigoCaixa = 'Estoque' and NumeroDocumento = '990009'"))))
+        Assert.Equal(6.0, Estoque("990016", "000001"))
+        Assert.Equal(0.0, CDbl(Le("Select Valor from caixa_demonstrativo Where CodigoCaixa = 'Estoque' and NumeroDocumento = '990016'")))
 
         Dim e = SolviVo.My.MyProject.Forms.fEstoque
         Abre(e)
