@@ -74,4 +74,30 @@ Public Class SharedTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub FillTable_com_condicao_de_maior_ou_menor_filtra_as_linhas()
+        TestDb.Inicia()
+        Dim vBD As New cBancoDados(vgADOComLoc)
+        Assert.Equal(0, vBD.FillTable("usuarios", "Id < 1").Rows.Count)
+    End Sub
+
+    ' Inventário mensal: a compra que leva um saldo negativo de volta a zero não aborta a geração.
+    <Fact>
+    Public Sub Inventario_mensal_com_compra_que_zera_saldo_negativo()
+        TestDb.Inicia()
+        Le("Delete from produtos Where CodigoProduto = '990031' or Id = 990031")
+        Le("Delete from produtos_movestoquef Where CodigoProduto = '990031'")
+        Le("Delete from produtos_inventario Where CodigoProduto = '990031'")
+        Le("Insert into produtos (Id, CodigoProduto, Descricao, Unidade, TipoItem, Ativo, PrecoVenda) Values (990031, '990031', 'Produto 990031', 'UN', '00', 1, 10)")
+        Dim vMes As Date = Date.Today.AddMonths(-2)
+        cBDEstoque.Produtos_MovEstoque(vgADOComLoc, "T-NEG", New Date(vMes.Year, vMes.Month, 5), vgEmpresaCodigo, "990031", 5, "S", "Venda", "")
+        cBDEstoque.Produtos_MovEstoque(vgADOComLoc, "T-NEG", New Date(vMes.Year, vMes.Month, 10), vgEmpresaCodigo, "990031", 5, "E", "Compra", "", 20)
+
+        cBDEstoque.Gerar_InventarioPI2(vgADOComLoc, vgEmpresaCodigo)
+
+        Dim vFoto = Le("Select EstoqueContado from produtos_inventario Where CodigoProduto = '990031' and DataInventario = @p0", cFuncoes.Data_MesFim(vMes).Date)
+        Assert.Equal(1, vFoto.Rows.Count)
+        Assert.Equal(0.0, CDbl(vFoto.Rows(0)(0)))
+    End Sub
+
 End Class
