@@ -305,7 +305,7 @@ Public Class VendasTests
         f.btnImprimir.PerformClick()
         Dim vPDF As String = IO.Path.Combine(Funcoes.App_Path(), "Relatorios", "Clientes", "PDF3-Clientes-SV.PDF")
         Assert.True(IO.File.Exists(vPDF) AndAlso IO.File.GetLastWriteTime(vPDF) >= vInicio)
-        f.btnExcel.PerformClick()
+        Respondendo(Sub() f.btnExcel.PerformClick())
         Assert.True(IO.Directory.GetFiles(IO.Path.Combine(Funcoes.App_Path(), "XLSX"), "CF-*.xlsx").Any(Function(a) IO.File.GetLastWriteTime(a) >= vInicio))
         f.Close()
     End Sub
