@@ -317,6 +317,24 @@ Public Class CaixaTests
         f.Close()
     End Sub
 
+    ' A till code used by two stores: an entry posted to this store's till and then reversed
+    ' leaves both stores' balances as they were.
+    <Fact>
+    Public Sub Caixa_EstornoDeMovimento_VoltaOSaldoDoCaixaDaLoja()
+        TestDb.Inicia()
+        Le("Delete from caixas Where CodigoCaixa = '077'")
+        Le("Delete from caixa_demonstrativo Where ID_Referencia = 'TS-077'")
+        Le("Insert into caixas (CodigoLoja, CodigoCaixa, Descricao, Valor) Values ('000002', '077', 'Caixa Outra Loja', 200)")
+        Le("Insert into caixas (CodigoLoja, CodigoCaixa, Descricao, Valor) Values (@p0, '077', 'Caixa Loja', 100)", vgEmpresaCodigo)
+        Dim vMov As New cCaixa.Movimento With {.Id_Referencia = "TS-077", .CodigoCaixa = "077", .TipoES = "E", .Valor = 50, .DataMovimento = Date.Now}
+        Assert.True(cCaixa.LancaCaixaDemontrativo(vMov, vgADOComLoc))
+        Assert.Equal(150D, CDec(Le("Select Valor from caixas Where CodigoCaixa = '077' and CodigoLoja = @p0", vgEmpresaCodigo).Rows(0)(0)))
+
+        Assert.True(cCaixa.ExcluiCaixaDemontrativo(New cCaixa.Movimento With {.Id_Referencia = "TS-077"}, vgADOComLoc))
+        Assert.Equal(100D, CDec(Le("Select Valor from caixas Where CodigoCaixa = '077' and CodigoLoja = @p0", vgEmpresaCodigo).Rows(0)(0)))
+        Assert.Equal(200D, CDec(Le("Select Valor from caixas Where CodigoCaixa = '077' and CodigoLoja = '000002'").Rows(0)(0)))
+    End Sub
+
     ' The payments query sums each form of payment over the period, leaving out pre-payments.
     <Fact>
     Public Sub PagamentosCons_ResumoSomaOPeriodo()

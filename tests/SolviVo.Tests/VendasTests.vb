@@ -165,6 +165,14 @@ Public Class VendasTests
         Digita(f.txtCPF, "390.533.447-05")
         Sai(f.txtCPF)
         Assert.Equal(vCodigo, f.txtCodigoCliente.Text)
+
+        ' With its CPF erased the client is saved again: CPF is optional.
+        Dim vCaixaCPF As TextBox = f.txtCPF.Controls.OfType(Of TextBox).First
+        vCaixaCPF.Text = ""
+        GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(vCaixaCPF, {New KeyEventArgs(Keys.Back)})
+        Respondendo(Sub() f.btnGravar.PerformClick())
+        Assert.Equal("", Le("Select CPF from clientes Where Codigo = @p0", vCodigo).Rows(0)(0).ToString)
+        vgADOComLoc.Comando_SQL("Delete from clientes Where Codigo = '" & vCodigo & "'")
         f.Close()
     End Sub
 
@@ -250,6 +258,16 @@ Public Class VendasTests
         Assert.Equal(11D, CDec(Le("Select EstQuantidade_000001 from produtos Where CodigoProduto = '996003'").Rows(0)(0)))
         Assert.Equal(-30D, CDec(Le("Select Sum(Valor) from pagamentos Where Id_Referencia = @p0 and TipoES = 'S'", "OPC-" & vId).Rows(0)(0)))
         Assert.False(f.grdOperacoes.Rows.Cast(Of DataGridViewRow).Any(Function(r) CStr(r.Cells("cId").Value) = vId.ToString))
+
+        ' The payments summary filtered by an internal product group lists that group's sales.
+        Operacao("VND", "30.00")
+        vgADOComLoc.Comando_SQL("Delete from produtos_grupos Where Codigo = '996'")
+        vgADOComLoc.Comando_SQL("Insert into produtos_grupos (Codigo, Descricao) Values ('996', 'Grupo Teste Vendas')")
+        vgADOComLoc.Comando_SQL("Update produtos Set Grupo = '996' Where CodigoProduto = '996003'")
+        Digita(f.txtGrupoInternoFt, "996")
+        Assert.Equal("Grupo Teste Vendas", f.lblGrupoInternoFt.Text)
+        f.btnAPagamentos.PerformClick()
+        Assert.True(CDec(f.lblTotalPagamentos.Text) >= 30D)
         f.Close()
     End Sub
 
