@@ -258,7 +258,7 @@ Public Class FinanceiroTests
     End Sub
 
     ' Plan of accounts: saves an account, the picker finds it, and deleting it takes its
-    ' sub-accounts too.
+    ' sub-accounts too; Excluir again on the cleared screen deletes nothing.
     <Fact>
     Public Sub PlanoContas_GravaPesquisaEExclui()
         Dim vBD = Banco()
@@ -289,19 +289,28 @@ Public Class FinanceiroTests
                 f.btnExcluir.PerformClick()
             End Using
             Assert.Equal(0, vBD.FillTable("Select Id from caixa_planocontas where Codigo like '990%'").Rows.Count)
+
+            Dim vContas As Integer = vBD.FillTable("Select Id from caixa_planocontas").Rows.Count
+            Assert.True(vContas > 0)
+            Using r As New Resposta(DialogResult.Yes)
+                f.btnExcluir.PerformClick()
+            End Using
+            Assert.Equal(vContas, vBD.FillTable("Select Id from caixa_planocontas").Rows.Count)
         Finally
             f.Close()
         End Try
     End Sub
 
     ' Receivables settle through the payment dialog (cash in fPagamentos); a settle date in the
-    ' future is refused.
+    ' future is refused. Without the dialog (CtasRec.PagamentoMFP off), the till entry takes the
+    ' increase charged on the account.
     <Fact>
     Public Sub ContasReceber_LiquidaPeloDialogoDePagamento_RecusaDataFutura()
         Dim vBD = Banco()
         Dim vConta As New cContasRP.Conta With {.CodigoLoja = vgEmpresaCodigo, .CodigoParticipante = Cliente, .TipoRP = "R",
             .Parcela = 1, .TotalParcelas = 1, .Vencimento = Date.Today, .ValorParcela = 80}
         cContasRP.Grava_Conta(vConta, vBD)
+        Dim vMFP As String = mBDRaldevel.Config_VeltaTia2("CtasRec.PagamentoMFP", "1", False, False)
 
         Dim f = Abre(SolviVo.My.MyProject.Forms.fContasReceber)
         Try
@@ -338,7 +347,20 @@ Public Class FinanceiroTests
             Assert.Equal(1, vPg.Rows.Count)
             Assert.Equal(80D, CDec(vPg.Rows(0)("Valor")))
             Assert.Equal("", vPg.Rows(0)("DocumentoOrigem").ToString)
+
+            Dim vConta2 As New cContasRP.Conta With {.CodigoLoja = vgEmpresaCodigo, .CodigoParticipante = Cliente, .TipoRP = "R",
+                .Parcela = 1, .TotalParcelas = 1, .Vencimento = Date.Today, .ValorParcela = 50, .Acrescimo = "5"}
+            cContasRP.Grava_Conta(vConta2, vBD)
+            mBDRaldevel.Config_VeltaTia2("CtasRec.PagamentoMFP", "0", False, True)
+            f.btnALiquidar.PerformClick()
+            Assert.Equal(1, f.grdContasEd.Rows.Count)
+            f.grdContasEd.Rows(0).Cells("cSel").Value = True
+            Using r As New Resposta(DialogResult.Yes)
+                f.btnLiquidar.PerformClick()
+            End Using
+            Assert.Equal(55D, CDec(vBD.FillTable("Select Valor from caixa_demonstrativo where ID_Referencia = 'CR-" & vConta2.Id & "'").Rows(0)(0)))
         Finally
+            mBDRaldevel.Config_VeltaTia2("CtasRec.PagamentoMFP", vMFP, False, True)
             f.Close()
         End Try
     End Sub
