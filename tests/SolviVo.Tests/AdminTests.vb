@@ -101,6 +101,9 @@ Public Class AdminTests
         Assert.False(vUsuario.ADM)
         Assert.True(cUsuario.Usuario_Acesso(vgEmpresaDados.CNPJ, "Teste Admin", "TesteAdm.Liberada", vUsuario, vgADOComLoc))
         Assert.False(cUsuario.Usuario_Acesso(vgEmpresaDados.CNPJ, "Teste Admin", "TesteAdm.Negada", vUsuario, vgADOComLoc))
+        ' Checked in another company, the user gets that company's default; the right given here stays.
+        Assert.False(cUsuario.Usuario_Acesso("45.723.174/0001-10", "Teste Admin", "TesteAdm.Liberada", vUsuario, vgADOComLoc))
+        Assert.True(cUsuario.Usuario_Acesso(vgEmpresaDados.CNPJ, "Teste Admin", "TesteAdm.Liberada", vUsuario, vgADOComLoc))
         Assert.Null(cUsuario.LoginCodigo(vCodigo, "errada", vgADOComLoc))
     End Sub
 
@@ -175,6 +178,51 @@ Public Class AdminTests
             f.Close()
             Assert.Equal(Format(vId, "000000"), Le("Select Codigo From clientes Where Id = @p0", vId).Rows(0)(0))
             Assert.Equal(Format(vId, "000000"), Le("Select CodigoCliente From pagamentos Where Id = @p0", vPgto).Rows(0)(0))
+        Finally
+            Le("Rollback")
+        End Try
+    End Sub
+
+    ' Importing products whose barcode field holds several codes makes one product per barcode,
+    ' each with its own code from the counter, also across source rows.
+    <Fact>
+    Public Sub Manutencao_ImportaProdutos_UmCodigoPorCodigoDeBarras()
+        TestDb.Inicia()
+        Le("Start Transaction")
+        Try
+            Le("Delete from _produtos")
+            Le("Insert into _produtos (Ativo, CodigoProduto, CodigoBarras, Descricao) Values ('1', 'A1', '|7890000000011||7890000000028|', 'Parafuso Importado'), ('1', 'B2', '|7890000000035||7890000000042|', 'Porca Importada')")
+            Dim f = SolviVo.My.MyProject.Forms.fManutencao
+            Abre(f)
+            f.tabAbas.SelectedTab = f.TabPage2
+            f.PN_Tab1.SelectedTab = f.TabPage3
+            f.txtMySql.Text = "930001"
+            f.PN_BtnFA2.PerformClick()
+            f.Close()
+            Dim vProdutos = Le("Select CodigoProduto, CodigoBarras From produtos Where CodigoBarras in ('7890000000011', '7890000000028', '7890000000035', '7890000000042') Order by CodigoBarras")
+            Assert.Equal({"930001", "930002", "930003", "930004"}, vProdutos.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("CodigoProduto"))).ToArray)
+        Finally
+            Le("Rollback")
+        End Try
+    End Sub
+
+    ' Repairing registration dates: a client without one and without any activity gets its own
+    ' key date, also when it is the first client handled.
+    <Fact>
+    Public Sub Manutencao_DataCadastro_SemMovimentoRecebeAKeyDate()
+        TestDb.Inicia()
+        Le("Start Transaction")
+        Try
+            ' Only this client lacks a registration date (the clients of other tests get one).
+            Le("Update clientes Set DataCadastro = Now() Where DataCadastro is null")
+            Le("Insert into clientes (Codigo, Nome, Ativo, KeyDate) Values ('T401', 'Cliente Sem Cadastro', '1', '2020-05-04 10:00:00')")
+            Dim f = SolviVo.My.MyProject.Forms.fManutencao
+            Abre(f)
+            f.tabAbas.SelectedTab = f.TabPage2
+            f.PN_Tab1.SelectedTab = f.TabPage4
+            f.PN_BtnFA12.PerformClick()
+            f.Close()
+            Assert.Equal(New Date(2020, 5, 4, 10, 0, 0), CDate(Le("Select DataCadastro From clientes Where Codigo = 'T401'").Rows(0)(0)))
         Finally
             Le("Rollback")
         End Try
