@@ -375,6 +375,8 @@ Public Class FiscalTests
         Dim vChaveVenda As String = Le("Select ChaveDFe from dfec Where Id = @p0", vVenda)
         Dim vVale As String = Funcoes.App_Path() & "/Relatorios/Operacoes/PDF3-ValeCredito48.PDF"
         If System.IO.File.Exists(vVale) Then System.IO.File.Delete(vVale)
+        ' The pens pay ICMS on their whole value (CSOSN 0101, full base).
+        Le("Update produtos Set TipoItem = '04', CSOSN = '0101', idICMS = 1 Where CodigoProduto = '995001'")
 
         Dim fLista = SolviVo.My.MyProject.Forms.fConsultaEmissao
         Abre(fLista)
@@ -387,6 +389,8 @@ Public Class FiscalTests
         Assert.Equal("003", f.txtOpFiscal.Text)
         Assert.Equal("000951", f.txtCodigoCliente.Text)
         Assert.Equal("5,00", f.lblTotalLiquido.Text)
+        ' The ICMS base is that of the two pens returned.
+        Assert.Equal("5,00", f.grdProdutos.Rows(0).Cells("colbBaseICMS").FormattedValue)
         Respondendo(Sub() f.btnImprimir.PerformClick())
 
         Dim vId As Integer = CInt(Le("Select Max(Id) from dfec"))
