@@ -205,6 +205,40 @@ Public Class FiscalTests
         Assert.Contains("(" & vChave & ")", vTexto)
     End Sub
 
+    ' Twelve products whose descriptions take two lines each fill 24 lines, more than the first
+    ' page's 23 only with the last product: the DANFE is one page.
+    <Fact>
+    Public Sub NFe_DozeProdutosDeDuasLinhas_DANFEDeUmaPagina()
+        TestDb.Inicia()
+        Relay()
+        Cadastros()
+        Dim vNFe As New NFe_VeltaTia
+        vNFe.vcEmpresaDados = vgEmpresaDados
+        vNFe.NFeEmitente = vgEmpresaDados
+        vNFe.NFeIDE.NumeroNFe = "+" : vNFe.NFeIDE.SerieNFe = vSerie : vNFe.NFeIDE.TipoDoc = "55" : vNFe.NFeIDE.TipoES = "1"
+        vNFe.NFeIDE.FinalidadeNFe = "1" : vNFe.NFeIDE._CodigoOperacao = "001" : vNFe.NFeIDE._DestinatarioId = "000951"
+        vNFe.NFeIDE.NaturezaOp = "Venda de Mercadorias" : vNFe.NFeIDE.DataHoraEmissao = CStr(Date.Now)
+        vNFe.NFeDestinatario = New NFeDestinatario With {.CPF = "529.982.247-25", .Nome = "Cliente Fiscal", .Logradouro = "Rua das Notas", .Numero = "10",
+                                                          .Bairro = "Centro", .Municipio = "Fortaleza", .CodigoMunicipio = "2304400", .UF = "CE", .CEP = "60000-000"}
+        For i = 1 To 12
+            vNFe.NFeProdutos.Add(New NFeProduto With {.CodigoProduto = "995002", .Descricao = "Caderno Fiscal 96 Folhas Capa Dura Espiral Sortido " & i, .NCM = "48202000",
+                                                     .CST = "0102", .CFOP = "5102", .Quantidade = "1", .ValorUnitario = "12,90", .ValorTotal = "12,90"})
+        Next
+        vNFe.NFeTotalizador.ValorTotalNota = "154,80"
+        Dim vId As Integer
+        Assert.True(vNFe.Grava_DFe(vgADOComLoc, vId, "", False))
+        Dim vMensagem As String = "", vXML As New XDocument
+        Assert.True(vNFe.Gera_DFe_XML(Funcoes.App_Path() & "\PNXML\DFe.xml", vMensagem, vXML), vMensagem)
+        vNFe.Conector.Envia_DFe(3)
+        Assert.Equal("100", vNFe.Conector.Retorno_Situacao_Codigo)
+
+        vNFe.LeiaXML()
+        vNFe.GeraNFePDF2(Funcoes.App_Path() & "\Relatorios\Fiscal\Nfe-M1.pdf")
+        Using vDoc As PdfDocument = PdfReader.Open(vNFe.Conector.Path_DocumentoPDF, PdfDocumentOpenMode.Import)
+            Assert.Equal(1, vDoc.PageCount)
+        End Using
+    End Sub
+
     ' A client without CPF/CNPJ, and a document without products, are refused before anything is
     ' saved or sent.
     <Fact>
