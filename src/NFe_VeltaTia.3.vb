@@ -49,7 +49,7 @@ Partial Public Class NFe_VeltaTia
         ' emitter's CNPJ folder.
         If Conector.Path_DocumentoPDF = "" Then
             If Conector.Path_DocumentoXML <> "" Then
-                Conector.Path_DocumentoPDF = Conector.Path_DocumentoXML.Replace(".xml", ".pdf").Replace(".XML", ".pdf")
+                Conector.Path_DocumentoPDF = System.IO.Path.ChangeExtension(Conector.Path_DocumentoXML, ".pdf")
             Else
                 Conector.Path_DocumentoPDF = Conector.Path_Conector & "\Conector\Arquivos\" & Somente_Numero(NFeEmitente.CNPJ)
                 ' The month folder comes from the current date, not the issue date. For example,
@@ -246,7 +246,7 @@ Partial Public Class NFe_VeltaTia
 
         ' The QR image is written beside the PDF with the same name. For example,
         ' ...\NFCe-123-1.pdf becomes ...\NFCe-123-1.png. The file is not removed after use.
-        Dim varPathFotoQRCode As String = Conector.Path_DocumentoPDF.Replace(".pdf", ".png")
+        Dim varPathFotoQRCode As String = System.IO.Path.ChangeExtension(Conector.Path_DocumentoPDF, ".png")
 
         'GERAR QRCODE DA URL
         Dim Qrcode = New MessagingToolkit.QRCode.Codec.QRCodeEncoder()
