@@ -38,9 +38,8 @@ Partial Public Class NFe_VeltaTia : Implements IDisposable
 
         If Me.Conector.Path_DocumentoPDF = "" Then
             If Me.Conector.Path_DocumentoXML <> "" Then
-                ' The PDF sits beside the XML. Both ".xml" and ".XML" spellings are turned into
-                ' ".pdf".
-                Me.Conector.Path_DocumentoPDF = Me.Conector.Path_DocumentoXML.Replace(".xml", ".pdf").Replace(".XML", ".pdf")
+                ' The PDF sits beside the XML, its extension replaced by ".pdf" whatever its letter case.
+                Me.Conector.Path_DocumentoPDF = System.IO.Path.ChangeExtension(Me.Conector.Path_DocumentoXML, ".pdf")
             Else
                 ' Without an XML path, files go under the issuer's CNPJ digits and the current
                 ' year-month.
@@ -245,7 +244,7 @@ Partial Public Class NFe_VeltaTia : Implements IDisposable
 
         '========================================================================================
         'Insere QRCode do documento
-        Dim NewQRCodeName As String = Me.Conector.Path_DocumentoPDF.Replace(".pdf", ".png")
+        Dim NewQRCodeName As String = System.IO.Path.ChangeExtension(Me.Conector.Path_DocumentoPDF, ".png")
         Dim qrcodeEncoder As QRCodeEncoder = New QRCodeEncoder
         Dim qrcodeImage As Bitmap = qrcodeEncoder.Encode(Me.NFeIDE.QRCode)
         cFile.SalvaImagem(qrcodeImage, NewQRCodeName)
