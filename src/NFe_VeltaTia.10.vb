@@ -27,7 +27,7 @@ Partial Public Class NFe_VeltaTia
                 Conector.Path_DocumentoPDF += "\" & Format(Date.Now, "yyyy-MM") & "\XML\NFCe\NFCe-" & NFeIDE.NumeroNFe & "-" & NFeIDE.SerieNFe & ".pdf"
             Else
                 ' Keeps the PDF next to the XML under the same base name.
-                Conector.Path_DocumentoPDF = Conector.Path_DocumentoXML.Replace(".xml", ".pdf").Replace(".XML", ".pdf")
+                Conector.Path_DocumentoPDF = System.IO.Path.ChangeExtension(Conector.Path_DocumentoXML, ".pdf")
             End If
         End If
         cFile.MKDirSub(Conector.Path_DocumentoPDF, False)
