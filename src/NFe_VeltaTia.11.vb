@@ -357,7 +357,7 @@ Partial Public Class NFe_VeltaTia : Implements IDisposable
         ' folder follows the clock at print time, not the emission date.
         If Conector.Path_DocumentoPDF = "" Then
             If Conector.Path_DocumentoXML <> "" Then
-                Conector.Path_DocumentoPDF = Conector.Path_DocumentoXML.Replace(".xml", ".pdf").Replace(".XML", ".pdf")
+                Conector.Path_DocumentoPDF = System.IO.Path.ChangeExtension(Conector.Path_DocumentoXML, ".pdf")
             Else
                 Conector.Path_DocumentoPDF = Conector.Path_Conector + "\Conector\Arquivos\" + cFormat.Somente_Numero(NFeEmitente.CNPJ, "")
                 Conector.Path_DocumentoPDF += "\" + Format(DateTime.Now, "yyyy-MM") + "\XML\NFCe\NFCe-" + NFeIDE.NumeroNFe + "-" + NFeIDE.SerieNFe + ".pdf"
@@ -365,7 +365,7 @@ Partial Public Class NFe_VeltaTia : Implements IDisposable
         End If
 
         ' The QR image is written beside the PDF with the same name.
-        PathImagemBarras = Conector.Path_DocumentoPDF.Replace(".pdf", ".png")
+        PathImagemBarras = System.IO.Path.ChangeExtension(Conector.Path_DocumentoPDF, ".png")
 
         Dim encoder As New QRCodeEncoder
         Dim img As Bitmap = encoder.Encode(NFeIDE.QRCode)
