@@ -53,6 +53,7 @@ Partial Public Class fConsultaReceber
         If Not vlADOCom.OpenBD("") Then
             MsgBox("Problemas ao conectar servidor de dados.", vbInformation, "Aviso")
             Me.Close()
+            Exit Sub
         End If
 
         If Not vLoad Then
@@ -329,6 +330,10 @@ Partial Public Class fConsultaReceber
         lblCarregando.Visible = False
     End Sub
 
+    ' Grid fonts are shared by every cell and created only once.
+    Private ReadOnly vFonteGrade As New Font("Segoe UI", 12)
+    Private ReadOnly vFonteGradeNegrito As New Font("Segoe UI", 12, FontStyle.Bold)
+
     Private Sub Pinta_grdContas()
         If tabAbas.SelectedTab.Name <> "TabPage1" Then Exit Sub
 
@@ -339,10 +344,10 @@ Partial Public Class fConsultaReceber
         Dim vContAbert As Double = 0
 
         For X As Integer = 0 To grdContas.Rows.Count - 1
-            Dim oFonte As New Font("Segoe UI", 12)
+            Dim oFonte As Font = vFonteGrade
 
             If grdContas.Rows(X).Cells("cNomeCliente").FormattedValue = "  -> Subtotal" Or grdContas.Rows(X).Cells("cNomeCliente").FormattedValue = "Total Geral" Then
-                oFonte = New Font("Segoe UI", 12, FontStyle.Bold)
+                oFonte = vFonteGradeNegrito
                 For Each vColuna As DataGridViewColumn In grdContas.Columns
                     If vColuna.Name <> "cNomeCliente" And vColuna.Name <> "cValor" Then
                         grdContas.Rows(X).Cells.Item(vColuna.Name).Value = ""
