@@ -57,8 +57,8 @@ Partial Public Class fDemonstrativoCaixa
         Me.Top = fPrincipal.Top + fPrincipal.pnlTitulo.Height + ((fPrincipal.pnlBody.Height - Me.Height) / 3)
         Me.Left = fPrincipal.Left + fPrincipal.pnlMenuLFixo.Width + 20
         ' Keeps the right edge inside the main form, with a 4-pixel margin.
-        If (Me.Left + Me.Width) > fPrincipal.Width Then
-            Me.Left = fPrincipal.Width - Me.Width - 4
+        If (Me.Left + Me.Width) > fPrincipal.Left + fPrincipal.Width Then
+            Me.Left = fPrincipal.Left + fPrincipal.Width - Me.Width - 4
         End If
 
         ' All queries on this screen go through vlADOCom, so the web or local connection chosen
@@ -80,6 +80,7 @@ Partial Public Class fDemonstrativoCaixa
         If Not vlADOCom.OpenBD("") Then
             MsgBox("Problemas ao conectar servidor de dados.", MsgBoxStyle.Information, "Aviso")
             Me.Close()
+            Exit Sub
         End If
 
         If Not vLoad Then
