@@ -4,6 +4,8 @@ Imports MySql.Data.MySqlClient
 Partial Public Class fDemonstrativoCaixa
     Inherits System.Windows.Forms.Form
 
+    Private ReadOnly vFonteCabecalho As New Font("Segoe UI", 10, FontStyle.Bold)
+
     Private Sub Pinta_grdPC()
         For i As Integer = 0 To grdPC.Rows.Count - 1
             If IsNumeric(grdPC.Rows(i).Cells("colPCValorTotal").FormattedValue) Then
@@ -31,10 +33,9 @@ Partial Public Class fDemonstrativoCaixa
             ' Three-character codes are group headers. This block runs after the colouring, so its
             ' bold black style always overrides the gray or red/green set above.
             If grdPC.Rows(i).Cells("colPCCodigo").FormattedValue.ToString.Length = 3 Then
-                Dim _newFont As New Font("Segoe UI", 10, FontStyle.Bold)
                 For x As Integer = 0 To 3
                     grdPC.Rows(i).Cells(x).Style.BackColor = Color.WhiteSmoke
-                    grdPC.Rows(i).Cells(x).Style.Font = _newFont
+                    grdPC.Rows(i).Cells(x).Style.Font = vFonteCabecalho
                     grdPC.Rows(i).Cells(x).Style.ForeColor = Color.Black
                 Next
             End If
