@@ -265,6 +265,7 @@ Partial Public Class fEstoqueInv
         If vlADOCom.OpenBD("") = False Then
             MsgBox("Problemas ao conectar servidor de dados.", MsgBoxStyle.Information, "Aviso")
             Me.Close()
+            Exit Sub
         End If
 
         If vLoad = False Then
