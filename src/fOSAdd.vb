@@ -74,7 +74,7 @@ Public Class fOSAdd
         Me.Top = fPrincipal.Top + fPrincipal.pnlTitulo.Height + ((fPrincipal.pnlBody.Height - Me.Height) / 3)
         Me.Left = fPrincipal.Left + fPrincipal.pnlMenuLFixo.Width + 20
         ' The left edge is pulled back so the right edge stays 4 px inside the main window.
-        If Me.Left + Me.Width > fPrincipal.Width Then Me.Left = fPrincipal.Width - Me.Width - 4
+        If Me.Left + Me.Width > fPrincipal.Left + fPrincipal.Width Then Me.Left = fPrincipal.Left + fPrincipal.Width - Me.Width - 4
 
         If varServidorWebBool Then
             vlADOCom = vgADOComWeb
@@ -85,6 +85,7 @@ Public Class fOSAdd
     Private Sub fMe_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         If vlADOCom.OpenBD("") = False Then
             MsgBox("Problemas ao conectar servidor de dados.", vbInformation, "Aviso") : Me.Close()
+            Exit Sub
         End If
 
         ' Activated runs on every activation. The connection is opened each time, but Active_Load
