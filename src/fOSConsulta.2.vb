@@ -59,8 +59,8 @@ Partial Public Class fOSConsulta
         Me.Top = fPrincipal.Top + fPrincipal.pnlTitulo.Height + ((fPrincipal.pnlBody.Height - Me.Height) / 3)
         Me.Left = fPrincipal.Left + fPrincipal.pnlMenuLFixo.Width + 20
         ' The right edge is clamped to 4 pixels inside fPrincipal.
-        If Me.Left + Me.Width > fPrincipal.Width Then
-            Me.Left = fPrincipal.Width - Me.Width - 4
+        If Me.Left + Me.Width > fPrincipal.Left + fPrincipal.Width Then
+            Me.Left = fPrincipal.Left + fPrincipal.Width - Me.Width - 4
         End If
         If varServidorWebBool Then
             vlADOCom = vgADOComWeb
@@ -73,6 +73,7 @@ Partial Public Class fOSConsulta
         If Not vlADOCom.OpenBD("") Then
             MsgBox("Problemas ao conectar servidor de dados.", vbInformation, "Aviso")
             Me.Close()
+            Exit Sub
         End If
         ' The initial load runs only on the first activation.
         If Not vLoad Then
