@@ -66,6 +66,7 @@ Public Class fPedidosForn
         If vlADOCom.OpenBD("") = False Then
             MsgBox("Problemas ao conectar servidor de dados.", MsgBoxStyle.Information, "Aviso")
             Me.Close()
+            Exit Sub
         End If
         ' Initialisation and the access check run only on the first activation.
         If vLoad = False Then
