@@ -77,6 +77,7 @@ Public Class fProdutosFaltas
         If Not vlADOCom.OpenBD("") Then
             MsgBox("Problemas ao conectar servidor de dados.", vbInformation + vbOKOnly, "Aviso")
             Me.Close()
+            Exit Sub
         End If
 
         If Not vLoad Then
