@@ -66,6 +66,7 @@ Public Class fVendaMeta
         If Not vlADOCom.OpenBD("") Then
             MsgBox("Problemas ao conectar servidor de dados.", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Aviso")
             Me.Close()
+            Exit Sub
         End If
         ' vLoad makes the first-load setup run once, not on every activation.
         If vLoad = False Then Active_Load()
