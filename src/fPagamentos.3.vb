@@ -37,7 +37,7 @@ Partial Public Class fPagamentos
     End Sub
 
     Private Sub fMe_Activated(sender As Object, e As System.EventArgs) Handles Me.Activated
-        If vlADOCom.OpenBD("") = False Then MsgBox("Problemas ao conectar servidor de dados.", MsgBoxStyle.Information, "Aviso") : Me.Close()
+        If vlADOCom.OpenBD("") = False Then MsgBox("Problemas ao conectar servidor de dados.", MsgBoxStyle.Information, "Aviso") : Me.Close() : Exit Sub
 
         ' Activated fires each time the form regains focus, so vLoad keeps Active_Load to the
         ' first activation only.
