@@ -44,6 +44,7 @@ Partial Public Class fManutencao
         If Not (vlADOCom.OpenBD()) Then
             MsgBox("Problemas ao conectar servidor de dados.", MsgBoxStyle.Information, "Aviso")
             Me.Close()
+            Exit Sub
         End If
         If Not (vLoad) Then
             vLoad = True
