@@ -42,7 +42,7 @@ Partial Public Class fCaixaPagamentos
         ' Placed a third of the way down the free body space of the main window, as its siblings.
         Top = fPrincipal.Top + fPrincipal.pnlTitulo.Height + (fPrincipal.pnlBody.Height - Height) / 3
         Left = fPrincipal.Left + fPrincipal.pnlMenuLFixo.Width + 20
-        If Left + Width > fPrincipal.Width Then Left = fPrincipal.Width - Width - 4
+        If Left + Width > fPrincipal.Left + fPrincipal.Width Then Left = fPrincipal.Left + fPrincipal.Width - Width - 4
 
         If varServidorWebBool Then
             vlADOCom = vgADOComWeb
@@ -278,6 +278,7 @@ Partial Public Class fCaixaPagamentos
         LblTotalSeq.Text = cFormat.Moeda(vTotal, "", -1)
     End Sub
 
+    Private Shared ReadOnly vlFonteDestaque As New Font("Segoe UI", 12, FontStyle.Bold)
     Private Sub Carrega_GrdCaixaDet()
         Dim vValores As New List(Of Object)
         Dim wrSql As String = "Select pagamentos.*, pagamentos_formas.Descricao as FormaPagamento from pagamentos "
@@ -294,10 +295,10 @@ Partial Public Class fCaixaPagamentos
             If IsDate(row.Cells("dDataMovimento").FormattedValue) Then row.Cells("dDataMovimento").Value = Format(CDate(row.Cells("dDataMovimento").FormattedValue), "dd/MM HH:mm")
             Select Case row.Cells("dOrigemPagamento").FormattedValue
                 Case "Abertura"
-                    row.Cells("dOrigemPagamento").Style.Font = New Font("Segoe UI", 12, FontStyle.Bold)
+                    row.Cells("dOrigemPagamento").Style.Font = vlFonteDestaque
                     row.Cells("dOrigemPagamento").Style.ForeColor = Color.FromArgb(155, 213, 166)
                 Case "Encerramento"
-                    row.Cells("dOrigemPagamento").Style.Font = New Font("Segoe UI", 12, FontStyle.Bold)
+                    row.Cells("dOrigemPagamento").Style.Font = vlFonteDestaque
                     row.Cells("dOrigemPagamento").Style.ForeColor = Color.FromArgb(222, 169, 169)
                 Case "Venda"
                     row.Cells("dOrigemPagamento").Style.ForeColor = Color.Blue
