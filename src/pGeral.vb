@@ -49,7 +49,7 @@ Public Class pGeral
         Abre_Conexao()
         PLoad()
         Me.Top = fPrincipal.Top + fPrincipal.pnlTitulo.Height + ((fPrincipal.pnlBody.Height - Me.Height) / 4)
-        Me.Left = (fPrincipal.Width - Me.Width) - 20
+        Me.Left = fPrincipal.Left + (fPrincipal.Width - Me.Width) - 20
         cForms.DrawBoderAddPnl(Me.pnlBody, Color.Silver)
         Me.ActiveControl = Me.txtPesquisa
     End Sub
