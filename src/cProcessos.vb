@@ -66,9 +66,8 @@ Public Class cProcessos
     End Function
 
     ''' <summary>
-    ''' Exact match, unlike ProcuraID. Window titles are lowered before comparing; process names are
-    ''' compared as they are. Only the first match is killed. Exceptions from Kill are not caught
-    ''' here.
+    ''' Exact match, unlike ProcuraID. Process names and window titles are lowered before comparing.
+    ''' Only the first match is killed. Exceptions from Kill are not caught here.
     ''' </summary>
     Public Shared Function DesligaKill(ByVal varProcesso As String) As Boolean
         varProcesso = varProcesso.ToLower
@@ -76,7 +75,7 @@ Public Class cProcessos
         Dim processes() As Process = Process.GetProcesses()
 
         For Each xProc As Process In processes
-            Dim xNome As String = xProc.ProcessName
+            Dim xNome As String = xProc.ProcessName.ToLower
             If xNome = varProcesso Then
                 Dim xProc2 As Process = Process.GetProcessById(xProc.Id)
                 xProc2.Kill()
