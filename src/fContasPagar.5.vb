@@ -53,8 +53,8 @@ Partial Public Class fContasPagar
         Dim varCod As String = cFormat.Digito3(grdContasEd.Rows(id).Cells("colFCobranca").FormattedValue).ToString
         grdContasEd.Rows(id).Cells("colFCodForma").Value = varCod
         grdContasEd.Rows(id).Cells("colFCobranca").Value = ""
-        ' Exits only when the value is all blanks; an empty value still goes on to both lookups.
-        If (Trim(varCod) = "" And varCod.Length > 0) Then
+        ' An empty or blank value clears the payment method without a lookup.
+        If Trim(varCod) = "" Then
             Exit Sub
         End If
         ' First tries an exact code match among active types whose tipoRP contains P. Quotes are
@@ -79,7 +79,7 @@ Partial Public Class fContasPagar
         Dim varPlanoContas As String = cFormat.SubGrupo(grdContasEd.Rows(id).Cells("colEdPlanoContas").FormattedValue).ToString
         grdContasEd.Rows(id).Cells("colEdCodPC").Value = varPlanoContas
         grdContasEd.Rows(id).Cells("colEdPlanoContas").Value = ""
-        If (Trim(varPlanoContas) = "" And varPlanoContas.Length > 0) Then
+        If Trim(varPlanoContas) = "" Then
             Exit Sub
         End If
         Dim row As DataRow = vlADOCom.FindRow("caixa_planocontas", "Codigo = '" & varPlanoContas.Replace("'", "''") & "'")
@@ -102,7 +102,7 @@ Partial Public Class fContasPagar
         Dim varCentroCusto As String = cFormat.SubGrupo(grdContasEd.Rows(id).Cells("colEdCentroCusto").FormattedValue).ToString
         grdContasEd.Rows(id).Cells("colEdCodCC").Value = varCentroCusto
         grdContasEd.Rows(id).Cells("colEdCentroCusto").Value = ""
-        If (Trim(varCentroCusto) = "" And varCentroCusto.Length > 0) Then
+        If Trim(varCentroCusto) = "" Then
             Exit Sub
         End If
         Dim row As DataRow = vlADOCom.FindRow("centrocusto", "Codigo = '" & varCentroCusto.Replace("'", "''") & "'")
