@@ -183,6 +183,36 @@ Public Class FinanceiroTests
         End Try
     End Sub
 
+    ' Payables edit: a cleared plan-of-accounts cell clears the bill's plan; it takes no other plan.
+    <Fact>
+    Public Sub ContasPagar_PlanoContasApagadoNaGrade_GravaVazio()
+        Dim vBD = Banco()
+        vBD.Comando_SQL("Delete from caixa_planocontas where Codigo = '990001'")
+        vBD.Comando_SQL("Insert into caixa_planocontas (Codigo, Descricao, TipoES, Fixa) values ('990001', 'Sub Teste', 'S', '0')")
+        cContasRP.Grava_Conta(New cContasRP.Conta With {.CodigoLoja = vgEmpresaCodigo, .CodigoParticipante = Fornecedor, .TipoRP = "P",
+            .Parcela = 1, .TotalParcelas = 1, .Vencimento = Date.Today, .ValorParcela = 100, .CPlanoContas = "990001"}, vBD)
+
+        Dim fp = Abre(SolviVo.My.MyProject.Forms.fContasPagar)
+        Try
+            fp.txtCodigoCliente.Text = Fornecedor
+            fp.Procura_ClienteId()
+            fp.chkCAbertas.Checked = True
+            fp.btnAEditar.PerformClick()
+            Assert.Equal("990001", fp.grdContasEd.Rows(0).Cells("colEdCodPC").FormattedValue)
+            fp.grdContasEd.CurrentCell = fp.grdContasEd.Rows(0).Cells("colEdPlanoContas")
+            fp.grdContasEd.BeginEdit(True)
+            fp.grdContasEd.EditingControl.Text = ""
+            fp.grdContasEd.EndEdit()
+            Using r As New Resposta(DialogResult.Yes)
+                fp.btnAlterar.PerformClick()
+            End Using
+            Assert.Equal("", Contas(vBD, Fornecedor).Rows(0)("CPlanoContas").ToString)
+        Finally
+            fp.Close()
+            vBD.Comando_SQL("Delete from caixa_planocontas where Codigo = '990001'")
+        End Try
+    End Sub
+
     ' Receivables entry: instalments "Dia do mês" on day 10; without a charge type chosen, the
     ' "(Indefinida)" one is saved.
     <Fact>
