@@ -1,5 +1,5 @@
 ' Stand-in for the BarcodeLib library, written for this project (SolviVo).
-' Only the members the program calls (NFe_VeltaTia.17.vb, fProdutosEtiquetas.vb). The bars come
+' Only the members the program calls (NFe_VeltaTia.DadosImpressao.vb, fProdutosEtiquetas.vb). The bars come
 ' from ZXing.Net's encoders; this class draws them in the size, colours and alignment asked for.
 
 Imports System.Drawing
