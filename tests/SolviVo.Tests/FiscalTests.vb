@@ -112,11 +112,10 @@ Public Class FiscalTests
 
 
     ''' <summary>
-    ''' An NF-e of pens to client 000951, saved and authorised through NFe_VeltaTia as fEmissaoNFe
-    ''' does it; an entry (a return from the client, TipoES 0) moves the stock itself. Returns its
-    ''' dfec Id.
+    ''' A new NF-e of the test company to client 000951, as fEmissaoNFe starts one: a sale (TipoES 1)
+    ''' or a return from the client (TipoES 0).
     ''' </summary>
-    Private Shared Function Autorizada(vTipoES As String, vQuantidade As String) As Integer
+    Private Shared Function NovaNFe(vTipoES As String) As NFe_VeltaTia
         Dim vNFe As New NFe_VeltaTia
         vNFe.vcEmpresaDados = vgEmpresaDados
         vNFe.NFeEmitente = vgEmpresaDados
@@ -129,6 +128,16 @@ Public Class FiscalTests
         vNFe.NFeIDE._DestinatarioId = "000951"
         vNFe.NFeIDE.NaturezaOp = If(vTipoES = "0", "Devolução de Venda", "Venda de Mercadorias")
         vNFe.NFeIDE.DataHoraEmissao = CStr(Date.Now)
+        Return vNFe
+    End Function
+
+    ''' <summary>
+    ''' An NF-e of pens to client 000951, saved and authorised through NFe_VeltaTia as fEmissaoNFe
+    ''' does it; an entry (a return from the client, TipoES 0) moves the stock itself. Returns its
+    ''' dfec Id.
+    ''' </summary>
+    Private Shared Function Autorizada(vTipoES As String, vQuantidade As String) As Integer
+        Dim vNFe As NFe_VeltaTia = NovaNFe(vTipoES)
         vNFe.NFeDestinatario = New NFeDestinatario With {.CPF = "529.982.247-25", .Nome = "Cliente Fiscal", .Logradouro = "Rua das Notas", .Numero = "10",
                                                           .Bairro = "Centro", .Municipio = "Fortaleza", .CodigoMunicipio = "2304400", .UF = "CE", .CEP = "60000-000"}
         vNFe.NFeProdutos.Add(New NFeProduto With {.CodigoProduto = "995001", .Descricao = "Caneta Azul Fiscal", .NCM = "96081000", .CST = "0102", .CFOP = If(vTipoES = "0", "1202", "5102"),
@@ -212,12 +221,7 @@ Public Class FiscalTests
         TestDb.Inicia()
         Relay()
         Cadastros()
-        Dim vNFe As New NFe_VeltaTia
-        vNFe.vcEmpresaDados = vgEmpresaDados
-        vNFe.NFeEmitente = vgEmpresaDados
-        vNFe.NFeIDE.NumeroNFe = "+" : vNFe.NFeIDE.SerieNFe = vSerie : vNFe.NFeIDE.TipoDoc = "55" : vNFe.NFeIDE.TipoES = "1"
-        vNFe.NFeIDE.FinalidadeNFe = "1" : vNFe.NFeIDE._CodigoOperacao = "001" : vNFe.NFeIDE._DestinatarioId = "000951"
-        vNFe.NFeIDE.NaturezaOp = "Venda de Mercadorias" : vNFe.NFeIDE.DataHoraEmissao = CStr(Date.Now)
+        Dim vNFe As NFe_VeltaTia = NovaNFe("1")
         vNFe.NFeDestinatario = New NFeDestinatario With {.CPF = "529.982.247-25", .Nome = "Cliente Fiscal", .Logradouro = "Rua das Notas", .Numero = "10",
                                                           .Bairro = "Centro", .Municipio = "Fortaleza", .CodigoMunicipio = "2304400", .UF = "CE", .CEP = "60000-000"}
         For i = 1 To 12
@@ -444,12 +448,7 @@ Public Class FiscalTests
         TestDb.Inicia()
         Relay()
         Cadastros()
-        Dim vNFe As New NFe_VeltaTia
-        vNFe.vcEmpresaDados = vgEmpresaDados
-        vNFe.NFeEmitente = vgEmpresaDados
-        vNFe.NFeIDE.NumeroNFe = "+" : vNFe.NFeIDE.SerieNFe = vSerie : vNFe.NFeIDE.TipoDoc = "55" : vNFe.NFeIDE.TipoES = "1"
-        vNFe.NFeIDE.FinalidadeNFe = "1" : vNFe.NFeIDE._CodigoOperacao = "001" : vNFe.NFeIDE._DestinatarioId = "000951"
-        vNFe.NFeIDE.NaturezaOp = "Venda de Mercadorias" : vNFe.NFeIDE.DataHoraEmissao = CStr(Date.Now)
+        Dim vNFe As NFe_VeltaTia = NovaNFe("1")
         vNFe.NFeProdutos.Add(New NFeProduto With {.CodigoProduto = "995002", .Descricao = "Caderno Fiscal 96 Folhas", .NCM = "48202000", .CST = "0102", .CFOP = "5102",
                                                  .Quantidade = "1", .ValorUnitario = "12,90", .ValorTotal = "12,90"})
         vNFe.NFeTotalizador.ValorTotalNota = "12,90"
