@@ -5,7 +5,7 @@ Partial Class fComprasAdd
     'Pode ser modificado usando o Windows Form Designer.  
     'Não o modifique usando o editor de códigos.
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart5()
+    Private Sub InitializeComponentMenuLateral()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(fComprasAdd))
         '
         'btnTitMenuH

@@ -880,10 +880,10 @@ Partial Class fComprasAdd
         'lblXml
         '
         Me.lblXml.Anchor = System.Windows.Forms.AnchorStyles.Top
-        Me.InitializeComponentPart2()
-        Me.InitializeComponentPart3()
-        Me.InitializeComponentPart4()
-        Me.InitializeComponentPart5()
+        Me.InitializeComponentProdutos()
+        Me.InitializeComponentTributacaoPreco()
+        Me.InitializeComponentResumo()
+        Me.InitializeComponentMenuLateral()
     End Sub
 
 End Class

@@ -903,9 +903,9 @@ Partial Class fConsultaOperacoes
         Me.TabPage2.Controls.Add(Me.Label6)
         Me.TabPage2.Location = New System.Drawing.Point(0, -4)
         Me.TabPage2.Name = "TabPage2"
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
+        InitializeComponentFiltrosProdutos()
+        InitializeComponentEstatisticas()
+        InitializeComponentMenuLateral()
     End Sub
 
 End Class

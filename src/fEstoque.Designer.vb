@@ -892,11 +892,11 @@ Partial Public Class fEstoque
         Me.btnExcluir.FlatAppearance.BorderColor = System.Drawing.Color.FromArgb(CType(CType(157, Byte), Integer), CType(CType(48, Byte), Integer), CType(CType(31, Byte), Integer))
         Me.btnExcluir.FlatAppearance.BorderSize = 0
         Me.btnExcluir.FlatAppearance.MouseDownBackColor = System.Drawing.Color.FromArgb(CType(CType(157, Byte), Integer), CType(CType(48, Byte), Integer), CType(CType(31, Byte), Integer))
-        Me.InitializeComponentPart2()
-        Me.InitializeComponentPart3()
-        Me.InitializeComponentPart4()
-        Me.InitializeComponentPart5()
-        Me.InitializeComponentPart6()
+        Me.InitializeComponentEstoqueAtual()
+        Me.InitializeComponentMovimentacao()
+        Me.InitializeComponentBaixas()
+        Me.InitializeComponentParados()
+        Me.InitializeComponentMenuLateral()
     End Sub
 
 End Class

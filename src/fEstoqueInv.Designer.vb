@@ -847,9 +847,9 @@ Partial Class fEstoqueInv
         Me.cboDirecao.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboDirecao.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.cboDirecao.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.InitializeComponentPart2()
-        Me.InitializeComponentPart3()
-        Me.InitializeComponentPart4()
+        Me.InitializeComponentMovimentacao()
+        Me.InitializeComponentBaixas()
+        Me.InitializeComponentMenuLateral()
 
     End Sub
 

@@ -943,9 +943,9 @@ Partial Class fPagamentos
         Me.lblValorReceber.Anchor = System.Windows.Forms.AnchorStyles.Top
         Me.lblValorReceber.Font = New System.Drawing.Font("Segoe UI", 20.0!)
         Me.lblValorReceber.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
+        InitializeComponentPrazo()
+        InitializeComponentOutrasFormas()
+        InitializeComponentMenuLateral()
     End Sub
 
 End Class

@@ -5,7 +5,7 @@ Partial Class fPagamentos
     'Pode ser modificado usando o Windows Form Designer.  
     'Não o modifique usando o editor de códigos.
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializeComponentMenuLateral()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(fPagamentos))
         Me.lblTEFBandeira.TextAlign = System.Drawing.ContentAlignment.BottomRight
         Me.lblTEFStatus.Anchor = System.Windows.Forms.AnchorStyles.Top

@@ -946,9 +946,9 @@ Partial Class fProdutosCad
         btnFindNCM.IconSize = 24
         btnFindNCM.Location = New Point(539, 80)
         btnFindNCM.Margin = New Padding(0)
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
-        InitializeComponentPart5()
+        InitializeComponentEstoqueCorrecao()
+        InitializeComponentEstoqueBaixa()
+        InitializeComponentTopoPromocao()
+        InitializeComponentTituloMenu()
     End Sub
 End Class

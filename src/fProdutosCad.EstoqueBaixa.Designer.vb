@@ -5,7 +5,7 @@ Partial Class fProdutosCad
     'Pode ser modificado usando o Windows Form Designer.  
     'Năo o modifique usando o editor de códigos.
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart3()
+    Private Sub InitializeComponentEstoqueBaixa()
         Me.lblETEstoqDest.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
         Me.lblETEstoqDest.Name = "lblETEstoqDest"
         Me.lblETEstoqDest.Padding = New System.Windows.Forms.Padding(0, 5, 0, 0)

@@ -5,7 +5,7 @@ Partial Class fProdutosCad
     'Pode ser modificado usando o Windows Form Designer.  
     'Não o modifique usando o editor de códigos.
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart2()
+    Private Sub InitializeComponentEstoqueCorrecao()
         Me.btnFindNCM.Name = "btnFindNCM"
         Me.btnFindNCM.Padding = New System.Windows.Forms.Padding(0, 5, 0, 0)
         Me.btnFindNCM.PN_BorderBackColor = System.Drawing.Color.Transparent

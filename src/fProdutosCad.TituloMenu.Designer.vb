@@ -5,7 +5,7 @@ Partial Class fProdutosCad
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart5()
+    Private Sub InitializeComponentTituloMenu()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(fProdutosCad))
         Me.btnAVendas.TabIndex = 14
         Me.btnAVendas.Text = "Vendas"

@@ -2,7 +2,7 @@ Partial Class fProdutosCad
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializeComponentTopoPromocao()
         Me.btnRelatorio.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
         Me.btnRelatorio.UseVisualStyleBackColor = False
         '

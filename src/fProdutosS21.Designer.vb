@@ -758,10 +758,10 @@ Partial Class fProdutosS21
         Me.btnAPromocao.Margin = New System.Windows.Forms.Padding(0)
         Me.btnAPromocao.Name = "btnAPromocao"
         Me.btnAPromocao.Padding = New System.Windows.Forms.Padding(24, 0, 0, 0)
-        Me.InitializeComponentPart2()
-        Me.InitializeComponentPart3()
-        Me.InitializeComponentPart4()
-        Me.InitializeComponentPart5()
+        Me.InitializeComponentCadastro()
+        Me.InitializeComponentEstoqueTransferencia()
+        Me.InitializeComponentEstoqueBaixa()
+        Me.InitializeComponentTopo()
     End Sub
 
 End Class

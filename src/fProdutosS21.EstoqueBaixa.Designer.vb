@@ -5,7 +5,7 @@ Partial Class fProdutosS21
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializeComponentEstoqueBaixa()
         Me.txtETQuantidade.BackColor = System.Drawing.Color.Gainsboro
         Me.txtETQuantidade.Font = New System.Drawing.Font("Segoe UI", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtETQuantidade.Location = New System.Drawing.Point(547, 144)

@@ -2,7 +2,7 @@ Partial Class fProdutosS21
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart3()
+    Private Sub InitializeComponentEstoqueTransferencia()
         '
         'btnDetEstoque
         '
