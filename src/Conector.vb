@@ -521,13 +521,13 @@ Public Class Conector
 
         ' The service answers the literal text "null" for an unknown CNPJ; this is treated like an
         ' empty reply.
-        If result.ToString.ToLower = "null" Then Return False
+        If result.ToLower = "null" Then Return False
 
         Dim resultJson As Object = Newtonsoft.Json.JsonConvert.DeserializeObject(result)
-        Dim vKeyAcessMataw As String = CStr(resultJson("ChaveAcesso"))
+        Dim vChaveAcesso As String = CStr(resultJson("ChaveAcesso"))
 
-        If IsNothing(vKeyAcessMataw) Then Return False
-        If vKeyAcessMataw.ToString = "" Then Return False
+        If IsNothing(vChaveAcesso) Then Return False
+        If vChaveAcesso = "" Then Return False
 
         Dim modelo As String = "NFe"
         If vChave.DFeModelo = "65" Then modelo = "NFCe"
@@ -547,7 +547,7 @@ Public Class Conector
 
         ' Must be set before EnviaConectorMigrate, which receives this object and reads the key
         ' from it.
-        ChaveMigrateComunicacao = vKeyAcessMataw
+        ChaveMigrateComunicacao = vChaveAcesso
 
         ' Replaces any invoice loaded into Doc_PNxml and Doc_PNParametros by the caller.
         Me.Doc_PNxml = cXML.Str2XDocument(vConsultaReg)
