@@ -207,15 +207,15 @@ Partial Public Class fClientesCad
 
         grdContatos.AutoGenerateColumns = False
         If IsNothing(vTabela) Then Exit Sub
-        For vQugt As Integer = 0 To vTabela.Rows.Count - 1
+        For i As Integer = 0 To vTabela.Rows.Count - 1
             ' Rows are appended and then addressed by index, so the grid must be empty first.
             ' Procura_ClienteId clears it through Limpa_Tela before this runs.
             grdContatos.Rows.Add()
-            grdContatos.Rows(vQugt).Cells.Item("cNome").Value = vTabela.Rows(vQugt)("Nome").ToString
-            grdContatos.Rows(vQugt).Cells.Item("cRelacao").Value = vTabela.Rows(vQugt)("Relacao").ToString
-            grdContatos.Rows(vQugt).Cells.Item("cNascimento").Value = cFormat.Data(vTabela.Rows(vQugt)("DataNascimento").ToString)
-            grdContatos.Rows(vQugt).Cells.Item("cTelefone").Value = vTabela.Rows(vQugt)("Telefone").ToString
-            grdContatos.Rows(vQugt).Cells.Item("cEmail").Value = vTabela.Rows(vQugt)("Email").ToString
+            grdContatos.Rows(i).Cells.Item("cNome").Value = vTabela.Rows(i)("Nome").ToString
+            grdContatos.Rows(i).Cells.Item("cRelacao").Value = vTabela.Rows(i)("Relacao").ToString
+            grdContatos.Rows(i).Cells.Item("cNascimento").Value = cFormat.Data(vTabela.Rows(i)("DataNascimento").ToString)
+            grdContatos.Rows(i).Cells.Item("cTelefone").Value = vTabela.Rows(i)("Telefone").ToString
+            grdContatos.Rows(i).Cells.Item("cEmail").Value = vTabela.Rows(i)("Email").ToString
         Next
     End Sub
 
@@ -508,19 +508,19 @@ Partial Public Class fClientesCad
         grdContatos.AutoGenerateColumns = False
         ' The last grid row is left out. With the grid's add-row enabled, that row is the empty
         ' new-entry row. Item is the row position, so contacts are rewritten by position.
-        For vQugt As Integer = 0 To grdContatos.Rows.Count - 2
-            Dim vRow As DataRow = vlADOCom.FindRow("clientes_contatos", "CodigoCliente = '" & lblID.Text & "' and Item = '" & vQugt & "'")
-            vRow("Item") = vQugt
+        For i As Integer = 0 To grdContatos.Rows.Count - 2
+            Dim vRow As DataRow = vlADOCom.FindRow("clientes_contatos", "CodigoCliente = '" & lblID.Text & "' and Item = '" & i & "'")
+            vRow("Item") = i
             vRow("CodigoCliente") = lblID.Text
-            vRow("Nome") = grdContatos.Rows(vQugt).Cells("cNome").FormattedValue
-            vRow("Relacao") = grdContatos.Rows(vQugt).Cells("cRelacao").FormattedValue
-            If IsDate(grdContatos.Rows(vQugt).Cells("cNascimento").FormattedValue) Then
-                vRow("DataNascimento") = grdContatos.Rows(vQugt).Cells("cNascimento").FormattedValue
+            vRow("Nome") = grdContatos.Rows(i).Cells("cNome").FormattedValue
+            vRow("Relacao") = grdContatos.Rows(i).Cells("cRelacao").FormattedValue
+            If IsDate(grdContatos.Rows(i).Cells("cNascimento").FormattedValue) Then
+                vRow("DataNascimento") = grdContatos.Rows(i).Cells("cNascimento").FormattedValue
             Else
                 vRow("DataNascimento") = DBNull.Value
             End If
-            vRow("Telefone") = grdContatos.Rows(vQugt).Cells("cTelefone").FormattedValue
-            vRow("Email") = grdContatos.Rows(vQugt).Cells("cEmail").FormattedValue
+            vRow("Telefone") = grdContatos.Rows(i).Cells("cTelefone").FormattedValue
+            vRow("Email") = grdContatos.Rows(i).Cells("cEmail").FormattedValue
             vlADOCom.UpdateRow(Nothing)
         Next
         ' Removes stored contacts beyond the last saved position. For example, 3 filled rows plus
