@@ -264,17 +264,17 @@ Module mSistema
     End Sub
 
     Sub Verifica_AtualizaoTabelas(Optional ByRef vlblStatus As Label = Nothing)
-        Dim XRadar As New SolviVo.cBancoDados(CType(Nothing, MySql.Data.MySqlClient.MySqlConnection))
+        Dim vBDModelo As New SolviVo.cBancoDados(CType(Nothing, MySql.Data.MySqlClient.MySqlConnection))
         Dim xConnectionString As String = String.Format("server={0};user id={1}; password={2}; database=gdmodelo2; pooling=false;",
                                                         "mysql.updates.example", "gdmodelo", "<password>")
-        XRadar.vConnectionString = xConnectionString
-        If Not XRadar.OpenBD() Then
+        vBDModelo.vConnectionString = xConnectionString
+        If Not vBDModelo.OpenBD() Then
         Else
             Dim vSQL As String = "SELECT * " &
                                  "FROM _tabelas " &
                                  "WHERE sistemas LIKE '%" & vgVersaoNome & "%'"
 
-            Dim vDTB As DataTable = XRadar.FillTable(vSQL)
+            Dim vDTB As DataTable = vBDModelo.FillTable(vSQL)
             If vgADOComLoc Is Nothing Then vgADOComLoc = New cBancoDados(CType(Nothing, MySql.Data.MySqlClient.MySqlConnection))
             If IsNothing(vDTB) Then Exit Sub
 
@@ -305,7 +305,7 @@ Module mSistema
                 End If
                 Application.DoEvents()
                 cFile.AddLogArqTXT("Atualizando tabela : " & vTabela)
-                Call cBancoDados.Compara_Tabelas(XRadar, vTabela, vVersao, vgADOComLoc, vTabela, vlblStatus)
+                Call cBancoDados.Compara_Tabelas(vBDModelo, vTabela, vVersao, vgADOComLoc, vTabela, vlblStatus)
                 If Not IsNothing(vlblStatus) Then vlblStatus.ForeColor = vcor
 
             Next
