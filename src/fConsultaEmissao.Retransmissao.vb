@@ -524,20 +524,20 @@ Partial Public Class fConsultaEmissao
     End Sub
     Private Sub Pinta_grdGrupos()
         'Formata itens
-        Dim vDRTT As Double = 0
+        Dim vTotalVenda As Double = 0
         Me.lblTotCustoGrupo.Text = "0"
         For i As Integer = 0 To grdGrupos.Rows.Count - 1
             Me.lblCarregando.Text = "Formatando..." & grdGrupos.Rows.Count - i
             Application.DoEvents()
             ' Non-numeric totals are skipped instead of being added.
             If IsNumeric(grdGrupos.Rows.Item(i).Cells("gTotalVendaP").FormattedValue) Then
-                vDRTT += grdGrupos.Rows.Item(i).Cells("gTotalVendaP").FormattedValue
+                vTotalVenda += grdGrupos.Rows.Item(i).Cells("gTotalVendaP").FormattedValue
             End If
             If IsNumeric(grdGrupos.Rows.Item(i).Cells("gTotCusto").FormattedValue) Then
                 lblTotCustoGrupo.Text += (grdGrupos.Rows.Item(i).Cells("gTotCusto").FormattedValue * 1)
             End If
         Next
-        lblValorTotalG.Text = Moeda(vDRTT, "", -1)
+        lblValorTotalG.Text = Moeda(vTotalVenda, "", -1)
         lblQtdGrupos.Text = "Total de " & grdGrupos.Rows.Count & " grupos, no valor de R$"
         lblTotCustoGrupo.Text = Moeda(lblTotCustoGrupo.Text, "", -1)
     End Sub
