@@ -411,13 +411,13 @@ Public Class fBodyVendas
     ''' </summary>
     Private Sub Pinta_grdMetas()
         Dim vDataRef As Date = cFuncoes.Data_MesIni(dtFatDataInicio.Value)
-        Dim vCalcados As Boolean = True
+        Dim vMesAtual As Boolean = True
         If Format(vDataRef, "yyyyMM") <> Format(Date.Now, "yyyyMM") Then
-            vCalcados = False
+            vMesAtual = False
         End If
 
         Dim iDiasUteisCorridos As Integer = 0
-        If vCalcados Then
+        If vMesAtual Then
             ' Counts the days from the 1st through today, skipping Sundays. For example, if the
             ' month starts on a Monday and today is the 10th, the 7th is skipped and the count is
             ' 9.
@@ -536,7 +536,7 @@ Linha2:
         ' Only for the current month: compares month-to-date sales with daily goal x days counted,
         ' matching rows by seller Id as text. For example, a goal of 4000 with 3200 sold shows
         ' 800,00 still to sell.
-        If vCalcados Then
+        If vMesAtual Then
             'Passa os valores acumulados para o outro grid
             For i = 0 To grdVendaMes.Rows.Count - 1
                 Dim vID As String = grdVendaMes.Rows(i).Cells("colmesId").FormattedValue
