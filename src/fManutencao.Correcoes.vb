@@ -19,14 +19,14 @@ Partial Public Class fManutencao
 
 ' GROUP BY returns one row per CPF, so each pass deletes only one row of each duplicated CPF; a
 ' CPF held by three rows needs two passes before every count is 1.
-RepetirAté3:
-        Dim varAchei3 As Boolean = False
+RepetirPassada:
+        Dim varAchouDuplicado As Boolean = False
         Dim tbl = vlADOCom.FillTable(varSQL)
         For i = 0 To tbl.Rows.Count - 1
             lblStatus.Text = "Eliminando..." & tbl.Rows.Count - i
             Application.DoEvents()
             If tbl.Rows(i).Item("QtdCPF") * 1 > 1 Then
-                varAchei3 = True
+                varAchouDuplicado = True
             Else
                 ' Rows are sorted by count descending, so the first count of 1 means no duplicates
                 ' remain in this pass.
@@ -34,7 +34,7 @@ RepetirAté3:
             End If
             vlADOCom.Comando_SQL("Delete from clientes where id = '" & SqlTexto(tbl.Rows(i).Item("Id")) & "'", False)
         Next
-        If varAchei3 Then GoTo RepetirAté3
+        If varAchouDuplicado Then GoTo RepetirPassada
 
         lblStatus.Text = "OK, pronto."
 
