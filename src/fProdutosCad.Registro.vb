@@ -469,17 +469,17 @@ Partial Public Class fProdutosCad
             ' The key is built from the terminal number. Looking it up returns a new row, so each
             ' price change adds one history record in the local database.
             varString = cFuncoes.GeraBigKey(vgNTerminal)
-            Dim vrrROw As Data.DataRow
-            vrrROw = vgADOComLoc.FindRow("produtos_precos", "BigKey = '" & varString & "'")
-            vrrROw("CodigoLoja") = vgEmpresaCodigo
-            vrrROw("BigKey") = varString
-            vrrROw("OrigemAlteracao") = "Cadastro Produtos PI"
-            vrrROw("CodigoProduto") = Me.txtCodigoProduto.Text
-            vrrROw("DataAlteracao") = Date.Now
+            Dim vRowPreco As Data.DataRow
+            vRowPreco = vgADOComLoc.FindRow("produtos_precos", "BigKey = '" & varString & "'")
+            vRowPreco("CodigoLoja") = vgEmpresaCodigo
+            vRowPreco("BigKey") = varString
+            vRowPreco("OrigemAlteracao") = "Cadastro Produtos PI"
+            vRowPreco("CodigoProduto") = Me.txtCodigoProduto.Text
+            vRowPreco("DataAlteracao") = Date.Now
             ' Read from the saved product row, so the history holds the same values as the
             ' product.
-            vrrROw("PrecoAnterior") = varRow("PrecoVendaAnterior")
-            vrrROw("PrecoVenda") = varRow("PrecoVenda")
+            vRowPreco("PrecoAnterior") = varRow("PrecoVendaAnterior")
+            vRowPreco("PrecoVenda") = varRow("PrecoVenda")
             vgADOComLoc.UpdateRow()
         End If
         varBoleano = True
