@@ -192,9 +192,9 @@ Public Class fPlanoContasCons
       End If
 
 
-      For i_0 As Integer = 0 To Me.grdPesquisa.Columns.Count - 1 Step 1
-        Me.grdPesquisa.Rows(i).Cells(i_0).Style.ForeColor = vCor
-        Me.grdPesquisa.Rows(i).Cells(i_0).Style.Font = vFonte
+      For j As Integer = 0 To Me.grdPesquisa.Columns.Count - 1 Step 1
+        Me.grdPesquisa.Rows(i).Cells(j).Style.ForeColor = vCor
+        Me.grdPesquisa.Rows(i).Cells(j).Style.Font = vFonte
       Next
     Next
 
