@@ -510,7 +510,7 @@ Partial Public Class fProdutosCad
         Procura_LocalB()
         Atualiza_EstoqueProdBaix()
     End Sub
-    Private Sub txtEOperador_TextChangeComplete(sender As Object, e As EventArgs) Handles txtECEstoqueCont.TextChangeComplete
+    Private Sub txtECEstoqueCont_TextChangeComplete(sender As Object, e As EventArgs) Handles txtECEstoqueCont.TextChangeComplete
 
     End Sub
     Private Sub btnBaixar_Click(sender As Object, e As EventArgs) Handles btnBaixar.Click

@@ -261,7 +261,7 @@ Partial Public Class fProdutosS21
         Atualiza_EstoqueProdBaix()
     End Sub
 
-    Private Sub txtEOperador_TextChangeComplete(sender As Object, e As EventArgs) Handles txtECEstoqueCont.TextChangeComplete
+    Private Sub txtECEstoqueCont_TextChangeComplete(sender As Object, e As EventArgs) Handles txtECEstoqueCont.TextChangeComplete
 
     End Sub
 
