@@ -161,7 +161,7 @@ Public Class cHTML
 
         Dim varString As String = vHtmlNode.ToString
         Dim vNode As String
-        vNode = varString.ToString
+        vNode = varString
 
 
         For vCont As Integer = 1 To vPosicao 'Pular as ocorrências, conforme posição inserida
@@ -172,12 +172,12 @@ Public Class cHTML
             ' closing tags, not opening ones.
             vNode = Mid(vNode, varPos + varStringTagClose.Length, vNode.Length) 'Caso exista a tag fechada, busca recursivamente até chegar na posição inserida
             varString = vNode
-            vNode = varString.ToString
+            vNode = varString
         Next
 
-        varPos = InStr(varString.ToString, vTag) 'Aqui já começa a busca na tag findada, e pega a primeira ocorrência do final da string
+        varPos = InStr(varString, vTag) 'Aqui já começa a busca na tag findada, e pega a primeira ocorrência do final da string
         ' Also looks for the opening tag with attributes, such as "<td " for "td".
-        varPos2 = InStr(varString.ToString, vTag.Replace(">", " ")) 'Aqui já começa a busca na tag findada, e pega a primeira ocorrência do final da string
+        varPos2 = InStr(varString, vTag.Replace(">", " ")) 'Aqui já começa a busca na tag findada, e pega a primeira ocorrência do final da string
 
         If varPos = 0 And varPos2 = 0 Then Return Nothing
 
@@ -185,7 +185,7 @@ Public Class cHTML
         ' absent.
         If (varPos2 > 0 And varPos2 < varPos) Or varPos = 0 Then varPos = varPos2
 
-        vNode = Mid(varString.ToString, varPos, varString.ToString.Length)
+        vNode = Mid(varString, varPos, varString.Length)
 
         varPos = InStr(vNode, varStringTagClose) 'Aqui já começa a busca na tag findada, e pega a primeira ocorrência do final da string
         If varPos = 0 Then Return Nothing

@@ -100,7 +100,7 @@ Public Class cXML
         vTag = "<" & vTag.Replace("<", "").Replace(">", "") & ">"
         Dim vTagClose = vTag.Replace("<", "</")
         Dim varRet As String = vHtmlNode.ToString
-        Dim varViewNext As String = varRet.ToString
+        Dim varViewNext As String = varRet
 
         ' Each pass skips past one closing tag; with vPosicao 0 the first occurrence is used.
         For i = 1 To vPosicao
@@ -108,18 +108,18 @@ Public Class cXML
             If vPos = 0 Then Return Nothing
             varViewNext = Mid(varViewNext, vPos + vTagClose.Length, varViewNext.Length)
             varRet = varViewNext
-            varViewNext = varRet.ToString
+            varViewNext = varRet
         Next
 
-        vPos = InStr(varRet.ToString, vTag)
+        vPos = InStr(varRet, vTag)
         ' Also looks for "<tag " so that tags carrying attributes are found.
-        vPosMSG = InStr(varRet.ToString, vTag.Replace(">", " "))
+        vPosMSG = InStr(varRet, vTag.Replace(">", " "))
         If vPos = 0 And vPosMSG = 0 Then Return Nothing
         ' And binds tighter than Or: take the attribute form when it comes first, or when the bare
         ' tag is absent.
         If vPosMSG > 0 And vPosMSG < vPos Or vPos = 0 Then vPos = vPosMSG
 
-        varViewNext = Mid(varRet.ToString, vPos, varRet.ToString.Length)
+        varViewNext = Mid(varRet, vPos, varRet.Length)
         vPos = InStr(varViewNext, vTagClose)
         If vPos = 0 Then Return Nothing
         varViewNext = Mid(varViewNext, 1, vPos + vTagClose.Length - 1)
