@@ -22,7 +22,7 @@ Partial Public Class fContasPagar
             End If
 
             'calcular vencimento de acordo com data atual + dias
-            sender.Rows(varLinha).Cells("cVencimento").Value = cFormat.Data(CStr(CDate(Date.Now).AddDays(sender.Rows(varLinha).Cells("cPrazo").FormattedValue)))
+            sender.Rows(varLinha).Cells("cVencimento").Value = cFormat.Data(CStr(Date.Now.AddDays(sender.Rows(varLinha).Cells("cPrazo").FormattedValue)))
 
         End If
 

@@ -29,7 +29,7 @@ Partial Public Class fContasReceber
 
             ' Due date is today plus the term in days, so a term of 30 entered today gives today +
             ' 30.
-            sender.Rows(vaLin).Cells("cVencimento").Value = cFormat.Data(CDate(Date.Now).AddDays(sender.Rows(vaLin).Cells("cPrazo").FormattedValue))
+            sender.Rows(vaLin).Cells("cVencimento").Value = cFormat.Data(Date.Now.AddDays(sender.Rows(vaLin).Cells("cPrazo").FormattedValue))
 
         End If
 
@@ -110,7 +110,7 @@ Partial Public Class fContasReceber
         ' Only the second option enables the day field, defaulting it to today's day of month; any
         ' other choice disables it and shows "-".
         If cboPrazo.SelectedIndex = 1 Then
-            txtDia.Text = CDate(Date.Now).Day
+            txtDia.Text = Date.Now.Day
             txtDia.Enabled = True
             txtDia.SetFocus()
         Else
