@@ -173,7 +173,7 @@ Partial Public Class fComprasAdd
         If grdProdutos.Rows.Count = 0 Then Exit Sub
         If IsNothing(grdProdutos.CurrentRow) Then grdProdutos.CurrentCell = grdProdutos.Rows.Item(0).Cells("colbCodigoProduto")
 
-        Procura_Produto(fConsultaProdutos.lblCodigo.Text, CInt(grdProdutos.CurrentRow.Index))
+        Procura_Produto(fConsultaProdutos.lblCodigo.Text, grdProdutos.CurrentRow.Index)
 
         ' Focus goes back to the main form and then to this form after the modal closes.
         fPrincipal.Select()
@@ -216,7 +216,7 @@ Partial Public Class fComprasAdd
 
         If IsNothing(grdProdutos.CurrentRow) Then Exit Sub
 
-        vX = CInt(grdProdutos.CurrentRow.Index)
+        vX = grdProdutos.CurrentRow.Index
 
         fProdutosCad.txtDescricao.Text = grdProdutos.Rows(vX).Cells("colbDescricao").FormattedValue
         ' Only the digits of the barcode are passed. The supplier's item code is passed as the
