@@ -178,11 +178,7 @@ Public Class cFile
     End Function
 
     Public Shared Function ReadtoBase64(ByVal varPath As String) As String
-        Dim vBinario As Byte() = IO.File.ReadAllBytes(varPath)
-
-        Dim vBase64 As String = Convert.ToBase64String(vBinario)
-
-        Return vBase64
+        Return Convert.ToBase64String(IO.File.ReadAllBytes(varPath))
     End Function
 
     Public Shared Function SaveBinariofromBase64(ByVal varPath As String, ByVal varDadosB64 As String) As Boolean

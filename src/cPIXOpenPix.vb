@@ -113,8 +113,7 @@ Public Class cPIXOpenPix
     ' An empty URL returns Nothing without a request.
     If String.IsNullOrEmpty(vQrCodeUrl) Then Return Nothing
     Dim vImageBytes = cASync.RunSync(Function() vClient.GetByteArrayAsync(vQrCodeUrl))
-    Dim base64String = Convert.ToBase64String(vImageBytes)
-    Return base64String
+    Return Convert.ToBase64String(vImageBytes)
   End Function
 
   Public Function VerificarSituacao(vId As String) As Cobranca

@@ -272,15 +272,11 @@ Public Class cWinInfo
     ''' </summary>
     ''' <returns>String</returns>
     Public Shared Function GetEnderecoIP() As String
-        Dim vR As String
         ' Only the first resolved address is used; its order comes from the resolver.
         Dim oHostEntry As Net.IPHostEntry = Net.Dns.GetHostByName(Net.Dns.GetHostName())
         ' Address is the legacy IPv4 value as Long; rebuilding the object yields the dotted text.
         Dim oIP As New Net.IPAddress(oHostEntry.AddressList(0).Address)
-        Dim mIP As String = oIP.ToString
-        oHostEntry = Nothing
-        vR = mIP
-        Return vR
+        Return oIP.ToString
     End Function
     ''' <summary>
     ''' Muda o Netbiosname do computador
@@ -314,9 +310,7 @@ Public Class cWinInfo
     ''' <returns>String</returns>
     Public Shared Function GetNomeComputador() As String
         ' get the machine name (aka host name)
-        Dim vR As String = Environment.MachineName
-
-        Return vR
+        Return Environment.MachineName
     End Function
     ''' <summary>
     ''' Retorna a Netbiosname do computador a partir do End.IP
