@@ -64,7 +64,6 @@ Module mSistema
         If IsNothing(vResp) Then Exit Sub
 
         For t As Integer = 0 To vResp.Rows.Count - 1
-            Dim vNTN As String = Format(Now, "HH:mm:ss")
             Dim vComando As String = vResp.Rows(t)("comando").ToString()
 
             If vComando = "autoatualiza" Then
