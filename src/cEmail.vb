@@ -237,7 +237,7 @@ Public Class cEmail
         vApi.ConteudoBody = vApi.GetJSonStr()
         Dim vRet As String = vApi.SendRequestPOST("application/json", varTimeOut)
         If Not IsNothing(vRet) Then
-            If vRet.ToString.Contains("200") Then
+            If vRet.Contains("200") Then
                 Return True
             Else
                 Return False

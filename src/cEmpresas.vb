@@ -122,7 +122,7 @@ Public Class cEmpresas
         Dim vApi As New cConsomeWSAPI
         vApi.URLWSDL = "https://www.receitaws.com.br/v1/cnpj/" & cFormat.Somente_Numero(varCNPJ, "")
         Dim vRet As String = vApi.SendRequestGET(10000)
-        If vRet.ToString().Contains("CNPJ inválido") Then Return False
+        If vRet.Contains("CNPJ inválido") Then Return False
         Dim vJSon As New cJSon
         vJSon.AddJSon(vRet)
         vcEmpresa.DataAtualizacao = vJSon.GetJSonValue("ultima_atualizacao")
