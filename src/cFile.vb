@@ -26,7 +26,7 @@ Public Class cFile
 
         Try
             vReader = IO.File.AppendText(vArquivoTXT)
-            vReader.Write(varLinhaTXT & Chr(13) & Chr(10))
+            vReader.Write(varLinhaTXT & vbCrLf)
             vReader.Flush()
             vReader.Close()
             Return True

@@ -523,8 +523,8 @@ Public Class cPDF
         If varTexto.Length = 0 Then Return ""
         If width = 0 Then Return varTexto
 
-        varTexto = varTexto.Replace(Chr(13), " ")
-        varTexto = varTexto.Replace(Chr(10), " ")
+        varTexto = varTexto.Replace(vbCr, " ")
+        varTexto = varTexto.Replace(vbLf, " ")
 
         Dim varFonte As New XFont(objTextImp.FontName, objTextImp.FontSize, objTextImp.FontStyle)
         Dim vTextoOrigem As String = varTexto

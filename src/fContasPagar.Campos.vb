@@ -153,7 +153,7 @@ Partial Public Class fContasPagar
         If vlQtd > 0 Then
             ' DefaultButton2 makes No the default, so pressing Enter cancels instead of
             ' confirming.
-            Dim vlResultado As MsgBoxResult = MsgBox("Confirma a desfazer o pagamento de " & vlQtd & " conta(s)," & Chr(13) & Chr(10) &
+            Dim vlResultado As MsgBoxResult = MsgBox("Confirma a desfazer o pagamento de " & vlQtd & " conta(s)," & vbCrLf &
                                                 "no valor total de R$ " & cFormat.Moeda(vlValor, "", -1) & " ?",
                                                 MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Confirmação de exclusão")
             If vlResultado = vbNo Then Exit Sub
