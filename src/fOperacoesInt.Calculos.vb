@@ -102,19 +102,17 @@ Partial Public Class fOperacoesInt
 
 
     Private Sub Calcula_Total()
-        Dim vlSubTotal As Double = 0
-        Dim vlSubTotalOri As Double = 0
+        Dim vlSubTotalBruto As Double = 0
+        Dim vlTotalLiquido As Double = 0
         For i = 0 To grdProdutos.Rows.Count - 1
             If grdProdutos.Rows(i).Cells("colbSubTotal").FormattedValue <> "" And IsNumeric(grdProdutos.Rows(i).Cells("colbSubTotal").FormattedValue) Then
-                ' The names are swapped: vlSubTotalOri sums the discounted subtotals (net) and
-                ' vlSubTotal sums the gross ones.
-                vlSubTotalOri = vlSubTotalOri + (cFormat.Moeda(grdProdutos.Rows(i).Cells("colbSubTotal").FormattedValue, "0") * 1)
-                vlSubTotal = vlSubTotal + (cFormat.Moeda(grdProdutos.Rows(i).Cells("colbSubTotalOrig").FormattedValue, "0") * 1)
+                vlTotalLiquido = vlTotalLiquido + (cFormat.Moeda(grdProdutos.Rows(i).Cells("colbSubTotal").FormattedValue, "0") * 1)
+                vlSubTotalBruto = vlSubTotalBruto + (cFormat.Moeda(grdProdutos.Rows(i).Cells("colbSubTotalOrig").FormattedValue, "0") * 1)
             End If
         Next
 
-        lblSubTotal.Text = cFormat.Moeda(vlSubTotal)
-        lblTotalLiquido.Text = cFormat.Moeda(vlSubTotalOri)
+        lblSubTotal.Text = cFormat.Moeda(vlSubTotalBruto)
+        lblTotalLiquido.Text = cFormat.Moeda(vlTotalLiquido)
         ' The discount is read back from the formatted labels, so it uses the displayed figures.
         ' Example: gross 100,00 and net 90,00 give 10,00 and 10,00%.
         txtDescontoRS.Text = cFormat.Moeda(CDbl(lblSubTotal.Text) - CDbl(lblTotalLiquido.Text))
