@@ -363,7 +363,7 @@ Registra_Produto:
         Dim vContImpresso As Integer = 1
         Dim vQtd As Long = 0
         Dim varPDF1 As cPDF = New cPDF()
-        Dim varImprimiu3P As Boolean = False
+        Dim varPaginaPendente As Boolean = False
         For vCont As Integer = 0 To grdProdutos.Rows.Count - 1
             '-> Verifica se possui código na linha
             If grdProdutos.Rows(vCont).Cells("colbDescricao").FormattedValue <> "" Then
@@ -441,12 +441,12 @@ Registra_Produto:
                             varPDF1 = New cPDF() : vContImpresso = 0
                             ' False means nothing is waiting to print. It becomes True again as
                             ' soon as a label is placed on a page that is not yet full.
-                            varImprimiu3P = False
+                            varPaginaPendente = False
 
                         End If
                     Else
                         '-> Imprimiu Novamente
-                        varImprimiu3P = True
+                        varPaginaPendente = True
                     End If
 
                     vContImpresso += 1
@@ -469,7 +469,7 @@ Registra_Produto:
             End If
         Else
             ' Prints the last, partly filled page only when labels are waiting on it.
-            If varImprimiu3P = True Then
+            If varPaginaPendente = True Then
                 varPDF1.Imprime_HTML("")
                 varPDF1.PDFPrint(varPDF1.HTMLMascara, True, varImpressora)
             End If
