@@ -132,13 +132,10 @@ Public Class cProcessos
     End Function
 
     ''' <summary>
-    ''' Returns the current process name, not a window title.
+    ''' Returns the current process name.
     ''' </summary>
-    Public Shared Function GetWindowNameMe() As String
-        Dim xProcM As Process = Process.GetCurrentProcess
-        Dim xProcMN As String = xProcM.ProcessName
-
-        Return xProcMN
+    Public Shared Function GetNomeProcessoAtual() As String
+        Return Process.GetCurrentProcess.ProcessName
     End Function
 
     Private Shared Function GetWindowName(ByVal handle As IntPtr) As String

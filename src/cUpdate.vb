@@ -21,9 +21,9 @@ Public Class cUpdate
         vVerificaUPD = ExisteUpdate(vlblStatus)
         If vVerificaUPD <> ConstMsgBox.Sim Then : Return vVerificaUPD : End If
 
-        Dim vAppTitle As String = cProcessos.GetWindowNameMe
+        Dim vNomeProcesso As String = cProcessos.GetNomeProcessoAtual
 
-        If IsNothing(vAppTitle) Then
+        If IsNothing(vNomeProcesso) Then
             Return ConstMsgBox.Alerta
         End If
 
@@ -32,7 +32,7 @@ Public Class cUpdate
         Dim mWebDown As cDown = New cDown
         mWebDown.Web_Down(vWebDowns + "PNUpdater.exe", vExePath + "PNUpdater.exe", Nothing)
         mWebDown.Web_Down(vWebDowns + "PNUpdater.config", vExePath + "PNUpdater.config", Nothing)
-        cConfig_Ini.ConfigSet(vExePath + "PNUpdater.ini", "PNUpdater", "NomeApp", vAppTitle)
+        cConfig_Ini.ConfigSet(vExePath + "PNUpdater.ini", "PNUpdater", "NomeApp", vNomeProcesso)
         cConfig_Ini.ConfigSet(vExePath + "PNUpdater.ini", "PNUpdater", "ExePath", vExePath)
         cConfig_Ini.ConfigSet(vExePath + "PNUpdater.ini", "PNUpdater", "ExeName", vExeNome)
         cConfig_Ini.ConfigSet(vExePath + "PNUpdater.ini", "PNUpdater", "ExeVersao", vVersaoWeb)
