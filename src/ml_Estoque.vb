@@ -9,10 +9,10 @@ Public Class ml_Estoque
     End Sub
 
     ''' <summary>
-    ''' Handles btnLCompras despite its name. The store code is set before the form is opened, so
+    ''' The store code is set before the form is opened, so
     ''' purchase entry starts preset to that store.
     ''' </summary>
-    Private Sub btnLReceber_Click(sender As Object, e As EventArgs) Handles btnLCompras.Click
+    Private Sub btnLCompras_Click(sender As Object, e As EventArgs) Handles btnLCompras.Click
         fComprasAdd.vLoja = "000002"
         mForms.cForms.openChildForm(fComprasAdd)
     End Sub
