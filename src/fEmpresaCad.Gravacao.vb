@@ -251,7 +251,7 @@ Partial Public Class fEmpresaCad
 
     End Sub
 
-    Private Sub btnAVender_Click(sender As Object, e As EventArgs) Handles btnACertificado.Click
+    Private Sub btnACertificado_Click(sender As Object, e As EventArgs) Handles btnACertificado.Click
         tabAbas0.SelectedTab = TabPage6
         ' DoEvents processes pending messages so the certificate tab is shown before the handler
         ' returns.

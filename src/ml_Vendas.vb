@@ -26,10 +26,7 @@ Public Class ml_Vendas
         mForms.cForms.openChildForm(fConsultaPagar)
     End Sub
 
-    ''' <summary>
-    ''' Wired to btnLConsOperacoes, the "Operações" query button, despite the handler name.
-    ''' </summary>
-    Private Sub btnAVender_Click(sender As Object, e As EventArgs) Handles btnLConsOperacoes.Click
+    Private Sub btnLConsOperacoes_Click(sender As Object, e As EventArgs) Handles btnLConsOperacoes.Click
         mForms.cForms.openChildForm(fConsultaOperacoes)
     End Sub
 
