@@ -286,7 +286,7 @@ Public Class fConsultaClientes
 
         Next
     End Sub
-    Private Sub grdProdutos_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles grdClientes.CellContentDoubleClick
+    Private Sub grdClientes_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles grdClientes.CellContentDoubleClick
         Dim r As Integer
 
         r = grdClientes.CurrentRow.Index
@@ -305,17 +305,17 @@ Public Class fConsultaClientes
             tabAbas.SelectedIndex = 0
         End If
     End Sub
-    Private Sub txtDescricao_KeyPressEnter(sender As Object, e As EventArgs) Handles txtNome.KeyPressEnter
+    Private Sub txtNome_KeyPressEnter(sender As Object, e As EventArgs) Handles txtNome.KeyPressEnter
         Atualiza_grdClientes()
         grdClientes.Select()
     End Sub
-    Private Sub grdProdutos_KeyDown(sender As Object, e As KeyEventArgs) Handles grdClientes.KeyDown
+    Private Sub grdClientes_KeyDown(sender As Object, e As KeyEventArgs) Handles grdClientes.KeyDown
         If e.KeyCode = Keys.Enter Then
             Me.btnSelecionar.PerformClick()
             e.SuppressKeyPress = True
         End If
     End Sub
-    Private Sub grdProdutos_SelectionChanged(sender As Object, e As EventArgs) Handles grdClientes.SelectionChanged
+    Private Sub grdClientes_SelectionChanged(sender As Object, e As EventArgs) Handles grdClientes.SelectionChanged
         ' Linha selecionada 
         Dim r As Integer
         ' CurrentRow is Nothing while the grid is empty or being refilled. Those errors are
