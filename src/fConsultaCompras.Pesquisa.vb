@@ -161,7 +161,7 @@ Partial Public Class fConsultaCompras
         End If
 
         ' This filter names fiscali, so every query that uses this clause must bring fiscali into
-        ' the FROM. Atualiza_grdNotasForn joins it only when a product is set, and
+        ' the FROM. Atualiza_grdCompras joins it only when a product is set, and
         ' Atualiza_grdNotasProd selects from it directly.
         If lblProduto.Text <> "" Then
             vlWhere += "And fiscali.CodigoProduto = '" & SQLTexto(txtProduto.Text) & "' "
@@ -175,14 +175,14 @@ Partial Public Class fConsultaCompras
         ' btnAProdutos_Click must match these cases.
         Select Case lblAba.Text
             Case "por Notas Fiscais"
-                Call Atualiza_grdNotasForn()
+                Call Atualiza_grdCompras()
             Case "por Produtos"
                 Call Atualiza_grdNotasProd()
             Case Else
         End Select
     End Sub
 
-    Private Sub Atualiza_grdNotasForn()
+    Private Sub Atualiza_grdCompras()
         Dim vlWhere As String = ""
 
         vlWhere = Config_Where()
@@ -212,10 +212,10 @@ Partial Public Class fConsultaCompras
         Call Atualiza_GrdProduto()
         Call Atualiza_GrdConta()
 
-        Call Pinta_grdNotasForn()
+        Call Pinta_grdCompras()
     End Sub
 
-    Private Sub Pinta_grdNotasForn()
+    Private Sub Pinta_grdCompras()
         Dim vlTotal As Double = 0
         For vlRow = 0 To grdCompras.Rows.Count - 1
             vlTotal += CDbl(cFormat.Moeda(grdCompras.Rows(vlRow).Cells("colnfTotalNF").FormattedValue, "0,00", -1))
@@ -428,7 +428,7 @@ Partial Public Class fConsultaCompras
         cForms.openChildForm(fProdutosCad)
     End Sub
 
-    Private Sub grdNotasForn_SelectionChanged(sender As Object, e As EventArgs) Handles grdCompras.SelectionChanged
+    Private Sub grdCompras_SelectionChanged(sender As Object, e As EventArgs) Handles grdCompras.SelectionChanged
         Call Atualiza_GrdProduto()
         Call Atualiza_GrdConta()
     End Sub
@@ -447,7 +447,7 @@ Partial Public Class fConsultaCompras
         ' The Id is taken before the grid is refreshed and the row disappears.
         Dim vlId As String = grdCompras.CurrentRow.Cells("colnfId").FormattedValue
         ExcluirCompra(vlId)
-        Call Atualiza_grdNotasForn()
+        Call Atualiza_grdCompras()
     End Sub
 
     Private Sub ExcluirCompra(varID As String)
@@ -517,6 +517,6 @@ Partial Public Class fConsultaCompras
         btnAImprimir.Enabled = True
     End Sub
 
-    Private Sub grdNotasForn_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles grdCompras.CellClick
+    Private Sub grdCompras_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles grdCompras.CellClick
     End Sub
 End Class
