@@ -146,7 +146,7 @@ Public Class fAtividades
         Atualiza_grdTarefas()
     End Sub
 
-    Private Sub grdVendaMeta_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles grdTarefas.CellEndEdit
+    Private Sub grdTarefas_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles grdTarefas.CellEndEdit
         Dim varI As Integer = e.RowIndex
         Dim varJ As Integer = e.ColumnIndex
         Dim vlNomeColuna As String = grdTarefas.Columns(varJ).Name
