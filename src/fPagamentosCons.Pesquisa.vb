@@ -442,14 +442,14 @@ Partial Public Class fPagamentosCons
 
 #End Region
 
-    Private Sub btnAOutros_Click(sender As Object, e As EventArgs) Handles btnACartoes.Click
+    Private Sub btnACartoes_Click(sender As Object, e As EventArgs) Handles btnACartoes.Click
         tabAbas.SelectedTab = TabPage3
         LblTituloAba.Text = "Pagamentos por Cartão"
         Carrega_GrdCrtBand()
         Carrega_GrdCrtPrazo()
     End Sub
 
-    Private Sub btnACadastro_Click(sender As Object, e As EventArgs) Handles btnAPgtos.Click
+    Private Sub btnAPgtos_Click(sender As Object, e As EventArgs) Handles btnAPgtos.Click
         tabAbas.SelectedTab = TabPage1
         LblTituloAba.Text = "Formas de Pagamentos"
         Carrega_GrdCaixaResumo()
