@@ -475,13 +475,13 @@ Public Class fConsultaPedidos
     End Sub
 
     '--- Status
-    Private Sub btnAberto_Click(sender As Object, e As EventArgs) Handles btnEfetuado.Click
+    Private Sub btnEfetuado_Click(sender As Object, e As EventArgs) Handles btnEfetuado.Click
         Atualiza_PedidosC("A")
     End Sub
     Private Sub btnRecebido_Click(sender As Object, e As EventArgs) Handles btnRecebido.Click
         Atualiza_PedidosC("R")
     End Sub
-    Private Sub brnCancelado_Click(sender As Object, e As EventArgs) Handles btnCancelado.Click
+    Private Sub btnCancelado_Click(sender As Object, e As EventArgs) Handles btnCancelado.Click
         Atualiza_PedidosC("C")
     End Sub
     Private Sub Atualiza_PedidosC(ByVal varSituacao As String)
