@@ -5,7 +5,7 @@ Public Class fConsultaClientes
     Dim vlADOCom As cBancoDados
     Dim varValorAnteriorCell As String
     Dim gw, gx As Single
-    Dim gy, gz As Single
+    Dim vMouseX, vMouseY As Single
     Public vWhere As String = ""
 
     Private Sub lblTitulo_MouseMove(sender As Object, e As MouseEventArgs) Handles lblTitulo.MouseMove
@@ -22,11 +22,11 @@ Public Class fConsultaClientes
     End Sub
     Private Sub pnlTitulo_MouseMove(sender As Object, e As MouseEventArgs) Handles pnlTitulo.MouseMove
         If e.Button = Windows.Forms.MouseButtons.None Then
-            gy = e.X
-            gz = e.Y
+            vMouseX = e.X
+            vMouseY = e.Y
         Else
-            Left += e.X - gy
-            Top += e.Y - gz
+            Left += e.X - vMouseX
+            Top += e.Y - vMouseY
         End If
     End Sub
     Private Sub btnMenuH_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnMenuH.Click

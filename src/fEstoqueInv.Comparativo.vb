@@ -227,16 +227,16 @@ Partial Public Class fEstoqueInv
     '=== MOVE FORM ===
     Private Sub lblTitulo_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblTitulo.MouseMove, lblStatus.MouseMove
         If e.Button = Windows.Forms.MouseButtons.None Then
-            bi1 = e.X : bi2 = e.Y
+            vMouseX = e.X : vMouseY = e.Y
         Else
-            Me.Left = Me.Left + (e.X - bi1) : Me.Top = Me.Top + (e.Y - bi2)
+            Me.Left = Me.Left + (e.X - vMouseX) : Me.Top = Me.Top + (e.Y - vMouseY)
         End If
     End Sub
     Private Sub pnlTitulo_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pnlTitulo.MouseMove
         If e.Button = Windows.Forms.MouseButtons.None Then
-            bi3 = e.X : bi4 = e.Y
+            vMouseX2 = e.X : vMouseY2 = e.Y
         Else
-            Me.Left = Me.Left + (e.X - bi3) : Me.Top = Me.Top + (e.Y - bi4)
+            Me.Left = Me.Left + (e.X - vMouseX2) : Me.Top = Me.Top + (e.Y - vMouseY2)
         End If
     End Sub
     Private Sub btnMenuH_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMenuH.Click

@@ -65,6 +65,6 @@ Partial Public Class fEstoqueInv
     ''' uses decides whether a first-time value counts as unchanged.
     ''' </summary>
     Dim varValorAnteriorCell As String
-    Dim bi1, bi2, bi3, bi4 As Single                                         '=== Usadas para deslocar o form pela barra de título
+    Dim vMouseX, vMouseY, vMouseX2, vMouseY2 As Single                                         '=== Usadas para deslocar o form pela barra de título
 
 End Class

@@ -42,8 +42,8 @@ Public Class fPrincipal
         btnUser.Text = vgUsuario.Nome
     End Sub
 #Region "  ?MENU SUPERIOR & MEXE TELA  "
-    Dim hi As Single
-    Dim hj As Single
+    Dim vMouseX As Single
+    Dim vMouseY As Single
     ''' <summary>
     ''' Drag for the borderless window. With no button held, the grab point inside the title panel
     ''' is stored; while held, the form moves by the cursor's offset from it. For example, grabbed
@@ -52,11 +52,11 @@ Public Class fPrincipal
     ''' </summary>
     Private Sub pnlTitulo_MouseMove(sender As Object, e As MouseEventArgs) Handles pnlTitulo.MouseMove
         If e.Button = MouseButtons.None Then
-            hi = e.X
-            hj = e.Y
+            vMouseX = e.X
+            vMouseY = e.Y
         Else
-            Me.Left = Me.Left + (e.X - hi)
-            Me.Top = Me.Top + (e.Y - hj)
+            Me.Left = Me.Left + (e.X - vMouseX)
+            Me.Top = Me.Top + (e.Y - vMouseY)
         End If
     End Sub
 

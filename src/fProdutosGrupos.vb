@@ -6,13 +6,13 @@
 Public Class fProdutosGrupos
     Dim vlADOCom As cBancoDados
     Dim vTBGrupos As DataTable
-    Dim bg1, bg2 As Single                                                   '=== Usadas para deslocar o form pela barra de título
+    Dim vMouseX, vMouseY As Single                                                   '=== Usadas para deslocar o form pela barra de título
 
     Private Sub lblTitulo_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblTitulo.MouseMove, pnlTitulo.MouseMove
         If e.Button = Windows.Forms.MouseButtons.None Then
-            bg1 = e.X : bg2 = e.Y
+            vMouseX = e.X : vMouseY = e.Y
         Else
-            Left += e.X - bg1 : Top += e.Y - bg2
+            Left += e.X - vMouseX : Top += e.Y - vMouseY
         End If
     End Sub
 
