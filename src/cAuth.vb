@@ -218,10 +218,8 @@ Public Class cAuth
                         Dim dt = New DataTable()
                         da.Fill(dt)
                         If dt.Rows(0)("MaxID").ToString <> "" Then
-                            vcListReq.Remove(vReqKey)
                             Return CInt(dt.Rows(0)("MaxID"))
                         Else
-                            vcListReq.Remove(vReqKey)
                             Return 0
                         End If
                     End Using
