@@ -817,29 +817,29 @@ Public Class cBancoDados
         End If
 
         Using proc As Process = Process.Start(cmd)
-        Try
-            Using vSaida As New IO.FileStream(varArquivoDestino, IO.FileMode.Append, IO.FileAccess.Write)
-                proc.StandardOutput.BaseStream.CopyTo(vSaida)
-            End Using
-        Catch ex As Exception
-            Return False
-        End Try
-        While True
             Try
-                If proc.ExitTime < DateTime.Now Then
-                    'Tempo de saida menor q agora = vai ter uma data de exit time
-
-                    Exit While
-
-                End If
+                Using vSaida As New IO.FileStream(varArquivoDestino, IO.FileMode.Append, IO.FileAccess.Write)
+                    proc.StandardOutput.BaseStream.CopyTo(vSaida)
+                End Using
             Catch ex As Exception
-                Try
-                    If proc.Responding = False Then Exit While
-                Catch exx As Exception
-                    Return False
-                End Try
+                Return False
             End Try
-        End While
+            While True
+                Try
+                    If proc.ExitTime < DateTime.Now Then
+                        'Tempo de saida menor q agora = vai ter uma data de exit time
+
+                        Exit While
+
+                    End If
+                Catch ex As Exception
+                    Try
+                        If proc.Responding = False Then Exit While
+                    Catch exx As Exception
+                        Return False
+                    End Try
+                End Try
+            End While
         End Using
 
         Return True

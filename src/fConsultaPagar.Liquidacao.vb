@@ -142,64 +142,64 @@ Partial Public Class fConsultaPagar
 
         btnLiquidar.Enabled = False
         Try
-        For vRow = 0 To grdContas.Rows.Count - 1
-            lblCarregando.Visible = True
-            ' The counter shows the rows still left to scan. DoEvents repaints the label but also
-            ' lets other UI events run mid-loop.
-            lblCarregando.Text = "Baixando... " & grdContas.Rows.Count - vRow
-            Application.DoEvents()
+            For vRow = 0 To grdContas.Rows.Count - 1
+                lblCarregando.Visible = True
+                ' The counter shows the rows still left to scan. DoEvents repaints the label but also
+                ' lets other UI events run mid-loop.
+                lblCarregando.Text = "Baixando... " & grdContas.Rows.Count - vRow
+                Application.DoEvents()
 
-            If grdContas.Rows(vRow).Cells("csel").FormattedValue = True Then
+                If grdContas.Rows(vRow).Cells("csel").FormattedValue = True Then
 
-                Dim vConta As New cContasRP.Conta
+                    Dim vConta As New cContasRP.Conta
 
-                ' In due-date mode the picker is overwritten with each bill's due date. This fires
-                ' ValueChanged and leaves the picker on the last bill's date, which is why vIsEOD
-                ' is read once before the loop.
-                If vIsEOD Then dtpPagamento.Value = grdContas.Rows(vRow).Cells("cVencimento").FormattedValue
+                    ' In due-date mode the picker is overwritten with each bill's due date. This fires
+                    ' ValueChanged and leaves the picker on the last bill's date, which is why vIsEOD
+                    ' is read once before the loop.
+                    If vIsEOD Then dtpPagamento.Value = grdContas.Rows(vRow).Cells("cVencimento").FormattedValue
 
-                vConta.Id = grdContas.Rows(vRow).Cells("cId").FormattedValue
-                vConta.DataPagamento = dtpPagamento.Value
-                vConta.Situacao = "90"
-                vConta.CodigoCaixa = txtCaixa.Text
+                    vConta.Id = grdContas.Rows(vRow).Cells("cId").FormattedValue
+                    vConta.DataPagamento = dtpPagamento.Value
+                    vConta.Situacao = "90"
+                    vConta.CodigoCaixa = txtCaixa.Text
 
-                cContasRP.Grava_Conta(vConta, vlADOCom)
+                    cContasRP.Grava_Conta(vConta, vlADOCom)
 
-                Dim vMov As New cCaixa.Movimento
-                ' The CP- prefix plus the bill id ties this cash movement back to the bill it
-                ' pays.
-                vMov.Id_Referencia = "CP-" + vConta.Id
-                ' The chosen payment day is combined with the current clock time, so movements
-                ' from one run share the day but carry real times.
-                vMov.DataMovimento = CDate(Format(dtpPagamento.Value, "yyyy-MM-dd ") + " " + Format(Date.Now, "HH:mm:ss"))
-                vMov.CodigoLoja = vgEmpresaCodigo
-                vMov.CodigoCaixa = txtCaixa.Text
-                vMov.CodigoParticipante = grdContas.Rows(vRow).Cells("cCodigoCliente").FormattedValue
-                vMov.NomeParticipante = grdContas.Rows(vRow).Cells("cNomeCliente").FormattedValue
-                vMov.CPlanoContas = grdContas.Rows(vRow).Cells("cCodPlanoContas").FormattedValue
-                vMov.CCentroCusto = grdContas.Rows(vRow).Cells("cCodCentroCusto").FormattedValue
-                vMov.NumeroDocumento = grdContas.Rows(vRow).Cells("cDocumento").FormattedValue
-                vMov.Complemento = grdContas.Rows(vRow).Cells("cObservacao").FormattedValue
-                vMov.TipoES = "S"
-                vMov.Valor = grdContas.Rows(vRow).Cells("cValor").FormattedValue * 1
-                cCaixa.LancaCaixaDemontrativo(vMov, vlADOCom)
+                    Dim vMov As New cCaixa.Movimento
+                    ' The CP- prefix plus the bill id ties this cash movement back to the bill it
+                    ' pays.
+                    vMov.Id_Referencia = "CP-" + vConta.Id
+                    ' The chosen payment day is combined with the current clock time, so movements
+                    ' from one run share the day but carry real times.
+                    vMov.DataMovimento = CDate(Format(dtpPagamento.Value, "yyyy-MM-dd ") + " " + Format(Date.Now, "HH:mm:ss"))
+                    vMov.CodigoLoja = vgEmpresaCodigo
+                    vMov.CodigoCaixa = txtCaixa.Text
+                    vMov.CodigoParticipante = grdContas.Rows(vRow).Cells("cCodigoCliente").FormattedValue
+                    vMov.NomeParticipante = grdContas.Rows(vRow).Cells("cNomeCliente").FormattedValue
+                    vMov.CPlanoContas = grdContas.Rows(vRow).Cells("cCodPlanoContas").FormattedValue
+                    vMov.CCentroCusto = grdContas.Rows(vRow).Cells("cCodCentroCusto").FormattedValue
+                    vMov.NumeroDocumento = grdContas.Rows(vRow).Cells("cDocumento").FormattedValue
+                    vMov.Complemento = grdContas.Rows(vRow).Cells("cObservacao").FormattedValue
+                    vMov.TipoES = "S"
+                    vMov.Valor = grdContas.Rows(vRow).Cells("cValor").FormattedValue * 1
+                    cCaixa.LancaCaixaDemontrativo(vMov, vlADOCom)
 
-                Dim vReceb As New cCaixa.Pagamento
+                    Dim vReceb As New cCaixa.Pagamento
 
-                vReceb.DataMovimento = CDate(Format(dtpPagamento.Value, "yyyy-MM-dd ") + " " + Format(Date.Now, "HH:mm:ss"))
-                vReceb.CodigoCaixa = vMov.CodigoCaixa
-                vReceb.Complemento = grdContas.Rows(vRow).Cells("cCodigoCliente").FormattedValue & " - " & grdContas.Rows(vRow).Cells("cNomeCliente").FormattedValue
-                vReceb.OrigemPagamento = "Pagamento de Conta"
-                vReceb.CodigoPagamento = "Din"
-                vReceb.DescricaoPagamento = "Dinheiro"
-                vReceb.Valor = vMov.Valor
-                vReceb.TipoES = "S"
-                cCaixa.LancaPagamento(vReceb, vlADOCom)
-            End If
-        Next
+                    vReceb.DataMovimento = CDate(Format(dtpPagamento.Value, "yyyy-MM-dd ") + " " + Format(Date.Now, "HH:mm:ss"))
+                    vReceb.CodigoCaixa = vMov.CodigoCaixa
+                    vReceb.Complemento = grdContas.Rows(vRow).Cells("cCodigoCliente").FormattedValue & " - " & grdContas.Rows(vRow).Cells("cNomeCliente").FormattedValue
+                    vReceb.OrigemPagamento = "Pagamento de Conta"
+                    vReceb.CodigoPagamento = "Din"
+                    vReceb.DescricaoPagamento = "Dinheiro"
+                    vReceb.Valor = vMov.Valor
+                    vReceb.TipoES = "S"
+                    cCaixa.LancaPagamento(vReceb, vlADOCom)
+                End If
+            Next
 
-        ' Reloads the list so the bills just paid show their new state.
-        Procura_Contas()
+            ' Reloads the list so the bills just paid show their new state.
+            Procura_Contas()
         Finally
             btnLiquidar.Enabled = True
         End Try

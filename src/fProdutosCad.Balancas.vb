@@ -69,67 +69,67 @@ Partial Public Class fProdutosCad
         vlStream = New StreamWriter(vlArquivo)
         vlStreamS = New StreamWriter(vlArquivoSetor)
         Try
-        For I As Integer = 0 To vlTable.Rows.Count - 1
-            Dim vlCodProduto As String = vlTable.Rows(I)("CodigoProduto")
-            Dim vlCodBarras As String = vlTable.Rows(I)("CodigoBarras")
-            Dim vlTipoUnidade As String
-            ' Only products whose barcode is "2" followed by the product code are exported to the
-            ' scale. Every other barcode is skipped.
-            If vlCodBarras = "2" & vlCodProduto Then
-                lblStatusBalancas.Text = "Gerando arquivos Filizola... " & vlCodBarras
-                Application.DoEvents()
-                If vlTable.Rows(I)("Unidade") = "KG" Then
-                    vlTipoUnidade = "P"
-                Else
-                    vlTipoUnidade = "U"
-                End If
-                ' Price goes out in cents with at least 7 digits, e.g. 12.50 becomes 1250 and then
-                ' "0001250". From 100000.00 up it grows past 7 digits and breaks the 36-character
-                ' record.
-                Dim vlPreco As String = Format(vlTable.Rows(I).Item("PrecoVenda") * 100, "#######0000000")
-                If IsNumeric(vlTable.Rows(I).Item("PrecoPromocao").ToString) Then
-                    If IsDate(vlTable.Rows(I).Item("DataEntradaPromocao").ToString) Then
-                        If IsDate(vlTable.Rows(I).Item("DataFimPromocao").ToString) Then
-                            ' Both dates are compared as yyyyMMdd strings, so text order matches
-                            ' date order. The promotion price applies up to and including its end
-                            ' date. The start date only has to be a valid date and is not compared
-                            ' with today.
-                            If Format(CDate(vlTable.Rows(I).Item("DataFimPromocao").ToString), "yyyyMMdd") >= Format(Now, "yyyyMMdd") Then
-                                vlPreco = Format(vlTable.Rows(I).Item("PrecoPromocao").ToString * 100, "#######0000000")
+            For I As Integer = 0 To vlTable.Rows.Count - 1
+                Dim vlCodProduto As String = vlTable.Rows(I)("CodigoProduto")
+                Dim vlCodBarras As String = vlTable.Rows(I)("CodigoBarras")
+                Dim vlTipoUnidade As String
+                ' Only products whose barcode is "2" followed by the product code are exported to the
+                ' scale. Every other barcode is skipped.
+                If vlCodBarras = "2" & vlCodProduto Then
+                    lblStatusBalancas.Text = "Gerando arquivos Filizola... " & vlCodBarras
+                    Application.DoEvents()
+                    If vlTable.Rows(I)("Unidade") = "KG" Then
+                        vlTipoUnidade = "P"
+                    Else
+                        vlTipoUnidade = "U"
+                    End If
+                    ' Price goes out in cents with at least 7 digits, e.g. 12.50 becomes 1250 and then
+                    ' "0001250". From 100000.00 up it grows past 7 digits and breaks the 36-character
+                    ' record.
+                    Dim vlPreco As String = Format(vlTable.Rows(I).Item("PrecoVenda") * 100, "#######0000000")
+                    If IsNumeric(vlTable.Rows(I).Item("PrecoPromocao").ToString) Then
+                        If IsDate(vlTable.Rows(I).Item("DataEntradaPromocao").ToString) Then
+                            If IsDate(vlTable.Rows(I).Item("DataFimPromocao").ToString) Then
+                                ' Both dates are compared as yyyyMMdd strings, so text order matches
+                                ' date order. The promotion price applies up to and including its end
+                                ' date. The start date only has to be a valid date and is not compared
+                                ' with today.
+                                If Format(CDate(vlTable.Rows(I).Item("DataFimPromocao").ToString), "yyyyMMdd") >= Format(Now, "yyyyMMdd") Then
+                                    vlPreco = Format(vlTable.Rows(I).Item("PrecoPromocao").ToString * 100, "#######0000000")
+                                End If
                             End If
                         End If
                     End If
-                End If
-                ' Multiplying by 1 turns the code into a number, dropping leading zeros before
-                ' padding to 6 digits. A code that is not numeric throws here.
-                vlString = Format(vlCodProduto * 1, "######000000")
-                vlString &= vlTipoUnidade
-                ' Padding with spaces and cutting to 22 keeps the description a fixed width,
-                ' whether it is short or long.
-                vlString &= Mid(cFormat.ASCII_Puro(vlTable.Rows(I).Item("Descricao")) & Space(180), 1, 22)
-                vlString &= vlPreco
-                ' Record is 6 code + 1 unit type + 22 description + 7 price = 36 characters. A
-                ' wrong length only shows a message and the line is still written.
-                If Not Len(vlString) = 36 Then
-                    MsgBox("Problema no gerar cadastro de balança.")
-                End If
+                    ' Multiplying by 1 turns the code into a number, dropping leading zeros before
+                    ' padding to 6 digits. A code that is not numeric throws here.
+                    vlString = Format(vlCodProduto * 1, "######000000")
+                    vlString &= vlTipoUnidade
+                    ' Padding with spaces and cutting to 22 keeps the description a fixed width,
+                    ' whether it is short or long.
+                    vlString &= Mid(cFormat.ASCII_Puro(vlTable.Rows(I).Item("Descricao")) & Space(180), 1, 22)
+                    vlString &= vlPreco
+                    ' Record is 6 code + 1 unit type + 22 description + 7 price = 36 characters. A
+                    ' wrong length only shows a message and the line is still written.
+                    If Not Len(vlString) = 36 Then
+                        MsgBox("Problema no gerar cadastro de balança.")
+                    End If
 
-                vlStream.Write(vlString & vbCrLf)
-                ' Sector record is "GERAL" padded to 12 + 6-digit code + "0001" = 22 characters.
-                vlString = Mid("GERAL" & Space(180), 1, 12)
-                vlString &= Format(vlCodProduto * 1, "######000000")
-                vlString &= "0001"
+                    vlStream.Write(vlString & vbCrLf)
+                    ' Sector record is "GERAL" padded to 12 + 6-digit code + "0001" = 22 characters.
+                    vlString = Mid("GERAL" & Space(180), 1, 12)
+                    vlString &= Format(vlCodProduto * 1, "######000000")
+                    vlString &= "0001"
 
-                If Not Len(vlString) = 22 Then
-                    MsgBox("Problema no gerar cadastro de balança setor.")
+                    If Not Len(vlString) = 22 Then
+                        MsgBox("Problema no gerar cadastro de balança setor.")
+                    End If
+
+                    vlStreamS.Write(vlString & vbCrLf)
                 End If
-
-                vlStreamS.Write(vlString & vbCrLf)
-            End If
-        Next
+            Next
         Finally
-        vlStream.Close()
-        vlStreamS.Close()
+            vlStream.Close()
+            vlStreamS.Close()
         End Try
 
         lblStatusBalancas.Text = "Arquivos gerados em -> " & vlDestino

@@ -357,11 +357,11 @@ Partial Public Class fProdutosCad
             'ATUALIZA CUSTO CADASTRAL
             Dim vRow As DataRow = vlADOCom.FindRow("produtos", "CodigoProduto = '" + SqlTexto(txtCodigoProduto.Text) + "'")
             If vlADOCom.vIDNew = False And IsNothing(vRow) = False Then
-            vRow("UCusto_NotaFiscalGeral") = txtCusto.Text
-            vlADOCom.UpdateRow()
-            ' The log records both old and new cost, so the change can be traced per product ID.
-            cUsuario.Grava_Log_Acessos(vgUsuario, vgEmpresaDados.CNPJ, lblTitulo.Text, "Produtos.Custo.Alterar",
-                                               lblID.Text, "Alterado de : " + lblCustoUlt.Text + " para : " + txtCusto.Text, vgADOComLoc2)
+                vRow("UCusto_NotaFiscalGeral") = txtCusto.Text
+                vlADOCom.UpdateRow()
+                ' The log records both old and new cost, so the change can be traced per product ID.
+                cUsuario.Grava_Log_Acessos(vgUsuario, vgEmpresaDados.CNPJ, lblTitulo.Text, "Produtos.Custo.Alterar",
+                                                   lblID.Text, "Alterado de : " + lblCustoUlt.Text + " para : " + txtCusto.Text, vgADOComLoc2)
             End If
         End If
         Call Limpa_Tela()
