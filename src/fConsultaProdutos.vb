@@ -3,8 +3,8 @@ Public Class fConsultaProdutos
     Dim vlADOCom As cBancoDados
 
     Private varValorAnteriorCell As String
-    Private fntSemEstoque As New Font("Segoe UI", 10, FontStyle.Italic)
-    Private fntServico As New Font("Segoe UI", 10)
+    Private ReadOnly vFonteSemEstoque As New Font("Segoe UI", 10, FontStyle.Italic)
+    Private ReadOnly vFonteServico As New Font("Segoe UI", 10)
     Dim br, bs, bt, bu As Single                                                   '=== Usadas para deslocar o form pela barra de título
 
     Public vWhere As String = ""
@@ -135,12 +135,12 @@ Public Class fConsultaProdutos
 
             If estLj + estDep <= 0 Then
                 grdProdutos.Rows(i).DefaultCellStyle.ForeColor = Color.Silver
-                grdProdutos.Rows(i).DefaultCellStyle.Font = fntSemEstoque
+                grdProdutos.Rows(i).DefaultCellStyle.Font = vFonteSemEstoque
             End If
 
             If grdProdutos.Rows(i).Cells("colTipoItem").FormattedValue = "09" Then                                                          'Serviço
                 grdProdutos.Rows(i).DefaultCellStyle.ForeColor = Color.FromArgb(21, 113, 190)
-                grdProdutos.Rows(i).DefaultCellStyle.Font = fntServico
+                grdProdutos.Rows(i).DefaultCellStyle.Font = vFonteServico
             End If
         Next
     End Sub

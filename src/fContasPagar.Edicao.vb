@@ -1,8 +1,8 @@
 Partial Public Class fContasPagar
     Inherits Form
 
-    Private ReadOnly mFonteGradeNormal As New Font("Segoe UI", 12)
-    Private ReadOnly mFonteGradeNegrito As New Font("Segoe UI", 12, FontStyle.Bold)
+    Private ReadOnly vFonteGrade As New Font("Segoe UI", 12)
+    Private ReadOnly vFonteGradeNegrito As New Font("Segoe UI", 12, FontStyle.Bold)
 
     ''' <summary>
     ''' Doubles single quotes and escapes backslashes so the text fits inside a quoted MySQL
@@ -88,9 +88,9 @@ Partial Public Class fContasPagar
                     btnDesfazer.Visible = True
                 End If
             End If
-            Fonte = mFonteGradeNormal
+            Fonte = vFonteGrade
             If grdContasEd.Rows(i).Cells("cSel").FormattedValue = True Then
-                Fonte = mFonteGradeNegrito
+                Fonte = vFonteGradeNegrito
                 SelecionadoEXC = True
                 j += 1
                 ' The selected total is gross and includes paid bills as well as open ones.
@@ -113,7 +113,7 @@ Partial Public Class fContasPagar
             End If
 
             If grdContasEd.Rows(i).Cells("colSalvar").FormattedValue = True Then
-                Fonte = mFonteGradeNegrito
+                Fonte = vFonteGradeNegrito
                 SelecionadoALT = True
             End If
             For l = 0 To grdContasEd.Columns.Count - 1

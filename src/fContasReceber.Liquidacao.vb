@@ -145,8 +145,7 @@ Partial Public Class fContasReceber
                     conMov.Complemento = grdContasEd.Rows(i).Cells("colEdObservacao").FormattedValue
                     conMov.TipoES = "E"
                     ' The cash entry is the original value minus any numeric discount plus any
-                    ' numeric increase. For
-                    ' example, 150.00 with a 10.00 discount posts 140.00.
+                    ' numeric increase. For example, 150.00 with a 10.00 discount posts 140.00.
                     conMov.Valor = grdContasEd.Rows(i).Cells("colEdValor").FormattedValue * 1
                     If IsNumeric(grdContasEd.Rows(i).Cells("colEdDesconto").FormattedValue) Then
                         conMov.Valor -= grdContasEd.Rows(i).Cells("colEdDesconto").FormattedValue * 1

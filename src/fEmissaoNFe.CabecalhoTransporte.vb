@@ -272,7 +272,7 @@ Partial Public Class fEmissaoNFe
         End If
     End Sub
 
-    Private mFonteTeste As Font
+    Private ReadOnly vFonteTeste As New Font("Segoe UI", 14, FontStyle.Bold)
 
     Private Sub txtObservacao_KeyUp2(sender As Object, e As EventArgs) Handles txtObservacao.KeyUp2
         ' The normal look is borrowed from txtCodigoCliente so the field goes back to the same
@@ -280,8 +280,7 @@ Partial Public Class fEmissaoNFe
         Dim objFont As Font = txtCodigoCliente.Font
         ' The check ignores case, so "teste" also triggers the large red warning.
         If txtObservacao.Text.ToUpper = "TESTE" Then
-            If mFonteTeste Is Nothing Then mFonteTeste = New Font("Segoe UI", 14, FontStyle.Bold)
-            objFont = mFonteTeste
+            objFont = vFonteTeste
             txtObservacao.ForeColor = Color.Red
             txtObservacao.Font = objFont
         Else
