@@ -20,19 +20,19 @@ Module app
         Dim oDown As New cDown
         Dim vAppName As String = Application.ProductName
         If Not cFile.Exists(App_Path() & "/" & vAppName & ".exe.config") Then
-            vArq = "http://downloads.example/Downs/App/" & vAppName & ".exe.txt"
+            vArq = "https://downloads.example/Downs/App/" & vAppName & ".exe.txt"
             oDown.Web_Down(vArq, App_Path() & "/SolviVo.exe.config", Nothing)
         End If
         If Not cFile.Exists(App_Path() & "/unrar.dll") Then
-            vArq = "http://downloads.example/Downs/DLLs/unrar.dll"
+            vArq = "https://downloads.example/Downs/DLLs/unrar.dll"
             oDown.Web_Down(vArq, App_Path() & "/unrar.dll", Nothing)
         End If
         If Not cFile.Exists(App_Path() & "/Newtonsoft.Json.dll") Then
-            vArq = "http://downloads.example/Downs/DLLs/Newtonsoft.Json.dll"
+            vArq = "https://downloads.example/Downs/DLLs/Newtonsoft.Json.dll"
             oDown.Web_Down(vArq, App_Path() & "/Newtonsoft.Json.dll", Nothing)
         End If
         If Not cFile.Exists(App_Path() & "/FontAwesome.Sharp.dll") Then
-            vArq = "http://downloads.example/Downs/DLLs/FontAwesome.Sharp.dll"
+            vArq = "https://downloads.example/Downs/DLLs/FontAwesome.Sharp.dll"
             oDown.Web_Down(vArq, App_Path() & "/FontAwesome.Sharp.dll", Nothing)
         End If
         oDown = Nothing
