@@ -112,7 +112,7 @@ Public Class cDown
         Application.DoEvents()
     End Sub
     Public Sub FTP_Upload()
-        UploadFile("c:\DSC05192.JPG", "ftp://203.0.113.10/DSC05192.JPG", "usuario_ftp", "SENHA_FTP")
+        UploadFile("c:\DSC05192.JPG", "ftp://203.0.113.10/DSC05192.JPG", "usuario_ftp", cConfig_Ini.ConfigGet(App_Path() & "\Senhas.ini", "FTP", "usuario_ftp"))
     End Sub
     ''' <summary>
     ''' Sends the file in 2 KB chunks. Errors are shown in a message box and not passed to the

@@ -57,7 +57,7 @@ Public Class cEmail
         Dim mailMessage As System.Net.Mail.MailMessage = Nothing
         Try
             SmtpClient = New System.Net.Mail.SmtpClient
-            SmtpClient.Credentials = New System.Net.NetworkCredential("registro@mailhost.example", "<SMTP_PASSWORD>")
+            SmtpClient.Credentials = New System.Net.NetworkCredential("registro@mailhost.example", cConfig_Ini.ConfigGet(App_Path() & "\Senhas.ini", "SMTP", "registro@mailhost.example"))
             SmtpClient.EnableSsl = True
             SmtpClient.Port = 587
             SmtpClient.Host = "smtp.mailhost.example"
@@ -122,7 +122,7 @@ Public Class cEmail
         Dim mailMessage As System.Net.Mail.MailMessage = Nothing
         Try
             SmtpClient = New System.Net.Mail.SmtpClient
-            SmtpClient.Credentials = New System.Net.NetworkCredential("mail@notas.example", "<SMTP_PASSWORD>")
+            SmtpClient.Credentials = New System.Net.NetworkCredential("mail@notas.example", cConfig_Ini.ConfigGet(App_Path() & "\Senhas.ini", "SMTP", "mail@notas.example"))
             SmtpClient.EnableSsl = True
             SmtpClient.Port = 587
             SmtpClient.Host = "smtp.notas.example"
@@ -174,7 +174,7 @@ Public Class cEmail
         Dim mailMessage As System.Net.Mail.MailMessage = Nothing
         Try
             SmtpClient = New System.Net.Mail.SmtpClient
-            SmtpClient.Credentials = New System.Net.NetworkCredential("mail@mailhost.example", "<SMTP_PASSWORD>")
+            SmtpClient.Credentials = New System.Net.NetworkCredential("mail@mailhost.example", cConfig_Ini.ConfigGet(App_Path() & "\Senhas.ini", "SMTP", "mail@mailhost.example"))
             SmtpClient.EnableSsl = True
             SmtpClient.Port = 587
             SmtpClient.Host = "smtpout.secureserver.net"
