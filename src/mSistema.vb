@@ -49,7 +49,7 @@ Module mSistema
 
         Dim ctaBanco As New SolviVo.cBancoDados(CType(Nothing, MySql.Data.MySqlClient.MySqlConnection))
         Dim xConnectionString As String = String.Format("server={0};user id={1}; password={2}; database=gdmodelo2; pooling=false;",
-                                                        "mysql.updates.example", "gdmodelo", "<password>")
+                                                        "mysql.updates.example", "gdmodelo", cConfig_Ini.ConfigGet(App_Path() & "\Senhas.ini", "BDModelo", "gdmodelo"))
         ctaBanco.vConnectionString = xConnectionString
         If Not ctaBanco.OpenBD() Then Exit Sub
 
@@ -265,7 +265,7 @@ Module mSistema
     Sub Verifica_AtualizaoTabelas(Optional ByRef vlblStatus As Label = Nothing)
         Dim vBDModelo As New SolviVo.cBancoDados(CType(Nothing, MySql.Data.MySqlClient.MySqlConnection))
         Dim xConnectionString As String = String.Format("server={0};user id={1}; password={2}; database=gdmodelo2; pooling=false;",
-                                                        "mysql.updates.example", "gdmodelo", "<password>")
+                                                        "mysql.updates.example", "gdmodelo", cConfig_Ini.ConfigGet(App_Path() & "\Senhas.ini", "BDModelo", "gdmodelo"))
         vBDModelo.vConnectionString = xConnectionString
         If Not vBDModelo.OpenBD() Then
         Else
