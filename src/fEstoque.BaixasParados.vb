@@ -37,12 +37,13 @@ Partial Public Class fEstoque
                                                         .CodigoCaixa = "Estoque", .NomeParticipante = "Rec", .NumeroDocumento = vlTab.Rows(i)("CodigoProduto").ToString,
                                                         .Complemento = vlTab.Rows(i)("Complemento").ToString, .TipoES = "S"}
 
-                ' Uses MCusto when it is numeric and above zero, otherwise UCusto. For example,
-                ' with MCusto blank, UCusto 2.50 and quantity 4, the value is 10.00.
+                ' Uses MCusto when it is numeric and above zero, otherwise UCusto, or 0 when that is
+                ' blank too. For example, with MCusto blank, UCusto 2.50 and quantity 4, the value is
+                ' 10.00.
                 If IsNumeric(vlTab.Rows(i)("MCusto_NotaFiscalGeral").ToString) AndAlso CDbl(vlTab.Rows(i)("MCusto_NotaFiscalGeral").ToString) * 1 > 0 Then
                     vlMov.Valor = CDbl(vlTab.Rows(i)("MCusto_NotaFiscalGeral").ToString) * CDbl(vlTab.Rows(i)("Quantidade").ToString)
                 Else
-                    vlMov.Valor = CDbl(vlTab.Rows(i)("UCusto_NotaFiscalGeral").ToString) * CDbl(vlTab.Rows(i)("Quantidade").ToString)
+                    vlMov.Valor = If(IsNumeric(vlTab.Rows(i)("UCusto_NotaFiscalGeral").ToString), CDbl(vlTab.Rows(i)("UCusto_NotaFiscalGeral").ToString), 0) * CDbl(vlTab.Rows(i)("Quantidade").ToString)
                 End If
 
                 cCaixa.LancaCaixaDemontrativo(vlMov, vgADOComLoc)

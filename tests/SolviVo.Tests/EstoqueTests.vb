@@ -364,6 +364,29 @@ Public Class EstoqueTests
         e.Close()
     End Sub
 
+    ' Posting the write-offs that have no ledger entry yet: one whose product is no longer in the
+    ' register, so it has no cost at all, is posted at 0 and the run goes on to its end.
+    <Fact>
+    Public Sub Baixas_CorrigeSemCustoLancaZero()
+        TestDb.Inicia()
+        Le("Start Transaction")
+        Try
+            Le("Delete from produtos Where CodigoProduto = '990020'")
+            Le("Insert into produtos_movestoquef (ID_Referencia, DataMovimento, CodigoLoja, CodigoProduto, Quantidade, TipoES, CodigoHistorico, Complemento) " &
+               "Values ('T-BXS', Now(), '000001', '990020', 2, 'S', 'Baixa', 'Sem cadastro')")
+            Dim vId = Le("Select Max(Id) from produtos_movestoquef")
+
+            Dim f = SolviVo.My.MyProject.Forms.fEstoque
+            Abre(f)
+            Executa(f, "Corrige_Baixas")
+            Assert.Equal("OK", f.lblETotCusto.Text)
+            Assert.Equal(0.0, CDbl(Le("Select Valor from caixa_demonstrativo Where Id_Referencia = @p0", "Mov-" & vId)))
+            f.Close()
+        Finally
+            Le("Rollback")
+        End Try
+    End Sub
+
     ' A purchase found by its invoice number, printed, then deleted: its items leave the
     ' warehouse again and its payables are marked cancelled ("80").
     <Fact>
