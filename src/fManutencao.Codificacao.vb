@@ -289,7 +289,7 @@ Partial Public Class fManutencao
         '
         lblStatus.Text = ""
         '
-        Sql = "Select * from Produtos Order by CodigoProduto Desc"
+        Sql = "Select * from Produtos Order by CodigoProduto * 1 Desc"
         vlDataTable = vlADOCom.FillTable(Sql)
         Dim vNovoCodigo As Integer
         vNovoCodigo = 9999999

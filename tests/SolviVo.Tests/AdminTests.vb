@@ -228,6 +228,34 @@ Public Class AdminTests
         End Try
     End Sub
 
+    ' Recoding products whose codes differ in length (9 and 100): both are unique, so each ID
+    ' becomes its code and no duplicate is reported.
+    <Fact>
+    Public Sub Manutencao_CodProdutos_CodigosDeTamanhosDiferentes()
+        TestDb.Inicia()
+        ' The job ends in an ALTER TABLE, which commits any transaction: it runs on a temporary
+        ' produtos, which hides the table from this connection alone until it is dropped.
+        Le("Create Temporary Table produtos Select * From produtos Where 1 = 0")
+        Try
+            Le("Alter Table produtos Modify Id Int Auto_Increment Primary Key")
+            Le("Insert into produtos (Id, CodigoProduto, Descricao) Values (1, '9', 'Prego'), (2, '100', 'Parafuso')")
+            Dim f = SolviVo.My.MyProject.Forms.fManutencao
+            Abre(f)
+            f.tabAbas.SelectedTab = f.TabPage2
+            f.PN_Tab1.SelectedTab = f.TabPage3
+            f.chkTecnico.Checked = True
+            f.txtSenha.Text = f.LblSenha.Text
+            Using vMensagens As New Mensagens
+                f.btnCodProdutos.PerformClick()
+                Assert.Empty(vMensagens.Textos)
+            End Using
+            f.Close()
+            Assert.Equal(100, CInt(Le("Select Id From produtos Where CodigoProduto = '100'").Rows(0)(0)))
+        Finally
+            Le("Drop Temporary Table If Exists produtos")
+        End Try
+    End Sub
+
     <Fact>
     Public Sub Empresa_Grava_RecusaCNPJInvalido()
         TestDb.Inicia()
