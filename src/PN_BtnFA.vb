@@ -527,9 +527,10 @@ Public Class PN_BtnFA
     Private Sub PN_BtnFA_EnabledChanged(sender As Object, e As EventArgs) Handles Me.EnabledChanged
         If Me.Enabled Then
             ' The saved colour is kept after enabling, so later disable and enable cycles restore
-            ' the first saved colour, not a BackColor set in between.
+            ' the first saved colour, not a BackColor set in between. A checked button gets its
+            ' checked colour back instead.
             If vBackColorOrigem <> Nothing Then
-                Me.BackColor = vBackColorOrigem
+                Me.BackColor = If(vChecked AndAlso vChkColorChecked <> Nothing, vChkColorChecked, vBackColorOrigem)
             End If
         Else
             ' Saved only when empty, so a checked button keeps the colour saved by PN_Checked

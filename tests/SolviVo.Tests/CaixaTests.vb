@@ -150,6 +150,27 @@ Public Class CaixaTests
         End Try
     End Sub
 
+    ' T.E.F. checked, then Cancelar: Limpa_Tela enables the button again, still checked, so it keeps
+    ' the checked colour.
+    <Fact>
+    Public Sub Pagamento_TEF_Cancelar_mantem_cor_do_botao_marcado()
+        TestDb.Inicia()
+        Cliente("000901", "Cliente Caixa")
+        mBDRaldevel.Config_VeltaTia2("Pagamentos.TEF", "1", False, True)
+        Dim f = AbrePagamentos("42,50")
+        Try
+            f.btnTEF.PerformClick()
+            f.btnACancelar.PerformClick()
+            Assert.True(f.btnTEF.Enabled)
+            Assert.True(f.btnTEF.PN_Checked)
+            Assert.Equal(f.btnTEF.PN_ColorChecked.ToArgb, f.btnTEF.BackColor.ToArgb)
+        Finally
+            mBDRaldevel.Config_VeltaTia2("Pagamentos.TEF", "0", False, True)
+            f.Close()
+            EncerraTEFApp()
+        End Try
+    End Sub
+
     ' The stand-in started by cTEF for this test, found by its command line and working folder.
     Private Shared Sub EncerraTEFApp()
         Dim vPasta As String = IO.Path.Combine(App_Path(), "TEF-App")
