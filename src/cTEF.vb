@@ -546,7 +546,7 @@ Public Class cTEF
         vConteudo = String.Join(vbCrLf, New String() {
             $"COMANDO:{cFormat.Left(Fluxo.Comando.ToString(), 5)}",
             $"VALORLIQUIDO:{vValor}",
-            $"AUTORIZADOR:{Get_EnumValue(Fluxo.Autorizador)}",
+            $"AUTORIZADOR:{Fluxo.Autorizador}",
             $"PAGAMENTO:{Get_EnumValue(Fluxo.Pagamento)}",
             $"CARTAO:{Get_EnumValue(Fluxo.Cartao)}",
             $"FINANCIAMENTO:{Get_EnumValue(Fluxo.Financiamento)}",
@@ -556,7 +556,7 @@ Public Class cTEF
 
         vConteudo = "COMANDO:" & Fluxo.Comando.ToString & vbCrLf
         vConteudo += "VALORLIQUIDO:" & vValor & vbCrLf
-        vConteudo += "AUTORIZADOR:" & Get_EnumValue(Fluxo.Autorizador) & vbCrLf
+        vConteudo += "AUTORIZADOR:" & Fluxo.Autorizador & vbCrLf
         vConteudo += "PAGAMENTO:" & Get_EnumValue(Fluxo.Pagamento) & vbCrLf
         vConteudo += "CARTAO:" & Get_EnumValue(Fluxo.Cartao) & vbCrLf
         vConteudo += "FINANCIAMENTO:" & Get_EnumValue(Fluxo.Financiamento) & vbCrLf

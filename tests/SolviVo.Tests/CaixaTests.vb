@@ -171,6 +171,26 @@ Public Class CaixaTests
         End Try
     End Sub
 
+    ' A sale sent to a named authorizer: the request carries the name and the stand-in approves it.
+    <Fact>
+    Public Sub TEF_Venda_com_autorizador_pelo_nome()
+        TestDb.Inicia()
+        Dim vTEF As New cTEF
+        Try
+            Assert.True(vTEF.Liga_TEFApp(0))
+            vTEF.Fluxo.Comando = cTEF.TEFComando.Venda
+            vTEF.Fluxo.Pagamento = cTEF.TEFPagamento.CARTAO
+            vTEF.Fluxo.Cartao = cTEF.TEFCartao.CREDITO
+            vTEF.Fluxo.Autorizador = "STONE"
+            vTEF.Fluxo.Valor = 10
+            vTEF.EnviaFluxo(New Label)
+            Assert.Equal("000", vTEF.CodigoRetorno)
+            Assert.Equal("STONE", vTEF.Retorno.Autorizador)
+        Finally
+            EncerraTEFApp()
+        End Try
+    End Sub
+
     ' The stand-in started by cTEF for this test, found by its command line and working folder.
     Private Shared Sub EncerraTEFApp()
         Dim vPasta As String = IO.Path.Combine(App_Path(), "TEF-App")
