@@ -70,12 +70,11 @@ Public Class cPIXOpenPix
 #End Region
 
   Public Function GerarPix(vPix As Pix) As Cobranca
-    ' Converts the amount to cents in place, so the caller's object is changed and passing the
-    ' same instance again scales it a second time. CInt rounds half to even: 12.345 becomes
-    ' 1234.5, which rounds to 1234.
-    vPix.Value = CInt(vPix.Value * 100)
+    ' Converts the amount to cents in a copy, so the caller's object stays as it was and can be
+    ' sent again. CInt rounds half to even: 12.345 becomes 1234.5, which rounds to 1234.
+    vPix = New Pix With {.CorrelationID = vPix.CorrelationID, .Value = CInt(vPix.Value * 100)}
     ' Clearing Splits drops them from the JSON, because null members are ignored. This makes the
-    ' charge unsplit, and the caller's list is lost.
+    ' charge unsplit; the caller's list is kept.
     vPix.Splits = Nothing
     Dim sJson = Json.JsonConvert.SerializeObject(vPix, _DefaultOptions)
     Dim vContent As HttpContent = New StringContent(sJson, Encoding.UTF8, "application/json")
@@ -95,8 +94,8 @@ Public Class cPIXOpenPix
       Return Nothing
     End If
 
-    vPix.Value = CInt(vPix.Value * 100)
-    ' Split values also become cents, rounded to whole numbers the same way as the total.
+    vPix = New Pix With {.CorrelationID = vPix.CorrelationID, .Value = CInt(vPix.Value * 100), .Splits = vPix.Splits.ConvertAll(Function(vSplit) New Pix.Split With {.PixKey = vSplit.PixKey, .Value = vSplit.Value})}
+    ' Split values also become cents in the copies, rounded to whole numbers the same way as the total.
     vPix.Splits.ForEach(Sub(vSplit) vSplit.Value = CInt(vSplit.Value * 100))
     Dim sJson = Json.JsonConvert.SerializeObject(vPix, _DefaultOptions)
     Dim vContent As HttpContent = New StringContent(sJson, Encoding.UTF8, "application/json")

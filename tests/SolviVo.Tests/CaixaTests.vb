@@ -127,6 +127,46 @@ Public Class CaixaTests
         f.btnFechar.PerformClick()
     End Sub
 
+    ' OpenPix, with a stand-in on this machine in place of its address and key: the same charge sent again
+    ' goes out in cents once more, 12,34 as 1234 both times, and so does a split charge.
+    <Fact>
+    Public Sub PIX_OpenPix_mesma_cobranca_enviada_de_novo_em_centavos()
+        Dim vSocket As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        vSocket.Start()
+        Dim vPorta As Integer = CType(vSocket.LocalEndpoint, Net.IPEndPoint).Port
+        vSocket.Stop()
+        Dim vValores As New List(Of Decimal)
+        Using vServidor As New Net.HttpListener
+            vServidor.Prefixes.Add("http://127.0.0.1:" & vPorta & "/")
+            vServidor.Start()
+            Dim vAtende = Threading.Tasks.Task.Run(
+                Sub()
+                    For i = 1 To 4
+                        Dim vCtx = vServidor.GetContext()
+                        Dim vPedido = New IO.StreamReader(vCtx.Request.InputStream).ReadToEnd()
+                        Dim vJson = Newtonsoft.Json.Linq.JObject.Parse(vPedido)
+                        vValores.Add(CDec(vJson("value")))
+                        If vJson("splits") IsNot Nothing Then vValores.Add(CDec(vJson("splits")(0)("value")))
+                        Dim vResposta = Text.Encoding.UTF8.GetBytes("{""charge"":{""correlationID"":""T1"",""status"":""ACTIVE"",""value"":1234}}")
+                        vCtx.Response.ContentType = "application/json"
+                        vCtx.Response.OutputStream.Write(vResposta, 0, vResposta.Length)
+                        vCtx.Response.Close()
+                    Next
+                End Sub)
+            Dim vOpenPix As New cPIXOpenPix
+            GetType(cPIXOpenPix).GetField("_ApiURL", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(vOpenPix, "http://127.0.0.1:" & vPorta & "/")
+            GetType(cPIXOpenPix).GetField("_AppID", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(vOpenPix, "AppIdTeste")
+            Dim vPix As New cPIXOpenPix.Pix With {.CorrelationID = "T1", .Value = 12.34D}
+            Assert.NotNull(vOpenPix.GerarPix(vPix))
+            Assert.NotNull(vOpenPix.GerarPix(vPix))
+            Dim vSplit As New cPIXOpenPix.Pix With {.CorrelationID = "T2", .Value = 10D, .Splits = New List(Of cPIXOpenPix.Pix.Split) From {New cPIXOpenPix.Pix.Split With {.PixKey = "chave", .Value = 2.5D}}}
+            Assert.NotNull(vOpenPix.GerarPixSplit(vSplit))
+            Assert.NotNull(vOpenPix.GerarPixSplit(vSplit))
+            Assert.True(vAtende.Wait(10000))
+        End Using
+        Assert.Equal({1234D, 1234D, 1000D, 250D, 1000D, 250D}, vValores.ToArray)
+    End Sub
+
     ' The card through TEF: the stand-in terminal program approves the amount it was sent.
     <Fact>
     Public Sub Pagamento_TEF_AprovadoPeloTerminal()
