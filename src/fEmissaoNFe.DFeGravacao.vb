@@ -89,7 +89,7 @@ Partial Public Class fEmissaoNFe
             ' Discount is the gap between quantity × unit price (rounded) and the grid subtotal,
             ' e.g. 3 × 10,50 = 31,50 against a subtotal of 30,00 gives 1,50.
             vcProds.Desconto = Moeda(CDbl(Moeda(CDbl(vcProds.Quantidade) * CDbl(vcProds.ValorUnitario))) - CDbl(vcProds.ValorTotal))
-            vcProds.ICMS_Normal_BasePerc = grdProdutos.Rows(i).Cells("colbBaseICMS").FormattedValue.ToString
+            vcProds.ICMS_Normal_BasePerc = grdProdutos.Rows(i).Cells("colbPercBaseICMS").FormattedValue.ToString
             vcProds.ICMS_Normal_Perc = grdProdutos.Rows(i).Cells("colbAliquotaICMS").FormattedValue.ToString
             If IsNumeric(vcProds.ICMS_Normal_BasePerc) And IsNumeric(vcProds.ICMS_Normal_Perc) Then
                 ' Base value is BasePerc percent of the item total, and the tax is the rate

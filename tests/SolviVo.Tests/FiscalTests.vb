@@ -468,4 +468,32 @@ Public Class FiscalTests
         Assert.Equal(vNFe.NFeIDE.ChaveDocumento, Le("Select ChaveDFe from dfec Where Id = @p0", vId))
     End Sub
 
+    ' A product whose ICMS base is 60% of its value (CST 20, normal regime): the grid shows the
+    ' base value and the note carries the base percentage (dfei, pRedBC).
+    <Fact>
+    Public Sub NFe_BaseReduzida_PercentualDaBaseNaNota()
+        TestDb.Inicia()
+        Cadastros()
+        Le("Delete from tributacaoicms Where Id = 9951")
+        Le("Insert into tributacaoicms (Id, DescricaoICMS, cstICMS, BaseICMSTrib, PercICMSTrib) Values (9951, 'Base reduzida', '020', 60, 18)")
+        Le("Update produtos Set PrecoVenda = 200, idicms = 9951 Where CodigoProduto = '995002'")
+        Dim vCRT As String = vgEmpresaDados.CRT
+        vgEmpresaDados.CRT = "3"
+        Try
+            Dim f = SolviVo.My.MyProject.Forms.fEmissaoNFe
+            Abre(f)
+            f.Limpa_Tela()
+            f.txtCodigoCliente.Text = "000951"
+            Executa(f, "Procura_DestinatarioCod")
+            Produto(f, "995002", "1")
+            Assert.Equal("120,00", f.grdProdutos.Rows(0).Cells("colbBaseICMS").FormattedValue)
+            Dim vNFe As NFe_VeltaTia = Executa(f, "DFe_PreencheDados")
+            Assert.Equal(60.0, CDbl(vNFe.NFeProdutos(0).ICMS_Normal_BasePerc))
+            Assert.Equal("120,00", vNFe.NFeProdutos(0).ICMS_Normal_BaseValor)
+            Assert.Equal("21,60", vNFe.NFeProdutos(0).ICMS_Normal_ValorICMS)
+        Finally
+            vgEmpresaDados.CRT = vCRT
+        End Try
+    End Sub
+
 End Class
