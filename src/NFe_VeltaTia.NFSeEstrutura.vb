@@ -343,9 +343,9 @@ Partial Public Class NFe_VeltaTia
         posY += 11
         '---------------------------------------------------------------------------------------------
         posX = -462
-        esquadro.DrawString(Me.NFeTotalizador.ISSQNValorRetido.ToString.Replace(".", ","), verdanaB8, XBrushes.Black, New XRect(posX, posY, pagina.Width, pagina.Height), formatString)
+        esquadro.DrawString(Me.NFeTotalizador.ValorTotalISSQN.ToString.Replace(".", ","), verdanaB8, XBrushes.Black, New XRect(posX, posY, pagina.Width, pagina.Height), formatString)
         posX = -390
-        esquadro.DrawString(Me.NFeTotalizador.ValorTotalDeducoes.ToString.Replace(".", ","), verdanaB8, XBrushes.Black, New XRect(posX, posY, pagina.Width, pagina.Height), formatString)
+        esquadro.DrawString(Me.NFeTotalizador.ISSQNValorRetido.ToString.Replace(".", ","), verdanaB8, XBrushes.Black, New XRect(posX, posY, pagina.Width, pagina.Height), formatString)
         posX = -252
         esquadro.DrawString(Me.NFeTotalizador.ValorDescCond.ToString.Replace(".", ","), verdanaB8, XBrushes.Black, New XRect(posX, posY, pagina.Width, pagina.Height), formatString)
         posX = -154

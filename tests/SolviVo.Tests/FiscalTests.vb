@@ -496,4 +496,31 @@ Public Class FiscalTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' An NFS-e of the test company with vServicos services of 1.234,00 at 5% ISS, drawn by
+    ''' GeraNFSePDF; returns the text of its PDF.
+    ''' </summary>
+    Private Shared Function NFSe(vServicos As Integer) As String
+        Dim vNFSe As New NFe_VeltaTia
+        vNFSe.NFeEmitente = New NFeEmitente With {.CNPJ = "11.222.333/0001-81", .Nome = "Empresa Modelo Ltda", .Municipio = "Fortaleza", .UF = "CE", .ISSQNPercentual = 5}
+        vNFSe.NFeDestinatario = New NFeDestinatario With {.CPF = "529.982.247-25", .Nome = "Cliente Fiscal", .Municipio = "Fortaleza", .UF = "CE"}
+        vNFSe.NFeIDE.RPSNumero = "42"
+        vNFSe.NFeIDE.RPSSerie = "1"
+        vNFSe.NFeIDE.DataHoraEmissao = "2026-12-10T09:30:00"
+        For i = 1 To vServicos
+            vNFSe.NFeServicos.Add(New NFeServico With {.ValorServico = 1234, .CodigoServicoMun = "0107", .CNAE = "6209100", .Descricao = "Suporte" & i, .DescricaoComplemento = "Mensal" & i})
+        Next
+        Assert.True(vNFSe.Valide_NFSe(vNFSe))
+        vNFSe.Conector.Path_DocumentoPDF = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "NFSe-" & vServicos & ".pdf")
+        vNFSe.GeraNFSePDF()
+        Return TextoPDF(vNFSe.Conector.Path_DocumentoPDF)
+    End Function
+
+    ' The ISS of a service note without retention shows under "ISS", and nothing under "ISS Retido".
+    <Fact>
+    Public Sub NFSe_ISSNaColunaDoISS()
+        Dim vTexto As String = NFSe(1)
+        Assert.Contains("(61,70)", vTexto)
+    End Sub
+
 End Class
