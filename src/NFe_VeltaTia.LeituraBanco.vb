@@ -301,10 +301,11 @@ Partial Public Class NFe_VeltaTia
     End Sub
 
     Public Shared Function DFe_Quebra_Chavxxxxe(ByRef varNFeLoc As NFe_VeltaTia, varChave As String) As NFe_VeltaTia
-        ' Only digits are counted here, but the substrings below read varChave as given, so the
-        ' offsets hold only for a key with no separators. Layout: 0 UF, 2 yyMM, 6 CNPJ, 20 model,
-        ' 22 series, 25 number, 34 emission type, 35 CodigoNF, 43 check digit.
-        If Somente_Numero(varChave, "").Length <> 44 Then Return Nothing
+        ' The key is read by its digits alone, so spaces or dots between the groups, as printed,
+        ' are dropped. Layout: 0 UF, 2 yyMM, 6 CNPJ, 20 model, 22 series, 25 number, 34 emission
+        ' type, 35 CodigoNF, 43 check digit.
+        varChave = Somente_Numero(varChave, "")
+        If varChave.Length <> 44 Then Return Nothing
         Dim vCNPJ As String = varChave.ToString.Substring(6, 14)
         Dim vAAMM As String = varChave.ToString.Substring(2, 4)
         Dim vModelo As String = varChave.ToString.Substring(20, 2)
@@ -328,7 +329,8 @@ Partial Public Class NFe_VeltaTia
     End Function
 
     Public Shared Function DFe_Quebra_Chaxxxxve(varChave As String) As NFe_VeltaTia
-        If Somente_Numero(varChave, "").Length <> 44 Then Return Nothing
+        varChave = Somente_Numero(varChave, "")
+        If varChave.Length <> 44 Then Return Nothing
 
         Dim varNovoNFe As New NFe_VeltaTia
 

@@ -523,4 +523,20 @@ Public Class FiscalTests
         Assert.Contains("(61,70)", vTexto)
     End Sub
 
+    ' An access key typed as printed, in groups of four digits, is read by its digits.
+    <Fact>
+    Public Sub QuebraChave_ComoImpressa()
+        Dim vChave As String = "4326 1299 8887 7700 0160 5500 1000 0012 3410 0001 2348"
+        Dim vNFe As NFe_VeltaTia = NFe_VeltaTia.DFe_Quebra_Chaxxxxve(vChave)
+        Assert.Equal("99888777000160", vNFe.NFeEmitente.CNPJ)
+        Assert.Equal("001", vNFe.NFeIDE.SerieNFe)
+        Assert.Equal("000001234", vNFe.NFeIDE.NumeroNFe)
+        Assert.Equal("00001234", vNFe.NFeIDE.CodigoNF)
+        Assert.EndsWith("\Arqs\99888777000160\NFe\202612\NFe\43261299888777000160550010000012341000012348-nfe.xml", vNFe.Path_ACBr)
+        vNFe = New NFe_VeltaTia
+        NFe_VeltaTia.DFe_Quebra_Chavxxxxe(vNFe, vChave.Replace(" ", "."))
+        Assert.Equal("99888777000160", vNFe.NFeEmitente.CNPJ)
+        Assert.Equal("000001234", vNFe.NFeIDE.NumeroNFe)
+    End Sub
+
 End Class
