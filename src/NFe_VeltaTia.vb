@@ -146,7 +146,7 @@ Partial Public Class NFe_VeltaTia
     ''' existing row for the same store, type, number and series is left untouched. The function
     ''' always returns True.
     ''' </summary>
-    Public Function SetProximoNumero(ByRef vADOComDFe As cBancoDados, ByVal varCNPJ As String, ByRef TipoDFe As String, ByVal varNumeroSet As String, ByVal varSerie As Boolean) As Boolean
+    Public Function SetProximoNumero(ByRef vADOComDFe As cBancoDados, ByVal varCNPJ As String, ByRef TipoDFe As String, ByVal varNumeroSet As String, ByVal varSerie As String) As Boolean
         If TipoDFe = "55" Then TipoDFe = "NFe"
         If TipoDFe = "65" Then TipoDFe = "NFCe"
 

@@ -523,6 +523,19 @@ Public Class FiscalTests
         Assert.Contains("(61,70)", vTexto)
     End Sub
 
+    ' The next number is set for series 2 and for series 3 of a store: each series keeps a row
+    ' of its own.
+    <Fact>
+    Public Sub SetProximoNumero_UmaLinhaPorSerie()
+        TestDb.Inicia()
+        Le("Delete from dfec Where CodigoLoja = '00.000.000/0001-91'")
+        Dim vNFe As New NFe_VeltaTia
+        Assert.True(vNFe.SetProximoNumero(vgADOComLoc, "00.000.000/0001-91", "55", "000100", "002"))
+        Assert.True(vNFe.SetProximoNumero(vgADOComLoc, "00.000.000/0001-91", "55", "000100", "003"))
+        Assert.Equal(1L, Le("Select Count(*) from dfec Where CodigoLoja = '00.000.000/0001-91' and SerieDFe = '002' and NumeroDFe = '000100'"))
+        Assert.Equal(1L, Le("Select Count(*) from dfec Where CodigoLoja = '00.000.000/0001-91' and SerieDFe = '003' and NumeroDFe = '000100'"))
+    End Sub
+
     ' An access key typed as printed, in groups of four digits, is read by its digits.
     <Fact>
     Public Sub QuebraChave_ComoImpressa()
