@@ -239,10 +239,10 @@ Partial Public Class NFe_VeltaTia
         caneta.DrawString("SERVIÇO PRESTADO", verdana8, XBrushes.DimGray, New XRect(posX, posY, pagina.Width, pagina.Height))
 
 
-        ' Each service advances 13 points and nothing limits the count. The list's height grows
-        ' with NFeServicos.Count, while the next section starts at a fixed Y.
+        ' The first service sits 13 points under the heading and the others follow 13 points
+        ' apart, closer when more than three would pass the rule at 430 that ends the section.
         For Each Titulo As NFeServico In NFeServicos
-            posY += 13
+            posY += If(Titulo Is NFeServicos(0), 13, Math.Min(13, 26 / (NFeServicos.Count - 1)))
             caneta.DrawString(Titulo.CodigoServicoMun + " - " + Titulo.Descricao + " CNAE: " + Titulo.CNAE, verdanaB6, XBrushes.Black, New XRect(posX, posY, pagina.Width, pagina.Height))
         Next
         '========================================================================================
@@ -250,10 +250,10 @@ Partial Public Class NFe_VeltaTia
         posY = 433
         posX = 26
         caneta.DrawString("DESCRIÇÃO DOS SERVIÇOS", verdana8, XBrushes.DimGray, New XRect(posX, posY, pagina.Width, pagina.Height))
-        ' Each service adds 12 points here, and nothing bounds it either. The next section is
-        ' placed at a fixed 624.
+        ' The same here with 12 points, closer when more than fifteen would pass the rule at 622,
+        ' before the next section at 624.
         For Each Titulo As NFeServico In NFeServicos
-            posY += 12
+            posY += If(Titulo Is NFeServicos(0), 12, Math.Min(12, 168 / (NFeServicos.Count - 1)))
             ' Format "0.00" always gives two decimals, and the decimal separator comes from the
             ' current culture.
             caneta.DrawString(Titulo.DescricaoComplemento + "  VALOR PIS (R$) = " + Format(Titulo.PisValor, "0.00") + "  VALOR COFINS (R$) = " + Format(Titulo.CofinsValor, "0.00"), verdana7, XBrushes.Black, New XRect(posX, posY, pagina.Width, pagina.Height))

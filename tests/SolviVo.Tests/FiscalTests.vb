@@ -523,6 +523,28 @@ Public Class FiscalTests
         Assert.Contains("(61,70)", vTexto)
     End Sub
 
+    ' The height above the page's foot at which the PDF's text writes vPalavra.
+    Private Shared Function Altura(vTexto As String, vPalavra As String) As Double
+        Dim vY As Double = 0
+        For Each vLinha In vTexto.Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+            Dim vPartes = vLinha.Trim.Split(" "c)
+            If vPartes.Last = "BT" Then vY = 0
+            If vPartes.Last = "Td" Then vY += Double.Parse(vPartes(1), Globalization.CultureInfo.InvariantCulture)
+            If vLinha.Trim = "(" & vPalavra & ") Tj" Then Return vY
+        Next
+        Throw New Xunit.Sdk.XunitException(vPalavra & " não está no PDF")
+    End Function
+
+    ' Four services, and sixteen: each list stays above the rule that closes its section (430 and
+    ' 622 points from the top of an 842-point page).
+    <Fact>
+    Public Sub NFSe_MuitosServicos_DentroDasSecoes()
+        Assert.True(Altura(NFSe(4), "Suporte4") > 842 - 430)
+        Dim vTexto As String = NFSe(16)
+        Assert.True(Altura(vTexto, "Suporte16") > 842 - 430)
+        Assert.True(Altura(vTexto, "Mensal16") > 842 - 622)
+    End Sub
+
     ' The next number is set for series 2 and for series 3 of a store: each series keeps a row
     ' of its own.
     <Fact>
