@@ -120,6 +120,7 @@ Partial Public Class fOperacoesInt
         ' The folder must exist before the XML is written to C:\PNXML\DFe.xml below.
         MKDirSub("C:\PNXML", False)
         Dim ErrorMsg As String = ""
+        Dim varAutorizado As Boolean = False
         Dim varDocDFe As New XDocument
         If varNFCe.Gera_DFe_XML("C:\PNXML\DFe.xml", ErrorMsg, varDocDFe, True) Then
             varNFCe.Conector.Envia_DFe(3, Nothing)
@@ -130,6 +131,7 @@ Partial Public Class fOperacoesInt
                     varNFCe.LeiaXML("")
                     varNFCe.NFeDestinatario._Codigo = txtCodigoCliente.Text
                     ShowAlert("Autorizado.", mPNAlert.PNAlertType.Success, "")
+                    varAutorizado = True
                 ElseIf varNFCe.Conector.Retorno_Situacao_Codigo = "204" Then
                     'Duplicidade de NF-e consultar e resgatar DFe
                     Dim vPostInstr As Integer = InStr(varNFCe.Conector.Retorno_Situacao_Mensagem, "[chNFe:") 'Indo para o final, pegar NSU
@@ -145,6 +147,7 @@ Partial Public Class fOperacoesInt
                         If varNFCe.Conector.Retorno_WS_Codigo = "01" Then
                             varNFCe.LeiaXML("")
                             ShowAlert("Autorizado.", mPNAlert.PNAlertType.Warning, "Com duplicidade.")
+                            varAutorizado = True
                         End If
                     End If
                 Else
@@ -153,20 +156,22 @@ Partial Public Class fOperacoesInt
             Else
                 ShowAlert(varNFCe.Conector.Retorno_Situacao_Mensagem, mPNAlert.PNAlertType.Warning, "")
             End If
-            ' This runs whatever the authorization result was. The PDF is printed and the result
-            ' recorded even after a rejection, and the function returns True whenever the XML was
-            ' generated.
-            If varNFCe.NFeProdutos.Count > 12 Then
-                ' Receipts with more than 12 items use the other PDF layout.
-                varNFCe.GeraNFCePDF(NFe_VeltaTia.TipoCabechalhoNFCe.LogoEsquerdo, False)
-            Else
-                varNFCe.GeraNFCePDF2("")
-            End If
+            ' The receipt is drawn and printed only for an authorized document. The result is
+            ' recorded for every reply, a rejection included, and the function returns whether the
+            ' document was authorized.
+            If varAutorizado Then
+                If varNFCe.NFeProdutos.Count > 12 Then
+                    ' Receipts with more than 12 items use the other PDF layout.
+                    varNFCe.GeraNFCePDF(NFe_VeltaTia.TipoCabechalhoNFCe.LogoEsquerdo, False)
+                Else
+                    varNFCe.GeraNFCePDF2("")
+                End If
 
-            Dim varPdf_Print As New Veltatia_PDF_Form
-            varPdf_Print.PDF_Print(varNFCe.Conector.Path_DocumentoPDF, "")
+                Dim varPdf_Print As New Veltatia_PDF_Form
+                varPdf_Print.PDF_Print(varNFCe.Conector.Path_DocumentoPDF, "")
+            End If
             varNFCe.Grava_AtualizacaoSefaz(vgADOComLoc)
-            Return True
+            Return varAutorizado
         Else
             MsgBox(ErrorMsg, MsgBoxStyle.Information, "Aviso")
             Return False
