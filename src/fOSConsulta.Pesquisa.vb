@@ -193,8 +193,10 @@ Partial Public Class fOSConsulta
             End If
             If grdOperacoes.Rows.Item(wInt).Cells.Item("cSituacao").FormattedValue = "8" Then
                 grdOperacoes.Rows.Item(wInt).Cells.Item("cSituacao").Value = "Can"
-                ' The cancelled number is cut down to its digits for display.
-                grdOperacoes.Rows.Item(wInt).Cells.Item("colOS").Value = cFormat.Somente_Numero(CStr(grdOperacoes.Rows.Item(wInt).Cells.Item("colOS").FormattedValue), "")
+                ' The cancelled number is shown without its "-Can" mark. The full number stays in the
+                ' cell's Tag, since the order's items are filed under it.
+                grdOperacoes.Rows.Item(wInt).Cells.Item("colOS").Tag = grdOperacoes.Rows.Item(wInt).Cells.Item("colOS").FormattedValue
+                grdOperacoes.Rows.Item(wInt).Cells.Item("colOS").Value = Split(CStr(grdOperacoes.Rows.Item(wInt).Cells.Item("colOS").Tag), "-Can")(0)
                 For wInt1 As Integer = 0 To grdOperacoes.Columns.Count - 1
                     grdOperacoes.Rows.Item(wInt).Cells.Item(wInt1).Style.ForeColor = Color.Firebrick
                     grdOperacoes.Rows.Item(wInt).Cells.Item(wInt1).Style.Font = New Font("Segoe UI", 10, FontStyle.Strikeout Or FontStyle.Italic)
@@ -225,12 +227,13 @@ Partial Public Class fOSConsulta
             Exit Sub
         End If
 
-        ' Items are linked to the order by "OSC-" plus this number. A non-numeric value leaves the
-        ' item grid unchanged.
+        ' Items are linked to the order by "OSC-" plus this number, the full one kept in the Tag for
+        ' a cancelled order. A non-numeric value leaves the item grid unchanged.
         Dim wVOS As String = CStr(grdOperacoes.CurrentRow.Cells.Item("colOS").FormattedValue)
         If Not IsNumeric(wVOS) Then
             Exit Sub
         End If
+        If Not IsNothing(grdOperacoes.CurrentRow.Cells.Item("colOS").Tag) Then wVOS = grdOperacoes.CurrentRow.Cells.Item("colOS").Tag
         Dim wPesq As String = "Where osi.Id_Referencia = 'OSC-" & wVOS & "' "
         wPesq += " Order by Item"
         Dim vLeft As String = ""
@@ -284,7 +287,7 @@ Partial Public Class fOSConsulta
         ' instalments are all keyed by "OSC-" plus this old number.
         Dim wOS As String = cRegC.Item("OSNumero").ToString
         ' The cancelled number gets "-Can" plus a generated key, so it is no longer numeric. The
-        ' grid shows only its digits, and Procura_Servicos skips non-numeric numbers.
+        ' grid shows the number before the mark, and Procura_Servicos reads the items by the full one.
         Dim wCancelado As String = cRegC.Item("OSNumero").ToString & "-Can" & cFuncoes.GeraBigKeyString(4, True)
         cRegC.Item("OSNumero") = wCancelado
         cRegC.Item("Situacao") = "8"

@@ -161,6 +161,10 @@ Public Class OSTests
         Assert.Equal("80", Le("Select Situacao from contas_rp Where Id_Referencia = @p0", vRef).Rows(0)(0))
         Dim vCan = f.grdOperacoes.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("cId").FormattedValue) = CStr(vOsc.Rows(0)("Id")))
         Assert.Equal("Can", vCan.Cells("cSituacao").FormattedValue)
+        ' Selected, the cancelled order shows its own number and its own two items.
+        f.grdOperacoes.CurrentCell = vCan.Cells("colOS")
+        Assert.Equal(vOS, vCan.Cells("colOS").FormattedValue)
+        Assert.Equal(2, f.grdProdutos.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
         f.Close()
     End Sub
 
