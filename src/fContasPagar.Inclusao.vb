@@ -28,12 +28,12 @@ Partial Public Class fContasPagar
 
         If nomeColuna = "cVencimento" Then
             sender.Rows(varLinha).Cells("cVencimento").Value = cFormat.Data(sender.Rows(varLinha).Cells("cVencimento").FormattedValue)
-            sender.Rows(varLinha).Cells("cVencimento").Value = Format(CDate(sender.Rows(varLinha).Cells("cVencimento").FormattedValue), "dd/MM/yyyy")
 
             ' An unreadable date goes back to the text stored in varValorAnteriorCell.
             If IsDate(sender.Rows(varLinha).Cells("cVencimento").FormattedValue) = False Then
                 sender.Rows(varLinha).Cells("cVencimento").Value = cFormat.Data(varValorAnteriorCell)
             End If
+            sender.Rows(varLinha).Cells("cVencimento").Value = Format(CDate(sender.Rows(varLinha).Cells("cVencimento").FormattedValue), "dd/MM/yyyy")
 
             ' Adding one day before DateDiff makes the count reach the due date despite the
             ' current time of day. For example, now 10/03 15:00 and due 12/03 gives 2.375 days, so

@@ -118,6 +118,26 @@ Public Class FinanceiroTests
         End Try
     End Sub
 
+    ' Payables entry: text that is no date, typed into a due-date cell, gives the cell back its
+    ' previous date.
+    <Fact>
+    Public Sub ContasPagar_VencimentoInvalidoNaGrade_VoltaAoAnterior()
+        Dim vBD = Banco()
+        Dim f = Abre(SolviVo.My.MyProject.Forms.fContasPagar)
+        Try
+            f.txtValorTotal.Text = "300,00"
+            f.txtParcelas.Text = "3"
+            f.cboPrazo.SelectedIndex = 0
+            f.btnGerar.PerformClick()
+            Dim vVencimento As String = f.grdContasInc.Rows(0).Cells("cVencimento").FormattedValue
+            DigitaCelula(f.grdContasInc, 0, "cVencimento", "amanha")
+            Assert.Equal(vVencimento, f.grdContasInc.Rows(0).Cells("cVencimento").FormattedValue)
+            Assert.Equal("30", f.grdContasInc.Rows(0).Cells("cPrazo").FormattedValue)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
     ' Payables query: lists the supplier's bills, refuses a settle date in the future, settles one
     ' (till movement and payment), and fContasPagar undoes it.
     <Fact>
