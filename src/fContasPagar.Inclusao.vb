@@ -153,17 +153,12 @@ Partial Public Class fContasPagar
                 'laçamento direto no caixa
                 varConta.DataPagamento = varConta.Vencimento
                 varConta.Situacao = "90"
-                ' The cash payment is posted before Grava_Conta runs, and it uses the whole
-                ' txtValorTotal rather than the row's amount. The à Vista form forces one
-                ' instalment.
-                Lanca_Caixa_Diario()
             End If
 
             'gravar a conta
             If cContasRP.Grava_Conta(varConta, vlADOCom) = False Then
                 Call mPNAlert.ShowAlert("Erro ao gravar conta.", mPNAlert.PNAlertType.Error, "")
-                ' Leaving here keeps the rows already saved in earlier iterations, and for à Vista
-                ' it keeps the payment already posted for this row.
+                ' Leaving here keeps the rows already saved in earlier iterations.
                 Exit Sub
             End If
 
@@ -171,6 +166,10 @@ Partial Public Class fContasPagar
 
                 'laçamento direto no caixa
                 'GRAVA LANÇAMENTO FINANCEIRO
+                ' The cash payment is posted only once Grava_Conta has saved the account, and it
+                ' uses the whole txtValorTotal rather than the row's amount. The à Vista form
+                ' forces one instalment.
+                Lanca_Caixa_Diario()
 
                 Dim varMovCaixa As New cCaixa.Movimento
 

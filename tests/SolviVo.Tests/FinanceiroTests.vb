@@ -138,6 +138,41 @@ Public Class FinanceiroTests
         End Try
     End Sub
 
+    ' Payables entry paid at once (à Vista) from till 001: a bill the database refuses to save
+    ' posts no cash payment either; saved, it posts one of its amount.
+    <Fact>
+    Public Sub ContasPagar_AVistaNaoGravada_NaoLancaPagamento()
+        Dim vBD = Banco()
+        Le("Drop trigger if exists contas_rp_teste_falha")
+        Le("Create trigger contas_rp_teste_falha Before Insert On contas_rp For Each Row " &
+           "If NEW.NumeroDocumento = 'NF-FALHA' Then Signal SQLSTATE '45000' Set MESSAGE_TEXT = 'falha'; End If")
+        Dim vPagamentos As String = "Select Count(*) from pagamentos Where OrigemPagamento = 'Pagamento a Vista' and Complemento = 'Fornecedor Teste'"
+        Dim vAntes As Integer = Le(vPagamentos).Rows(0)(0)
+        Dim f = Abre(SolviVo.My.MyProject.Forms.fContasPagar)
+        Try
+            f.txtCodigoCliente.Text = Fornecedor
+            f.Procura_ClienteId()
+            f.txtDocumentoOrigem.Text = "NF-FALHA"
+            f.txtValorTotal.Text = "80,00"
+            f.cboPrazo.SelectedIndex = 4
+            GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.cboPrazo, {New KeyEventArgs(Keys.Enter)})
+            Digita(f.txtCaixaInc, "001")
+            Assert.Equal(1, f.grdContasInc.Rows.Count)
+            f.btnGravar.PerformClick()
+            Assert.Equal(0, Contas(vBD, Fornecedor).Rows.Count)
+            Assert.Equal(vAntes, CInt(Le(vPagamentos).Rows(0)(0)))
+
+            f.txtDocumentoOrigem.Text = "NF-23"
+            f.btnGravar.PerformClick()
+            Assert.Equal("90", Contas(vBD, Fornecedor).Rows(0)("Situacao"))
+            Assert.Equal(vAntes + 1, CInt(Le(vPagamentos).Rows(0)(0)))
+            Assert.Equal(-80D, CDec(Le("Select Valor from pagamentos Where OrigemPagamento = 'Pagamento a Vista' and Complemento = 'Fornecedor Teste' Order by Id Desc").Rows(0)(0)))
+        Finally
+            f.Close()
+            Le("Drop trigger if exists contas_rp_teste_falha")
+        End Try
+    End Sub
+
     ' Payables query: lists the supplier's bills, refuses a settle date in the future, settles one
     ' (till movement and payment), and fContasPagar undoes it.
     <Fact>
