@@ -224,6 +224,8 @@ Partial Public Class fDemonstrativoCaixa
         ' raises an error before any record exists.
         _Obj_CaixaDem.Valor = txtTransfValor.Text * 1
         If Not cCaixa.LancaCaixaDemontrativo(_Obj_CaixaDem, vlADOCom) Then
+            mPNAlert.ShowAlert("Erro na transferência.", mPNAlert.PNAlertType.Error)
+            Exit Sub
         End If
 
         _Obj_CaixaDem = New cCaixa.Movimento
@@ -236,6 +238,10 @@ Partial Public Class fDemonstrativoCaixa
         _Obj_CaixaDem.TipoES = "E"
         _Obj_CaixaDem.Valor = txtTransfValor.Text * 1
         If Not cCaixa.LancaCaixaDemontrativo(_Obj_CaixaDem, vlADOCom) Then
+            ' The outgoing entry, the only one so far under this reference, is reversed.
+            cCaixa.ExcluiCaixaDemontrativo(New cCaixa.Movimento With {.Id_Referencia = _Id_Referencia}, vlADOCom)
+            mPNAlert.ShowAlert("Erro na transferência.", mPNAlert.PNAlertType.Error)
+            Exit Sub
         End If
 
         Dim _Obj_Pag As New cCaixa.Pagamento

@@ -360,6 +360,35 @@ Public Class CaixaTests
         f.Close()
     End Sub
 
+    ' A transfer whose destination till is gone by the time it is written (removed at another
+    ' station after the look-up): nothing stays posted, and the origin keeps its balance.
+    <Fact>
+    Public Sub Demonstrativo_TransferenciaSemDestino_NadaFicaLancado()
+        TestDb.Inicia()
+        Le("Delete from caixas Where CodigoCaixa = '078'")
+        Le("Insert into caixas (CodigoLoja, CodigoCaixa, Descricao, Valor) Values ('*', '078', 'Caixa Removido', 0)")
+        SolviVo.My.MyProject.Forms.fDemonstrativoCaixa = Nothing
+        Dim f = SolviVo.My.MyProject.Forms.fDemonstrativoCaixa
+        Abre(f)
+        Dim vSaldo010 As Decimal = SaldoCaixa("010")
+        Dim vPagamentos As String = "Select Count(*) from pagamentos Where OrigemPagamento = 'Transferência' and Complemento like '%(Cx.078)%'"
+        Dim vAntes As Integer = Le(vPagamentos).Rows(0)(0)
+        Dim vSaida As String = "Select Count(*) from caixa_demonstrativo Where CodigoCaixa = '010' and Complemento like '-> (Cx.078)%'"
+        Dim vSaidasAntes As Integer = Le(vSaida).Rows(0)(0)
+        f.btnAOutros.PerformClick()
+        f.txtCaixaOrig.Text = "010"
+        f.txtCaixaDest.Text = "078"
+        f.Procura_Caixa(f.txtCaixaOrig, f.lblCaixaOrig, f.lblSaldoCaixOrig, , f.lblLojaOrigem)
+        f.Procura_Caixa(f.txtCaixaDest, f.lblCaixaDest, f.lblSaldoCaixDest, , f.lblLojaDestino)
+        Le("Delete from caixas Where CodigoCaixa = '078'")
+        f.txtTransfValor.Text = "15,00"
+        f.btnTransferir.PerformClick()
+        Assert.Equal(vSaldo010, SaldoCaixa("010"))
+        Assert.Equal(vAntes, CInt(Le(vPagamentos).Rows(0)(0)))
+        Assert.Equal(vSaidasAntes, CInt(Le(vSaida).Rows(0)(0)))
+        f.Close()
+    End Sub
+
     ' A manual expense on the safe: the paid payable, the cash payment and the statement entry with
     ' the balance, then the statement of that till lists it and prints.
     <Fact>
