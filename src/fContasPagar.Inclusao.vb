@@ -167,8 +167,8 @@ Partial Public Class fContasPagar
                 'laçamento direto no caixa
                 'GRAVA LANÇAMENTO FINANCEIRO
                 ' The cash payment is posted only once Grava_Conta has saved the account, and it
-                ' uses the whole txtValorTotal rather than the row's amount. The à Vista form
-                ' forces one instalment.
+                ' takes the grid's total, which is this row's amount: the à Vista form forces
+                ' one instalment.
                 Lanca_Caixa_Diario()
 
                 Dim varMovCaixa As New cCaixa.Movimento
@@ -222,7 +222,7 @@ Partial Public Class fContasPagar
         varMovDiario.OrigemPagamento = "Pagamento a Vista"
         varMovDiario.CodigoPagamento = cCombobox.GetValue(cboPagamento)
         varMovDiario.DescricaoPagamento = cCombobox.GetTexto(cboPagamento)
-        varMovDiario.Valor = txtValorTotal.Text
+        varMovDiario.Valor = lblTotalParcelado.Text
         varMovDiario.TipoES = "S"
 
         cCaixa.LancaPagamento(varMovDiario, vlADOCom)

@@ -173,6 +173,30 @@ Public Class FinanceiroTests
         End Try
     End Sub
 
+    ' Payables entry paid at once (à Vista): the amount typed over the instalment's is the one
+    ' the bill, the till statement and the cash payment all take.
+    <Fact>
+    Public Sub ContasPagar_AVistaComValorAlterado_PagamentoDoValorDaParcela()
+        Dim vBD = Banco()
+        Dim f = Abre(SolviVo.My.MyProject.Forms.fContasPagar)
+        Try
+            f.txtCodigoCliente.Text = Fornecedor
+            f.Procura_ClienteId()
+            f.txtValorTotal.Text = "80,00"
+            f.cboPrazo.SelectedIndex = 4
+            GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.cboPrazo, {New KeyEventArgs(Keys.Enter)})
+            Digita(f.txtCaixaInc, "001")
+            DigitaCelula(f.grdContasInc, 0, "cValor", "70,00")
+            f.btnGravar.PerformClick()
+            Dim vId As String = Contas(vBD, Fornecedor).Rows(0)("Id").ToString
+            Assert.Equal(70D, CDec(Contas(vBD, Fornecedor).Rows(0)("ValorParcela")))
+            Assert.Equal(-70D, CDec(Le("Select Valor from caixa_demonstrativo Where ID_Referencia = @p0", "CP-" & vId).Rows(0)(0)))
+            Assert.Equal(-70D, CDec(Le("Select Valor from pagamentos Where OrigemPagamento = 'Pagamento a Vista' and Complemento = 'Fornecedor Teste' Order by Id Desc").Rows(0)(0)))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
     ' Payables query: lists the supplier's bills, refuses a settle date in the future, settles one
     ' (till movement and payment), and fContasPagar undoes it.
     <Fact>
