@@ -204,6 +204,10 @@ Partial Public Class fDemonstrativoCaixa
             mPNAlert.ShowAlert("Aviso", mPNAlert.PNAlertType.Warning, "Caixa origem e destino devem ser diferentes.")
             Exit Sub
         End If
+        If Not IsNumeric(txtTransfValor.Text) OrElse txtTransfValor.Text * 1 <= 0 Then
+            mPNAlert.ShowAlert("Valor inválido.", mPNAlert.PNAlertType.Warning)
+            Exit Sub
+        End If
 
         ' One reference is shared by all four records of the transfer so they can be traced
         ' together. It is "TF-", then ten digits from the clock, then eight characters from
@@ -220,8 +224,6 @@ Partial Public Class fDemonstrativoCaixa
         _Obj_CaixaDem.CPlanoContas = "LS"
         _Obj_CaixaDem.Complemento = "-> (Cx." & txtCaixaDest.Text & ") " & txtTransfComp.Text
         _Obj_CaixaDem.TipoES = "S"
-        ' The amount is converted here, before the first write. A non-numeric amount therefore
-        ' raises an error before any record exists.
         _Obj_CaixaDem.Valor = txtTransfValor.Text * 1
         If Not cCaixa.LancaCaixaDemontrativo(_Obj_CaixaDem, vlADOCom) Then
             mPNAlert.ShowAlert("Erro na transferência.", mPNAlert.PNAlertType.Error)

@@ -389,6 +389,29 @@ Public Class CaixaTests
         f.Close()
     End Sub
 
+    ' A transfer with no amount, or a negative one, is refused and leaves both tills as they were.
+    <Fact>
+    Public Sub Demonstrativo_TransferenciaSemValorOuNegativa_Recusada()
+        TestDb.Inicia()
+        SolviVo.My.MyProject.Forms.fDemonstrativoCaixa = Nothing
+        Dim f = SolviVo.My.MyProject.Forms.fDemonstrativoCaixa
+        Abre(f)
+        Dim vSaldo001 As Decimal = SaldoCaixa("001")
+        Dim vSaldo010 As Decimal = SaldoCaixa("010")
+        f.btnAOutros.PerformClick()
+        f.txtCaixaOrig.Text = "010"
+        f.txtCaixaDest.Text = "001"
+        f.Procura_Caixa(f.txtCaixaOrig, f.lblCaixaOrig, f.lblSaldoCaixOrig, , f.lblLojaOrigem)
+        f.Procura_Caixa(f.txtCaixaDest, f.lblCaixaDest, f.lblSaldoCaixDest, , f.lblLojaDestino)
+        f.txtTransfValor.Text = ""
+        f.btnTransferir.PerformClick()
+        f.txtTransfValor.Text = "-15,00"
+        f.btnTransferir.PerformClick()
+        Assert.Equal(vSaldo010, SaldoCaixa("010"))
+        Assert.Equal(vSaldo001, SaldoCaixa("001"))
+        f.Close()
+    End Sub
+
     ' A manual expense on the safe: the paid payable, the cash payment and the statement entry with
     ' the balance, then the statement of that till lists it and prints.
     <Fact>
