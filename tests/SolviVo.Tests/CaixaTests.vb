@@ -318,7 +318,8 @@ Public Class CaixaTests
     End Sub
 
     ' A transfer between two tills on the statement screen: the pair of statement entries and the
-    ' balances of both, which Recalcular keeps; a transfer onto the same till is refused.
+    ' balances of both, which Recalcular keeps; a transfer onto the same till, with no amount or
+    ' with a negative one is refused.
     <Fact>
     Public Sub Demonstrativo_TransferenciaEntreCaixas()
         TestDb.Inicia()
@@ -340,6 +341,13 @@ Public Class CaixaTests
 
         f.txtCaixaDest.Text = "001"
         f.Procura_Caixa(f.txtCaixaDest, f.lblCaixaDest, f.lblSaldoCaixDest, , f.lblLojaDestino)
+        For Each vValor In {"", "-15,00"}
+            f.txtTransfValor.Text = vValor
+            f.btnTransferir.PerformClick()
+        Next
+        Assert.Equal(vSaldo010, SaldoCaixa("010"))
+        Assert.Equal(vSaldo001, SaldoCaixa("001"))
+
         f.txtTransfValor.Text = "15,00"
         f.txtTransfComp.Text = "Troco"
         f.btnTransferir.PerformClick()
@@ -386,29 +394,6 @@ Public Class CaixaTests
         Assert.Equal(vSaldo010, SaldoCaixa("010"))
         Assert.Equal(vAntes, CInt(Le(vPagamentos).Rows(0)(0)))
         Assert.Equal(vSaidasAntes, CInt(Le(vSaida).Rows(0)(0)))
-        f.Close()
-    End Sub
-
-    ' A transfer with no amount, or a negative one, is refused and leaves both tills as they were.
-    <Fact>
-    Public Sub Demonstrativo_TransferenciaSemValorOuNegativa_Recusada()
-        TestDb.Inicia()
-        SolviVo.My.MyProject.Forms.fDemonstrativoCaixa = Nothing
-        Dim f = SolviVo.My.MyProject.Forms.fDemonstrativoCaixa
-        Abre(f)
-        Dim vSaldo001 As Decimal = SaldoCaixa("001")
-        Dim vSaldo010 As Decimal = SaldoCaixa("010")
-        f.btnAOutros.PerformClick()
-        f.txtCaixaOrig.Text = "010"
-        f.txtCaixaDest.Text = "001"
-        f.Procura_Caixa(f.txtCaixaOrig, f.lblCaixaOrig, f.lblSaldoCaixOrig, , f.lblLojaOrigem)
-        f.Procura_Caixa(f.txtCaixaDest, f.lblCaixaDest, f.lblSaldoCaixDest, , f.lblLojaDestino)
-        f.txtTransfValor.Text = ""
-        f.btnTransferir.PerformClick()
-        f.txtTransfValor.Text = "-15,00"
-        f.btnTransferir.PerformClick()
-        Assert.Equal(vSaldo010, SaldoCaixa("010"))
-        Assert.Equal(vSaldo001, SaldoCaixa("001"))
         f.Close()
     End Sub
 

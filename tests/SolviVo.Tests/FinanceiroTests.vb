@@ -80,7 +80,8 @@ Public Class FinanceiroTests
         Application.DoEvents()
     End Sub
 
-    ' Payables entry: 300,00 in three instalments of 30 days; without a supplier nothing is saved.
+    ' Payables entry: 300,00 in three instalments of 30 days, a due date that is no date is refused;
+    ' without a supplier nothing is saved.
     <Fact>
     Public Sub ContasPagar_Inclui300EmTresParcelas_RecusaSemFornecedor()
         Dim vBD = Banco()
@@ -92,6 +93,11 @@ Public Class FinanceiroTests
             f.btnGerar.PerformClick()
             Assert.Equal(3, f.grdContasInc.Rows.Count)
             Assert.Equal("300,00", f.lblTotalParcelado.Text)
+            ' Text that is no date, typed into a due-date cell, gives the cell back its previous date.
+            Dim vVencimento As String = f.grdContasInc.Rows(0).Cells("cVencimento").FormattedValue
+            DigitaCelula(f.grdContasInc, 0, "cVencimento", "amanha")
+            Assert.Equal(vVencimento, f.grdContasInc.Rows(0).Cells("cVencimento").FormattedValue)
+            Assert.Equal("30", f.grdContasInc.Rows(0).Cells("cPrazo").FormattedValue)
             f.btnGravar.PerformClick()
             Assert.Equal(0, Contas(vBD, Fornecedor).Rows.Count)
 
@@ -118,28 +124,9 @@ Public Class FinanceiroTests
         End Try
     End Sub
 
-    ' Payables entry: text that is no date, typed into a due-date cell, gives the cell back its
-    ' previous date.
-    <Fact>
-    Public Sub ContasPagar_VencimentoInvalidoNaGrade_VoltaAoAnterior()
-        Dim vBD = Banco()
-        Dim f = Abre(SolviVo.My.MyProject.Forms.fContasPagar)
-        Try
-            f.txtValorTotal.Text = "300,00"
-            f.txtParcelas.Text = "3"
-            f.cboPrazo.SelectedIndex = 0
-            f.btnGerar.PerformClick()
-            Dim vVencimento As String = f.grdContasInc.Rows(0).Cells("cVencimento").FormattedValue
-            DigitaCelula(f.grdContasInc, 0, "cVencimento", "amanha")
-            Assert.Equal(vVencimento, f.grdContasInc.Rows(0).Cells("cVencimento").FormattedValue)
-            Assert.Equal("30", f.grdContasInc.Rows(0).Cells("cPrazo").FormattedValue)
-        Finally
-            f.Close()
-        End Try
-    End Sub
-
     ' Payables entry paid at once (à Vista) from till 001: a bill the database refuses to save
-    ' posts no cash payment either; saved, it posts one of its amount.
+    ' posts no cash payment either; saved with 70,00 typed over the instalment's 80,00, the bill,
+    ' the till statement and the cash payment all take 70,00.
     <Fact>
     Public Sub ContasPagar_AVistaNaoGravada_NaoLancaPagamento()
         Dim vBD = Banco()
@@ -163,37 +150,17 @@ Public Class FinanceiroTests
             Assert.Equal(vAntes, CInt(Le(vPagamentos).Rows(0)(0)))
 
             f.txtDocumentoOrigem.Text = "NF-23"
-            f.btnGravar.PerformClick()
-            Assert.Equal("90", Contas(vBD, Fornecedor).Rows(0)("Situacao"))
-            Assert.Equal(vAntes + 1, CInt(Le(vPagamentos).Rows(0)(0)))
-            Assert.Equal(-80D, CDec(Le("Select Valor from pagamentos Where OrigemPagamento = 'Pagamento a Vista' and Complemento = 'Fornecedor Teste' Order by Id Desc").Rows(0)(0)))
-        Finally
-            f.Close()
-            Le("Drop trigger if exists contas_rp_teste_falha")
-        End Try
-    End Sub
-
-    ' Payables entry paid at once (à Vista): the amount typed over the instalment's is the one
-    ' the bill, the till statement and the cash payment all take.
-    <Fact>
-    Public Sub ContasPagar_AVistaComValorAlterado_PagamentoDoValorDaParcela()
-        Dim vBD = Banco()
-        Dim f = Abre(SolviVo.My.MyProject.Forms.fContasPagar)
-        Try
-            f.txtCodigoCliente.Text = Fornecedor
-            f.Procura_ClienteId()
-            f.txtValorTotal.Text = "80,00"
-            f.cboPrazo.SelectedIndex = 4
-            GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.cboPrazo, {New KeyEventArgs(Keys.Enter)})
-            Digita(f.txtCaixaInc, "001")
             DigitaCelula(f.grdContasInc, 0, "cValor", "70,00")
             f.btnGravar.PerformClick()
-            Dim vId As String = Contas(vBD, Fornecedor).Rows(0)("Id").ToString
-            Assert.Equal(70D, CDec(Contas(vBD, Fornecedor).Rows(0)("ValorParcela")))
-            Assert.Equal(-70D, CDec(Le("Select Valor from caixa_demonstrativo Where ID_Referencia = @p0", "CP-" & vId).Rows(0)(0)))
+            Dim vConta = Contas(vBD, Fornecedor).Rows(0)
+            Assert.Equal("90", vConta("Situacao"))
+            Assert.Equal(70D, CDec(vConta("ValorParcela")))
+            Assert.Equal(-70D, CDec(Le("Select Valor from caixa_demonstrativo Where ID_Referencia = @p0", "CP-" & vConta("Id").ToString).Rows(0)(0)))
+            Assert.Equal(vAntes + 1, CInt(Le(vPagamentos).Rows(0)(0)))
             Assert.Equal(-70D, CDec(Le("Select Valor from pagamentos Where OrigemPagamento = 'Pagamento a Vista' and Complemento = 'Fornecedor Teste' Order by Id Desc").Rows(0)(0)))
         Finally
             f.Close()
+            Le("Drop trigger if exists contas_rp_teste_falha")
         End Try
     End Sub
 
