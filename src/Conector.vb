@@ -466,7 +466,7 @@ Public Class Conector
                 sDocXML = sDocXML.Replace("<DFe_XMLResult>", "").Replace("</DFe_XMLResult>", "")
                 ' Keeps only the span from the first "<NF" to the closing "</NFe>".
                 sDocXML = Mid(sDocXML, InStr(sDocXML, "<NF"), 99999)
-                sDocXML = Mid(sDocXML, 1, InStr(sDocXML, "</NFe>") + 6)
+                sDocXML = Mid(sDocXML, 1, InStr(sDocXML, "</NFe>") + 5)
 
                 Me.Path_DocumentoXML = Me.Path_Conector & "\" & cFuncoes.GeraBigKey() & ".xml"
                 cFile.MKDirSub(Path_DocumentoXML, False)

@@ -468,6 +468,32 @@ Public Class FiscalTests
         Assert.Equal(vNFe.NFeIDE.ChaveDocumento, Le("Select ChaveDFe from dfec Where Id = @p0", vId))
     End Sub
 
+    ' An NF-e sent again after its authorisation gets the duplicate reply (204) with its key, and
+    ' that note is retrieved from the relay.
+    <Fact>
+    Public Sub NFe_Duplicada_Resgatada()
+        TestDb.Inicia()
+        Relay()
+        Cadastros()
+        Dim vNFe As NFe_VeltaTia = NovaNFe("1")
+        vNFe.NFeDestinatario = New NFeDestinatario With {.CPF = "529.982.247-25", .Nome = "Cliente Fiscal", .Logradouro = "Rua das Notas", .Numero = "10",
+                                                          .Bairro = "Centro", .Municipio = "Fortaleza", .CodigoMunicipio = "2304400", .UF = "CE", .CEP = "60000-000"}
+        vNFe.NFeProdutos.Add(New NFeProduto With {.CodigoProduto = "995002", .Descricao = "Caderno Fiscal 96 Folhas", .NCM = "48202000", .CST = "0102", .CFOP = "5102",
+                                                 .Quantidade = "1", .ValorUnitario = "12,90", .ValorTotal = "12,90"})
+        vNFe.NFeTotalizador.ValorTotalNota = "12,90"
+        Dim vId As Integer
+        Assert.True(vNFe.Grava_DFe(vgADOComLoc, vId, "", False))
+        Dim f = SolviVo.My.MyProject.Forms.fEmissaoNFe
+        Abre(f)
+        f.Limpa_Tela()
+        Executa(f, "Imprime_NFe", vNFe)
+        Assert.Equal("100", vNFe.Conector.Retorno_Situacao_Codigo)
+
+        Executa(f, "Imprime_NFe", vNFe)
+        Assert.Equal("204", vNFe.Conector.Retorno_Situacao_Codigo)
+        Assert.Equal("01", vNFe.Conector.Retorno_WS_Codigo)
+    End Sub
+
     ' A product whose ICMS base is 60% of its value (CST 20, normal regime): the grid shows the
     ' base value and the note carries the base percentage (dfei, pRedBC).
     <Fact>
