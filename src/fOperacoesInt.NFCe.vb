@@ -138,9 +138,8 @@ Partial Public Class fOperacoesInt
                     ' When the "[chNFe:" marker is absent, nothing is retrieved and no alert is
                     ' shown.
                     If vPostInstr > 0 Then
-                        ' Up to 99 characters from the marker onward go through Somente_Numero to
-                        ' get the access key.
-                        Dim vChave As String = Somente_Numero(Mid(varNFCe.Conector.Retorno_Situacao_Mensagem, vPostInstr, 99), "")
+                        ' The 44 characters after the marker are the access key.
+                        Dim vChave As String = Somente_Numero(Mid(varNFCe.Conector.Retorno_Situacao_Mensagem, vPostInstr + 7, 44), "")
                         varNFCe.Conector.Solicita_DFe(vChave)
                         ' The retrieval call reports success as "01", unlike the "00" expected
                         ' after sending.

@@ -388,4 +388,30 @@ Public Class VendasTests
         f.Close()
     End Sub
 
+    ' An NFC-e sent again with a number the tax authority has already authorised gets the duplicate
+    ' reply (204) with the key on file; that note is retrieved and the sale reported authorised.
+    <Fact>
+    Public Sub NFCe_Duplicada_Resgatada()
+        TestDb.Inicia()
+        For Each vPreparo In {"Relay", "Cadastros"}
+            GetType(FiscalTests).GetMethod(vPreparo, BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, Nothing)
+        Next
+        Dim f = Abre(SolviVo.My.MyProject.Forms.fOperacoesInt)
+        f.btnAVender.PerformClick()
+        Digita(f.txtVendedor, "1")
+        DigitaCelula(f.grdProdutos, 0, "colbCodigoProduto", "995001")
+        Dim vImprime As MethodInfo = GetType(fOperacoesInt).GetMethod("Imprime_NFCe", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Dim vNFCe As NFe_VeltaTia = GetType(fOperacoesInt).GetMethod("DFe_PreencheDados", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, Nothing)
+        Dim vId As Integer
+        Assert.True(vNFCe.Grava_DFe(vgADOComLoc, vId, "", False))
+        Assert.True(vImprime.Invoke(f, {vNFCe}))
+        Dim vChave As String = vNFCe.NFeIDE.ChaveDocumento
+
+        Assert.True(vImprime.Invoke(f, {vNFCe}))
+        Assert.Equal("204", vNFCe.Conector.Retorno_Situacao_Codigo)
+        Assert.Equal("01", vNFCe.Conector.Retorno_WS_Codigo)
+        Assert.Equal(vChave, vNFCe.NFeIDE.ChaveDocumento)
+        f.Close()
+    End Sub
+
 End Class
