@@ -362,36 +362,11 @@ Public Class VendasTests
     End Sub
 
     ' An NFC-e of a sale that the tax authority rejects (here for a blank nature of operation) has
-    ' the rejection recorded, and no receipt is drawn or printed for it.
+    ' the rejection recorded, and no receipt is drawn or printed for it. Mended, it is authorised;
+    ' sent again, it gets the duplicate reply (204) with the key on file, and that note is
+    ' retrieved and the sale reported authorised.
     <Fact>
-    Public Sub NFCe_Rejeitada_SemCupom()
-        TestDb.Inicia()
-        For Each vPreparo In {"Relay", "Cadastros"}
-            GetType(FiscalTests).GetMethod(vPreparo, BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, Nothing)
-        Next
-        Dim f = Abre(SolviVo.My.MyProject.Forms.fOperacoesInt)
-        f.btnAVender.PerformClick()
-        Digita(f.txtVendedor, "1")
-        DigitaCelula(f.grdProdutos, 0, "colbCodigoProduto", "995001")
-        Dim vNFCe As NFe_VeltaTia = GetType(fOperacoesInt).GetMethod("DFe_PreencheDados", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, Nothing)
-        vNFCe.NFeIDE.NaturezaOp = ""
-        Dim vId As Integer
-        Assert.True(vNFCe.Grava_DFe(vgADOComLoc, vId, "", False))
-        Dim vInicio As Date = Date.Now.AddSeconds(-1)
-
-        Assert.False(GetType(fOperacoesInt).GetMethod("Imprime_NFCe", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {vNFCe}))
-        Dim vDFe = Le("Select * from dfec Where Id = @p0", vId)
-        Assert.Equal("NT", vDFe.Rows(0)("Situacao"))
-        Assert.Equal("225", vDFe.Rows(0)("CodigoRetornoSEFAZ"))
-        Dim vCupom As String = vNFCe.Conector.Path_DocumentoPDF
-        Assert.False(IO.File.Exists(vCupom) AndAlso IO.File.GetLastWriteTime(vCupom) >= vInicio, vCupom)
-        f.Close()
-    End Sub
-
-    ' An NFC-e sent again with a number the tax authority has already authorised gets the duplicate
-    ' reply (204) with the key on file; that note is retrieved and the sale reported authorised.
-    <Fact>
-    Public Sub NFCe_Duplicada_Resgatada()
+    Public Sub NFCe_RejeitadaSemCupom_DuplicadaResgatada()
         TestDb.Inicia()
         For Each vPreparo In {"Relay", "Cadastros"}
             GetType(FiscalTests).GetMethod(vPreparo, BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, Nothing)
@@ -402,8 +377,20 @@ Public Class VendasTests
         DigitaCelula(f.grdProdutos, 0, "colbCodigoProduto", "995001")
         Dim vImprime As MethodInfo = GetType(fOperacoesInt).GetMethod("Imprime_NFCe", BindingFlags.NonPublic Or BindingFlags.Instance)
         Dim vNFCe As NFe_VeltaTia = GetType(fOperacoesInt).GetMethod("DFe_PreencheDados", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, Nothing)
+        Dim vNaturezaOp As String = vNFCe.NFeIDE.NaturezaOp
+        vNFCe.NFeIDE.NaturezaOp = ""
         Dim vId As Integer
         Assert.True(vNFCe.Grava_DFe(vgADOComLoc, vId, "", False))
+        Dim vInicio As Date = Date.Now.AddSeconds(-1)
+
+        Assert.False(vImprime.Invoke(f, {vNFCe}))
+        Dim vDFe = Le("Select * from dfec Where Id = @p0", vId)
+        Assert.Equal("NT", vDFe.Rows(0)("Situacao"))
+        Assert.Equal("225", vDFe.Rows(0)("CodigoRetornoSEFAZ"))
+        Dim vCupom As String = vNFCe.Conector.Path_DocumentoPDF
+        Assert.False(IO.File.Exists(vCupom) AndAlso IO.File.GetLastWriteTime(vCupom) >= vInicio, vCupom)
+
+        vNFCe.NFeIDE.NaturezaOp = vNaturezaOp
         Assert.True(vImprime.Invoke(f, {vNFCe}))
         Dim vChave As String = vNFCe.NFeIDE.ChaveDocumento
 
