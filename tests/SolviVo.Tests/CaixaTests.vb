@@ -167,7 +167,7 @@ Public Class CaixaTests
         Assert.Equal({1234D, 1234D, 1000D, 250D, 1000D, 250D}, vValores.ToArray)
     End Sub
 
-    ' The card through TEF: the stand-in terminal program approves the amount it was sent.
+    ' The card through TEF, once cancelled: the stand-in terminal program approves the amount it was sent.
     <Fact>
     Public Sub Pagamento_TEF_AprovadoPeloTerminal()
         TestDb.Inicia()
@@ -175,6 +175,13 @@ Public Class CaixaTests
         mBDRaldevel.Config_VeltaTia2("Pagamentos.TEF", "1", False, True)
         Dim f = AbrePagamentos("42,50")
         Try
+            ' Cancelar enables the button again, still checked, so it keeps the checked colour.
+            f.btnTEF.PerformClick()
+            f.btnACancelar.PerformClick()
+            Assert.True(f.btnTEF.Enabled)
+            Assert.True(f.btnTEF.PN_Checked)
+            Assert.Equal(f.btnTEF.PN_ColorChecked.ToArgb, f.btnTEF.BackColor.ToArgb)
+
             f.btnTEF.PerformClick()
             f.cboTEFPgto.SelectedIndex = 1
             f.btnConfirmaTEF.PerformClick()
@@ -183,27 +190,6 @@ Public Class CaixaTests
             Assert.Equal("42,50", f.grdPgtos.Rows(0).Cells("pValor").FormattedValue.ToString)
             Assert.Equal("04", f.grdPgtos.Rows(0).Cells("pcolXML").FormattedValue.ToString)
             Assert.Equal("DEBITO", f.lblTEFCartao.Text)
-        Finally
-            mBDRaldevel.Config_VeltaTia2("Pagamentos.TEF", "0", False, True)
-            f.Close()
-            EncerraTEFApp()
-        End Try
-    End Sub
-
-    ' T.E.F. checked, then Cancelar: Limpa_Tela enables the button again, still checked, so it keeps
-    ' the checked colour.
-    <Fact>
-    Public Sub Pagamento_TEF_Cancelar_mantem_cor_do_botao_marcado()
-        TestDb.Inicia()
-        Cliente("000901", "Cliente Caixa")
-        mBDRaldevel.Config_VeltaTia2("Pagamentos.TEF", "1", False, True)
-        Dim f = AbrePagamentos("42,50")
-        Try
-            f.btnTEF.PerformClick()
-            f.btnACancelar.PerformClick()
-            Assert.True(f.btnTEF.Enabled)
-            Assert.True(f.btnTEF.PN_Checked)
-            Assert.Equal(f.btnTEF.PN_ColorChecked.ToArgb, f.btnTEF.BackColor.ToArgb)
         Finally
             mBDRaldevel.Config_VeltaTia2("Pagamentos.TEF", "0", False, True)
             f.Close()
