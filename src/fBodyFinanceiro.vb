@@ -9,7 +9,7 @@ Public Class fBodyFinanceiro
 
     Dim vConsVendas As New fConsultaOperacoes
 
-    Dim vCoresCondicional() As Color = Nothing
+    Dim vCorQtdCond, vCorValorCond, vCorPnlCond As Color
 
     ''' <summary>
     ''' Runs on every activation, and the connection is picked and opened each time. Only the first
@@ -134,17 +134,15 @@ Public Class fBodyFinanceiro
 
         ' IsNumeric guards the "* 1" conversion, because Somente_Numero may return an empty
         ' string. A count of 0 greys out the whole card.
-        If vCoresCondicional Is Nothing Then
-            vCoresCondicional = {lblQtdCondicional.ForeColor, lblValorCondicional.ForeColor, pnlCond.BackColor}
-        End If
-        lblQtdCondicional.ForeColor = vCoresCondicional(0)
-        lblValorCondicional.ForeColor = vCoresCondicional(1)
-        pnlCond.BackColor = vCoresCondicional(2)
         If IsNumeric(lblQtdCondicional.Text) Then
             If lblQtdCondicional.Text * 1 = 0 Then
                 lblQtdCondicional.ForeColor = Color.LightGray
                 lblValorCondicional.ForeColor = Color.LightGray
                 pnlCond.BackColor = Color.LightGray
+            Else
+                lblQtdCondicional.ForeColor = vCorQtdCond
+                lblValorCondicional.ForeColor = vCorValorCond
+                pnlCond.BackColor = vCorPnlCond
             End If
         End If
     End Sub
@@ -754,6 +752,9 @@ Public Class fBodyFinanceiro
         Next
     End Sub
     Private Sub fBodyFinanceiro_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        vCorQtdCond = lblQtdCondicional.ForeColor
+        vCorValorCond = lblValorCondicional.ForeColor
+        vCorPnlCond = pnlCond.BackColor
     End Sub
     ''' <summary>
     ''' Hovering any control other than the three week labels resets their colours and paints the
