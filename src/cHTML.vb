@@ -202,8 +202,9 @@ Public Class cHTML
         Dim var_HtmlDoc = CreateDocument(vHtmlString)
 
         ' Matches the class attribute as a whole string, so an element with several classes needs
-        ' them in the same order and spacing. Only the first match is used.
-        Dim varNode As HtmlAgilityPack.HtmlNode = var_HtmlDoc.DocumentNode.SelectSingleNode("//" & vTag & "[@class='" & vClass & "']")
+        ' them in the same order and spacing. vPosicao picks the match in document order, 0 being
+        ' the first.
+        Dim varNode As HtmlAgilityPack.HtmlNode = var_HtmlDoc.DocumentNode.SelectSingleNode("(//" & vTag & "[@class='" & vClass & "'])[" & vPosicao + 1 & "]")
 
         If IsNothing(varNode) Then Return Nothing
 

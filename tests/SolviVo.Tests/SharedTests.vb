@@ -100,4 +100,13 @@ Public Class SharedTests
         Assert.Equal(0.0, CDbl(vFoto.Rows(0)(0)))
     End Sub
 
+    ' A posição escolhe entre os elementos da mesma tag e classe, a contar de zero.
+    <Fact>
+    Public Sub Get_HtmlNodebyTagClass_pega_o_elemento_da_posicao()
+        Dim vHtml As String = "<div><span class='preco'>10,00</span><span class='preco'>12,50</span></div>"
+        Assert.Equal("10,00", cHTML.Get_HtmlNodebyTagClass(vHtml, "span", "preco"))
+        Assert.Equal("12,50", cHTML.Get_HtmlNodebyTagClass(vHtml, "span", "preco", 1))
+        Assert.Null(cHTML.Get_HtmlNodebyTagClass(vHtml, "span", "preco", 2))
+    End Sub
+
 End Class
