@@ -467,6 +467,8 @@ Public Class cTEF
         ' Lê o arquivo de retorno, e processa
         '===========================================================
 
+        vcUltInfo = Nothing
+        vcUltInfo1 = ""
         _Processando = True
         vcLabel = varLabel
         vcTimer.Enabled = True
@@ -508,6 +510,8 @@ Public Class cTEF
         ' Lê o arquivo de retorno, e processa
         '===========================================================
 
+        vcUltInfo = Nothing
+        vcUltInfo1 = ""
         _Processando = True
         vcLabel = varLabel
         vcTimer.Enabled = True
@@ -585,6 +589,8 @@ Public Class cTEF
         cFile.AddLogArqTXT("Fluxo : " & Fluxo.Comando.ToString & " - " & vValor & " (" & vcFilenameTemp & ")", varArquivoLog)
 
 
+        vcUltInfo = Nothing
+        vcUltInfo1 = ""
         _Processando = True
         vcLabel = varLabel
         vcTimer.Enabled = True

@@ -198,6 +198,8 @@ Public Class CaixaTests
     End Sub
 
     ' A sale sent to a named authorizer: the request carries the name and the stand-in approves it.
+    ' A second sale on the same object, with the terminal program closed, waits from the placeholder
+    ' and its 20 ticks, not from the first sale's reply.
     <Fact>
     Public Sub TEF_Venda_com_autorizador_pelo_nome()
         TestDb.Inicia()
@@ -212,6 +214,14 @@ Public Class CaixaTests
             vTEF.EnviaFluxo(New Label)
             Assert.Equal("000", vTEF.CodigoRetorno)
             Assert.Equal("STONE", vTEF.Retorno.Autorizador)
+
+            EncerraTEFApp()
+            Dim vLabel As New Label
+            Dim vTextos As New List(Of String)
+            AddHandler vLabel.TextChanged, Sub() vTextos.Add(vLabel.Text)
+            vTEF.EnviaFluxo(vLabel)
+            Assert.Equal("Aguardando informações -  (20)", vTextos(0))
+            Assert.Equal("009", vTEF.CodigoRetorno)
         Finally
             EncerraTEFApp()
         End Try
