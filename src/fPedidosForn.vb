@@ -303,6 +303,15 @@ Public Class fPedidosForn
         If grdProdutos.CurrentRow.Index = grdProdutos.Rows.Count - 1 Then
             grdProdutos.Rows.Insert(grdProdutos.Rows.Count - 1, "")
         End If
+        ' A code that matches no product, or a failed lookup, fills nothing: the line is left empty
+        ' and the totals are recomputed without it. Its index is still returned for the callers.
+        If IsNothing(vRow) Or vlADOCom.vIDNew Then
+            For Each vCelula As DataGridViewCell In grdProdutos.Rows(vidxrw).Cells
+                vCelula.Value = Nothing
+            Next
+            Calcula_Total()
+            Return vidxrw
+        End If
         grdProdutos.Rows(vidxrw).Cells("colbCodigoProduto").Value = vRow("CodigoProduto").ToString
         grdProdutos.Rows(vidxrw).Cells("colbDescricao").Value = vRow("Descricao").ToString
         grdProdutos.Rows(vidxrw).Cells("colbValorUnitario").Value = Moeda(vRow("PrecoVenda").ToString, "", -1)

@@ -192,6 +192,11 @@ Public Class VendasTests
         DigitaCelula(f.grdProdutos, 0, "colbCodigoProduto", "996001")
         DigitaCelula(f.grdProdutos, 0, "colbQuantidade", "5")
         DigitaCelula(f.grdProdutos, 1, "colbCodigoProduto", "996002")
+        ' A code that is no product, typed over a line, leaves the line empty and out of the total.
+        DigitaCelula(f.grdProdutos, 1, "colbCodigoProduto", "999999")
+        Assert.Equal("", f.grdProdutos.Rows(1).Cells("colbQuantidade").FormattedValue)
+        Assert.Equal("50,00", f.lblSubTotal.Text)
+        DigitaCelula(f.grdProdutos, 1, "colbCodigoProduto", "996002")
         f.btnGravar.PerformClick()
 
         Dim vPed = Le("Select * from pedfornc Order by Id Desc Limit 1")
