@@ -169,13 +169,13 @@ Partial Public Class NFe_VeltaTia : Implements IDisposable
 
             formatString.Alignment = XStringAlignment.Far
             'vl Unitário
-            varTexto = NFeProdutos(varCount).ValorUnitario.Replace(".", ",")
+            varTexto = cFormat.Moeda(NFeProdutos(varCount).ValorUnitario)
             varDesenho = New XRect(65, varDesenho.Y, 60, PDFMeasureHeight(esquadro, varTexto, fonteNormal, 80))
             esquadro.DrawString(varTexto, fonteNormal, XBrushes.Black, varDesenho, formatString)
             If _ModoDesignNFe = True Then esquadro.DrawRectangle(varPen, varDesenho)
 
             'Desconto
-            varTexto = NFeProdutos(varCount).Desconto.Replace(".", ",")
+            varTexto = cFormat.Moeda(NFeProdutos(varCount).Desconto)
             ' The discount column is drawn only for a numeric discount above zero.
             If (IsNumeric(varTexto) AndAlso CDbl(varTexto * 1) > 0) Then
                 varDesenho = New XRect(100, varDesenho.Y, 60, PDFMeasureHeight(esquadro, varTexto, fonteNormal, 80))

@@ -332,7 +332,8 @@ Public Class FiscalTests
     End Sub
 
     ' An NFC-e from the sale screen: the sale is saved and paid, the NFC-e authorised and its roll
-    ' receipt drawn with the products and the QR code.
+    ' receipt drawn with the products and the QR code; past 12 items, in the long layout, with an
+    ' item's price and discount of a thousand or more.
     <Fact>
     Public Sub NFCe_DaVenda_AutorizadaComCupom()
         TestDb.Inicia()
@@ -345,6 +346,11 @@ Public Class FiscalTests
         Digita(f.txtVendedor, "1")
         DigitaCelula(f.grdProdutos, 0, "colbCodigoProduto", "995001")
         DigitaCelula(f.grdProdutos, 1, "colbCodigoProduto", "995002")
+        DigitaCelula(f.grdProdutos, 1, "colbValorUnitario", "12.900,00")
+        DigitaCelula(f.grdProdutos, 1, "colbDesconto", "10")
+        For i = 2 To 12
+            DigitaCelula(f.grdProdutos, i, "colbCodigoProduto", "995001")
+        Next
         Dim vUltimo As Integer = CInt(Le("Select IfNull(Max(Id), 0) from dfec"))
 
         Dim vMensagens = Respondendo(Sub() f.btnImprimir.PerformClick())
@@ -361,7 +367,7 @@ Public Class FiscalTests
         Dim vCupom = System.IO.Directory.GetFiles(Funcoes.App_Path() & "/PNConector/Conector/Arquivos", "NFCe-" & vNumero & "-" & vSerie & ".pdf", System.IO.SearchOption.AllDirectories)
         Assert.Single(vCupom)
         Dim vTexto As String = TextoPDF(vCupom(0))
-        For Each vPalavra In {"Caneta", "Caderno", "15,40"}
+        For Each vPalavra In {"Caneta", "Caderno", "12.900,00", "1.290,00", "11.610,00", "11.640,00"}
             Assert.Contains(vPalavra, vTexto)
         Next
         Assert.Contains("/Subtype/Image", System.IO.File.ReadAllText(vCupom(0), Text.Encoding.GetEncoding(1252)))
