@@ -176,7 +176,7 @@ Public Class fPedidosForn
         ' Only a valid CPF/CNPJ triggers the lookup.
         If Confere_CPF_CNPJ(txtCPFForn.Text) = False Then Exit Sub
         txtCPFForn.Text = Format_CPFCNPJ(txtCPFForn.Text, False)
-        If txtCodigoForn.Text = txtCodigoForn.TextAnterior And txtCodigoForn.Text <> "" Then Exit Sub
+        If txtCPFForn.Text = txtCPFForn.TextAnterior And txtCPFForn.Text <> "" Then Exit Sub
         txtCodigoForn.Text = ""
         lblFornecedor.Text = ""
         lblEndereco.Text = ""

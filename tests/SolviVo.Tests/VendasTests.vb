@@ -185,8 +185,16 @@ Public Class VendasTests
         Produto("996002", "Produto Teste B", "25.50")
         vgADOComLoc.Comando_SQL("Delete from clientes Where Codigo = '000961'")
         vgADOComLoc.Comando_SQL("Insert into clientes (Codigo, Nome, CPF, Ativo) Values ('000961', 'Fornecedor Pedido', '', '1')")
+        vgADOComLoc.Comando_SQL("Delete from clientes Where Codigo = '000962' Or CPF = '111.444.777-35'")
+        vgADOComLoc.Comando_SQL("Insert into clientes (Codigo, Nome, CPF, Ativo) Values ('000962', 'Fornecedor CPF', '111.444.777-35', '1')")
 
         Dim f = Abre(SolviVo.My.MyProject.Forms.fPedidosForn)
+        Digita(f.txtCodigoForn, "961")
+        Assert.Equal("Fornecedor Pedido", f.lblFornecedor.Text)
+        ' Another supplier's CPF, typed with a code already filled, brings that supplier.
+        Digita(f.txtCPFForn, "11144477735")
+        Assert.Equal("000962", f.txtCodigoForn.Text)
+        Assert.Equal("Fornecedor CPF", f.lblFornecedor.Text)
         Digita(f.txtCodigoForn, "961")
         Assert.Equal("Fornecedor Pedido", f.lblFornecedor.Text)
         DigitaCelula(f.grdProdutos, 0, "colbCodigoProduto", "996001")
