@@ -282,7 +282,14 @@ Public Class fPedidosForn
     Function Procura_Produto(varCodigo As String) As Integer
 
         If varCodigo = "" Or IsNumeric(varCodigo) = False Then
-            grdProdutos.Rows(grdProdutos.Rows.Count - 1).Cells("colbCodigoProduto").Value = ""
+            ' The edited line, which holds the bad code, is left empty as for a code not found. A
+            ' cancelled search ("") leaves a line that holds a product as it is.
+            If Not IsNothing(grdProdutos.CurrentRow) AndAlso grdProdutos.CurrentRow.Cells("colbCodigoProduto").FormattedValue = varCodigo Then
+                For Each vCelula As DataGridViewCell In grdProdutos.CurrentRow.Cells
+                    vCelula.Value = Nothing
+                Next
+                Calcula_Total()
+            End If
             Return -1
         End If
         varCodigo = Digito6(varCodigo)

@@ -205,6 +205,17 @@ Public Class VendasTests
         Assert.Equal("", f.grdProdutos.Rows(1).Cells("colbQuantidade").FormattedValue)
         Assert.Equal("50,00", f.lblSubTotal.Text)
         DigitaCelula(f.grdProdutos, 1, "colbCodigoProduto", "996002")
+        ' So does a code that is not a number, or an empty one, on that line or on the new line.
+        DigitaCelula(f.grdProdutos, 1, "colbCodigoProduto", "abc")
+        Assert.Equal("", f.grdProdutos.Rows(1).Cells("colbCodigoProduto").FormattedValue)
+        Assert.Equal("50,00", f.lblSubTotal.Text)
+        DigitaCelula(f.grdProdutos, 1, "colbCodigoProduto", "996002")
+        DigitaCelula(f.grdProdutos, 1, "colbCodigoProduto", "")
+        Assert.Equal("", f.grdProdutos.Rows(1).Cells("colbDescricao").FormattedValue)
+        Assert.Equal("50,00", f.lblSubTotal.Text)
+        DigitaCelula(f.grdProdutos, 1, "colbCodigoProduto", "996002")
+        DigitaCelula(f.grdProdutos, 2, "colbCodigoProduto", "xyz")
+        Assert.Equal("", f.grdProdutos.Rows(2).Cells("colbCodigoProduto").FormattedValue)
         f.btnGravar.PerformClick()
 
         Dim vPed = Le("Select * from pedfornc Order by Id Desc Limit 1")
