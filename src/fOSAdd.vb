@@ -630,6 +630,11 @@ Inclui_Produto:
     Private Sub btnExcluirProduto_Click(sender As Object, e As EventArgs) Handles btnExcluirProduto.Click
         Excluir_ItemGrdProdutos()
     End Sub
+    Private Sub grdProdutos_SelectionChanged(sender As Object, e As EventArgs) Handles grdProdutos.SelectionChanged
+        If IsNothing(grdProdutos.CurrentRow) Then Exit Sub
+        ' Back on a row with a service, the delete button disabled on an empty row is enabled again.
+        If grdProdutos.CurrentRow.Cells("colbDescricao").FormattedValue <> "" Then btnExcluirProduto.Enabled = True
+    End Sub
     Private Sub Excluir_ItemGrdProdutos()
 
         If grdProdutos.Columns("colbCodigoProduto").ReadOnly Then Exit Sub

@@ -75,6 +75,16 @@ Public Class OSTests
         Assert.Equal("003", f.grdProdutos.Rows(0).Cells("colbCodCC").FormattedValue)
         Assert.Equal("", f.grdProdutos.Rows(1).Cells("colbTecnico").FormattedValue)
         Assert.Equal("100,00", f.lblTotalLiquido.Text)
+        ' Delete on the empty row removes nothing; back on a service line, that line can be removed.
+        DigitaCelula(f.grdProdutos, 2, "colbCodigoProduto", "910002")
+        f.grdProdutos.CurrentCell = f.grdProdutos.Rows(3).Cells("colbCodigoProduto")
+        f.btnExcluirProduto.PerformClick()
+        f.grdProdutos.CurrentCell = f.grdProdutos.Rows(2).Cells("colbCodigoProduto")
+        Using New Resposta(DialogResult.Yes)
+            f.btnExcluirProduto.PerformClick()
+        End Using
+        Assert.Equal(3, f.grdProdutos.Rows.Count)
+        Assert.Equal("100,00", f.lblTotalLiquido.Text)
 
         f.btnGravar.PerformClick()
         Digita(f.txtCodigoCliente, "910")
