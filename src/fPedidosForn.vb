@@ -549,6 +549,12 @@ Public Class fPedidosForn
         Dim vUltItem As Integer = 0
         For vLn As Integer = 0 To grdProdutos.Rows.Count - 1
             If grdProdutos.Rows(vLn).Cells("colbCodigoProduto").FormattedValue = "" Then
+                ' A line left empty drops the item stored under its number.
+                Using vComando As New MySql.Data.MySqlClient.MySqlCommand("Delete from pedforni Where Item = @Item And Id_Referencia = @Ref", vlADOCom.vADOComLoc)
+                    vComando.Parameters.AddWithValue("@Item", vLn + 1)
+                    vComando.Parameters.AddWithValue("@Ref", "PDC-" & varID)
+                    vComando.ExecuteNonQuery()
+                End Using
                 Continue For
             End If
             ' Items are matched by "PDC-" plus the header id and by the 1-based grid position.

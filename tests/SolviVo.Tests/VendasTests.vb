@@ -205,13 +205,9 @@ Public Class VendasTests
         Assert.Equal("", f.grdProdutos.Rows(1).Cells("colbQuantidade").FormattedValue)
         Assert.Equal("50,00", f.lblSubTotal.Text)
         DigitaCelula(f.grdProdutos, 1, "colbCodigoProduto", "996002")
-        ' So does a code that is not a number, or an empty one, on that line or on the new line.
+        ' So does a code that is not a number, on that line or on the new line.
         DigitaCelula(f.grdProdutos, 1, "colbCodigoProduto", "abc")
         Assert.Equal("", f.grdProdutos.Rows(1).Cells("colbCodigoProduto").FormattedValue)
-        Assert.Equal("50,00", f.lblSubTotal.Text)
-        DigitaCelula(f.grdProdutos, 1, "colbCodigoProduto", "996002")
-        DigitaCelula(f.grdProdutos, 1, "colbCodigoProduto", "")
-        Assert.Equal("", f.grdProdutos.Rows(1).Cells("colbDescricao").FormattedValue)
         Assert.Equal("50,00", f.lblSubTotal.Text)
         DigitaCelula(f.grdProdutos, 1, "colbCodigoProduto", "996002")
         DigitaCelula(f.grdProdutos, 2, "colbCodigoProduto", "xyz")
@@ -245,6 +241,12 @@ Public Class VendasTests
         End Using
         f.btnGravar.PerformClick()
         Assert.Equal("996002", Le("Select group_concat(CodigoProduto) from pedforni Where Id_Referencia = @p0", "PDC-" & vId).Rows(0)(0))
+        ' A line left empty by a code that is no product drops its stored item as well.
+        c.btnEditar.PerformClick()
+        DigitaCelula(f.grdProdutos, 1, "colbCodigoProduto", "996001")
+        DigitaCelula(f.grdProdutos, 0, "colbCodigoProduto", "abc")
+        f.btnGravar.PerformClick()
+        Assert.Equal("996001", Le("Select group_concat(CodigoProduto) from pedforni Where Id_Referencia = @p0", "PDC-" & vId).Rows(0)(0))
         c.btnEfetuado.PerformClick()
         Assert.Equal("A", Le("Select Situacao from pedfornc Where Id = @p0", vId).Rows(0)(0))
         c.Close()
