@@ -333,6 +333,7 @@ Partial Public Class fConsultaEmissao
     End Sub
 
     Private Sub btnSegundaVia_Click(sender As Object, e As EventArgs) Handles btnSegundaVia.Click
+        If IsNothing(grdEmissao.CurrentRow) Then Exit Sub
         Dim sChave As String = grdEmissao.CurrentRow.Cells("colChaveDFe").FormattedValue
         If sChave = "" Then
             MsgBox("Não foi possível localizar a chave deste documento fiscal.", vbInformation, "Aviso")

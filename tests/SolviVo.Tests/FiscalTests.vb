@@ -474,6 +474,24 @@ Public Class FiscalTests
         Assert.Equal(vNFe.NFeIDE.ChaveDocumento, Le("Select ChaveDFe from dfec Where Id = @p0", vId))
     End Sub
 
+    ' A day with no document leaves the DF-e list empty: "2ª Via" then does nothing.
+    <Fact>
+    Public Sub ConsultaEmissao_ListaVazia_BotoesSemLinha()
+        TestDb.Inicia()
+        Dim f = SolviVo.My.MyProject.Forms.fConsultaEmissao
+        Abre(f)
+        Try
+            f.dtEDataInicio.Value = New Date(2000, 1, 3)
+            f.dtEDataFinal.Value = New Date(2000, 1, 3)
+            f.btnAtualizar.PerformClick()
+            Assert.Equal(0, f.grdEmissao.Rows.Count)
+            f.btnSegundaVia.PerformClick()
+        Finally
+            ' The other tests list today's documents on a new list.
+            f.Close()
+        End Try
+    End Sub
+
     ' An NF-e sent again after its authorisation gets the duplicate reply (204) with its key, and
     ' that note is retrieved from the relay.
     <Fact>
