@@ -544,6 +544,7 @@ Partial Public Class fConsultaEmissao
     End Sub
 
     Private Sub btnProdutosGp_Click(sender As Object, e As EventArgs) Handles btnProdutosGp.Click
+        If IsNothing(grdGrupos.CurrentRow) Then Exit Sub
         btnACProdutos.PN_Checked = True
         txtGrupoInterno.Text = grdGrupos.CurrentRow.Cells("gCodigoGrupo").FormattedValue
         lblGrupoInterno.Text = grdGrupos.CurrentRow.Cells("gCodigoGrupoP").FormattedValue

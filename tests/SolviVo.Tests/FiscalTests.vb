@@ -474,7 +474,8 @@ Public Class FiscalTests
         Assert.Equal(vNFe.NFeIDE.ChaveDocumento, Le("Select ChaveDFe from dfec Where Id = @p0", vId))
     End Sub
 
-    ' A day with no document leaves the DF-e list empty: "2ª Via" then does nothing.
+    ' A day with no document leaves the DF-e list and its groups empty: "2ª Via" and the groups'
+    ' "Produtos" then do nothing.
     <Fact>
     Public Sub ConsultaEmissao_ListaVazia_BotoesSemLinha()
         TestDb.Inicia()
@@ -486,6 +487,9 @@ Public Class FiscalTests
             f.btnAtualizar.PerformClick()
             Assert.Equal(0, f.grdEmissao.Rows.Count)
             f.btnSegundaVia.PerformClick()
+            f.btnAGrupos.PerformClick()
+            Assert.Equal(0, f.grdGrupos.Rows.Count)
+            f.btnProdutosGp.PerformClick()
         Finally
             ' The other tests list today's documents on a new list.
             f.Close()
