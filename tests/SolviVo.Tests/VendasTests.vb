@@ -185,8 +185,8 @@ Public Class VendasTests
         Produto("996002", "Produto Teste B", "25.50")
         vgADOComLoc.Comando_SQL("Delete from clientes Where Codigo = '000961'")
         vgADOComLoc.Comando_SQL("Insert into clientes (Codigo, Nome, CPF, Ativo) Values ('000961', 'Fornecedor Pedido', '', '1')")
-        vgADOComLoc.Comando_SQL("Delete from clientes Where Codigo = '000962' Or CPF = '111.444.777-35'")
-        vgADOComLoc.Comando_SQL("Insert into clientes (Codigo, Nome, CPF, Ativo) Values ('000962', 'Fornecedor CPF', '111.444.777-35', '1')")
+        vgADOComLoc.Comando_SQL("Delete from clientes Where Codigo = '000962' Or CPF = '111.444.777-35' Or Id = 962")
+        vgADOComLoc.Comando_SQL("Insert into clientes (Id, Codigo, Nome, CPF, Ativo) Values (962, '000962', 'Fornecedor CPF', '111.444.777-35', '1')")
 
         Dim f = Abre(SolviVo.My.MyProject.Forms.fPedidosForn)
         Digita(f.txtCodigoForn, "961")
