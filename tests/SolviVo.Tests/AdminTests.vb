@@ -19,6 +19,14 @@ Public Class AdminTests
         Application.DoEvents()
     End Sub
 
+    ' The maintenance screen, on its tab of tools.
+    Private Shared Function AbreManutencao() As fManutencao
+        Dim f = SolviVo.My.MyProject.Forms.fManutencao
+        Abre(f)
+        f.tabAbas.SelectedTab = f.TabPage2
+        Return f
+    End Function
+
 
     ' Answers (OK) the message boxes a job opens and keeps their texts.
     Private Class Mensagens
@@ -168,9 +176,7 @@ Public Class AdminTests
             Dim vId As Integer = Le("Select Max(Id) From clientes").Rows(0)(0)
             Le("Insert into pagamentos (CodigoCliente, Valor) Values ('T400', 1)")
             Dim vPgto As Integer = Le("Select Max(Id) From pagamentos").Rows(0)(0)
-            Dim f = SolviVo.My.MyProject.Forms.fManutencao
-            Abre(f)
-            f.tabAbas.SelectedTab = f.TabPage2
+            Dim f = AbreManutencao()
             f.PN_Tab1.SelectedTab = f.TabPage3
             f.chkTecnico.Checked = True
             f.txtSenha.Text = f.LblSenha.Text
@@ -192,9 +198,7 @@ Public Class AdminTests
         Try
             Le("Delete from _produtos")
             Le("Insert into _produtos (Ativo, CodigoProduto, CodigoBarras, Descricao) Values ('1', 'A1', '|7890000000011||7890000000028|', 'Parafuso Importado'), ('1', 'B2', '|7890000000035||7890000000042|', 'Porca Importada')")
-            Dim f = SolviVo.My.MyProject.Forms.fManutencao
-            Abre(f)
-            f.tabAbas.SelectedTab = f.TabPage2
+            Dim f = AbreManutencao()
             f.PN_Tab1.SelectedTab = f.TabPage3
             f.txtMySql.Text = "930001"
             f.PN_BtnFA2.PerformClick()
@@ -216,9 +220,7 @@ Public Class AdminTests
             ' Only this client lacks a registration date (the clients of other tests get one).
             Le("Update clientes Set DataCadastro = Now() Where DataCadastro is null")
             Le("Insert into clientes (Codigo, Nome, Ativo, KeyDate) Values ('T401', 'Cliente Sem Cadastro', '1', '2020-05-04 10:00:00')")
-            Dim f = SolviVo.My.MyProject.Forms.fManutencao
-            Abre(f)
-            f.tabAbas.SelectedTab = f.TabPage2
+            Dim f = AbreManutencao()
             f.PN_Tab1.SelectedTab = f.TabPage4
             f.PN_BtnFA12.PerformClick()
             f.Close()
@@ -239,9 +241,7 @@ Public Class AdminTests
         Try
             Le("Alter Table produtos Modify Id Int Auto_Increment Primary Key")
             Le("Insert into produtos (Id, CodigoProduto, Descricao) Values (1, '9', 'Prego'), (2, '100', 'Parafuso')")
-            Dim f = SolviVo.My.MyProject.Forms.fManutencao
-            Abre(f)
-            f.tabAbas.SelectedTab = f.TabPage2
+            Dim f = AbreManutencao()
             f.PN_Tab1.SelectedTab = f.TabPage3
             f.chkTecnico.Checked = True
             f.txtSenha.Text = f.LblSenha.Text

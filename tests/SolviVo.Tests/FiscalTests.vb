@@ -126,6 +126,8 @@ Public Class FiscalTests
         vNFe.NFeIDE.FinalidadeNFe = "1"
         vNFe.NFeIDE._CodigoOperacao = If(vTipoES = "0", "003", "001")
         vNFe.NFeIDE._DestinatarioId = "000951"
+        vNFe.NFeDestinatario = New NFeDestinatario With {.CPF = "529.982.247-25", .Nome = "Cliente Fiscal", .Logradouro = "Rua das Notas", .Numero = "10",
+                                                          .Bairro = "Centro", .Municipio = "Fortaleza", .CodigoMunicipio = "2304400", .UF = "CE", .CEP = "60000-000"}
         vNFe.NFeIDE.NaturezaOp = If(vTipoES = "0", "Devolução de Venda", "Venda de Mercadorias")
         vNFe.NFeIDE.DataHoraEmissao = CStr(Date.Now)
         Return vNFe
@@ -138,8 +140,6 @@ Public Class FiscalTests
     ''' </summary>
     Private Shared Function Autorizada(vTipoES As String, vQuantidade As String) As Integer
         Dim vNFe As NFe_VeltaTia = NovaNFe(vTipoES)
-        vNFe.NFeDestinatario = New NFeDestinatario With {.CPF = "529.982.247-25", .Nome = "Cliente Fiscal", .Logradouro = "Rua das Notas", .Numero = "10",
-                                                          .Bairro = "Centro", .Municipio = "Fortaleza", .CodigoMunicipio = "2304400", .UF = "CE", .CEP = "60000-000"}
         vNFe.NFeProdutos.Add(New NFeProduto With {.CodigoProduto = "995001", .Descricao = "Caneta Azul Fiscal", .NCM = "96081000", .CST = "0102", .CFOP = If(vTipoES = "0", "1202", "5102"),
                                                  .Quantidade = vQuantidade, .ValorUnitario = "2,50", .ValorTotal = CStr(CDbl(vQuantidade) * 2.5)})
         vNFe.NFeTotalizador.ValorTotalNota = CStr(CDbl(vQuantidade) * 2.5)
@@ -222,8 +222,6 @@ Public Class FiscalTests
         Relay()
         Cadastros()
         Dim vNFe As NFe_VeltaTia = NovaNFe("1")
-        vNFe.NFeDestinatario = New NFeDestinatario With {.CPF = "529.982.247-25", .Nome = "Cliente Fiscal", .Logradouro = "Rua das Notas", .Numero = "10",
-                                                          .Bairro = "Centro", .Municipio = "Fortaleza", .CodigoMunicipio = "2304400", .UF = "CE", .CEP = "60000-000"}
         For i = 1 To 12
             vNFe.NFeProdutos.Add(New NFeProduto With {.CodigoProduto = "995002", .Descricao = "Caderno Fiscal 96 Folhas Capa Dura Espiral Sortido " & i, .NCM = "48202000",
                                                      .CST = "0102", .CFOP = "5102", .Quantidade = "1", .ValorUnitario = "12,90", .ValorTotal = "12,90"})
@@ -504,8 +502,6 @@ Public Class FiscalTests
         Relay()
         Cadastros()
         Dim vNFe As NFe_VeltaTia = NovaNFe("1")
-        vNFe.NFeDestinatario = New NFeDestinatario With {.CPF = "529.982.247-25", .Nome = "Cliente Fiscal", .Logradouro = "Rua das Notas", .Numero = "10",
-                                                          .Bairro = "Centro", .Municipio = "Fortaleza", .CodigoMunicipio = "2304400", .UF = "CE", .CEP = "60000-000"}
         vNFe.NFeProdutos.Add(New NFeProduto With {.CodigoProduto = "995002", .Descricao = "Caderno Fiscal 96 Folhas", .NCM = "48202000", .CST = "0102", .CFOP = "5102",
                                                  .Quantidade = "1", .ValorUnitario = "12,90", .ValorTotal = "12,90"})
         vNFe.NFeTotalizador.ValorTotalNota = "12,90"
