@@ -133,6 +133,16 @@ Public Class FiscalTests
         Return vNFe
     End Function
 
+    ' An NF-e of one notebook to client 000951, saved and not yet sent; vId takes its dfec Id.
+    Private Shared Function CadernoGravado(ByRef vId As Integer) As NFe_VeltaTia
+        Dim vNFe As NFe_VeltaTia = NovaNFe("1")
+        vNFe.NFeProdutos.Add(New NFeProduto With {.CodigoProduto = "995002", .Descricao = "Caderno Fiscal 96 Folhas", .NCM = "48202000", .CST = "0102", .CFOP = "5102",
+                                                 .Quantidade = "1", .ValorUnitario = "12,90", .ValorTotal = "12,90"})
+        vNFe.NFeTotalizador.ValorTotalNota = "12,90"
+        Assert.True(vNFe.Grava_DFe(vgADOComLoc, vId, "", False))
+        Return vNFe
+    End Function
+
     ''' <summary>
     ''' An NF-e of pens to client 000951, saved and authorised through NFe_VeltaTia as fEmissaoNFe
     ''' does it; an entry (a return from the client, TipoES 0) moves the stock itself. Returns its
@@ -452,12 +462,8 @@ Public Class FiscalTests
         TestDb.Inicia()
         Relay()
         Cadastros()
-        Dim vNFe As NFe_VeltaTia = NovaNFe("1")
-        vNFe.NFeProdutos.Add(New NFeProduto With {.CodigoProduto = "995002", .Descricao = "Caderno Fiscal 96 Folhas", .NCM = "48202000", .CST = "0102", .CFOP = "5102",
-                                                 .Quantidade = "1", .ValorUnitario = "12,90", .ValorTotal = "12,90"})
-        vNFe.NFeTotalizador.ValorTotalNota = "12,90"
         Dim vId As Integer
-        Assert.True(vNFe.Grava_DFe(vgADOComLoc, vId, "", False))
+        Dim vNFe As NFe_VeltaTia = CadernoGravado(vId)
         Le("Update dfec Set Situacao = 'NT' Where Id = @p0", vId)
 
         Dim f = SolviVo.My.MyProject.Forms.fConsultaEmissao
@@ -501,12 +507,8 @@ Public Class FiscalTests
         TestDb.Inicia()
         Relay()
         Cadastros()
-        Dim vNFe As NFe_VeltaTia = NovaNFe("1")
-        vNFe.NFeProdutos.Add(New NFeProduto With {.CodigoProduto = "995002", .Descricao = "Caderno Fiscal 96 Folhas", .NCM = "48202000", .CST = "0102", .CFOP = "5102",
-                                                 .Quantidade = "1", .ValorUnitario = "12,90", .ValorTotal = "12,90"})
-        vNFe.NFeTotalizador.ValorTotalNota = "12,90"
         Dim vId As Integer
-        Assert.True(vNFe.Grava_DFe(vgADOComLoc, vId, "", False))
+        Dim vNFe As NFe_VeltaTia = CadernoGravado(vId)
         Dim f = SolviVo.My.MyProject.Forms.fEmissaoNFe
         Abre(f)
         f.Limpa_Tela()
